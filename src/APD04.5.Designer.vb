@@ -1,0 +1,56 @@
+Partial Class APD04
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btnCLEAR As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnCANCEL As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnSAVE As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents tbxUPDATE_DATE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl14 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents tbxUSER_ID As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl15 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents TbxYEAR As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblScreenName As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TbxBOY_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl4 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TbxVNAME As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl3 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TbxVCODE As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents TextEdit35 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit34 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit31 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit32 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit33 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit25 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit26 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit30 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit23 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit24 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit21 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit22 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxMAR_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxFEB_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxJAN_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxMAR_CAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxFEB_CAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxJAN_CAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxMAR_PAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxFEB_PAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxJAN_PAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxMAR_BAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxFEB_BAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxJAN_BAMT As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit5 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit18 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit4 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit17 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TextEdit16 As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxDEC_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxNOV_BAL As DevExpress.XtraEditors.TextEdit
+    Friend WithEvents TbxOCT_BAL As DevExpress.XtraEditors.TextEdit
+End Class

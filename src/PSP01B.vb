@@ -1,0 +1,6 @@
+''' <summary>
+''' Header controls and layout are built in the designer partial file.
+''' </summary>
+Public Class PSP01B
+
+End Class

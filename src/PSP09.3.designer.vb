@@ -1,0 +1,4 @@
+Partial Class PSP09
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class REF06
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class STP07
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class mainMenu
+    Inherits System.Windows.Forms.Form
+End Class
