@@ -52,9 +52,8 @@ Public Class selectServerForm
 
     Private Sub btnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelect.Click
         If setServer() Then
-            ' The form is hidden, not closed, so it stays loaded while the login dialog runs
-            ' modally.
-            Me.Hide()
+            ' Setting DialogResult ends this dialog once the login dialog, shown over it, has closed.
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             loginForm.ShowDialog()
         End If
     End Sub
@@ -97,7 +96,7 @@ Public Class selectServerForm
 
     Private Sub listServer_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles listServer.DoubleClick
         If setServer() Then
-            Me.Hide()
+            Me.DialogResult = Windows.Forms.DialogResult.OK
             loginForm.ShowDialog()
         End If
     End Sub

@@ -1,0 +1,17 @@
+' Stand-in for Crystal Reports (CrystalDecisions.ReportSource): a plain replacement written for this program.
+' The program's Cached*_Report classes implement ICachedReport; nothing here caches anything.
+Namespace CrystalDecisions.ReportSource
+
+    Public Interface ICachedReport
+        Property IsCacheable As Boolean
+        Property ShareDBLogonInfo As Boolean
+        Property CacheTimeOut As TimeSpan
+        Function CreateReport() As CrystalDecisions.CrystalReports.Engine.ReportDocument
+        Function GetCustomizedCacheKey(ByVal request As CrystalDecisions.Shared.RequestContext) As String
+    End Interface
+
+    Public Class CachedReportConstants
+        Public Shared ReadOnly DEFAULT_TIMEOUT As TimeSpan = TimeSpan.FromMinutes(10)
+    End Class
+
+End Namespace
