@@ -241,7 +241,7 @@ Public Class PSP04
                 sqlComm.Parameters.Add("@P_ITEM", SqlDbType.VarChar)
                 sqlComm.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
                 For Each dr As DataRow In DataTable1.Rows
-                    sqlComm.Parameters("@P_PS_NO").Value = dr("REFNO")
+                    sqlComm.Parameters("@P_PS_NO").Value = dr("PS_NO")
                     sqlComm.Parameters("@P_ITEM").Value = dr("ITEM")
                     sqlComm.ExecuteNonQuery()
                 Next

@@ -299,7 +299,7 @@ Public Class REF05
         End Try
     End Sub
 
-    Private Sub lkupCustCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub lkupCustCode_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles lkupCustCode.Leave
         If lkupCustCode.Text.Trim = "" Then
             lkupCustCode.EditValue = Nothing
             Exit Sub

@@ -104,7 +104,7 @@ Partial Public Class STP05
             cmdDetail.Parameters.Add("@P_OBJECT_NO", SqlDbType.VarChar, 255)
             cmdDetail.Parameters.Add("@P_EMPLOYEE", SqlDbType.VarChar, 255)
             cmdDetail.Parameters.Add("@P_GCODE", SqlDbType.VarChar, 255)
-            cmdDetail.Parameters.Add("@GSEC", SqlDbType.VarChar, 255)
+            cmdDetail.Parameters.Add("@P_SEC_FLAG", SqlDbType.VarChar, 255)
             cmdDetail.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
             cmdDetail.Parameters.Add("@OUT_REF_NO", SqlDbType.VarChar, 255)
             cmdDetail.Parameters("@OUT_REF_NO").Direction = ParameterDirection.Output

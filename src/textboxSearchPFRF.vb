@@ -37,10 +37,11 @@ Public Class textboxSearchPFRF
 
     Public Overrides Property Text() As String
         Get
+            If TbxKey Is Nothing Then Return ""
             Return TbxKey.Text
         End Get
         Set(ByVal value As String)
-            TbxKey.Text = value
+            If TbxKey IsNot Nothing Then TbxKey.Text = value
         End Set
     End Property
 
@@ -249,7 +250,7 @@ Public Class textboxSearchPFRF
     End Sub
 #End Region
 
-    ''' <summary>A flat button that draws its arrow; it takes no focus from the box.</summary>
+    ''' <summary>A flat button that draws its arrow.</summary>
     Friend Class SearchButton
         Inherits Button
 
@@ -264,7 +265,6 @@ Public Class textboxSearchPFRF
         Public Glyph As Shape
 
         Public Sub New()
-            SetStyle(ControlStyles.Selectable, False)
             FlatStyle = FlatStyle.Flat
             FlatAppearance.BorderColor = SystemColors.ControlDark
             BackColor = SystemColors.Control

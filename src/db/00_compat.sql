@@ -66,11 +66,11 @@ CREATE FUNCTION month(d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
 CREATE FUNCTION day(d timestamp) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
     AS $$ SELECT extract(day FROM d)::integer $$;
 CREATE FUNCTION year(d text) RETURNS integer LANGUAGE sql STABLE STRICT
-    AS $$ SELECT year(d::timestamp) $$;
+    AS $$ SELECT year(CASE WHEN d ~ '^\s*\d{4}\s*$' THEN trim(d) || '-01-01' ELSE d END::timestamp) $$;
 CREATE FUNCTION month(d text) RETURNS integer LANGUAGE sql STABLE STRICT
-    AS $$ SELECT month(d::timestamp) $$;
+    AS $$ SELECT month(CASE WHEN d ~ '^\s*\d{4}\s*$' THEN trim(d) || '-01-01' ELSE d END::timestamp) $$;
 CREATE FUNCTION day(d text) RETURNS integer LANGUAGE sql STABLE STRICT
-    AS $$ SELECT day(d::timestamp) $$;
+    AS $$ SELECT day(CASE WHEN d ~ '^\s*\d{4}\s*$' THEN trim(d) || '-01-01' ELSE d END::timestamp) $$;
 
 -- STR(number[, length]): the number rounded to a whole number, right-aligned in length
 -- characters (10 by default); '*' x length when it does not fit.

@@ -278,7 +278,6 @@ Namespace DevExpress.XtraBars
                 AddHandler tb.TextChanged, Sub(s, e) EditValue = tb.Text
                 t = tb
             End If
-            t.AutoSize = False
             t.Width = Width
             If _editValue IsNot Nothing Then t.Text = _editValue.ToString()
             Return t
@@ -379,7 +378,7 @@ Namespace DevExpress.XtraBars
             Dim docks() As DockStyle = {DockStyle.Top, DockStyle.Bottom, DockStyle.Left, DockStyle.Right}
             For i As Integer = 0 To Math.Min(DockControls.Count, docks.Length) - 1
                 DockControls(i).Dock = docks(i)
-                DockControls(i).Size = New Size(0, 0)
+                DockControls(i).Visible = False
             Next
 
             ' Top bars in DockRow order; added last-first so that row 0 ends up topmost.

@@ -378,12 +378,17 @@ Namespace DevExpress.XtraEditors
             End If
             pc.Visible = True
             mDropDown.Show(Me, New Point(0, Height))
+            pc.SelectNextControl(Nothing, True, True, True, False)
         End Sub
 
         Private Sub DropDownClosing(sender As Object, e As ToolStripDropDownClosingEventArgs)
             Dim ce As New CancelEventArgs
             RaiseEvent QueryCloseUp(Me, ce)
-            If ce.Cancel AndAlso e.CloseReason <> ToolStripDropDownCloseReason.CloseCalled Then e.Cancel = True
+            If ce.Cancel AndAlso e.CloseReason <> ToolStripDropDownCloseReason.CloseCalled Then
+                e.Cancel = True
+            ElseIf e.CloseReason <> ToolStripDropDownCloseReason.AppClicked Then
+                BeginInvoke(New MethodInvoker(Sub() Focus()))
+            End If
         End Sub
 
         Public Sub ClosePopup()

@@ -1069,7 +1069,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Finally
                 _suppress -= 1
             End Try
-            _lastRow = CurrentRowView()
             CheckFocusChange()
         End Sub
 

@@ -1,8 +1,9 @@
 ' SQL Server stand-in over PostgreSQL, written for this program: reads T-SQL text (tokens, statements, IF/BEGIN/END
 ' blocks) and rewrites each statement into PostgreSQL. It rewrites the T-SQL features this program's SQL uses:
 ' [bracketed] names, dbo. prefixes, TOP n / TOP (x) (to LIMIT), CONVERT(type, x[, style]), ISNULL, GETDATE(),
-' SUBSTRING, STR, YEAR/MONTH/DAY, LIKE (case-insensitive, as the server's collation), the old *= / =* outer join,
-' DELETE without FROM, INSERT without INTO, N'..' literals, bare column aliases and @parameters (as literals).
+' SUBSTRING, STR, YEAR/MONTH/DAY, LIKE (case-insensitive, as the server's collation), ORDER BY (NULL first, as
+' SQL Server sorts it), the old *= / =* outer join, DELETE without FROM, INSERT without INTO, N'..' literals,
+' bare column aliases and @parameters (as literals).
 ' String '+' is left to the tds.+ operator that compat.sql makes in every database.
 
 ''' <summary>A T-SQL error the stand-in raises itself, with SQL Server's error number.</summary>
@@ -66,6 +67,7 @@ End Class
 ''' <summary>A parameter value as it goes into the PostgreSQL text.</summary>
 Public Class ParamLiteral
     Public Quoted As String     ' 'text' (typed by its context in PostgreSQL) or NULL
+    Public Typed As String      ' in statements: a datetime as a timestamp; Nothing for others (Quoted)
     Public Bare As String       ' a number as a number, used next to arithmetic operators; Nothing for others
 End Class
 
@@ -234,7 +236,7 @@ Public Class TSql
 
     ''' <summary>
     ''' The names SQL Server would give the columns of a SELECT statement: each item's alias, or its column name as
-    ''' written, or "" for an expression. Nothing when the list has a * or the statement is no SELECT.
+    ''' written, or "" for an expression; Nothing in the list for a * item. Nothing when the statement is no SELECT.
     ''' </summary>
     Public Shared Function OutputNames(t As List(Of Tok)) As List(Of String)
         If t.Count = 0 OrElse Not t(0).Is("SELECT") Then Return Nothing
@@ -255,7 +257,7 @@ Public Class TSql
             If a >= 0 Then
                 names.Add(t(a).Text)
             ElseIf t(y - 1).IsOp("*") Then
-                Return Nothing
+                names.Add(Nothing)
             ElseIf (t(y - 1).Kind = TokKind.Word OrElse t(y - 1).Kind = TokKind.Quoted) AndAlso
                    (y - x = 1 OrElse t(y - 2).IsOp(".")) AndAlso Not IsKeyword(t(y - 1)) Then
                 names.Add(t(y - 1).Text)
@@ -401,7 +403,7 @@ Public Class TSql
                     If p.Bare IsNot Nothing AndAlso (IsArith(prev) OrElse IsArith(nextTok)) Then
                         o.Add(p.Bare)
                     Else
-                        o.Add(p.Quoted)
+                        o.Add(If(p.Typed, p.Quoted))
                     End If
                 Case TokKind.Quoted, TokKind.Word
                     If nextTok IsNot Nothing AndAlso nextTok.IsOp(".") AndAlso String.Equals(k.Text, "dbo", StringComparison.OrdinalIgnoreCase) Then
@@ -422,6 +424,14 @@ Public Class TSql
                         o.Add("INSERT INTO")
                     ElseIf k.Is("LIKE") Then
                         o.Add("ILIKE")
+                    ElseIf k.Is("ORDER") AndAlso nextTok IsNot Nothing AndAlso nextTok.Is("BY") Then
+                        ' NULL sorts below every value in SQL Server
+                        Dim keys As New List(Of String)
+                        For Each r In Split(t, i + 2, b, ",")
+                            keys.Add(Seq(t, r.Item1, r.Item2) & If(t(r.Item2 - 1).Is("DESC"), " NULLS LAST", " NULLS FIRST"))
+                        Next
+                        o.Add("ORDER BY " & String.Join(", ", keys))
+                        Exit While
                     Else
                         o.Add(k.Text)
                     End If
@@ -678,7 +688,7 @@ Public Class TSql
             If sb.Length > 0 Then
                 Dim last = sb(sb.Length - 1)
                 Dim first = piece(0)
-                If Not (last = "."c OrElse last = "("c OrElse first = "."c OrElse first = ","c OrElse first = ")"c) Then sb.Append(" "c)
+                If Not (last = "."c OrElse last = "("c OrElse piece = "." OrElse first = ","c OrElse first = ")"c) Then sb.Append(" "c)
             End If
             sb.Append(piece)
         End Sub

@@ -126,6 +126,7 @@ Public Class TdsColumn
                     dt = Date.Parse(CStr(v), CultureInfo.InvariantCulture)
                 Else
                     dt = CDate(v)
+                    If dt.Kind = DateTimeKind.Utc Then dt = dt.ToLocalTime()
                 End If
                 Dim days = CInt((dt.Date - Epoch).TotalDays)
                 Dim ticks = CLng(Math.Round(dt.TimeOfDay.Ticks / 10000D * 0.3D))

@@ -376,12 +376,21 @@ Public Class TdsSession
                     r.GetValues(values)
                     rows.Add(values)
                 End While
+                ' A * item stands for the fields between the items before it and the items after it.
+                Dim star = If(names Is Nothing, -1, names.IndexOf(Nothing))
+                Dim known = names IsNot Nothing AndAlso names.Where(Function(n) n Is Nothing).Count() <= 1 AndAlso
+                            (If(star < 0, names.Count = r.FieldCount, names.Count - 1 <= r.FieldCount))
                 Dim cols As New List(Of TdsColumn)
                 For i = 0 To r.FieldCount - 1
-                    Dim name As String
-                    If names IsNot Nothing AndAlso names.Count = r.FieldCount Then
-                        name = names(i)
-                    Else
+                    Dim name As String = Nothing
+                    If known Then
+                        If star < 0 OrElse i < star Then
+                            name = names(i)
+                        ElseIf i >= r.FieldCount - (names.Count - 1 - star) Then
+                            name = names(i - r.FieldCount + names.Count)
+                        End If
+                    End If
+                    If name Is Nothing Then
                         name = r.GetName(i)
                         If name = "?column?" Then name = ""
                         If name = name.ToLowerInvariant() Then name = name.ToUpperInvariant()
@@ -470,11 +479,17 @@ Public Class TdsSession
 
     ' ---------------------------------------------------------------- parameters
 
-    ''' <summary>A parameter value as PostgreSQL text: quoted, so PostgreSQL types it from where it stands.</summary>
+    ''' <summary>
+    ''' A parameter value as PostgreSQL text: quoted, so PostgreSQL types it from where it stands (in a statement a
+    ''' datetime is a timestamp, as in T-SQL; a number next to + - * / % stays a number).
+    ''' </summary>
     Private Shared Function Literal(v As Object) As ParamLiteral
         If v Is Nothing OrElse v Is DBNull.Value Then Return New ParamLiteral With {.Quoted = "NULL"}
         If TypeOf v Is String Then Return New ParamLiteral With {.Quoted = TSql.QuoteString(CStr(v))}
-        If TypeOf v Is Date Then Return New ParamLiteral With {.Quoted = "'" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture) & "'"}
+        If TypeOf v Is Date Then
+            Dim q = "'" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture) & "'"
+            Return New ParamLiteral With {.Quoted = q, .Typed = "CAST(" & q & " AS timestamp)"}
+        End If
         If TypeOf v Is Boolean Then
             Dim b = If(CBool(v), "1", "0")
             Return New ParamLiteral With {.Quoted = "'" & b & "'", .Bare = b}

@@ -1,0 +1,434 @@
+-- Stored procedures of the reference-data screens (REF05, REF13, REF17, REF22, STF01, STF02, PED00),
+-- written as PostgreSQL functions under the callers' names and parameter names (called in named
+-- notation; every parameter DEFAULT NULL). Values come as text: a blank text is NULL, numbers as
+-- typed, flags '*' or NULL.
+--
+-- The pattern, worked out from the forms:
+--   *_PROC001 (REF05 with p_ACTION 'A' add / 'U' update, the others without: add or update by key)
+--       saves the record on screen.
+--   *_PROC002 marks the record cancelled ('*', with the date where the table keeps one); the
+--       form reads the flag back and offers RE-USE. *_PROC003 clears the flag again.
+--   REF13 and REF17 keep the cancel flag as a check box that SAVE stores; their DELETE removes the
+--       record (the form then clears and reloads its lookup list without it).
+-- Every write records the user (p_USER_ID) and the time in USER_ID / UPDATE_DATE.
+
+-- The stock levels REF05 and REF17 read back into boxes whose masks take whole numbers only
+-- ([0-9]+, [1-9]\d*) are whole numbers; REF17's re-order point takes up to two decimals as typed.
+ALTER TABLE PS_MODEL ALTER COLUMN RE_ORDER TYPE integer;
+ALTER TABLE PS_MODEL ALTER COLUMN MIN_PRO TYPE integer;
+ALTER TABLE PS_MODEL ALTER COLUMN MAX_PRO TYPE integer;
+ALTER TABLE PS_MODEL ALTER COLUMN SAFETY_ST TYPE integer;
+ALTER TABLE PS_GOODS ALTER COLUMN ORDER_QTY TYPE integer;
+ALTER TABLE PS_GOODS ALTER COLUMN PCS_CAR TYPE integer;
+ALTER TABLE PS_GOODS ALTER COLUMN REORDER TYPE numeric;
+
+-- A text value: trimmed, blank = NULL.
+CREATE OR REPLACE FUNCTION ref_txt(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
+    SELECT nullif(trim(p), '')
+$$;
+
+-- A number sent as text ('' or NULL = NULL; thousands separators dropped).
+CREATE OR REPLACE FUNCTION ref_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
+    SELECT nullif(replace(trim(p), ',', ''), '')::numeric
+$$;
+
+-- A flag: '*' when set, else NULL.
+CREATE OR REPLACE FUNCTION ref_flag(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
+    SELECT CASE WHEN trim(p) = '*' THEN '*' END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- REF05: models (PS_MODEL; cancelled = CANCEL '*' with CANCEL_DATE).
+
+-- REF05_PROC001: adds ('A') or updates ('U') the model with the values on screen.
+CREATE OR REPLACE FUNCTION ref05_proc001(
+    p_action text DEFAULT NULL,
+    p_model text DEFAULT NULL,
+    p_project text DEFAULT NULL,
+    p_ccode text DEFAULT NULL,
+    p_lot_chr text DEFAULT NULL,
+    p_car_name text DEFAULT NULL,
+    p_code_group text DEFAULT NULL,
+    p_re_order text DEFAULT NULL,
+    p_min_pro text DEFAULT NULL,
+    p_max_pro text DEFAULT NULL,
+    p_safety_st text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_model) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก [รุ่น] ก่อนบันทึกข้อมูล';
+    END IF;
+    IF p_action = 'A' THEN
+        IF EXISTS (SELECT 1 FROM PS_MODEL WHERE MODEL = trim(p_model)) THEN
+            RAISE EXCEPTION 'Model [%] already exists.', trim(p_model);
+        END IF;
+    ELSIF p_action IS DISTINCT FROM 'U' THEN
+        RAISE EXCEPTION 'Unknown save action [%].', p_action;
+    END IF;
+    UPDATE PS_MODEL SET PROJECT = ref_txt(p_project), CCODE = ref_txt(p_ccode),
+                        LOT_CHR = ref_txt(p_lot_chr), CAR_NAME = ref_txt(p_car_name),
+                        CODE_GROUP = ref_txt(p_code_group), RE_ORDER = ref_num(p_re_order),
+                        MIN_PRO = ref_num(p_min_pro), MAX_PRO = ref_num(p_max_pro),
+                        SAFETY_ST = ref_num(p_safety_st), USER_ID = p_user_id,
+                        UPDATE_DATE = localtimestamp(0)
+    WHERE MODEL = trim(p_model);
+    IF NOT FOUND THEN
+        INSERT INTO PS_MODEL (MODEL, PROJECT, CCODE, LOT_CHR, CAR_NAME, CODE_GROUP, RE_ORDER,
+                              MIN_PRO, MAX_PRO, SAFETY_ST, USER_ID, UPDATE_DATE)
+        VALUES (trim(p_model), ref_txt(p_project), ref_txt(p_ccode), ref_txt(p_lot_chr),
+                ref_txt(p_car_name), ref_txt(p_code_group), ref_num(p_re_order), ref_num(p_min_pro),
+                ref_num(p_max_pro), ref_num(p_safety_st), p_user_id, localtimestamp(0));
+    END IF;
+END
+$$;
+
+-- REF05_PROC002: cancels the model as of today (the form then offers RE-USE).
+CREATE OR REPLACE FUNCTION ref05_proc002(
+    p_model text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_MODEL SET CANCEL = '*', CANCEL_DATE = current_date, USER_ID = p_user_id,
+                        UPDATE_DATE = localtimestamp(0)
+    WHERE MODEL = trim(p_model);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Model [%] not found.', trim(p_model);
+    END IF;
+END
+$$;
+
+-- REF05_PROC003: takes the cancelled model back into use.
+CREATE OR REPLACE FUNCTION ref05_proc003(
+    p_model text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_MODEL SET CANCEL = NULL, CANCEL_DATE = NULL, USER_ID = p_user_id,
+                        UPDATE_DATE = localtimestamp(0)
+    WHERE MODEL = trim(p_model);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Model [%] not found.', trim(p_model);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- REF13: projects (PS_PROJECT). The cancel check box is saved with the record; CANCEL_DATE is the
+-- day it was first ticked and goes when it is cleared.
+
+-- REF13_SAVE: adds or updates the project.
+CREATE OR REPLACE FUNCTION ref13_save(
+    p_project text DEFAULT NULL,
+    p_project_name text DEFAULT NULL,
+    p_ccode text DEFAULT NULL,
+    p_max_pro text DEFAULT NULL,
+    p_min_pro text DEFAULT NULL,
+    p_cancel_flag text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_project) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก PROJECT Code';
+    END IF;
+    INSERT INTO PS_PROJECT (PROJECT, PROJECT_NAME, CCODE, MAX_PRO, MIN_PRO, CANCEL_FLAG, CANCEL_DATE,
+                            USER_ID, UPDATE_DATE)
+    VALUES (trim(p_project), ref_txt(p_project_name), ref_txt(p_ccode), ref_num(p_max_pro),
+            ref_num(p_min_pro), ref_flag(p_cancel_flag),
+            CASE WHEN ref_flag(p_cancel_flag) = '*' THEN current_date END,
+            p_user_id, localtimestamp(0))
+    ON CONFLICT (PROJECT) DO UPDATE SET
+        PROJECT_NAME = excluded.PROJECT_NAME, CCODE = excluded.CCODE, MAX_PRO = excluded.MAX_PRO,
+        MIN_PRO = excluded.MIN_PRO, CANCEL_FLAG = excluded.CANCEL_FLAG,
+        CANCEL_DATE = CASE WHEN excluded.CANCEL_FLAG = '*'
+                           THEN coalesce(CASE WHEN PS_PROJECT.CANCEL_FLAG = '*' THEN PS_PROJECT.CANCEL_DATE END,
+                                         excluded.CANCEL_DATE) END,
+        USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- REF13_DELETE: deletes the project.
+CREATE OR REPLACE FUNCTION ref13_delete(
+    p_project text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_PROJECT WHERE PROJECT = trim(p_project);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'ไม่พบข้อมูล Project %', trim(p_project);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- REF17: goods codes (PS_GOODS). Cancel check box and DELETE as in REF13.
+
+-- REF17_SAVE: adds or updates the goods code.
+CREATE OR REPLACE FUNCTION ref17_save(
+    p_goods_code text DEFAULT NULL,
+    p_goods_type text DEFAULT NULL,
+    p_part_no text DEFAULT NULL,
+    p_goods_name text DEFAULT NULL,
+    p_outsize_flag text DEFAULT NULL,
+    p_reorder text DEFAULT NULL,
+    p_order_qty text DEFAULT NULL,
+    p_cust_code text DEFAULT NULL,
+    p_st_area text DEFAULT NULL,
+    p_pcs_car text DEFAULT NULL,
+    p_project text DEFAULT NULL,
+    p_item text DEFAULT NULL,
+    p_group_project text DEFAULT NULL,
+    p_group_series text DEFAULT NULL,
+    p_group_goods text DEFAULT NULL,
+    p_lot_leader text DEFAULT NULL,
+    p_seller_code text DEFAULT NULL,
+    p_cancel_flag text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_goods_code) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก GOODS CODE';
+    END IF;
+    INSERT INTO PS_GOODS (GOODS_CODE, GOODS_TYPE, PART_NO, GOODS_NAME, OUTSIZE_FLAG, REORDER,
+                          ORDER_QTY, CUST_CODE, ST_AREA, PCS_CAR, PROJECT, ITEM, GROUP_PROJECT,
+                          GROUP_SERIES, GROUP_GOODS, LOT_LEADER, SELLER_CODE, CANCEL_FLAG,
+                          CANCEL_DATE, USER_ID, UPDATE_DATE)
+    VALUES (trim(p_goods_code), ref_txt(p_goods_type), ref_txt(p_part_no), ref_txt(p_goods_name),
+            ref_flag(p_outsize_flag), ref_num(p_reorder), ref_num(p_order_qty), ref_txt(p_cust_code),
+            ref_txt(p_st_area), ref_num(p_pcs_car), ref_txt(p_project), ref_txt(p_item),
+            ref_txt(p_group_project), ref_txt(p_group_series), ref_txt(p_group_goods),
+            ref_txt(p_lot_leader), ref_txt(p_seller_code), ref_flag(p_cancel_flag),
+            CASE WHEN ref_flag(p_cancel_flag) = '*' THEN current_date END,
+            p_user_id, localtimestamp(0))
+    ON CONFLICT (GOODS_CODE) DO UPDATE SET
+        GOODS_TYPE = excluded.GOODS_TYPE, PART_NO = excluded.PART_NO,
+        GOODS_NAME = excluded.GOODS_NAME, OUTSIZE_FLAG = excluded.OUTSIZE_FLAG,
+        REORDER = excluded.REORDER, ORDER_QTY = excluded.ORDER_QTY, CUST_CODE = excluded.CUST_CODE,
+        ST_AREA = excluded.ST_AREA, PCS_CAR = excluded.PCS_CAR, PROJECT = excluded.PROJECT,
+        ITEM = excluded.ITEM, GROUP_PROJECT = excluded.GROUP_PROJECT,
+        GROUP_SERIES = excluded.GROUP_SERIES, GROUP_GOODS = excluded.GROUP_GOODS,
+        LOT_LEADER = excluded.LOT_LEADER, SELLER_CODE = excluded.SELLER_CODE,
+        CANCEL_FLAG = excluded.CANCEL_FLAG,
+        CANCEL_DATE = CASE WHEN excluded.CANCEL_FLAG = '*'
+                           THEN coalesce(CASE WHEN PS_GOODS.CANCEL_FLAG = '*' THEN PS_GOODS.CANCEL_DATE END,
+                                         excluded.CANCEL_DATE) END,
+        USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- REF17_DELETE: deletes the goods code.
+CREATE OR REPLACE FUNCTION ref17_delete(
+    p_goods_code text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_GOODS WHERE GOODS_CODE = trim(p_goods_code);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'ไม่พบข้อมูลสินค้ารหัส %', trim(p_goods_code);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- STF01: special stores (PS_SPECIAL_STORE).
+
+-- STF01_PROC001: adds or updates the special store.
+CREATE OR REPLACE FUNCTION stf01_proc001(
+    p_stf_code text DEFAULT NULL,
+    p_stf_name text DEFAULT NULL,
+    p_stf_type text DEFAULT NULL,
+    p_stf_gcode text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_stf_code) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอกรหัสทะเบียน';
+    END IF;
+    INSERT INTO PS_SPECIAL_STORE (STF_CODE, STF_NAME, STF_TYPE, STF_GCODE, USER_ID, UPDATE_DATE)
+    VALUES (trim(p_stf_code), ref_txt(p_stf_name), ref_txt(p_stf_type), ref_txt(p_stf_gcode),
+            p_user_id, localtimestamp(0))
+    ON CONFLICT (STF_CODE) DO UPDATE SET
+        STF_NAME = excluded.STF_NAME, STF_TYPE = excluded.STF_TYPE, STF_GCODE = excluded.STF_GCODE,
+        USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- STF01_PROC002: cancels the special store (the form then offers RE-USE).
+CREATE OR REPLACE FUNCTION stf01_proc002(
+    p_stf_code text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_SPECIAL_STORE SET CANCEL_FLAG = '*', USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE STF_CODE = trim(p_stf_code);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Special store [%] not found.', trim(p_stf_code);
+    END IF;
+END
+$$;
+
+-- STF01_PROC003: takes the cancelled special store back into use.
+CREATE OR REPLACE FUNCTION stf01_proc003(
+    p_stf_code text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_SPECIAL_STORE SET CANCEL_FLAG = NULL, USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE STF_CODE = trim(p_stf_code);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Special store [%] not found.', trim(p_stf_code);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- STF02: special store types (PS_SPECIAL_STORE_TYPE).
+
+-- STF02_PROC001: adds or updates the type.
+CREATE OR REPLACE FUNCTION stf02_proc001(
+    p_stf_type text DEFAULT NULL,
+    p_type_name text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_stf_type) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอกรหัสประเภท';
+    END IF;
+    INSERT INTO PS_SPECIAL_STORE_TYPE (STF_TYPE, TYPE_NAME, USER_ID, UPDATE_DATE)
+    VALUES (trim(p_stf_type), ref_txt(p_type_name), p_user_id, localtimestamp(0))
+    ON CONFLICT (STF_TYPE) DO UPDATE SET
+        TYPE_NAME = excluded.TYPE_NAME, USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- STF02_PROC002: cancels the type (the form then offers RE-USE).
+CREATE OR REPLACE FUNCTION stf02_proc002(
+    p_stf_type text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_SPECIAL_STORE_TYPE SET CANCEL_FLAG = '*', USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE STF_TYPE = trim(p_stf_type);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Special store type [%] not found.', trim(p_stf_type);
+    END IF;
+END
+$$;
+
+-- STF02_PROC003: takes the cancelled type back into use.
+CREATE OR REPLACE FUNCTION stf02_proc003(
+    p_stf_type text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_SPECIAL_STORE_TYPE SET CANCEL_FLAG = NULL, USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE STF_TYPE = trim(p_stf_type);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Special store type [%] not found.', trim(p_stf_type);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- PED00: departments (PS_DEPARTMENT; the form shows UPDATE_TIME as the update date).
+
+-- PED00_PROC001: adds or updates the department.
+CREATE OR REPLACE FUNCTION ped00_proc001(
+    p_gcode text DEFAULT NULL,
+    p_gname text DEFAULT NULL,
+    p_gposition text DEFAULT NULL,
+    p_gname_eng text DEFAULT NULL,
+    p_gposit_eng text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_gcode) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก GCODE';
+    END IF;
+    INSERT INTO PS_DEPARTMENT (GCODE, GNAME, GPOSITION, GNAME_ENG, GPOSIT_ENG, USER_ID,
+                               UPDATE_DATE, UPDATE_TIME)
+    VALUES (trim(p_gcode), ref_txt(p_gname), ref_txt(p_gposition), ref_txt(p_gname_eng),
+            ref_txt(p_gposit_eng), p_user_id, localtimestamp(0), localtimestamp(0))
+    ON CONFLICT (GCODE) DO UPDATE SET
+        GNAME = excluded.GNAME, GPOSITION = excluded.GPOSITION, GNAME_ENG = excluded.GNAME_ENG,
+        GPOSIT_ENG = excluded.GPOSIT_ENG, USER_ID = excluded.USER_ID,
+        UPDATE_DATE = excluded.UPDATE_DATE, UPDATE_TIME = excluded.UPDATE_TIME;
+END
+$$;
+
+-- PED00_PROC002: cancels the department as of today.
+CREATE OR REPLACE FUNCTION ped00_proc002(
+    p_gcode text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_DEPARTMENT SET CANCEL_FLAG = '*', CANCEL_DATE = current_date, USER_ID = p_user_id,
+                             UPDATE_DATE = localtimestamp(0), UPDATE_TIME = localtimestamp(0)
+    WHERE GCODE = trim(p_gcode);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Department [%] not found.', trim(p_gcode);
+    END IF;
+END
+$$;
+
+-- PED00_PROC003: takes the cancelled department back into use.
+CREATE OR REPLACE FUNCTION ped00_proc003(
+    p_gcode text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_DEPARTMENT SET CANCEL_FLAG = NULL, CANCEL_DATE = NULL, USER_ID = p_user_id,
+                             UPDATE_DATE = localtimestamp(0), UPDATE_TIME = localtimestamp(0)
+    WHERE GCODE = trim(p_gcode);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Department [%] not found.', trim(p_gcode);
+    END IF;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- REF22: machine groups (PS_MC_GROUP).
+
+-- REF22_PROC001: adds or updates the machine group.
+CREATE OR REPLACE FUNCTION ref22_proc001(
+    p_mcgroup text DEFAULT NULL,
+    p_mcgroup_name text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF ref_txt(p_mcgroup) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอกรหัสกลุ่มเครื่องจักร';
+    END IF;
+    INSERT INTO PS_MC_GROUP (MCGROUP, MCGROUP_NAME, USER_ID, UPDATE_DATE)
+    VALUES (trim(p_mcgroup), ref_txt(p_mcgroup_name), p_user_id, localtimestamp(0))
+    ON CONFLICT (MCGROUP) DO UPDATE SET
+        MCGROUP_NAME = excluded.MCGROUP_NAME, USER_ID = excluded.USER_ID,
+        UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- REF22_PROC002: cancels the machine group (the form then offers RE-USE).
+CREATE OR REPLACE FUNCTION ref22_proc002(
+    p_mcgroup text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_MC_GROUP SET CANCEL_FLAG = '*', USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE MCGROUP = trim(p_mcgroup);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Machine group [%] not found.', trim(p_mcgroup);
+    END IF;
+END
+$$;
+
+-- REF22_PROC003: takes the cancelled machine group back into use.
+CREATE OR REPLACE FUNCTION ref22_proc003(
+    p_mcgroup text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    UPDATE PS_MC_GROUP SET CANCEL_FLAG = NULL, USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE MCGROUP = trim(p_mcgroup);
+    IF NOT FOUND THEN
+        RAISE EXCEPTION 'Machine group [%] not found.', trim(p_mcgroup);
+    END IF;
+END
+$$;

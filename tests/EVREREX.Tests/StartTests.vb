@@ -1,0 +1,87 @@
+' The start job: server choice, sign-in and the main window, and the settings rules behind it.
+Imports System.IO
+
+Public Class StartTests
+    <Fact>
+    Public Sub SignInOpensTheMainWindowWithTheUserAndPeriod()
+        Dim main = App.Main()
+        UI.Run(Sub()
+                   Assert.True(main.Visible)
+                   Assert.Equal(FormWindowState.Maximized, main.WindowState)
+                   Assert.Equal("ADMIN", CStr(Configuration.LoginUser))
+                   Assert.Equal(Date.Today.Month.ToString, main.barLblMonth.Caption)
+                   Assert.Equal(Date.Today.Year.ToString, main.barLblYear.Caption)
+                   Assert.True(main.mnuSTP00.Enabled)
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub WrongPasswordSaysSoAndStays()
+        App.Main()
+        UI.ClearSaid()
+        Dim stayed As Boolean
+        UI.WhenShown(Of loginForm)(Sub(f)
+                                       f.tbxUserID.Text = "ADMIN"
+                                       f.tbxPassword.Text = "wrong"
+                                       f.btnOK.PerformClick()
+                                       stayed = f.Visible
+                                       f.Close()
+                                   End Sub)
+        UI.Run(Sub() Call New loginForm().ShowDialog())
+        Assert.True(stayed)
+        Assert.NotEqual("", UI.LastSaid())
+        Assert.Equal("ADMIN", CStr(Configuration.LoginUser))
+    End Sub
+End Class
+
+Public Class ConfigurationTests
+    Private Shared Function WriteIni(ByVal text As String) As String
+        Dim path = System.IO.Path.GetTempFileName()
+        File.WriteAllText(path, text)
+        Return path
+    End Function
+
+    Private Shared Function ThisNetwork() As String
+        For Each ip In System.Net.Dns.GetHostEntry(String.Empty).AddressList
+            If ip.AddressFamily = Net.Sockets.AddressFamily.InterNetwork Then
+                Dim s = ip.ToString()
+                Return s.Substring(0, s.LastIndexOf("."))
+            End If
+        Next
+        Return ""
+    End Function
+
+    <Fact>
+    Public Sub ConfigLoaderPicksTheOneServerOfThisNetwork()
+        Dim ini = WriteIni("[GENERAL]" & vbLf & "DATABASE_COUNT=2" & vbLf &
+                           "[DATABASE_01]" & vbLf & "DESCRIPTION=OTHER" & vbLf & "IPFORMAT=10.99.99" & vbLf &
+                           "[DATABASE_02]" & vbLf & "DESCRIPTION=HERE" & vbLf & "IPFORMAT=" & ThisNetwork() & vbLf &
+                           "DATABASE_ACCOUNT=ACC2" & vbLf)
+        Dim found = Configuration.ConfigLoader(ini)
+        Assert.Equal(New Object() {2}, found.ToArray())
+        Assert.Equal("HERE", CStr(Configuration.CFDescription))
+        Assert.Equal("ACC2", CStr(Configuration.CFAccountDatabase))
+        Assert.Equal("XXX", CStr(Configuration.CFDataSource))
+    End Sub
+
+    <Fact>
+    Public Sub ConfigLoaderSelectsNothingWhenAutoSelectIsFalse()
+        Dim ini = WriteIni("[GENERAL]" & vbLf & "AUTO_SELECT_SERVER=false" & vbLf &
+                           "[DATABASE_01]" & vbLf & "IPFORMAT=" & ThisNetwork() & vbLf)
+        Assert.Empty(Configuration.ConfigLoader(ini))
+    End Sub
+
+    <Fact>
+    Public Sub SelectedBranchMatchesByNameAndUnknownCodeTakesTheFirst()
+        UI.Run(Sub()
+                   Dim combo As New DevExpress.XtraEditors.ComboBoxEdit
+                   combo.Properties.Items.AddRange(New Object() {"LOCAL", "WELLGROW - BRANCH1 (x)", "SAMRONG - HEAD OFFICE"})
+                   Configuration.setSelectedBranch(combo, "1")
+                   Assert.Equal(2, combo.SelectedIndex)
+                   Configuration.setSelectedBranch(combo, "2")
+                   Assert.Equal(1, combo.SelectedIndex)
+                   Configuration.setSelectedBranch(combo, "Z")
+                   Assert.Equal(0, combo.SelectedIndex)
+               End Sub)
+    End Sub
+End Class
