@@ -459,7 +459,7 @@ Public Class TSql
             Case "ISNULL"
                 Return "COALESCE(" & arg(0) & ", " & arg(1) & ")"
             Case "YEAR", "MONTH", "DAY"
-                Return "CAST(date_part('" & name.ToLowerInvariant() & "', CAST(" & arg(0) & " AS timestamp)) AS integer)"
+                Return "CAST(date_part('" & name.ToLowerInvariant() & "', tds.to_datetime(" & arg(0) & ", 0)) AS integer)"
             Case "SUBSTRING"
                 Return "substring(CAST(" & arg(0) & " AS text), CAST(" & arg(1) & " AS integer), CAST(" & arg(2) & " AS integer))"
             Case "STR"

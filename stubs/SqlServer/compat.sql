@@ -43,11 +43,12 @@ CREATE OR REPLACE FUNCTION tds.to_varchar(x boolean, style integer) RETURNS text
   SELECT CASE WHEN x THEN '1' ELSE '0' END $$;
 
 -- CONVERT(datetime, x, style): text read by style (103 dd/mm/yyyy; others as ISO yyyy-mm-dd [hh:mi:ss]);
--- an empty string is 1900-01-01 as in SQL Server; dates stay dates.
+-- an empty string is 1900-01-01 and a bare year its 1 January, as in SQL Server; dates stay dates.
 CREATE OR REPLACE FUNCTION tds.to_datetime(x text, style integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$
   SELECT CASE
     WHEN btrim(x) = '' THEN timestamp '1900-01-01'
     WHEN style IN (103, 3) THEN to_timestamp(x, 'DD/MM/YYYY HH24:MI:SS')::timestamp
+    WHEN btrim(x) ~ '^[0-9]{4}$' THEN make_timestamp(btrim(x)::integer, 1, 1, 0, 0, 0)
     ELSE x::timestamp
   END $$;
 CREATE OR REPLACE FUNCTION tds.to_datetime(x timestamp, style integer) RETURNS timestamp LANGUAGE sql IMMUTABLE AS $$
@@ -74,3 +75,49 @@ CREATE OR REPLACE FUNCTION tds.to_int(x boolean) RETURNS integer LANGUAGE sql IM
 -- STR(x[, length]): x rounded to a whole number, right-aligned in length characters (* when it does not fit).
 CREATE OR REPLACE FUNCTION tds.str(x double precision, len integer DEFAULT 10) RETURNS text LANGUAGE sql IMMUTABLE AS $$
   SELECT CASE WHEN length(round(x)::bigint::text) > len THEN repeat('*', len) ELSE lpad(round(x)::bigint::text, len) END $$;
+
+-- SQL Server converts text to a number or a date where the other side needs it. The program
+--    sends most values as text (AddWithValue of a String, dates as 'yyyy-mm-dd'), also into
+--    integer, numeric and datetime columns, so text is stored into them by assignment ...
+CREATE CAST (text AS integer) WITH INOUT AS ASSIGNMENT;
+CREATE CAST (varchar AS integer) WITH INOUT AS ASSIGNMENT;
+CREATE CAST (text AS numeric) WITH INOUT AS ASSIGNMENT;
+CREATE CAST (varchar AS numeric) WITH INOUT AS ASSIGNMENT;
+CREATE CAST (text AS timestamp) WITH INOUT AS ASSIGNMENT;
+CREATE CAST (varchar AS timestamp) WITH INOUT AS ASSIGNMENT;
+
+-- ... and compared with them: the text side is converted to the other side's type, as SQL
+--    Server does (integer, numeric and datetime rank above varchar there).
+CREATE FUNCTION tds.tsql_cmp(a integer, b text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT btint4cmp(a, b::integer) $$;
+CREATE FUNCTION tds.tsql_cmp(a text, b integer) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT btint4cmp(a::integer, b) $$;
+CREATE FUNCTION tds.tsql_cmp(a numeric, b text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT numeric_cmp(a, b::numeric) $$;
+CREATE FUNCTION tds.tsql_cmp(a text, b numeric) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT numeric_cmp(a::numeric, b) $$;
+CREATE FUNCTION tds.tsql_cmp(a timestamp, b text) RETURNS integer LANGUAGE sql STABLE STRICT
+    AS $$ SELECT timestamp_cmp(a, b::timestamp) $$;
+CREATE FUNCTION tds.tsql_cmp(a text, b timestamp) RETURNS integer LANGUAGE sql STABLE STRICT
+    AS $$ SELECT timestamp_cmp(a::timestamp, b) $$;
+
+DO $$
+DECLARE
+    pair text[];
+    op text[];
+BEGIN
+    FOREACH pair SLICE 1 IN ARRAY ARRAY[['integer','text'],['text','integer'],
+                                        ['numeric','text'],['text','numeric'],
+                                        ['timestamp','text'],['text','timestamp']] LOOP
+        FOREACH op SLICE 1 IN ARRAY ARRAY[['eq','=','= 0'],['ne','<>','<> 0'],['lt','<','< 0'],
+                                          ['gt','>','> 0'],['le','<=','<= 0'],['ge','>=','>= 0']] LOOP
+            EXECUTE format('CREATE FUNCTION tds.tsql_%s(a %s, b %s) RETURNS boolean LANGUAGE sql %s STRICT '
+                           'AS $f$ SELECT tds.tsql_cmp(a, b) %s $f$',
+                           op[1], pair[1], pair[2],
+                           CASE WHEN 'timestamp' = ANY (pair) THEN 'STABLE' ELSE 'IMMUTABLE' END, op[3]);
+            EXECUTE format('CREATE OPERATOR tds.%s (LEFTARG = %s, RIGHTARG = %s, FUNCTION = tds.tsql_%s)',
+                           op[2], pair[1], pair[2], op[1]);
+        END LOOP;
+    END LOOP;
+END
+$$;
