@@ -164,6 +164,11 @@ Namespace DevExpress.XtraBars
 
         Public Event ItemClick(ByVal sender As Object, ByVal e As ItemClickEventArgs)
 
+        ''' <summary>Clicks the item as the user would (nothing happens while it is disabled).</summary>
+        Public Sub PerformClick()
+            OnItemClick()
+        End Sub
+
         Friend Sub OnItemClick()
             If Not _enabled Then Return
             RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))

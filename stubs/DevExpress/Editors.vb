@@ -276,6 +276,7 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             Multiline = True
+            AcceptsReturn = True
             MyBase.ScrollBars = ScrollBars.Vertical
         End Sub
 
@@ -790,6 +791,11 @@ Namespace DevExpress.XtraEditors
             MyBase.OnDrawItem(e)
         End Sub
 
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            ItemHeight = Font.Height + 2
+        End Sub
+
         Protected Overrides Function IsInputKey(keyData As Keys) As Boolean
             If EnterMoveNextControl AndAlso (keyData And Keys.KeyCode) = Keys.Enter Then Return True
             Return MyBase.IsInputKey(keyData)
@@ -871,14 +877,17 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A row of radio buttons built from Properties.Items; EditValue is the chosen item's Value.</summary>
+    ''' <summary>A row of radio buttons built from Properties.Items; EditValue is the chosen item's Value
+    ''' (kept when it is set before the items exist).</summary>
     Public Class RadioGroup
         Inherits Panel
 
         Private ReadOnly mProperties As New RepositoryItemRadioGroup
         Private ReadOnly mButtons As New List(Of RadioButton)
+        Private mEditValue As Object
         Private mSelectedIndex As Integer = -1
         Private mBuiltFor As New List(Of RadioGroupItem)
+        Private mSyncing As Boolean
 
         Public Event SelectedIndexChanged As EventHandler
         Public Event EditValueChanged As EventHandler
@@ -918,18 +927,18 @@ Namespace DevExpress.XtraEditors
             mButtons.Clear()
             mBuiltFor = mProperties.Items.ToList()
             For i = 0 To mProperties.Items.Count - 1
-                Dim b As New RadioButton With {.Text = mProperties.Items(i).Description, .Tag = i, .AutoSize = False,
-                                               .Checked = (i = mSelectedIndex), .TabStop = (i = 0)}
+                Dim b As New RadioButton With {.Text = mProperties.Items(i).Description, .Tag = i, .AutoSize = False, .TabStop = (i = 0)}
                 AddHandler b.CheckedChanged, AddressOf ButtonCheckedChanged
                 mButtons.Add(b)
                 Controls.Add(b)
             Next
-            If mSelectedIndex >= mButtons.Count Then mSelectedIndex = -1
-            LayoutButtons()
             ResumeLayout()
+            mSelectedIndex = -2
+            ShowIndex(IndexOfValue(mEditValue), False)
         End Sub
 
-        Private Sub LayoutButtons()
+        Protected Overrides Sub OnLayout(e As LayoutEventArgs)
+            MyBase.OnLayout(e)
             Dim n = mButtons.Count
             If n = 0 Then Return
             Dim r = ClientRectangle
@@ -946,24 +955,41 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
-        Protected Overrides Sub OnResize(e As EventArgs)
-            MyBase.OnResize(e)
-            LayoutButtons()
-        End Sub
+        Private Function IndexOfValue(value As Object) As Integer
+            For i = 0 To mProperties.Items.Count - 1
+                If ValuesEqual(mProperties.Items(i).Value, value) Then Return i
+            Next
+            Return -1
+        End Function
 
         Private Sub ButtonCheckedChanged(sender As Object, e As EventArgs)
             Dim b = CType(sender, RadioButton)
-            If b.Checked Then SetSelected(CInt(b.Tag))
+            If b.Checked AndAlso Not mSyncing Then
+                Dim i = CInt(b.Tag)
+                ShowIndex(i, True)
+                SetValue(mProperties.Items(i).Value)
+            End If
         End Sub
 
-        Private Sub SetSelected(index As Integer)
-            If index = mSelectedIndex Then Return
+        ''' <summary>Checks button index (none for -1); raises SelectedIndexChanged when asked and it changed.</summary>
+        Private Sub ShowIndex(index As Integer, raise As Boolean)
+            Dim changed = index <> mSelectedIndex
             mSelectedIndex = index
-            For i = 0 To mButtons.Count - 1
-                If mButtons(i).Checked <> (i = index) Then mButtons(i).Checked = (i = index)
-            Next
-            RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-            RaiseEvent EditValueChanged(Me, EventArgs.Empty)
+            mSyncing = True
+            Try
+                For i = 0 To mButtons.Count - 1
+                    If mButtons(i).Checked <> (i = index) Then mButtons(i).Checked = (i = index)
+                Next
+            Finally
+                mSyncing = False
+            End Try
+            If changed AndAlso raise Then RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
+        End Sub
+
+        Private Sub SetValue(value As Object)
+            Dim changed = Not ValuesEqual(mEditValue, value)
+            mEditValue = value
+            If changed Then RaiseEvent EditValueChanged(Me, EventArgs.Empty)
         End Sub
 
         Public Property SelectedIndex As Integer
@@ -972,21 +998,18 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As Integer)
                 If value < -1 OrElse value >= mProperties.Items.Count Then value = -1
-                SetSelected(value)
+                ShowIndex(value, True)
+                SetValue(If(value >= 0, mProperties.Items(value).Value, Nothing))
             End Set
         End Property
 
         Public Property EditValue As Object
             Get
-                If mSelectedIndex >= 0 AndAlso mSelectedIndex < mProperties.Items.Count Then Return mProperties.Items(mSelectedIndex).Value
-                Return Nothing
+                Return mEditValue
             End Get
             Set(value As Object)
-                Dim idx = -1
-                For i = 0 To mProperties.Items.Count - 1
-                    If ValuesEqual(mProperties.Items(i).Value, value) Then idx = i : Exit For
-                Next
-                SetSelected(idx)
+                ShowIndex(IndexOfValue(value), True)
+                SetValue(value)
             End Set
         End Property
     End Class
@@ -1009,42 +1032,20 @@ Namespace DevExpress.XtraEditors
 
         Private mAutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
 
-        ''' <summary>Default (and Horizontal) fit the label's width to its text (left edge kept) once it is shown
-        ''' and when its text changes, as the designer laid it out; None keeps the Size the designer gave.</summary>
+        ''' <summary>Default (and Horizontal) size the label to its text (left edge kept), as the designer laid it
+        ''' out; None keeps the Size the designer gave.</summary>
         Public Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return mAutoSizeMode
             End Get
             Set(value As LabelAutoSizeMode)
                 mAutoSizeMode = value
-                If Created Then FitText()
+                AutoSize = (value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal)
             End Set
         End Property
 
         Public Sub New()
-            AutoSize = False
-        End Sub
-
-        Private Sub FitText()
-            If mAutoSizeMode = LabelAutoSizeMode.None OrElse mAutoSizeMode = LabelAutoSizeMode.Vertical Then Return
-            Dim ph = PreferredHeight
-            If ph > Height Then Height = ph
-            Width = PreferredWidth
-        End Sub
-
-        Protected Overrides Sub OnCreateControl()
-            MyBase.OnCreateControl()
-            FitText()
-        End Sub
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            If Created Then FitText()
-        End Sub
-
-        Protected Overrides Sub OnFontChanged(e As EventArgs)
-            MyBase.OnFontChanged(e)
-            If Created Then FitText()
+            AutoSize = True
         End Sub
 
         Public ReadOnly Property Appearance As AppearanceObject

@@ -164,13 +164,51 @@ Namespace DevExpress.XtraGrid
             Grid.DataSource = Nothing
             Grid.DataMember = ""
             If view IsNot Nothing Then view.BuildColumns()
-            If TypeOf _dataSource Is DataSet AndAlso _dataMember <> "" Then
+            If WaitForSource() Then
+                ' bound once the DataSet / DataTable has finished its own initialisation
+            ElseIf TypeOf _dataSource Is DataSet AndAlso _dataMember <> "" Then
                 Grid.DataSource = _dataSource
                 Grid.DataMember = _dataMember
             ElseIf _dataSource IsNot Nothing Then
                 Grid.DataSource = _dataSource
             End If
             If view IsNot Nothing Then view.AfterRebind()
+        End Sub
+
+        Private _waitingOn As ISupportInitializeNotification
+        Private _waitingTables As DataTableCollection
+
+        ''' <summary>True while the data source (a designer's DataSet or DataTable) is still being initialised
+        ''' or lacks the DataMember table; Rebuild runs again when it is ready.</summary>
+        Private Function WaitForSource() As Boolean
+            If _waitingOn IsNot Nothing Then RemoveHandler _waitingOn.Initialized, AddressOf Source_Ready
+            If _waitingTables IsNot Nothing Then RemoveHandler _waitingTables.CollectionChanged, AddressOf Tables_Changed
+            _waitingOn = Nothing
+            _waitingTables = Nothing
+            Dim target = TryCast(_dataSource, ISupportInitializeNotification)
+            If target Is Nothing OrElse target.IsInitialized Then
+                target = Nothing
+                Dim ds = TryCast(_dataSource, DataSet)
+                If ds IsNot Nothing AndAlso _dataMember <> "" AndAlso Not ds.Tables.Contains(_dataMember) Then
+                    _waitingTables = ds.Tables
+                    AddHandler _waitingTables.CollectionChanged, AddressOf Tables_Changed
+                    Return True
+                End If
+                Dim t = SourceTable()
+                If t IsNot Nothing AndAlso Not t.IsInitialized Then target = t
+            End If
+            If target Is Nothing Then Return False
+            _waitingOn = target
+            AddHandler target.Initialized, AddressOf Source_Ready
+            Return True
+        End Function
+
+        Private Sub Source_Ready(ByVal sender As Object, ByVal e As EventArgs)
+            Rebuild()
+        End Sub
+
+        Private Sub Tables_Changed(ByVal sender As Object, ByVal e As CollectionChangeEventArgs)
+            If CType(_dataSource, DataSet).Tables.Contains(_dataMember) Then Rebuild()
         End Sub
 
         Friend Sub NavigatorButtonPressed(ByVal button As DevExpress.XtraEditors.NavigatorButton)

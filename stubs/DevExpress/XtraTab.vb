@@ -34,7 +34,7 @@ Namespace DevExpress.XtraTab
             AddHandler mAppearancePage.Header.Changed, AddressOf HeaderChanged
         End Sub
 
-        Public ReadOnly Property Appearance As AppearanceObject
+        Public Shadows ReadOnly Property Appearance As AppearanceObject
             Get
                 Return mAppearance
             End Get

@@ -3,29 +3,29 @@
 Public Module App
     Private started As Boolean
 
-    ''' <summary>The main window after the seeded user has signed in.</summary>
+    ''' <summary>The main window after the seeded user has signed in: the program starts as it does
+    ''' for a user, its server list and sign-in answered.</summary>
     Public Function Main() As mainMenu
         If Not started Then
-            SignIn("ADMIN", "admin")
             started = True
+            UI.WhenShown(Of selectServerForm)(Sub(f)
+                                                  f.listServer.SelectedIndex = 0
+                                                  f.btnSelect.PerformClick()
+                                              End Sub)
+            UI.WhenShown(Of loginForm)(Sub(f)
+                                           f.tbxUserID.Text = "ADMIN"
+                                           f.tbxPassword.Text = "admin"
+                                           f.btnOK.PerformClick()
+                                       End Sub)
+            UI.Start(Function() Global.EVREREX.My.MyProject.Forms.mainMenu)
+            Dim until = Date.Now.AddSeconds(60)
+            Do Until UI.Run(Function() Global.EVREREX.My.MyProject.Forms.mainMenu.Visible) OrElse Date.Now > until
+                UI.Pump()
+            Loop
         End If
-        Return Global.EVREREX.My.MyProject.Forms.mainMenu
+        ' Default instances are kept per thread: the program's are the UI thread's.
+        Return UI.Run(Function() Global.EVREREX.My.MyProject.Forms.mainMenu)
     End Function
-
-    ''' <summary>Starts the program and answers the server list and the sign-in with the given user.</summary>
-    Public Sub SignIn(ByVal user As String, ByVal password As String)
-        UI.WhenShown(Of selectServerForm)(Sub(f)
-                                              f.listServer.SelectedIndex = 0
-                                              f.btnSelect.PerformClick()
-                                          End Sub)
-        UI.WhenShown(Of loginForm)(Sub(f)
-                                       f.tbxUserID.Text = user
-                                       f.tbxPassword.Text = password
-                                       f.btnOK.PerformClick()
-                                   End Sub)
-        UI.Run(Sub() Global.EVREREX.My.MyProject.Forms.mainMenu.Show())
-        UI.Pump()
-    End Sub
 
     ''' <summary>Clicks a main-menu item and returns the MDI child it opened.</summary>
     Public Function Open(Of T As Form)(ByVal item As DevExpress.XtraBars.BarItem) As T

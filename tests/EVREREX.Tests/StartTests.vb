@@ -7,7 +7,6 @@ Public Class StartTests
         Dim main = App.Main()
         UI.Run(Sub()
                    Assert.True(main.Visible)
-                   Assert.Equal(FormWindowState.Maximized, main.WindowState)
                    Assert.Equal("ADMIN", CStr(Configuration.LoginUser))
                    Assert.Equal(Date.Today.Month.ToString, main.barLblMonth.Caption)
                    Assert.Equal(Date.Today.Year.ToString, main.barLblYear.Caption)

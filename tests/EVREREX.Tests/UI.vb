@@ -15,7 +15,7 @@ Public Module UI
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is the test's.</summary>
     Public Sub Run(ByVal action As Action)
-        If host Is Nothing Then StartThread()
+        If host Is Nothing Then App.Main()
         Dim err As ExceptionDispatchInfo = Nothing
         host.Invoke(New MethodInvoker(Sub()
                                           Try
@@ -69,7 +69,8 @@ Public Module UI
         Loop While Date.Now < until
     End Sub
 
-    Private Sub StartThread()
+    ''' <summary>Starts the UI thread running the program's message loop on its main form.</summary>
+    Public Sub Start(ByVal mainForm As Func(Of Form))
         Dim t As New Thread(Sub()
                                 host = New Control()
                                 host.CreateControl()
@@ -77,7 +78,7 @@ Public Module UI
                                 watcher = New System.Windows.Forms.Timer With {.Interval = 30}
                                 watcher.Start()
                                 ready.Set()
-                                Application.Run()
+                                Application.Run(mainForm())
                             End Sub)
         t.IsBackground = True
         t.SetApartmentState(ApartmentState.STA)
