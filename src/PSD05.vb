@@ -5,7 +5,7 @@ Public Class PSD05
 
 #Region " Procedure & Function "
 
-    Private Sub ClearControl()
+    Private Sub ClearControl() Handles btnCLEAR.Click
         DataSet1.Clear()
     End Sub
 

@@ -1,7 +1,7 @@
 Public Class PSD06
     Dim sqlconn As New SqlClient.SqlConnection
 
-    Private Sub ClearControl()
+    Private Sub ClearControl() Handles btnCLEAR.Click
         DataSet1.Clear()
     End Sub
 

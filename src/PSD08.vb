@@ -2,7 +2,7 @@ Public Class PSD08
 
     Dim sqlconn As New SqlClient.SqlConnection
 
-    Private Sub ClearControl()
+    Private Sub ClearControl() Handles btnCLEAR.Click
 
         DataSet1.Clear()
 

@@ -18,9 +18,8 @@ Partial Class PSP01
 
     ''' <summary>
     ''' A class-level Dim is Private, so this connection is visible to every part of PSP01 and to
-    ''' nothing outside it. It is not WithEvents and has no initializer, so it stays Nothing until
-    ''' some code assigns it.
+    ''' nothing outside it.
     ''' </summary>
-    Dim sqlconn As System.Data.SqlClient.SqlConnection
+    Dim sqlconn As New System.Data.SqlClient.SqlConnection
 
 End Class

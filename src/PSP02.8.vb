@@ -409,6 +409,8 @@ Partial Public Class PSP02
                 ' Renumbering and totals run whether or not the user confirmed the removal.
                 Call RearrangeItem(DataTable1, "ITEM")
                 Call CALC_PS()
+                ' The row is removed above (or kept on No), not by the navigator afterwards.
+                e.Handled = True
             End If
         End If
     End Sub
@@ -429,7 +431,7 @@ Partial Public Class PSP02
     ''' exists, and must have no VAT when the VAT flag is off. Non-cash purchases always need VAT.
     ''' Negative VAT is sent to the credit-note program.
     ''' </summary>
-    Private Sub TbxVAT_AMT_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub TbxVAT_AMT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxVAT_AMT.Leave
         If ChkSERVICE_FLAG.Checked Then
             If ChkCASH_FLAG.Checked Then
                 If ChkVAT_FLAG.Checked Then

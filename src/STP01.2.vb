@@ -40,6 +40,7 @@ Partial Public Class STP01
         btnGDelete.Visible = False
         btnSAVE.Enabled = True
         btnCANCEL.Enabled = True
+        DataTable2.Clear()
     End Sub
 
     Private Sub clearGData()

@@ -234,5 +234,5 @@ Partial Class STP07
     Friend WithEvents colREALDATE1 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colREALDATE3 As DevExpress.XtraGrid.Columns.GridColumn
     Friend WithEvents colREALDATE2 As DevExpress.XtraGrid.Columns.GridColumn
-    Private sqlconn As System.Data.SqlClient.SqlConnection
+    Private sqlconn As New System.Data.SqlClient.SqlConnection
 End Class

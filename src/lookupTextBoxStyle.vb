@@ -15,12 +15,12 @@ Public Class lookupTextBoxStyle
     End Sub
 
     Private displayValue As String
-    Dim textvalue As String
+    Dim textvalue As String = ""
     Dim textEditMask As String
 
     ''' <summary>
-    ''' Returns the stored value, not what is typed in the editor. Only this setter and a
-    ''' double-click update it.
+    ''' Returns the stored value: set here, by a double-click, or from the typed text when the
+    ''' editor is left.
     ''' </summary>
     Public Overrides Property Text() As String
         Get
@@ -101,7 +101,7 @@ Public Class lookupTextBoxStyle
 
 
     Private Sub PopupContainerEdit1_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PopupContainerEdit1.Leave
-
+        textvalue = PopupContainerEdit1.Text
     End Sub
 
     Private Sub GridView1_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GridView1.DoubleClick

@@ -167,7 +167,8 @@ Public Class textboxSearchPFRF
         popup = New ListPopup(Me, Text.Trim)
         AddHandler popup.FormClosed, AddressOf Popup_FormClosed
         If Not popup.Reload() Then
-            popup.Close()
+            popup.Dispose()
+            popup = Nothing
             Exit Sub
         End If
         Dim area As Rectangle = Screen.FromControl(Me).WorkingArea
@@ -296,6 +297,7 @@ Public Class textboxSearchPFRF
     ''' </summary>
     Private Class ListPopup
         Inherits Form
+        Implements IMessageFilter
 
         Private ReadOnly search As textboxSearchPFRF
         Private ReadOnly TbxFilter As New TextBox
@@ -307,9 +309,10 @@ Public Class textboxSearchPFRF
         Public Sub New(ByVal search As textboxSearchPFRF, ByVal filter As String)
             Me.search = search
             Name = "textboxSearchPFRFPopup"
-            FormBorderStyle = FormBorderStyle.FixedToolWindow
-            ControlBox = False
-            Text = ""
+            FormBorderStyle = FormBorderStyle.None
+            ' The 1-pixel padding shows the form's colour as a border.
+            Padding = New Padding(1)
+            BackColor = SystemColors.ControlDark
             ShowInTaskbar = False
             StartPosition = FormStartPosition.Manual
             KeyPreview = True
@@ -329,19 +332,34 @@ Public Class textboxSearchPFRF
             GrdList.RowHeadersVisible = False
             GrdList.MultiSelect = False
             GrdList.SelectionMode = DataGridViewSelectionMode.FullRowSelect
-            GrdList.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
             GrdList.BackgroundColor = SystemColors.Window
 
             LblCount.Name = "LblCount"
             LblCount.Dock = DockStyle.Bottom
             LblCount.Height = 18
             LblCount.TextAlign = ContentAlignment.MiddleLeft
+            LblCount.BackColor = SystemColors.Control
 
             Controls.Add(GrdList)
             Controls.Add(TbxFilter)
             Controls.Add(LblCount)
             AddHandler TbxFilter.TextChanged, AddressOf TbxFilter_TextChanged
         End Sub
+
+        ''' <summary>
+        ''' A mouse press outside the popup closes it (besides Deactivate, which X servers without a
+        ''' window manager never send); the list button's own press is left to toggle it.
+        ''' </summary>
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            Select Case m.Msg
+                Case &H201, &H204, &H207, &HA1, &HA4, &HA7 ' WM_(L/R/M)BUTTONDOWN, WM_NC(L/R/M)BUTTONDOWN
+                    Dim c As Control = Control.FromChildHandle(m.HWnd)
+                    If Not isClosing AndAlso c IsNot search.BtnList AndAlso (c Is Nothing OrElse c.FindForm() IsNot Me) Then
+                        BeginInvoke(New MethodInvoker(AddressOf Close))
+                    End If
+            End Select
+            Return False
+        End Function
 
         ''' <summary>Fills the list for the filter; False (after the message) when a query fails.</summary>
         Public Function Reload() As Boolean
@@ -358,6 +376,25 @@ Public Class textboxSearchPFRF
             End Try
         End Function
 
+        ''' <summary>Each column as wide as its text; the last one also takes the width left over.</summary>
+        Private Sub GrdList_DataBindingComplete(ByVal sender As Object, ByVal e As DataGridViewBindingCompleteEventArgs) Handles GrdList.DataBindingComplete
+            Dim dt As DataTable = TryCast(GrdList.DataSource, DataTable)
+            If dt Is Nothing OrElse GrdList.Columns.Count <> dt.Columns.Count Then Exit Sub
+            Dim used As Integer = 0
+            For i As Integer = 0 To GrdList.Columns.Count - 1
+                Dim w As Integer = TextRenderer.MeasureText(GrdList.Columns(i).HeaderText, GrdList.Font).Width
+                For Each dr As DataRow In dt.Rows
+                    w = Math.Max(w, TextRenderer.MeasureText(dr(i).ToString, GrdList.Font).Width)
+                Next
+                GrdList.Columns(i).Width = w + 12
+                used += w + 12
+            Next
+            If GrdList.Columns.Count > 0 Then
+                Dim last As DataGridViewColumn = GrdList.Columns(GrdList.Columns.Count - 1)
+                last.Width = Math.Max(last.Width, last.Width + ClientSize.Width - Padding.Horizontal - SystemInformation.VerticalScrollBarWidth - used - 3)
+            End If
+        End Sub
+
         Private Sub TakeCurrent()
             If GrdList.CurrentRow Is Nothing Then Exit Sub
             Dim value As Object = GrdList.CurrentRow.Cells(keyCol).Value
@@ -367,6 +404,7 @@ Public Class textboxSearchPFRF
         End Sub
 
         Private Sub ListPopup_Shown(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Shown
+            Application.AddMessageFilter(Me)
             TbxFilter.Focus()
             TbxFilter.SelectionStart = TbxFilter.TextLength
         End Sub
@@ -377,6 +415,7 @@ Public Class textboxSearchPFRF
 
         Private Sub ListPopup_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
             isClosing = True
+            Application.RemoveMessageFilter(Me)
         End Sub
 
         Private Sub ListPopup_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown

@@ -60,6 +60,22 @@ LANGUAGE sql AS $$
 $$;
 
 ------------------------------------------------------------------------------------------------
+-- A line of a note or adjustment (PSP08, PSP09) names its order line as 'PO_NO-ITEM' in PO_NO (the
+-- grid's PO column); a bill line (PSP02) in PO_NO and PO_ITEM. Its quantity counts in that order
+-- line's RCV_QTY, as the forms' quantity checks take it.
+CREATE FUNCTION ps52_line_receive(p_po_no text, p_po_item text, p_qty numeric) RETURNS void
+LANGUAGE plpgsql AS $$
+BEGIN
+    IF ps52_text(p_po_item) IS NOT NULL THEN
+        PERFORM ps52_po_receive(p_po_no, p_po_item, p_qty);
+    ELSIF trim(p_po_no) ~ '-[0-9]+$' THEN
+        PERFORM ps52_po_receive(substring(trim(p_po_no) FROM '^(.*)-[0-9]+$'),
+                                substring(trim(p_po_no) FROM '-([0-9]+)$'), p_qty);
+    END IF;
+END
+$$;
+
+------------------------------------------------------------------------------------------------
 -- PSD04: purchase totals of a vendor and year (PS_PSTOTAL, one row per YEAR + VCODE).
 
 -- PSD04_SAVE: adds or replaces the vendor's row for the year with its twelve month amounts.
@@ -286,9 +302,9 @@ $$;
 -- PSP01: purchase orders (PS_PURCHASE_ORDER, one row per PO_NO + ITEM, header values repeated).
 
 -- PSP01_GEN_PO_NO_SEQUENCE: the next PO number for the PO date (today when none): 'D' (THB,
--- domestic) gives 'PO' + yymm + three digits, 9 characters; 'I' (other currencies, import)
--- gives 'PI' + yyyymm + three digits, 11 characters - the two lengths PSP08 and PSP09 cut a
--- "PO_NO-ITEM" reference by.
+-- domestic) gives yymm + five digits, 9 digits (the '\d{9}-\d' mask of the PO column of PSP08 and
+-- PSP09); 'I' (other currencies, import) gives 'PI' + yyyymm + three digits, 11 characters - the
+-- two lengths PSP08 and PSP09 check a "PO_NO-ITEM" reference by (VAT / no VAT).
 CREATE FUNCTION psp01_gen_po_no_sequence(p_po_date text DEFAULT NULL,
     p_unit_price text DEFAULT NULL, INOUT out_seq text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
@@ -296,20 +312,23 @@ DECLARE
     v_date timestamp := coalesce(ps52_date(p_po_date), localtimestamp);
     v_pre text;
     v_last integer;
+    v_digits integer := 3;
 BEGIN
     IF ps52_text(p_unit_price) = 'D' THEN
-        v_pre := 'PO' || to_char(v_date, 'YYMM');
+        v_pre := to_char(v_date, 'YYMM');
+        v_digits := 5;
     ELSE
         v_pre := 'PI' || to_char(v_date, 'YYYYMM');
     END IF;
     PERFORM pg_advisory_xact_lock(hashtext('PSP01_GEN_PO_NO_SEQUENCE'));
     SELECT max(substr(PO_NO, length(v_pre) + 1)::integer) INTO v_last
       FROM PS_PURCHASE_ORDER
-     WHERE PO_NO LIKE v_pre || '%' AND substr(PO_NO, length(v_pre) + 1) ~ '^[0-9]{3}$';
-    IF coalesce(v_last, 0) >= 999 THEN
+     WHERE PO_NO LIKE v_pre || '%'
+       AND substr(PO_NO, length(v_pre) + 1) ~ ('^[0-9]{' || v_digits || '}$');
+    IF coalesce(v_last, 0) >= 10 ^ v_digits - 1 THEN
         RAISE EXCEPTION 'PSP01_GEN_PO_NO_SEQUENCE: no PO number left for %', v_pre;
     END IF;
-    out_seq := v_pre || lpad((coalesce(v_last, 0) + 1)::text, 3, '0');
+    out_seq := v_pre || lpad((coalesce(v_last, 0) + 1)::text, v_digits, '0');
 END
 $$;
 
@@ -817,6 +836,8 @@ BEGIN
     INSERT INTO PS_PSVENDER (ACTYPE, PS_NO, VCODE, VNAME, VREF, USER_ID, UPDATE_DATE)
     VALUES (trim(p_actype), trim(p_ps_no), ps52_text(p_vcode), ps52_text(p_vname2),
             ps52_text(p_vat_refno), p_user_id, localtimestamp);
+    PERFORM ps52_line_receive(PO_NO, PO_ITEM, -PQTY)
+       FROM PS_PURCHASE_ITEM WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no);
     DELETE FROM PS_PURCHASE_ITEM WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no);
 END
 $$;
@@ -844,13 +865,15 @@ BEGIN
         extract(year FROM v_inv), ps52_text(p_acode), p_pname, p_psize, p_punit, ps52_num(p_pqty),
         ps52_num(p_bamt), ps52_num(p_percent), ps52_num(p_pprc), ps52_text(p_po_no),
         ps52_text(p_gcode), p_user_id, localtimestamp);
+    PERFORM ps52_line_receive(p_po_no, NULL, ps52_num(p_pqty));
 END
 $$;
 
 ------------------------------------------------------------------------------------------------
 -- PSP08: supplier credit (ACTYPE 1) and debit (ACTYPE 3) notes.
 
--- PSP08_HEADER: adds or replaces the note's header and name, and clears its lines.
+-- PSP08_HEADER: adds or replaces the note's header and name, and clears its lines (their
+-- quantities leave their order lines).
 CREATE FUNCTION psp08_header(p_branch_code text DEFAULT NULL, p_date text DEFAULT NULL,
     p_month integer DEFAULT NULL, p_year integer DEFAULT NULL, p_actype integer DEFAULT NULL,
     p_ps_no text DEFAULT NULL, p_do_no text DEFAULT NULL, p_vat_refno text DEFAULT NULL,
@@ -866,7 +889,7 @@ RETURNS void LANGUAGE sql AS $$
         p_vat_amt, p_user_id);
 $$;
 
--- PSP08_DETAIL: one line of the note.
+-- PSP08_DETAIL: one line of the note; its quantity counts on its order line.
 CREATE FUNCTION psp08_detail(p_branch_code text DEFAULT NULL, p_actype integer DEFAULT NULL,
     p_ps_no text DEFAULT NULL, p_ps_date text DEFAULT NULL, p_due_date text DEFAULT NULL,
     p_do_no text DEFAULT NULL, p_vcode text DEFAULT NULL, p_vat_flag text DEFAULT NULL,
@@ -883,11 +906,14 @@ RETURNS void LANGUAGE sql AS $$
         p_po_no, p_gcode);
 $$;
 
--- PSP08_CANCEL: deletes the note: its lines, its name and its header.
+-- PSP08_CANCEL: deletes the note: its lines (their quantities leave their order lines), its name
+-- and its header.
 CREATE FUNCTION psp08_cancel(p_actype integer DEFAULT NULL, p_ps_no text DEFAULT NULL,
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
+    PERFORM ps52_line_receive(PO_NO, PO_ITEM, -PQTY)
+       FROM PS_PURCHASE_ITEM WHERE ACTYPE = p_actype::text AND PS_NO = trim(p_ps_no);
     DELETE FROM PS_PURCHASE_ITEM WHERE ACTYPE = p_actype::text AND PS_NO = trim(p_ps_no);
     DELETE FROM PS_PSVENDER WHERE ACTYPE = p_actype::text AND PS_NO = trim(p_ps_no);
     DELETE FROM PS_PURCHASE WHERE ACTYPE = p_actype::text AND PS_NO = trim(p_ps_no);
@@ -904,7 +930,8 @@ $$;
 
 -- PSP09_DEL_OLDPS: reverses document PS_NO_DEL by an offsetting document PS_NO_UPDATE dated
 -- PS_DATE in the accounting month: the same header and lines with quantities and amounts
--- negated. A VAT-numbered original gets a new VAT number for the reversal; returns NEW_VAT_NO.
+-- negated (their quantities leave their order lines). A VAT-numbered original gets a new VAT
+-- number for the reversal; returns NEW_VAT_NO.
 CREATE FUNCTION psp09_del_oldps(p_branch_code text DEFAULT NULL, p_actype integer DEFAULT NULL,
     p_ps_no_update text DEFAULT NULL, p_ps_no_del text DEFAULT NULL, p_ps_date text DEFAULT NULL,
     p_month integer DEFAULT NULL, p_year integer DEFAULT NULL, p_user_id text DEFAULT NULL)
@@ -963,6 +990,8 @@ BEGIN
         ps52_date(p_ps_date), PUNIT, REQ_ITEM, STORE_FLAG, SUB_PO, VAT_FLAG, VAT_PCT, VCODE,
         p_year, p_user_id, localtimestamp
       FROM PS_PURCHASE_ITEM WHERE ACTYPE = v_actype AND PS_NO = v_del;
+    PERFORM ps52_line_receive(PO_NO, PO_ITEM, -PQTY)
+       FROM PS_PURCHASE_ITEM WHERE ACTYPE = v_actype AND PS_NO = v_del;
 
     INSERT INTO PS_DEBIT_CREDIT (ACTYPE, PS_NO, PS_DATE, POST_TYPE, REF_TYPE, REF_NO, REF_DATE,
                                  USER_ID, UPDATE_DATE)

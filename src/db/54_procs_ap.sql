@@ -60,6 +60,24 @@ CREATE OR REPLACE FUNCTION ap_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE
     SELECT nullif(replace(trim(p), ',', ''), '')::numeric
 $$;
 
+-- An amount sent as text; a blank box is 0.
+CREATE OR REPLACE FUNCTION ap_amt(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
+    SELECT coalesce(ap_num(p), 0)
+$$;
+
+-- APD04 totals the amounts of a ledger row with Val(), which refuses NULL: the ledger's amounts
+-- start at 0 (rows made by APP11 / APP12) and a blank box is saved as 0 (APD04_SAVE).
+DO $$
+DECLARE
+    c record;
+BEGIN
+    FOR c IN SELECT column_name FROM information_schema.columns
+             WHERE table_name = 'ps_debit_ledger' AND data_type = 'numeric' LOOP
+        EXECUTE format('ALTER TABLE PS_DEBIT_LEDGER ALTER COLUMN %I SET DEFAULT 0', c.column_name);
+    END LOOP;
+END
+$$;
+
 -- A vendor code within a From/To range; a blank bound is open.
 CREATE OR REPLACE FUNCTION ap_in_range(p_vcode text, p_from text, p_to text) RETURNS boolean
 LANGUAGE sql IMMUTABLE AS $$
@@ -164,19 +182,19 @@ BEGIN
         DEC_BAMT, DEC_CAMT, DEC_PAMT, DEC_BAL,
         USER_ID, UPDATE_DATE, UPDATE_TIME)
     VALUES (
-        trim(p_year)::integer, trim(p_vcode), ap_num(p_boy_bal),
-        ap_num(p_jan_bamt), ap_num(p_jan_camt), ap_num(p_jan_pamt), ap_num(p_jan_bal),
-        ap_num(p_feb_bamt), ap_num(p_feb_camt), ap_num(p_feb_pamt), ap_num(p_feb_bal),
-        ap_num(p_mar_bamt), ap_num(p_mar_camt), ap_num(p_mar_pamt), ap_num(p_mar_bal),
-        ap_num(p_apr_bamt), ap_num(p_apr_camt), ap_num(p_apr_pamt), ap_num(p_apr_bal),
-        ap_num(p_may_bamt), ap_num(p_may_camt), ap_num(p_may_pamt), ap_num(p_may_bal),
-        ap_num(p_jun_bamt), ap_num(p_jun_camt), ap_num(p_jun_pamt), ap_num(p_jun_bal),
-        ap_num(p_jul_bamt), ap_num(p_jul_camt), ap_num(p_jul_pamt), ap_num(p_jul_bal),
-        ap_num(p_aug_bamt), ap_num(p_aug_camt), ap_num(p_aug_pamt), ap_num(p_aug_bal),
-        ap_num(p_sep_bamt), ap_num(p_sep_camt), ap_num(p_sep_pamt), ap_num(p_sep_bal),
-        ap_num(p_oct_bamt), ap_num(p_oct_camt), ap_num(p_oct_pamt), ap_num(p_oct_bal),
-        ap_num(p_nov_bamt), ap_num(p_nov_camt), ap_num(p_nov_pamt), ap_num(p_nov_bal),
-        ap_num(p_dec_bamt), ap_num(p_dec_camt), ap_num(p_dec_pamt), ap_num(p_dec_bal),
+        trim(p_year)::integer, trim(p_vcode), ap_amt(p_boy_bal),
+        ap_amt(p_jan_bamt), ap_amt(p_jan_camt), ap_amt(p_jan_pamt), ap_amt(p_jan_bal),
+        ap_amt(p_feb_bamt), ap_amt(p_feb_camt), ap_amt(p_feb_pamt), ap_amt(p_feb_bal),
+        ap_amt(p_mar_bamt), ap_amt(p_mar_camt), ap_amt(p_mar_pamt), ap_amt(p_mar_bal),
+        ap_amt(p_apr_bamt), ap_amt(p_apr_camt), ap_amt(p_apr_pamt), ap_amt(p_apr_bal),
+        ap_amt(p_may_bamt), ap_amt(p_may_camt), ap_amt(p_may_pamt), ap_amt(p_may_bal),
+        ap_amt(p_jun_bamt), ap_amt(p_jun_camt), ap_amt(p_jun_pamt), ap_amt(p_jun_bal),
+        ap_amt(p_jul_bamt), ap_amt(p_jul_camt), ap_amt(p_jul_pamt), ap_amt(p_jul_bal),
+        ap_amt(p_aug_bamt), ap_amt(p_aug_camt), ap_amt(p_aug_pamt), ap_amt(p_aug_bal),
+        ap_amt(p_sep_bamt), ap_amt(p_sep_camt), ap_amt(p_sep_pamt), ap_amt(p_sep_bal),
+        ap_amt(p_oct_bamt), ap_amt(p_oct_camt), ap_amt(p_oct_pamt), ap_amt(p_oct_bal),
+        ap_amt(p_nov_bamt), ap_amt(p_nov_camt), ap_amt(p_nov_pamt), ap_amt(p_nov_bal),
+        ap_amt(p_dec_bamt), ap_amt(p_dec_camt), ap_amt(p_dec_pamt), ap_amt(p_dec_bal),
         p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI:SS'))
     ON CONFLICT (VCODE, YEAR) DO UPDATE SET
         BOY_BAL = excluded.BOY_BAL,

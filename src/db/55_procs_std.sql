@@ -193,24 +193,14 @@ BEGIN
 END
 $$;
 
--- STD01A_DELETE_ROW: deletes one code (an item taken off the grid, or the whole group on
--- DELETE). A code already used by the purchasing or store files is kept: the same six files
--- STD01A's checkCanUpdate looks in before it lets an item be edited or deleted.
+-- STD01A_DELETE_ROW: deletes one code (an item taken off the grid, or the header and every item
+-- on DELETE). It checks nothing: the form hides an item's delete button while the code is in use,
+-- and its DELETE button asks only for confirmation.
 CREATE OR REPLACE FUNCTION std01a_delete_row(
     p_pcode text DEFAULT NULL,
     p_user_id text DEFAULT NULL)
-RETURNS void LANGUAGE plpgsql AS $$
-BEGIN
-    IF EXISTS (SELECT PCODE FROM PS_PURCHASE_ORDER WHERE PCODE = trim(p_pcode)
-               UNION ALL SELECT PCODE FROM PS_REQUEST WHERE PCODE = trim(p_pcode)
-               UNION ALL SELECT PCODE FROM PS_PURCHASE_ITEM WHERE PCODE = trim(p_pcode)
-               UNION ALL SELECT PCODE FROM PS_RECEIVE WHERE PCODE = trim(p_pcode)
-               UNION ALL SELECT PCODE FROM PS_STOCK_REMAIN WHERE PCODE = trim(p_pcode)
-               UNION ALL SELECT PCODE FROM PS_PERSON_STUFF WHERE PCODE = trim(p_pcode)) THEN
-        RAISE EXCEPTION 'PCODE % ถูกใช้งานแล้ว ไม่สามารถลบได้', trim(p_pcode);
-    END IF;
+RETURNS void LANGUAGE sql AS $$
     DELETE FROM PS_PRODUCT_CODE WHERE PCODE = trim(p_pcode);
-END
 $$;
 
 -------------------------------------------------------------------------------------------------

@@ -54,6 +54,7 @@ Namespace DevExpress.XtraGrid
         Public Sub New()
             Grid = New GridDataGridView(Me)
             Grid.Dock = DockStyle.Fill
+            Grid.BorderStyle = BorderStyle.None
             _navigator = New GridControlNavigator(Me)
             _navigator.Visible = False
             Me.Controls.Add(Grid)
@@ -270,6 +271,28 @@ Namespace DevExpress.XtraGrid
                Not v.BeforeCellChange(rowIndex) Then Return False
             Return MyBase.SetCurrentCellAddressCore(columnIndex, rowIndex, setAnchorCellAddress, validateCurrentCell, throughMouseClick)
         End Function
+
+        ' The grid binds its rows again when its handle is made or its binding context changes: the
+        ' view keeps its focused row through that and raises no focus events for it.
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            Dim v = View
+            If v IsNot Nothing Then v.BeforeRebind()
+            Try
+                MyBase.OnHandleCreated(e)
+            Finally
+                If v IsNot Nothing Then v.AfterRebind()
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnBindingContextChanged(ByVal e As EventArgs)
+            Dim v = View
+            If v IsNot Nothing Then v.BeforeRebind()
+            Try
+                MyBase.OnBindingContextChanged(e)
+            Finally
+                If v IsNot Nothing Then v.AfterRebind()
+            End Try
+        End Sub
 
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             Dim v = View

@@ -1,7 +1,7 @@
 ' Stand-in for DevExpress XtraGrid views and columns (GridView, BandedGridView, GridColumn, the view
 ' events): a plain Windows Forms replacement written for this program. A view lays out the DataGridView
-' of its GridControl; row handles are the grid's row indexes, NewItemHandle is a row
-' added by AddNewRow (or the navigator) that is not yet in its DataTable, and InvalidRowHandle is no row.
+' of its GridControl; row handles are the grid's row indexes, GridControl.NewItemRowHandle is a row added
+' by AddNewRow (or the navigator) that is not yet in its DataTable, GridControl.InvalidRowHandle no row.
 Imports System.ComponentModel
 Imports DevExpress.XtraGrid.Columns
 Imports DevExpress.XtraGrid.Views.Base
@@ -401,9 +401,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             GridControl.Rebuild()
         End Sub
 
+        Private _rebindDepth As Integer
+
         Friend Sub BeforeRebind()
             If _grid Is Nothing Then Return
+            _rebindDepth += 1
             _suppress += 1
+            If _rebindDepth > 1 Then Return
             If _grid.IsCurrentCellInEditMode Then
                 Try
                     _grid.EndEdit()
@@ -417,7 +421,12 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Friend Sub AfterRebind()
-            If _grid Is Nothing Then Return
+            If _grid Is Nothing OrElse _rebindDepth = 0 Then Return
+            _rebindDepth -= 1
+            If _rebindDepth > 0 Then
+                _suppress -= 1
+                Return
+            End If
             Try
                 Dim index As Integer = -1
                 If _savedRow IsNot Nothing Then index = IndexOfRowView(_savedRow)
@@ -1052,7 +1061,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             CheckFocusChange()
         End Sub
 
-        ''' <summary>Adds a new row (NewItemHandle until it is stored) and focuses it.</summary>
+        ''' <summary>Adds a new row (GridControl.NewItemRowHandle until it is stored) and focuses it.</summary>
         Public Sub AddNewRow()
             If _grid Is Nothing Then Return
             If Not PostEditor() Then Return

@@ -56,11 +56,18 @@ Public Class ConfigurationTests
                            "[DATABASE_01]" & vbLf & "DESCRIPTION=OTHER" & vbLf & "IPFORMAT=10.99.99" & vbLf &
                            "[DATABASE_02]" & vbLf & "DESCRIPTION=HERE" & vbLf & "IPFORMAT=" & ThisNetwork() & vbLf &
                            "DATABASE_ACCOUNT=ACC2" & vbLf)
-        Dim found = Configuration.ConfigLoader(ini)
-        Assert.Equal(New Object() {2}, found.ToArray())
-        Assert.Equal("HERE", CStr(Configuration.CFDescription))
-        Assert.Equal("ACC2", CStr(Configuration.CFAccountDatabase))
-        Assert.Equal("XXX", CStr(Configuration.CFDataSource))
+        Dim kept = {CFDescription, CFDataSource, CFDatabase, CFAccountDatabase, CFGLDatabase, CFUser}
+        Try
+            Dim found = Configuration.ConfigLoader(ini)
+            Assert.Equal(New Object() {2}, found.ToArray())
+            Assert.Equal("HERE", CStr(Configuration.CFDescription))
+            Assert.Equal("ACC2", CStr(Configuration.CFAccountDatabase))
+            Assert.Equal("XXX", CStr(Configuration.CFDataSource))
+        Finally
+            ' The program's connection settings are shared by every test that follows.
+            CFDescription = kept(0) : CFDataSource = kept(1) : CFDatabase = kept(2)
+            CFAccountDatabase = kept(3) : CFGLDatabase = kept(4) : CFUser = kept(5)
+        End Try
     End Sub
 
     <Fact>

@@ -12,6 +12,8 @@ Public Module UI
     Private ReadOnly scripts As New List(Of KeyValuePair(Of Type, Action(Of Form)))
     ''' <summary>The texts of the message boxes shown so far.</summary>
     Public ReadOnly Said As New List(Of String)
+    ''' <summary>An exception the program's message loop did not handle, for the running test to report.</summary>
+    Private unhandled As Exception
 
     ''' <summary>Runs the action on the UI thread and waits for it; its exception is the test's.</summary>
     Public Sub Run(ByVal action As Action)
@@ -25,6 +27,8 @@ Public Module UI
                                           End Try
                                       End Sub))
         If err IsNot Nothing Then err.Throw()
+        Dim loose = Threading.Interlocked.Exchange(unhandled, Nothing)
+        If loose IsNot Nothing Then ExceptionDispatchInfo.Capture(loose).Throw()
     End Sub
 
     Public Function Run(Of T)(ByVal f As Func(Of T)) As T
@@ -77,6 +81,8 @@ Public Module UI
                                 Dim h = host.Handle
                                 watcher = New System.Windows.Forms.Timer With {.Interval = 30}
                                 watcher.Start()
+                                Application.SetUnhandledExceptionMode(UnhandledExceptionMode.CatchException)
+                                AddHandler Application.ThreadException, Sub(sender, e) unhandled = e.Exception
                                 ready.Set()
                                 Application.Run(mainForm())
                             End Sub)

@@ -1,0 +1,490 @@
+' The payables and costing jobs (APD, APP, COST menu items): each form opened from the main menu,
+' used as a user does, checked against what reached the database.
+Imports DevExpress.XtraGrid.Views.Grid
+
+Friend Module Pay
+    ''' <summary>Runs a statement on the program's database (setting up the rows a job starts from).</summary>
+    Public Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+        App.Main()
+        App.Scalar(sql, values)
+    End Sub
+
+    Public Sub Bank(ByVal code As String)
+        Exec("INSERT INTO PS_BANK (PS_BANK_CODE, BANK_AC, BANK_NAME) VALUES (@p0, '001-2-' + @p0, 'BANK ' + @p0)", code)
+    End Sub
+
+    Public Sub Vendor(ByVal code As String, Optional ByVal personType As Object = "JURISTIC", Optional ByVal bankCode As String = Nothing)
+        Exec("INSERT INTO PS_VENDER (VCODE, VNAME, VABV, VADR1, TAX_ID, PERSON_TYPE, ACODE, PS_BANK_CODE) " &
+             "VALUES (@p0, 'NAME ' + @p0, @p0, 'ADDR ' + @p0, '0105', @p1, '21100', @p2)", code, If(personType, DBNull.Value),
+             If(CObj(bankCode), DBNull.Value))
+    End Sub
+
+    ''' <summary>A bill (ACTYPE 0) of one item line plus refundable VAT: its amount is items + vat.</summary>
+    Public Sub Bill(ByVal psNo As String, ByVal vcode As String, ByVal items As Decimal, ByVal vat As Decimal, ByVal due As Date)
+        Exec("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_DATE, DUE_DATE, VAT_FLAG, VAT_AMT, REFUND_FLAG, YEAR, MONTH) " &
+             "VALUES ('0', @p0, @p1, @p2, @p2, '*', @p3, '*', @p4, @p5)", psNo, vcode, due, vat, due.Year, due.Month)
+        Exec("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, BAMT, VCODE) VALUES ('0', @p0, 1, '51100', @p1, @p2)",
+             psNo, items, vcode)
+    End Sub
+
+    ''' <summary>The form's date text (dd/MM/yyyy) as a date.</summary>
+    Public Function ThDate(ByVal text As String) As Date
+        Return Date.ParseExact(text, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    Public Function Count(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+        Return CInt(App.Scalar(sql, values))
+    End Function
+
+    ''' <summary>Goes into the box (the box left runs its Leave) and enters the value, as a user tabs
+    ''' from box to box.</summary>
+    Public Sub Type(ByVal box As Control, ByVal value As Object)
+        box.Focus()
+        CallByName(box, "EditValue", CallType.Let, value)
+    End Sub
+
+    Public Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
+        grid.EmbeddedNavigator.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>Types text into a cell of the focused row and posts it (the view's ValidatingEditor runs).</summary>
+    Public Sub TypeCell(ByVal view As GridView, ByVal field As String, ByVal text As String)
+        Dim dgv = view.GridControl.Controls.OfType(Of DataGridView)().First()
+        view.FocusedColumn = view.Columns(field)
+        dgv.BeginEdit(True)
+        Dim combo = TryCast(dgv.EditingControl, ComboBox)
+        If combo IsNot Nothing AndAlso combo.DataSource IsNot Nothing Then
+            combo.SelectedValue = text
+        Else
+            dgv.EditingControl.Text = text
+        End If
+        dgv.NotifyCurrentCellDirty(True)
+        view.CloseEditor()
+        view.UpdateCurrentRow()
+    End Sub
+
+    ''' <summary>The report a ReportViewerMini shows and its parameters ("NAME=value").</summary>
+    Public Function Shown(ByVal viewer As ReportViewerMini) As String
+        Dim report = viewer.CrystalReportViewer1.ReportSource
+        Dim params As New List(Of String)
+        For Each field As CrystalDecisions.Shared.ParameterField In viewer.CrystalReportViewer1.ParameterFieldInfo
+            For Each v As CrystalDecisions.Shared.ParameterDiscreteValue In field.CurrentValues
+                params.Add(field.ParameterFieldName & "=" & CStr(v.Value))
+            Next
+        Next
+        Return If(report Is Nothing, "", report.GetType().Name) & " " & String.Join(" ", params)
+    End Function
+End Module
+
+Public Class APP05Tests
+    ''' <summary>Opens APP05 and picks the vendor, as a user starts a payment.</summary>
+    Private Shared Function OpenFor(ByVal vcode As String) As APP05
+        Dim f = App.Open(Of APP05)(App.Main().mnuAPP05)
+        UI.Run(Sub() f.TbxVCODE.EditValue = vcode)
+        Return f
+    End Function
+
+    Private Shared Sub AddBill(ByVal f As APP05, ByVal psNo As String)
+        ClickNavigator(f.GridControl1, "+")
+        TypeCell(f.GridView1, "PS_NO", psNo)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentIsSavedWithItsTaxAndVouchersAndFoundAgainByVendor()
+        Bank("BK51") : Vendor("V51") : Bill("B51-1", "V51", 1000D, 70D, Date.Today)
+        Dim f = OpenFor("V51")
+        Try
+            UI.ClearSaid()
+            Dim payNo = UI.Run(Function()
+                                   Dim d = ThDate(f.TbxPAY_DATE.Text)
+                                   Assert.Equal("P" & d.ToString("yyMMdd") & "V51", f.TbxPAY_NO.Text)
+                                   Assert.Equal("NAME V51", f.TbxVABV.Text)
+                                   ' the vendor's unpaid bills are offered for the grid
+                                   Dim offered = CType(f.ResPS_NO.DataSource, DataTable)
+                                   Assert.Equal(1070D, CDec(offered.Select("PS_NO = 'B51-1'")(0)("AMOUNT")))
+                                   AddBill(f, "B51-1")
+                                   Assert.Equal(1070D, CDec(f.TbxTotalAmount.EditValue))
+                                   Type(f.CboBank, "BK51")
+                                   ' 3% withheld from a base of 1,000: the payment is the rest
+                                   Type(f.TbxTOTAL_AMT_3, 1000D)
+                                   Assert.Equal("BANK BK51", f.TbxBANK_AC.Text)
+                                   Type(f.TbxTAX3DESC, "SERVICE")
+                                   Assert.Equal(30D, CDec(f.TbxTAX_AMT.EditValue))
+                                   Assert.Equal(1040D, CDec(f.TbxPAY_AMT.EditValue))
+                                   f.btnSAVE.PerformClick()
+                                   Return f.TbxPAY_NO.Text
+                               End Function)
+            Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(1040D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0 AND DO_NO = 'BK51'", payNo)))
+            Assert.Equal("B51-1", App.Scalar("SELECT PS_NO FROM PS_PAYMENT WHERE PAY_TYPE = '8' AND PAY_NO = @p0", payNo))
+            Dim whNo = UI.Run(Function() f.TbxWH_NO.Text)
+            Assert.Equal(30D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND PAY_NO = @p1", whNo, payNo)))
+            ' the voucher balances: the bill against bank and tax
+            Assert.Equal(1070D, CDec(App.Scalar("SELECT sum(DR_AMT) FROM PS_VOUCHER WHERE PS_NO = @p0", payNo)))
+            Assert.Equal(1070D, CDec(App.Scalar("SELECT sum(CR_AMT) FROM PS_VOUCHER WHERE PS_NO = @p0", payNo)))
+
+            ' found again: the vendor brings back the payment, its bill and its certificate
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal(0, f.DataTable1.Rows.Count)
+                       f.TbxVCODE.EditValue = "V51"
+                       Assert.Equal("B51-1", f.DataTable1.Rows(0)("PS_NO"))
+                       Assert.Equal("BK51", f.CboBank.Text)
+                       Assert.Equal(1040D, CDec(f.TbxPAY_AMT.EditValue))
+                       Assert.Equal(whNo, f.TbxWH_NO.Text)
+                       f.BtnPrint.PerformClick()
+                       Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
+                       Assert.Equal("APR27B_FORM_Report WH_NO=" & whNo, Shown(f.ReportViewerMini1))
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesAMissingVendorBankPersonTypeOrBillAndAmountsThatDoNotAddUp()
+        Bank("BK52") : Vendor("V52", personType:=Nothing) : Bill("B52-1", "V52", 500D, 35D, Date.Today)
+        Dim f = App.Open(Of APP05)(App.Main().mnuAPP05)
+        Try
+            Dim said = UI.Run(Function()
+                                  Dim texts As New List(Of String)
+                                  Dim save = Sub()
+                                                 UI.ClearSaid()
+                                                 f.btnSAVE.PerformClick()
+                                                 texts.Add(UI.LastSaid())
+                                             End Sub
+                                  save()
+                                  f.TbxVCODE.EditValue = "V52"
+                                  save()
+                                  f.CboBank.Text = "BK52"
+                                  save()
+                                  f.Rdo_PERSON_TYPE.SelectedIndex = 0
+                                  save()
+                                  AddBill(f, "B52-1")
+                                  f.TbxPAY_AMT.EditValue = 530
+                                  save()
+                                  Return texts
+                              End Function)
+            Assert.Equal(New String() {"กรุณากรอก ผู้ขาย ก่อนสั่งบันทึก", "กรุณากรอก Bank ที่จ่าย ก่อนสั่งบันทึก",
+                                       "กรุณากรอกเลือกประเภทบุคคล", "กรุณากรอก รายการ ก่อนสั่งบันทึก",
+                                       "จำนวนเงินในบิลไม่ตรงกับที่จ่าย"}, said.ToArray())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_PURCHASE WHERE ACTYPE = '8' AND VCODE = 'V52'"))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+    <Fact>
+    Public Sub PostingToTheLedgerAndDeletingUndoTheWholePayment()
+        Bank("BK53") : Vendor("V53") : Bill("B53-1", "V53", 200D, 14D, Date.Today)
+        Dim f = OpenFor("V53")
+        Try
+            Dim payNo = UI.Run(Function()
+                                   AddBill(f, "B53-1")
+                                   f.CboBank.Text = "BK53"
+                                   f.TbxPAY_AMT.EditValue = 214
+                                   f.ChkGLFlag.Checked = True
+                                   f.btnSAVE.PerformClick()
+                                   Return f.TbxPAY_NO.Text
+                               End Function)
+            ' posted under a GL number that the payment keeps and the form shows again
+            Dim glNo = UI.Run(Function() f.TbxGLTransNo.Text)
+            Assert.NotEqual("", glNo)
+            Assert.Equal(glNo, App.Scalar("SELECT GL_TRANS_NO FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0 AND GL_FLAG = '*'", payNo))
+            Assert.Equal(214D, CDec(App.Scalar("SELECT sum(DR_AMT) - sum(CR_AMT) + 214 FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND PS_NO = @p1", glNo, payNo)))
+            Assert.Equal("21100", App.Scalar("SELECT ACODE FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND DR_AMT = 214", glNo))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE PAY_NO = @p0", payNo))
+
+            ' saved again: the same GL number, posted once
+            UI.Run(Sub() f.btnSAVE.PerformClick())
+            Assert.Equal(1, Count("SELECT count(*) FROM GL_VOUCHER WHERE PS_NO = @p0 AND TRANS_NO = @p1", payNo, glNo))
+
+            ' delete asks first: Cancel keeps it, OK removes payment, vouchers and posting
+            UI.Answer(DialogResult.Cancel)
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.Equal(1, Count("SELECT count(*) FROM PS_PAYMENT WHERE PAY_NO = @p0", payNo))
+            UI.ClearSaid()
+            UI.Answer(DialogResult.OK)
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0", payNo))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_PAYMENT WHERE PAY_NO = @p0", payNo))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_VOUCHER WHERE PS_NO = @p0", payNo))
+            Assert.Equal(0, Count("SELECT count(*) FROM GL_VOUCHER_DETAIL WHERE PS_NO = @p0", payNo))
+            ' the bill is unpaid again and offered for the next payment
+            UI.Run(Sub()
+                       f.TbxVCODE.EditValue = "V53"
+                       Assert.Equal(0, f.DataTable1.Rows.Count)
+                       Assert.Equal(1, CType(f.ResPS_NO.DataSource, DataTable).Select("PS_NO = 'B53-1'").Length)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class APD04Tests
+    <Fact>
+    Public Sub LedgerRowIsAddedFoundAgainByVendorAndDeleted()
+        Vendor("V41")
+        Dim f = App.Open(Of APD04)(App.Main().mnuAPD04)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       Assert.Equal(Date.Now.Year.ToString, f.TbxYEAR.Text)
+                       Type(f.TbxVCODE, "V41")
+                       Type(f.TbxBOY_BAL, 100D)
+                       Assert.Equal("NAME V41", f.TbxVNAME.Text)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       For Each fld In GetType(APD04).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
+                           Dim te = TryCast(fld.GetValue(f), DevExpress.XtraEditors.TextEdit)
+                           If te IsNot Nothing AndAlso te.EditValue Is Nothing Then te.EditValue = ""
+                       Next
+                       Type(f.TbxJAN_BAMT, 50D)
+                       Type(f.TbxJAN_PAMT, 30D)
+                       Type(f.TbxJAN_BAL, 120D)
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(120D, CDec(App.Scalar("SELECT JAN_BAL FROM PS_DEBIT_LEDGER WHERE VCODE = 'V41' AND YEAR = @p0", Date.Now.Year)))
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       Type(f.TbxVCODE, "V41")
+                       f.TbxBOY_BAL.Focus()
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       Assert.Equal(50D, CDec(f.TbxJAN_BAMT.EditValue))
+                       ' the year's totals: opening balance plus the monthly balances
+                       Assert.Equal(50D, CDec(f.TbxTOTAL_BAMT.EditValue))
+                       Assert.Equal(220D, CDec(f.TbxTOTAL_BAL.EditValue))
+                       f.btnCANCEL.PerformClick()
+                   End Sub)
+            Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_DEBIT_LEDGER WHERE VCODE = 'V41'"))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub UnknownVendorAndMissingYearAreRefusedAndTheReportGetsItsRange()
+        Dim f = App.Open(Of APD04)(App.Main().mnuAPD04)
+        Try
+            Dim said = UI.Run(Function()
+                                  Dim texts As New List(Of String)
+                                  UI.ClearSaid()
+                                  Type(f.TbxVCODE, "NO-SUCH")
+                                  f.TbxBOY_BAL.Focus()
+                                  texts.Add(UI.LastSaid())
+                                  Type(f.TbxVCODE, "")
+                                  f.btnSAVE.PerformClick()
+                                  texts.Add(UI.LastSaid())
+                                  Type(f.TbxYEAR, "")
+                                  f.btnSAVE.PerformClick()
+                                  texts.Add(UI.LastSaid())
+                                  f.BtnPrint.PerformClick()
+                                  texts.Add(UI.LastSaid())
+                                  Return texts
+                              End Function)
+            Assert.Equal(New String() {"ไม่พบรหัสเจ้าหนี้นี้", "กรุณากรอก [รหัสเจ้าหนี้] ก่อนบันทึกข้อมูล",
+                                       "กรุณากรอก [ปี] ก่อนบันทึกข้อมูล", "กรุณากรอก [ปี] ก่อนแสดงรายงาน"}, said.ToArray())
+            UI.Run(Sub()
+                       Type(f.TbxYEAR, "2024")
+                       Type(f.TbxBVCode, "A")
+                       f.BtnPrint.PerformClick()
+                       Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
+                       Assert.Equal("APDR04_Report YEAR=2024 BVCODE=A EVCODE=0", Shown(f.ReportViewerMini1))
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+''' <summary>Bill placement for the pay date (APP03), bills paid (APP04) and a placed payment's bank and
+''' withholding tax (APP02): the chain of a pay run.</summary>
+Public Class PayRunTests
+    ''' <summary>The pay date the forms work on (BEGIN's PAY_DATE setting).</summary>
+    Private Shared Function PayDate() As Date
+        App.Main()
+        Return ThDate(CStr(App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'PAY_DATE'")))
+    End Function
+
+    ''' <summary>Runs APP03 for the pay date; a date placed before (by any test) asks first: answered.</summary>
+    Private Shared Sub Process(Optional ByVal lastMonths As Boolean = False, Optional ByVal answer As DialogResult = DialogResult.OK)
+        Dim f = App.Open(Of APP03)(App.Main().mnuAPP03)
+        Try
+            UI.Answer(answer)
+            UI.Run(Sub()
+                       f.ChkPVS_FLAG.Checked = lastMonths
+                       f.BtnProcess.PerformClick()
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BillsDueByThePayDateArePlacedOnTheirVendorsPaymentAndRerunAsksFirst()
+        Dim d = PayDate()
+        Dim payNo = "P" & d.ToString("yyMMdd") & "V31"
+        Bank("BK31") : Vendor("V31", bankCode:="BK31")
+        Bill("B31-DUE", "V31", 100D, 7D, d)
+        Bill("B31-OLD", "V31", 200D, 14D, d.AddMonths(-1))
+        Bill("B31-LATER", "V31", 300D, 21D, d.AddDays(1))
+        UI.ClearSaid()
+        Process()
+        Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
+        Assert.Equal("B31-DUE", App.Scalar("SELECT string_agg(PS_NO, ',') FROM PS_PAYMENT WHERE PAY_TYPE = '8' AND PAY_NO = @p0", payNo))
+        Assert.Equal(107D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0 AND DO_NO = 'BK31'", payNo)))
+        Assert.Equal(107D, CDec(App.Scalar("SELECT sum(DR_AMT) FROM PS_VOUCHER WHERE PS_NO = @p0", payNo)))
+
+        ' the date is placed already: a rerun asks; Cancel changes nothing, OK places again, with the
+        ' earlier months' bills when asked for
+        Process(lastMonths:=True, answer:=DialogResult.Cancel)
+        Assert.Equal(1, Count("SELECT count(*) FROM PS_PAYMENT WHERE PAY_NO = @p0", payNo))
+        UI.ClearSaid()
+        Process(lastMonths:=True)
+        Assert.Equal(New String() {"วันที่จ่ายนี้มีการประมวลผลวางบิลไปแล้ว ต้องการประมวลผลใหม่ใช่หรือไม่?", "ประมวลผลเรียบร้อยแล้ว"}, UI.Said.ToArray())
+        Assert.Equal("B31-DUE,B31-OLD", App.Scalar("SELECT string_agg(PS_NO, ',' ORDER BY PS_NO) FROM PS_PAYMENT WHERE PAY_NO = @p0", payNo))
+        Assert.Equal(321D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0", payNo)))
+    End Sub
+
+    <Fact>
+    Public Sub PlacedPaymentTakesItsBankAndTaxThenItsBillsAreRecordedPaid()
+        Dim d = PayDate()
+        Dim payNo = "P" & d.ToString("yyMMdd") & "V32"
+        Bank("BK32") : Bank("BK32B") : Vendor("V32", bankCode:="BK32")
+        Bill("B32-1", "V32", 1000D, 0D, d)
+        Process()
+        Dim f = App.Open(Of APP02)(App.Main().mnuAPP02)
+        Try
+            UI.ClearSaid()
+            Dim said = UI.Run(Function()
+                                  Dim texts As New List(Of String)
+                                  f.CboVCODE.SelectedItem = "V32"
+                                  Assert.Equal(payNo, f.TbxPAY_NO.Text)
+                                  Assert.Equal("V32", f.TbxVABV.Text)
+                                  Assert.Equal("BK32", f.CboBANK_CODE.Text)
+                                  Assert.Equal("001-2-BK32", f.TbxBANK_AC.Text)
+                                  Assert.Equal(1000D, CDec(f.TbxTOTAL_AMT.EditValue))
+                                  ' 3% withheld: paid and withheld must add up to the bills
+                                  f.TbxTAX_AMT.EditValue = 30D
+                                  f.btnSAVE.PerformClick()
+                                  texts.Add(UI.LastSaid())
+                                  f.CboBANK_CODE.SelectedItem = "BK32B"
+                                  f.TbxPAY_AMT.EditValue = 970D
+                                  f.btnSAVE.PerformClick()
+                                  texts.Add(UI.LastSaid())
+                                  Return texts
+                              End Function)
+            Assert.Equal(New String() {"จำนวนเงินในบิลไม่ตรงกับที่จ่าย", "บันทึกข้อมูลเรียบร้อยแล้ว"}, said.ToArray())
+            Assert.Equal("BK32B 970.00 30.00", App.Scalar("SELECT DO_NO + ' ' + CONVERT(varchar(20), PS_AMT) + ' ' + CONVERT(varchar(20), VAT_AMT) FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0", payNo))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+
+        Dim g = App.Open(Of APP04)(App.Main().mnuAPP04)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       ' a range without placed payments is refused
+                       g.TbxVCODE_FROM.Text = "ZZ-NONE"
+                       g.TbxVCODE_TO.Text = "ZZ-NONE"
+                       g.BtnProcess.PerformClick()
+                       Assert.StartsWith("ไม่พบรายการวางบิลของงวดวันที่", UI.LastSaid())
+                       g.TbxVCODE_FROM.Text = "V32"
+                       g.TbxVCODE_TO.Text = "V32"
+                       g.BtnProcess.PerformClick()
+                   End Sub)
+            Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(d, CDate(App.Scalar("SELECT PAY_DATE FROM PS_PURCHASE WHERE ACTYPE = '0' AND PS_NO = 'B32-1'")))
+        Finally
+            UI.Run(Sub() g.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class APD05Tests
+    Private Shared Function InThePeriod(ByVal day As Integer) As String
+        Return day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString()
+    End Function
+
+    <Fact>
+    Public Sub CertificateIsNumberedFoundAgainByItsNumberPrintedAndCancelled()
+        Vendor("V55")
+        Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
+        Try
+            UI.ClearSaid()
+            Dim whNo = UI.Run(Function()
+                                  Type(f.LueVCODE, "V55")
+                                  Assert.Equal("NAME V55", f.TbxVNAME.Text)
+                                  Type(f.TbxPS_DATE, InThePeriod(10))
+                                  ' 3% of the base, computed on leaving the box
+                                  Type(f.TbxTOTAL_AMT, 2500D)
+                                  Type(f.TbxTAX3DESC, "TRANSPORT")
+                                  Assert.Equal(75D, CDec(f.TbxTAX_AMT.EditValue))
+                                  f.btnSAVE.PerformClick()
+                                  Return f.TbxWH_NO.Text
+                              End Function)
+            Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            ' numbered: branch, two-digit Buddhist year, running number
+            Assert.Matches("^[12]?" & (ACC_YEAR + 543).ToString().Substring(2, 2) & "[0-9]{5}$", whNo)
+            Assert.Equal(75D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND VCODE = 'V55' AND TAX3_DESC = 'TRANSPORT'", whNo)))
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       Assert.Null(f.LueVCODE.EditValue)
+                       Type(f.TbxWH_NO, whNo)
+                       f.TbxPS_DATE.Focus()
+                       Assert.Equal("V55", f.LueVCODE.EditValue)
+                       Assert.Equal(2500D, CDec(f.TbxTOTAL_AMT.EditValue))
+                       f.BtnPrint.PerformClick()
+                       Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
+                       Assert.Equal("APR27B_FORM_Report WH_NO=" & whNo, Shown(f.ReportViewerMini1))
+                       f.btnCANCEL.PerformClick()
+                   End Sub)
+            Assert.Contains("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.Said)
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0", whNo))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SaveRefusesMissingVendorDateOrDescriptionAndALockedMonth()
+        Vendor("V56")
+        Exec("INSERT INTO PS_WITHHOLDING_TAX (WH_NO, VCODE, PS_DATE, TOTAL_AMT_1, TAX_AMT_1, TAX1_DESC, PERSON_TYPE) " &
+             "VALUES ('WH-56', 'V56', '2020-01-10', 100, 1, 'OLD', 'JURISTIC')")
+        Exec("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (2020, 1, '*')")
+        Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
+        Try
+            Dim said = UI.Run(Function()
+                                  Dim texts As New List(Of String)
+                                  Dim save = Sub()
+                                                 UI.ClearSaid()
+                                                 f.btnSAVE.PerformClick()
+                                                 texts.Add(UI.LastSaid())
+                                             End Sub
+                                  save()
+                                  Type(f.LueVCODE, "V56")
+                                  save()
+                                  Type(f.TbxPS_DATE, InThePeriod(10))
+                                  Type(f.TbxTOTAL_AMT_1, 100D)
+                                  save()
+                                  ' a certificate of a locked month is shown but not saved again
+                                  Type(f.TbxWH_NO, "NO-SUCH")
+                                  f.TbxName.Focus()
+                                  texts.Add(UI.LastSaid())
+                                  Type(f.TbxWH_NO, "WH-56")
+                                  f.TbxName.Focus()
+                                  Assert.Equal("10/01/2020", f.TbxPS_DATE.Text)
+                                  save()
+                                  Return texts
+                              End Function)
+            Assert.Equal(New String() {"กรุณากรอก [รหัสผู้ขาย] ก่อนบันทึกข้อมูล", "กรุณากรอก [วันที่หักภาษี ณ ที่จ่าย] ก่อนบันทึกข้อมูล",
+                                       "กรุณากรอก [หักภาษี ณ ที่จ่าย 1%] ก่อนบันทึกข้อมูล", "ไม่พบหมายเลขนี้",
+                                       "การทำงานในเดือน-ปี นี้ถูกล็อคแล้ว ไม่สามารถบันทึกข้อมูลได้"}, said.ToArray())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE VCODE = 'V56' AND WH_NO <> 'WH-56'"))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
