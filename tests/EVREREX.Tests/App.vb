@@ -38,6 +38,7 @@ Public Module App
 
     ''' <summary>The first column of the first row of a query on the program's database.</summary>
     Public Function Scalar(ByVal sql As String, ByVal ParamArray values() As Object) As Object
+        App.Main()
         Using conn As New SqlConnection(Configuration.GetAccSqlConnString())
             conn.Open()
             Using cmd As New SqlCommand(sql, conn)
