@@ -485,7 +485,8 @@ Public Class TdsSession
     ''' </summary>
     Private Shared Function Literal(v As Object) As ParamLiteral
         If v Is Nothing OrElse v Is DBNull.Value Then Return New ParamLiteral With {.Quoted = "NULL"}
-        If TypeOf v Is String Then Return New ParamLiteral With {.Quoted = TSql.QuoteString(CStr(v))}
+        ' An empty string is typed text, so that the T-SQL comparisons of compat.sql read it as SQL Server does.
+        If TypeOf v Is String Then Return New ParamLiteral With {.Quoted = If(CStr(v) = "", "''::text", TSql.QuoteString(CStr(v)))}
         If TypeOf v Is Date Then
             Dim q = "'" & CDate(v).ToString("yyyy-MM-dd HH:mm:ss.fff", CultureInfo.InvariantCulture) & "'"
             Return New ParamLiteral With {.Quoted = q, .Typed = "CAST(" & q & " AS timestamp)"}

@@ -88,18 +88,21 @@ CREATE CAST (varchar AS timestamp) WITH INOUT AS ASSIGNMENT;
 
 -- ... and compared with them: the text side is converted to the other side's type, as SQL
 --    Server does (integer, numeric and datetime rank above varchar there).
+-- An empty string is 0 where a number is wanted, as in SQL Server.
+CREATE FUNCTION tds.tsql_num(x text) RETURNS text LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT CASE WHEN btrim(x) = '' THEN '0' ELSE x END $$;
 CREATE FUNCTION tds.tsql_cmp(a integer, b text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
-    AS $$ SELECT btint4cmp(a, b::integer) $$;
+    AS $$ SELECT btint4cmp(a, tds.tsql_num(b)::integer) $$;
 CREATE FUNCTION tds.tsql_cmp(a text, b integer) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
-    AS $$ SELECT btint4cmp(a::integer, b) $$;
+    AS $$ SELECT btint4cmp(tds.tsql_num(a)::integer, b) $$;
 CREATE FUNCTION tds.tsql_cmp(a numeric, b text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
-    AS $$ SELECT numeric_cmp(a, b::numeric) $$;
+    AS $$ SELECT numeric_cmp(a, tds.tsql_num(b)::numeric) $$;
 CREATE FUNCTION tds.tsql_cmp(a text, b numeric) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
-    AS $$ SELECT numeric_cmp(a::numeric, b) $$;
+    AS $$ SELECT numeric_cmp(tds.tsql_num(a)::numeric, b) $$;
 CREATE FUNCTION tds.tsql_cmp(a timestamp, b text) RETURNS integer LANGUAGE sql STABLE STRICT
-    AS $$ SELECT timestamp_cmp(a, b::timestamp) $$;
+    AS $$ SELECT timestamp_cmp(a, tds.to_datetime(b, 0)) $$;
 CREATE FUNCTION tds.tsql_cmp(a text, b timestamp) RETURNS integer LANGUAGE sql STABLE STRICT
-    AS $$ SELECT timestamp_cmp(a::timestamp, b) $$;
+    AS $$ SELECT timestamp_cmp(tds.to_datetime(a, 0), b) $$;
 
 DO $$
 DECLARE
