@@ -172,7 +172,7 @@ Partial Public Class STP01
     ''' Exactly one matching ITEM moves the grid to that row. Otherwise the entry fields are cleared
     ''' but the typed item number is kept.
     ''' </summary>
-    Private Sub tbxGITEM_Leave(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub tbxGITEM_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxGITEM.Leave
         If tbxGITEM.Text.Trim <> "" Then
             Dim FoundRows() As System.Data.DataRow
             Dim strITEM As String = Me.tbxGITEM.Text.Trim

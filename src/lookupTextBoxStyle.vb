@@ -15,7 +15,7 @@ Public Class lookupTextBoxStyle
     End Sub
 
     Private displayValue As String
-    Dim textvalue As String = ""
+    Dim textvalue As String
     Dim textEditMask As String
 
     ''' <summary>
@@ -24,7 +24,8 @@ Public Class lookupTextBoxStyle
     ''' </summary>
     Public Overrides Property Text() As String
         Get
-            Return textvalue
+            ' Never Nothing: Mono's window creation reads Text and fails on Nothing.
+            Return If(textvalue, "")
         End Get
         Set(ByVal value As String)
             textvalue = value

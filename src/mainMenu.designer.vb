@@ -320,7 +320,7 @@ Partial Class mainMenu
 		Me.Bar2.DockCol = 0
 		Me.Bar2.DockRow = 0
 		Me.Bar2.DockStyle = DevExpress.XtraBars.BarDockStyle.Top
-		Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupMasterData, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupPurchase, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupStore, True), New DevExpress.XtraBars.LinkPersistInfo(Me.BarSubItem27, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupOption)})
+		Me.Bar2.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupMasterData, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupPurchase, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupStore, True), New DevExpress.XtraBars.LinkPersistInfo(Me.BarSubItem27, True), New DevExpress.XtraBars.LinkPersistInfo(Me.mnuGroupOption), New DevExpress.XtraBars.LinkPersistInfo(Me.BarSubItem5)})
 		Me.Bar2.OptionsBar.AllowQuickCustomization = False
 		Me.Bar2.OptionsBar.DisableCustomization = True
 		Me.Bar2.OptionsBar.MultiLine = True

@@ -22,6 +22,10 @@ ALTER TABLE PS_GOODS ALTER COLUMN ORDER_QTY TYPE integer;
 ALTER TABLE PS_GOODS ALTER COLUMN PCS_CAR TYPE integer;
 ALTER TABLE PS_GOODS ALTER COLUMN REORDER TYPE numeric;
 
+-- COP01 lists a department's products ORDER BY ITEM and renumbers them by that order when a row is
+-- deleted; ITEM is the row number, so it sorts as a number (10 after 9).
+ALTER TABLE PS_COF02 ALTER COLUMN ITEM TYPE integer USING ITEM::integer;
+
 -- A text value: trimmed, blank = NULL.
 CREATE OR REPLACE FUNCTION ref_txt(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
     SELECT nullif(trim(p), '')

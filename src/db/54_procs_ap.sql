@@ -863,8 +863,9 @@ $$;
 
 -- APP11_PROCESS: the month's figures per vendor (From-To, blank = all): <MON>_BAMT = bills and debit
 -- notes of the month (ACTYPE 0/3), <MON>_CAMT = credit notes and adjustments (ACTYPE 1/5),
--- <MON>_PAMT = bills paid in the month (APP04), <MON>_BAL = the balance before the month (the last
--- earlier month's balance, else BOY_BAL) + BAMT + CAMT - PAMT; amounts as APP05 computes them.
+-- <MON>_PAMT = bills paid in the month (APP04), <MON>_BAL = the balance before the month (the
+-- month before's balance; BOY_BAL for January) + BAMT + CAMT (credit notes are negative) - PAMT;
+-- amounts as APP05 computes them. The months are processed in turn.
 -- Vendors with no ledger row and nothing to book are skipped.
 CREATE OR REPLACE FUNCTION app11_process(
     year text DEFAULT NULL,
@@ -881,7 +882,6 @@ DECLARE
     r record;
     v_led jsonb;
     v_prev numeric;
-    m integer;
 BEGIN
     IF coalesce(trim(app11_process.year), '') !~ '^[0-9]{1,4}$'
        OR coalesce(trim(app11_process.month), '') !~ '^[0-9]{1,2}$'
@@ -908,12 +908,7 @@ BEGIN
         ORDER BY V.VCODE
     LOOP
         SELECT to_jsonb(L) INTO v_led FROM PS_DEBIT_LEDGER L WHERE L.VCODE = r.VCODE AND L.YEAR = v_year;
-        v_prev := NULL;
-        FOR m IN REVERSE v_month - 1 .. 1 LOOP
-            v_prev := (v_led ->> (v_mon[m] || '_bal'))::numeric;
-            EXIT WHEN v_prev IS NOT NULL;
-        END LOOP;
-        v_prev := coalesce(v_prev, (v_led ->> 'boy_bal')::numeric, 0);
+        v_prev := coalesce((v_led ->> CASE WHEN v_month = 1 THEN 'boy_bal' ELSE v_mon[v_month - 1] || '_bal' END)::numeric, 0);
         CONTINUE WHEN v_led IS NULL AND r.BAMT = 0 AND r.CAMT = 0 AND r.PAMT = 0 AND v_prev = 0;
 
         IF v_led IS NULL THEN
@@ -928,7 +923,7 @@ END
 $$;
 
 -- APP12_PROCESS: carries each vendor's (From-To, blank = all) closing balance of the last year (its
--- last month with a balance, else its BOY_BAL) into BOY_BAL of the current year.
+-- December balance, APP11 having processed the year's months) into BOY_BAL of the current year.
 CREATE OR REPLACE FUNCTION app12_process(
     p_year text DEFAULT NULL,
     p_last_year text DEFAULT NULL,
@@ -950,8 +945,7 @@ BEGIN
     END IF;
     INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL, USER_ID, UPDATE_DATE, UPDATE_TIME)
     SELECT L.VCODE, v_year,
-           coalesce(L.DEC_BAL, L.NOV_BAL, L.OCT_BAL, L.SEP_BAL, L.AUG_BAL, L.JUL_BAL,
-                    L.JUN_BAL, L.MAY_BAL, L.APR_BAL, L.MAR_BAL, L.FEB_BAL, L.JAN_BAL, L.BOY_BAL, 0),
+           coalesce(L.DEC_BAL, 0),
            p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI:SS')
     FROM PS_DEBIT_LEDGER L
     WHERE L.YEAR = v_last AND ap_in_range(L.VCODE, p_vcode_from, p_vcode_to)

@@ -501,7 +501,8 @@ $$;
 -- STP08S: personal items returned to the store (rdoType 0) or a return undone (rdoType 1).
 
 -- STP08S_PROC001: the piece comes back from its holder (normal, damaged or lost), as STP07_RETURN
--- does; an open withdrawal of the piece is closed with it. A piece already back is refused.
+-- does; an open withdrawal of the piece is closed with it. A piece already back in the store is
+-- refused in the form's own words for a returned piece (its checks let such a piece through).
 CREATE FUNCTION stp08s_proc001(p_object_no text DEFAULT NULL, p_issue_no text DEFAULT NULL,
     p_issue_date text DEFAULT NULL, p_employee text DEFAULT NULL, p_gcode text DEFAULT NULL,
     p_damage_flag text DEFAULT NULL, p_loss_flag text DEFAULT NULL,
@@ -517,7 +518,7 @@ BEGIN
     IF NOT FOUND THEN
         RAISE EXCEPTION 'Personal item % does not exist', v_object;
     ELSIF v_stuff.GCODE = '1300' AND v_stuff.EMPLOYEE IS NULL THEN
-        RAISE EXCEPTION 'Personal item % is already in the store', v_object;
+        RAISE EXCEPTION 'เลขที่นี้ได้คืนของเรียบร้อยแล้ว';
     END IF;
     PERFORM stp56_close_tracking(v_object, NULL, NULL, p_damage_flag, p_loss_flag, v_date, p_user_id);
     UPDATE PS_PERSON_STUFF

@@ -192,6 +192,17 @@ Namespace DevExpress.XtraEditors
             End If
         End Sub
 
+        ''' <summary>Assigning Text parses it into EditValue, also when the shown text stays the same.</summary>
+        Public Overrides Property Text As String
+            Get
+                Return MyBase.Text
+            End Get
+            Set(value As String)
+                MyBase.Text = value
+                If Not mUpdating Then SetEditValue(ParseText(MyBase.Text))
+            End Set
+        End Property
+
         Protected Overrides Sub OnTextChanged(e As EventArgs)
             If Not mUpdating Then
                 SetEditValue(ParseText(MyBase.Text))

@@ -380,12 +380,60 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ValueUnchecked As Object = False
         Public Property ValueGrayed As Object
 
+        ''' <summary>True when a cell value is ValueChecked (the grid shows it ticked; anything else unticked).</summary>
+        Friend Function IsChecked(value As Object) As Boolean
+            If value Is Nothing OrElse IsDBNull(value) OrElse ValueChecked Is Nothing Then Return False
+            If TypeOf value Is Boolean AndAlso TypeOf ValueChecked Is Boolean Then Return CBool(value) = CBool(ValueChecked)
+            Return RepositoryItemLookUpEditBase.KeysEqual(value, ValueChecked)
+        End Function
+
         Friend Overrides Function CreateGridColumn() As DataGridViewColumn
             Dim c As New DataGridViewCheckBoxColumn
+            c.CellTemplate = New CheckEditCell(Me)
             ApplyToGridColumn(c)
-            c.TrueValue = ValueChecked
-            c.FalseValue = If(ValueUnchecked, DBNull.Value)
-            c.IndeterminateValue = DBNull.Value
+            Return c
+        End Function
+    End Class
+
+    ''' <summary>A grid check box cell that shows its value as ticked when it is the item's ValueChecked ("*", True ...)
+    ''' and stores a tick as ValueChecked, a cleared box as ValueUnchecked (the grid's own cell knows only booleans).</summary>
+    Friend Class CheckEditCell
+        Inherits DataGridViewCheckBoxCell
+
+        Private mItem As RepositoryItemCheckEdit
+
+        Public Sub New()
+            Me.New(New RepositoryItemCheckEdit)
+        End Sub
+
+        Public Sub New(item As RepositoryItemCheckEdit)
+            mItem = item
+        End Sub
+
+        Protected Overrides Function GetValue(rowIndex As Integer) As Object
+            Return mItem.IsChecked(MyBase.GetValue(rowIndex))
+        End Function
+
+        ''' <summary>ValueChecked for a tick, ValueUnchecked (DBNull for Nothing) for a cleared box.</summary>
+        Private Function Stored(ticked As Boolean) As Object
+            Dim value = If(ticked, mItem.ValueChecked, mItem.ValueUnchecked)
+            Return If(value, DBNull.Value)
+        End Function
+
+        Protected Overrides Function SetValue(rowIndex As Integer, value As Object) As Boolean
+            If TypeOf value Is Boolean Then value = Stored(CBool(value))
+            Return MyBase.SetValue(rowIndex, value)
+        End Function
+
+        ' The edited value as the grid's view hands it to ValidatingEditor.
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            If TypeOf formattedValue Is Boolean Then Return Stored(CBool(formattedValue))
+            Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+        End Function
+
+        Public Overrides Function Clone() As Object
+            Dim c = CType(MyBase.Clone(), CheckEditCell)
+            c.mItem = mItem
             Return c
         End Function
     End Class

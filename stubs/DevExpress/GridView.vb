@@ -481,6 +481,26 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ApplyColumnState(CType(dc.Tag, GridColumn))
                 _grid.Columns.Add(dc)
             Next
+            FitRowHeight()
+        End Sub
+
+        ''' <summary>Rows as tall as the largest cell font needs (Thai text included): Mono's grid draws no text
+        ''' at all in a cell too low for its font.</summary>
+        Private Sub FitRowHeight()
+            Dim fonts As New List(Of Font) From {_grid.Font}
+            If _grid.DefaultCellStyle.Font IsNot Nothing Then fonts.Add(_grid.DefaultCellStyle.Font)
+            For Each dc As DataGridViewColumn In _grid.Columns
+                If dc.DefaultCellStyle.Font IsNot Nothing Then fonts.Add(dc.DefaultCellStyle.Font)
+            Next
+            Dim h As Integer = 20
+            For Each f In fonts
+                h = Math.Max(h, TextRenderer.MeasureText("Ag" & ChrW(&HE17) & ChrW(&HE31) & ChrW(&HE49) & ChrW(&HE07) & ChrW(&HE0E) & ChrW(&HE38), f).Height + 4)
+            Next
+            If _grid.RowTemplate.Height = h Then Return
+            _grid.RowTemplate.Height = h
+            For Each r As DataGridViewRow In _grid.Rows
+                r.Height = h
+            Next
         End Sub
 
         Private ReadOnly _editItems As New List(Of DevExpress.XtraEditors.Repository.RepositoryItem)
@@ -515,6 +535,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 ApplyColumnState(c)
                 fresh.Dispose()
             Next
+            FitRowHeight()
             _grid.Invalidate()
         End Sub
 

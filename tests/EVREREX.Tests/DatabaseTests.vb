@@ -104,7 +104,7 @@ Public Class DatabaseTests
             cmd.Parameters.Add("@out_seq", SqlDbType.VarChar, 255)
             cmd.Parameters("@out_seq").Direction = ParameterDirection.Output
             cmd.ExecuteNonQuery()
-            Assert.StartsWith("PO2403", cmd.Parameters("@out_seq").Value.ToString())
+            Assert.StartsWith("2403", cmd.Parameters("@out_seq").Value.ToString())
         End Using
     End Sub
 

@@ -2,53 +2,63 @@
 ' used as a user does, checked against what reached the database.
 Imports DevExpress.XtraGrid.Views.Grid
 
-Friend Module Pay
+' Helpers of the payables tests: setting up rows and using the forms' controls as a user does.
+Public MustInherit Class PayablesTest
     ''' <summary>Runs a statement on the program's database (setting up the rows a job starts from).</summary>
-    Public Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
+    Protected Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
         App.Main()
         App.Scalar(sql, values)
     End Sub
 
-    Public Sub Bank(ByVal code As String)
+    Protected Shared Sub Bank(ByVal code As String)
         Exec("INSERT INTO PS_BANK (PS_BANK_CODE, BANK_AC, BANK_NAME) VALUES (@p0, '001-2-' + @p0, 'BANK ' + @p0)", code)
     End Sub
 
-    Public Sub Vendor(ByVal code As String, Optional ByVal personType As Object = "JURISTIC", Optional ByVal bankCode As String = Nothing)
+    Protected Shared Sub Vendor(ByVal code As String, Optional ByVal personType As Object = "JURISTIC", Optional ByVal bankCode As String = Nothing)
         Exec("INSERT INTO PS_VENDER (VCODE, VNAME, VABV, VADR1, TAX_ID, PERSON_TYPE, ACODE, PS_BANK_CODE) " &
              "VALUES (@p0, 'NAME ' + @p0, @p0, 'ADDR ' + @p0, '0105', @p1, '21100', @p2)", code, If(personType, DBNull.Value),
              If(CObj(bankCode), DBNull.Value))
     End Sub
 
-    ''' <summary>A bill (ACTYPE 0) of one item line plus refundable VAT: its amount is items + vat.</summary>
-    Public Sub Bill(ByVal psNo As String, ByVal vcode As String, ByVal items As Decimal, ByVal vat As Decimal, ByVal due As Date)
+    ''' <summary>A bill (ACTYPE 0; 1 a credit note) of one item line plus refundable VAT: its amount is
+    ''' items + vat.</summary>
+    Protected Shared Sub Bill(ByVal psNo As String, ByVal vcode As String, ByVal items As Decimal, ByVal vat As Decimal, ByVal due As Date,
+                    Optional ByVal actype As String = "0")
         Exec("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_DATE, DUE_DATE, VAT_FLAG, VAT_AMT, REFUND_FLAG, YEAR, MONTH) " &
-             "VALUES ('0', @p0, @p1, @p2, @p2, '*', @p3, '*', @p4, @p5)", psNo, vcode, due, vat, due.Year, due.Month)
-        Exec("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, BAMT, VCODE) VALUES ('0', @p0, 1, '51100', @p1, @p2)",
-             psNo, items, vcode)
+             "VALUES (@p6, @p0, @p1, @p2, @p2, '*', @p3, '*', @p4, @p5)", psNo, vcode, due, vat, due.Year, due.Month, actype)
+        Exec("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, BAMT, VCODE) VALUES (@p3, @p0, 1, '51100', @p1, @p2)",
+             psNo, items, vcode, actype)
     End Sub
 
     ''' <summary>The form's date text (dd/MM/yyyy) as a date.</summary>
-    Public Function ThDate(ByVal text As String) As Date
+    Protected Shared Function ThDate(ByVal text As String) As Date
         Return Date.ParseExact(text, "dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)
     End Function
 
-    Public Function Count(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
+    Protected Shared Function Count(ByVal sql As String, ByVal ParamArray values() As Object) As Integer
         Return CInt(App.Scalar(sql, values))
     End Function
 
     ''' <summary>Goes into the box (the box left runs its Leave) and enters the value, as a user tabs
     ''' from box to box.</summary>
-    Public Sub Type(ByVal box As Control, ByVal value As Object)
+    Protected Shared Sub Type(ByVal box As Control, ByVal value As Object)
         box.Focus()
         CallByName(box, "EditValue", CallType.Let, value)
     End Sub
 
-    Public Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
+    ''' <summary>The Enter key let go in the box (its KeyUp).</summary>
+    Protected Shared Sub PressEnter(ByVal box As Control)
+        box.Focus()
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+            Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
+    End Sub
+
+    Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
         grid.EmbeddedNavigator.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text).PerformClick()
     End Sub
 
     ''' <summary>Types text into a cell of the focused row and posts it (the view's ValidatingEditor runs).</summary>
-    Public Sub TypeCell(ByVal view As GridView, ByVal field As String, ByVal text As String)
+    Protected Shared Sub TypeCell(ByVal view As GridView, ByVal field As String, ByVal text As String)
         Dim dgv = view.GridControl.Controls.OfType(Of DataGridView)().First()
         view.FocusedColumn = view.Columns(field)
         dgv.BeginEdit(True)
@@ -64,7 +74,7 @@ Friend Module Pay
     End Sub
 
     ''' <summary>The report a ReportViewerMini shows and its parameters ("NAME=value").</summary>
-    Public Function Shown(ByVal viewer As ReportViewerMini) As String
+    Protected Shared Function Shown(ByVal viewer As ReportViewerMini) As String
         Dim report = viewer.CrystalReportViewer1.ReportSource
         Dim params As New List(Of String)
         For Each field As CrystalDecisions.Shared.ParameterField In viewer.CrystalReportViewer1.ParameterFieldInfo
@@ -74,9 +84,12 @@ Friend Module Pay
         Next
         Return If(report Is Nothing, "", report.GetType().Name) & " " & String.Join(" ", params)
     End Function
-End Module
+End Class
 
+''' <summary>A vendor's payment (APP05): its bills, bank, withholding tax, vouchers and ledger posting.</summary>
 Public Class APP05Tests
+    Inherits PayablesTest
+
     ''' <summary>Opens APP05 and picks the vendor, as a user starts a payment.</summary>
     Private Shared Function OpenFor(ByVal vcode As String) As APP05
         Dim f = App.Open(Of APP05)(App.Main().mnuAPP05)
@@ -91,14 +104,14 @@ Public Class APP05Tests
 
     <Fact>
     Public Sub PaymentIsSavedWithItsTaxAndVouchersAndFoundAgainByVendor()
-        Bank("BK51") : Vendor("V51") : Bill("B51-1", "V51", 1000D, 70D, Date.Today)
-        Dim f = OpenFor("V51")
+        Bank("BK51") : Vendor("APV51") : Bill("B51-1", "APV51", 1000D, 70D, Date.Today)
+        Dim f = OpenFor("APV51")
         Try
             UI.ClearSaid()
             Dim payNo = UI.Run(Function()
                                    Dim d = ThDate(f.TbxPAY_DATE.Text)
-                                   Assert.Equal("P" & d.ToString("yyMMdd") & "V51", f.TbxPAY_NO.Text)
-                                   Assert.Equal("NAME V51", f.TbxVABV.Text)
+                                   Assert.Equal("P" & d.ToString("yyMMdd") & "APV51", f.TbxPAY_NO.Text)
+                                   Assert.Equal("NAME APV51", f.TbxVABV.Text)
                                    ' the vendor's unpaid bills are offered for the grid
                                    Dim offered = CType(f.ResPS_NO.DataSource, DataTable)
                                    Assert.Equal(1070D, CDec(offered.Select("PS_NO = 'B51-1'")(0)("AMOUNT")))
@@ -127,7 +140,7 @@ Public Class APP05Tests
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        Assert.Equal(0, f.DataTable1.Rows.Count)
-                       f.TbxVCODE.EditValue = "V51"
+                       f.TbxVCODE.EditValue = "APV51"
                        Assert.Equal("B51-1", f.DataTable1.Rows(0)("PS_NO"))
                        Assert.Equal("BK51", f.CboBank.Text)
                        Assert.Equal(1040D, CDec(f.TbxPAY_AMT.EditValue))
@@ -143,7 +156,7 @@ Public Class APP05Tests
 
     <Fact>
     Public Sub SaveRefusesAMissingVendorBankPersonTypeOrBillAndAmountsThatDoNotAddUp()
-        Bank("BK52") : Vendor("V52", personType:=Nothing) : Bill("B52-1", "V52", 500D, 35D, Date.Today)
+        Bank("BK52") : Vendor("APV52", personType:=Nothing) : Bill("B52-1", "APV52", 500D, 35D, Date.Today)
         Dim f = App.Open(Of APP05)(App.Main().mnuAPP05)
         Try
             Dim said = UI.Run(Function()
@@ -154,7 +167,7 @@ Public Class APP05Tests
                                                  texts.Add(UI.LastSaid())
                                              End Sub
                                   save()
-                                  f.TbxVCODE.EditValue = "V52"
+                                  f.TbxVCODE.EditValue = "APV52"
                                   save()
                                   f.CboBank.Text = "BK52"
                                   save()
@@ -168,15 +181,16 @@ Public Class APP05Tests
             Assert.Equal(New String() {"กรุณากรอก ผู้ขาย ก่อนสั่งบันทึก", "กรุณากรอก Bank ที่จ่าย ก่อนสั่งบันทึก",
                                        "กรุณากรอกเลือกประเภทบุคคล", "กรุณากรอก รายการ ก่อนสั่งบันทึก",
                                        "จำนวนเงินในบิลไม่ตรงกับที่จ่าย"}, said.ToArray())
-            Assert.Equal(0, Count("SELECT count(*) FROM PS_PURCHASE WHERE ACTYPE = '8' AND VCODE = 'V52'"))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_PURCHASE WHERE ACTYPE = '8' AND VCODE = 'APV52'"))
         Finally
             UI.Run(Sub() f.Close())
         End Try
     End Sub
+
     <Fact>
     Public Sub PostingToTheLedgerAndDeletingUndoTheWholePayment()
-        Bank("BK53") : Vendor("V53") : Bill("B53-1", "V53", 200D, 14D, Date.Today)
-        Dim f = OpenFor("V53")
+        Bank("BK53") : Vendor("APV53") : Bill("B53-1", "APV53", 200D, 14D, Date.Today)
+        Dim f = OpenFor("APV53")
         Try
             Dim payNo = UI.Run(Function()
                                    AddBill(f, "B53-1")
@@ -190,7 +204,8 @@ Public Class APP05Tests
             Dim glNo = UI.Run(Function() f.TbxGLTransNo.Text)
             Assert.NotEqual("", glNo)
             Assert.Equal(glNo, App.Scalar("SELECT GL_TRANS_NO FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0 AND GL_FLAG = '*'", payNo))
-            Assert.Equal(214D, CDec(App.Scalar("SELECT sum(DR_AMT) - sum(CR_AMT) + 214 FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND PS_NO = @p1", glNo, payNo)))
+            Assert.Equal(214D, CDec(App.Scalar("SELECT sum(DR_AMT) FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND PS_NO = @p1", glNo, payNo)))
+            Assert.Equal(214D, CDec(App.Scalar("SELECT sum(CR_AMT) FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND PS_NO = @p1", glNo, payNo)))
             Assert.Equal("21100", App.Scalar("SELECT ACODE FROM GL_VOUCHER_DETAIL WHERE TRANS_NO = @p0 AND DR_AMT = 214", glNo))
             Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE PAY_NO = @p0", payNo))
 
@@ -212,7 +227,7 @@ Public Class APP05Tests
             Assert.Equal(0, Count("SELECT count(*) FROM GL_VOUCHER_DETAIL WHERE PS_NO = @p0", payNo))
             ' the bill is unpaid again and offered for the next payment
             UI.Run(Sub()
-                       f.TbxVCODE.EditValue = "V53"
+                       f.TbxVCODE.EditValue = "APV53"
                        Assert.Equal(0, f.DataTable1.Rows.Count)
                        Assert.Equal(1, CType(f.ResPS_NO.DataSource, DataTable).Select("PS_NO = 'B53-1'").Length)
                    End Sub)
@@ -222,33 +237,32 @@ Public Class APP05Tests
     End Sub
 End Class
 
+''' <summary>The creditor ledger file (APD04): a vendor's year by month.</summary>
 Public Class APD04Tests
+    Inherits PayablesTest
+
     <Fact>
     Public Sub LedgerRowIsAddedFoundAgainByVendorAndDeleted()
-        Vendor("V41")
+        Vendor("APV41")
         Dim f = App.Open(Of APD04)(App.Main().mnuAPD04)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
                        Assert.Equal(Date.Now.Year.ToString, f.TbxYEAR.Text)
-                       Type(f.TbxVCODE, "V41")
+                       Type(f.TbxVCODE, "APV41")
                        Type(f.TbxBOY_BAL, 100D)
-                       Assert.Equal("NAME V41", f.TbxVNAME.Text)
+                       Assert.Equal("NAME APV41", f.TbxVNAME.Text)
                        Assert.Equal("ADD", f.btnSAVE.Text)
-                       For Each fld In GetType(APD04).GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public)
-                           Dim te = TryCast(fld.GetValue(f), DevExpress.XtraEditors.TextEdit)
-                           If te IsNot Nothing AndAlso te.EditValue Is Nothing Then te.EditValue = ""
-                       Next
                        Type(f.TbxJAN_BAMT, 50D)
                        Type(f.TbxJAN_PAMT, 30D)
                        Type(f.TbxJAN_BAL, 120D)
                        f.btnSAVE.PerformClick()
                    End Sub)
             Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
-            Assert.Equal(120D, CDec(App.Scalar("SELECT JAN_BAL FROM PS_DEBIT_LEDGER WHERE VCODE = 'V41' AND YEAR = @p0", Date.Now.Year)))
+            Assert.Equal(120D, CDec(App.Scalar("SELECT JAN_BAL FROM PS_DEBIT_LEDGER WHERE VCODE = 'APV41' AND YEAR = @p0", Date.Now.Year)))
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
-                       Type(f.TbxVCODE, "V41")
+                       Type(f.TbxVCODE, "APV41")
                        f.TbxBOY_BAL.Focus()
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        Assert.Equal(50D, CDec(f.TbxJAN_BAMT.EditValue))
@@ -258,7 +272,7 @@ Public Class APD04Tests
                        f.btnCANCEL.PerformClick()
                    End Sub)
             Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
-            Assert.Equal(0, Count("SELECT count(*) FROM PS_DEBIT_LEDGER WHERE VCODE = 'V41'"))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_DEBIT_LEDGER WHERE VCODE = 'APV41'"))
         Finally
             UI.Run(Sub() f.Close())
         End Try
@@ -302,6 +316,8 @@ End Class
 ''' <summary>Bill placement for the pay date (APP03), bills paid (APP04) and a placed payment's bank and
 ''' withholding tax (APP02): the chain of a pay run.</summary>
 Public Class PayRunTests
+    Inherits PayablesTest
+
     ''' <summary>The pay date the forms work on (BEGIN's PAY_DATE setting).</summary>
     Private Shared Function PayDate() As Date
         App.Main()
@@ -325,11 +341,11 @@ Public Class PayRunTests
     <Fact>
     Public Sub BillsDueByThePayDateArePlacedOnTheirVendorsPaymentAndRerunAsksFirst()
         Dim d = PayDate()
-        Dim payNo = "P" & d.ToString("yyMMdd") & "V31"
-        Bank("BK31") : Vendor("V31", bankCode:="BK31")
-        Bill("B31-DUE", "V31", 100D, 7D, d)
-        Bill("B31-OLD", "V31", 200D, 14D, d.AddMonths(-1))
-        Bill("B31-LATER", "V31", 300D, 21D, d.AddDays(1))
+        Dim payNo = "P" & d.ToString("yyMMdd") & "APV31"
+        Bank("BK31") : Vendor("APV31", bankCode:="BK31")
+        Bill("B31-DUE", "APV31", 100D, 7D, d)
+        Bill("B31-OLD", "APV31", 200D, 14D, d.AddMonths(-1))
+        Bill("B31-LATER", "APV31", 300D, 21D, d.AddDays(1))
         UI.ClearSaid()
         Process()
         Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
@@ -351,18 +367,18 @@ Public Class PayRunTests
     <Fact>
     Public Sub PlacedPaymentTakesItsBankAndTaxThenItsBillsAreRecordedPaid()
         Dim d = PayDate()
-        Dim payNo = "P" & d.ToString("yyMMdd") & "V32"
-        Bank("BK32") : Bank("BK32B") : Vendor("V32", bankCode:="BK32")
-        Bill("B32-1", "V32", 1000D, 0D, d)
+        Dim payNo = "P" & d.ToString("yyMMdd") & "APV32"
+        Bank("BK32") : Bank("BK32B") : Vendor("APV32", bankCode:="BK32")
+        Bill("B32-1", "APV32", 1000D, 0D, d)
         Process()
         Dim f = App.Open(Of APP02)(App.Main().mnuAPP02)
         Try
             UI.ClearSaid()
             Dim said = UI.Run(Function()
                                   Dim texts As New List(Of String)
-                                  f.CboVCODE.SelectedItem = "V32"
+                                  f.CboVCODE.SelectedItem = "APV32"
                                   Assert.Equal(payNo, f.TbxPAY_NO.Text)
-                                  Assert.Equal("V32", f.TbxVABV.Text)
+                                  Assert.Equal("APV32", f.TbxVABV.Text)
                                   Assert.Equal("BK32", f.CboBANK_CODE.Text)
                                   Assert.Equal("001-2-BK32", f.TbxBANK_AC.Text)
                                   Assert.Equal(1000D, CDec(f.TbxTOTAL_AMT.EditValue))
@@ -391,8 +407,8 @@ Public Class PayRunTests
                        g.TbxVCODE_TO.Text = "ZZ-NONE"
                        g.BtnProcess.PerformClick()
                        Assert.StartsWith("ไม่พบรายการวางบิลของงวดวันที่", UI.LastSaid())
-                       g.TbxVCODE_FROM.Text = "V32"
-                       g.TbxVCODE_TO.Text = "V32"
+                       g.TbxVCODE_FROM.Text = "APV32"
+                       g.TbxVCODE_TO.Text = "APV32"
                        g.BtnProcess.PerformClick()
                    End Sub)
             Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
@@ -403,20 +419,23 @@ Public Class PayRunTests
     End Sub
 End Class
 
+''' <summary>The withholding-tax certificate (APD05).</summary>
 Public Class APD05Tests
+    Inherits PayablesTest
+
     Private Shared Function InThePeriod(ByVal day As Integer) As String
         Return day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString()
     End Function
 
     <Fact>
     Public Sub CertificateIsNumberedFoundAgainByItsNumberPrintedAndCancelled()
-        Vendor("V55")
+        Vendor("APV55")
         Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
         Try
             UI.ClearSaid()
             Dim whNo = UI.Run(Function()
-                                  Type(f.LueVCODE, "V55")
-                                  Assert.Equal("NAME V55", f.TbxVNAME.Text)
+                                  Type(f.LueVCODE, "APV55")
+                                  Assert.Equal("NAME APV55", f.TbxVNAME.Text)
                                   Type(f.TbxPS_DATE, InThePeriod(10))
                                   ' 3% of the base, computed on leaving the box
                                   Type(f.TbxTOTAL_AMT, 2500D)
@@ -428,13 +447,13 @@ Public Class APD05Tests
             Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
             ' numbered: branch, two-digit Buddhist year, running number
             Assert.Matches("^[12]?" & (ACC_YEAR + 543).ToString().Substring(2, 2) & "[0-9]{5}$", whNo)
-            Assert.Equal(75D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND VCODE = 'V55' AND TAX3_DESC = 'TRANSPORT'", whNo)))
+            Assert.Equal(75D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND VCODE = 'APV55' AND TAX3_DESC = 'TRANSPORT'", whNo)))
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        Assert.Null(f.LueVCODE.EditValue)
                        Type(f.TbxWH_NO, whNo)
                        f.TbxPS_DATE.Focus()
-                       Assert.Equal("V55", f.LueVCODE.EditValue)
+                       Assert.Equal("APV55", f.LueVCODE.EditValue)
                        Assert.Equal(2500D, CDec(f.TbxTOTAL_AMT.EditValue))
                        f.BtnPrint.PerformClick()
                        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
@@ -450,10 +469,10 @@ Public Class APD05Tests
 
     <Fact>
     Public Sub SaveRefusesMissingVendorDateOrDescriptionAndALockedMonth()
-        Vendor("V56")
+        Vendor("APV56")
         Exec("INSERT INTO PS_WITHHOLDING_TAX (WH_NO, VCODE, PS_DATE, TOTAL_AMT_1, TAX_AMT_1, TAX1_DESC, PERSON_TYPE) " &
-             "VALUES ('WH-56', 'V56', '2020-01-10', 100, 1, 'OLD', 'JURISTIC')")
-        Exec("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (2020, 1, '*')")
+             "VALUES ('WH-56', 'APV56', '1987-01-10', 100, 1, 'OLD', 'JURISTIC')")
+        Exec("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (1987, 1, '*')")
         Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
         Try
             Dim said = UI.Run(Function()
@@ -464,7 +483,7 @@ Public Class APD05Tests
                                                  texts.Add(UI.LastSaid())
                                              End Sub
                                   save()
-                                  Type(f.LueVCODE, "V56")
+                                  Type(f.LueVCODE, "APV56")
                                   save()
                                   Type(f.TbxPS_DATE, InThePeriod(10))
                                   Type(f.TbxTOTAL_AMT_1, 100D)
@@ -475,16 +494,198 @@ Public Class APD05Tests
                                   texts.Add(UI.LastSaid())
                                   Type(f.TbxWH_NO, "WH-56")
                                   f.TbxName.Focus()
-                                  Assert.Equal("10/01/2020", f.TbxPS_DATE.Text)
+                                  Assert.Equal("10/01/1987", f.TbxPS_DATE.Text)
                                   save()
                                   Return texts
                               End Function)
             Assert.Equal(New String() {"กรุณากรอก [รหัสผู้ขาย] ก่อนบันทึกข้อมูล", "กรุณากรอก [วันที่หักภาษี ณ ที่จ่าย] ก่อนบันทึกข้อมูล",
                                        "กรุณากรอก [หักภาษี ณ ที่จ่าย 1%] ก่อนบันทึกข้อมูล", "ไม่พบหมายเลขนี้",
                                        "การทำงานในเดือน-ปี นี้ถูกล็อคแล้ว ไม่สามารถบันทึกข้อมูลได้"}, said.ToArray())
-            Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE VCODE = 'V56' AND WH_NO <> 'WH-56'"))
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_WITHHOLDING_TAX WHERE VCODE = 'APV56' AND WH_NO <> 'WH-56'"))
         Finally
             UI.Run(Sub() f.Close())
         End Try
+    End Sub
+End Class
+
+''' <summary>The A/P ledger's month run (APP11) and year carry (APP12).</summary>
+Public Class LedgerRunTests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub MonthRunBooksBillsCreditNotesAndPaymentsOntoTheBalance()
+        Dim period As New Date(ACC_YEAR, ACC_MONTH, 1)
+        Dim mon = period.ToString("MMM", Globalization.CultureInfo.InvariantCulture).ToUpper()
+        Vendor("APV61")
+        Exec("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL) VALUES ('APV61', @p0, 1000)", ACC_YEAR)
+        If ACC_MONTH > 1 Then Exec("UPDATE PS_DEBIT_LEDGER SET " & period.AddMonths(-1).ToString("MMM", Globalization.CultureInfo.InvariantCulture) & "_BAL = 1000 WHERE VCODE = 'APV61'")
+        Bill("B61-1", "APV61", 100D, 7D, period)
+        Bill("C61-1", "APV61", -50D, 0D, period, actype:="1")
+        Bill("B61-0", "APV61", 200D, 14D, period.AddYears(-1))
+        Exec("UPDATE PS_PURCHASE SET PAY_DATE = @p0 WHERE PS_NO = 'B61-0'", period)
+        Dim f = App.Open(Of APP11)(App.Main().mnuAPP11)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       Assert.Equal(ACC_MONTH.ToString, f.TbxMonth.Text)
+                       Type(f.TbxVCODE_FROM, "APV61")
+                       Type(f.TbxVCODE_TO, "APV61")
+                       f.BtnProcess.PerformClick()
+                   End Sub)
+            Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal("107.00 -50.00 214.00 843.00", App.Scalar(
+                "SELECT CONVERT(varchar(20), " & mon & "_BAMT) + ' ' + CONVERT(varchar(20), " & mon & "_CAMT) + ' ' + CONVERT(varchar(20), " & mon & "_PAMT) + ' ' + CONVERT(varchar(20), " & mon & "_BAL) " &
+                "FROM PS_DEBIT_LEDGER WHERE VCODE = 'APV61' AND YEAR = @p0", ACC_YEAR))
+            ' a month that is not one is refused
+            UI.Run(Sub()
+                       Type(f.TbxMonth, "")
+                       f.BtnProcess.PerformClick()
+                   End Sub)
+            Assert.StartsWith("กรุณากรอก ปี และ เดือน (1-12) ให้ถูกต้อง", UI.LastSaid())
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub YearCarryOpensTheYearWithLastDecembersBalance()
+        Vendor("APV62")
+        Exec("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL, DEC_BAL) VALUES ('APV62', @p0, 10, 500)", ACC_YEAR - 1)
+        Dim f = App.Open(Of APP12)(App.Main().mnuAPP12)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       Assert.Equal((ACC_YEAR - 1).ToString, f.TbxLastYear.Text)
+                       Type(f.TbxVCODE_FROM, "APV62")
+                       Type(f.TbxVCODE_TO, "APV62")
+                       f.BtnProcess.PerformClick()
+                   End Sub)
+            Assert.Equal("ประมวลผลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(500D, CDec(App.Scalar("SELECT BOY_BAL FROM PS_DEBIT_LEDGER WHERE VCODE = 'APV62' AND YEAR = @p0", ACC_YEAR)))
+            ' a year without balances to carry says so
+            UI.Run(Sub()
+                       Type(f.TbxLastYear, "1990")
+                       Type(f.TbxYear, "1991")
+                       f.BtnProcess.PerformClick()
+                   End Sub)
+            Assert.StartsWith("ไม่พบยอดเจ้าหนี้ของปี 1990", UI.LastSaid())
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+''' <summary>The payment, cheque and cost files that only show what is stored (APD02, APD03, APP07) and
+''' the cost screens (COST01 transfers; COST, COST02, COST10, COSTX have no work yet).</summary>
+Public Class PayFilesAndCostTests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub PaymentFileListsThePaymentRowsOnSearchAndClearEmptiesIt()
+        Exec("INSERT INTO PS_PAYMENT (PAY_TYPE, PAY_NO, PAY_ITEM, PAY_DATE, ACTYPE, PS_NO, VCODE) VALUES ('8', 'PN-21', 1, '2024-03-05', '0', 'B-21', 'APV21')")
+        Dim f = App.Open(Of APD02)(App.Main().mnuAPD02)
+        Try
+            UI.Run(Sub()
+                       Type(f.TbxPayType, "8")
+                       f.btnSearch.PerformClick()
+                       Dim row = f.DataTable1.Select("PAY_NO = 'PN-21'").Single()
+                       Assert.Equal("05/03/2024", row("PAY_DATE"))
+                       Assert.Equal("B-21", row("PS_NO"))
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal(0, f.DataTable1.Rows.Count)
+                       Assert.Equal("", f.TbxPayType.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ChequeFilesShowTheChequeOfTheNumberTyped()
+        Vendor("APV22")
+        Bank("BK22")
+        Exec("INSERT INTO PS_CHEQUE (CHEQUE_NO, PAY_DATE, CHEQUE_DATE, VCODE, VNAME, AMOUNT, CHEQUE_TYPE, BANK_CODE) " &
+             "VALUES ('CQ-22', '2024-03-05', '2024-03-10', 'APV22', 'NAME APV22', 1234.5, 'A', 'BK22')")
+        Dim f = App.Open(Of APD03)(App.Main().mnuAPD03)
+        Try
+            UI.Run(Sub()
+                       Type(f.TbxCHEQUE_NO, "CQ-22")
+                       PressEnter(f.TbxCHEQUE_NO)
+                       Assert.Equal("05/03/2024", f.TbxPAY_DATE.Text)
+                       Assert.Equal("10/03/2024", f.TbxCHEQUE_DATE.Text)
+                       Assert.Equal("NAME APV22", f.TbxVNAME.Text)
+                       Assert.Equal("BK22", f.TbxBANK_CODE.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.TbxCHEQUE_NO.Text & f.TbxVCODE.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+        Dim g = App.Open(Of APP07)(App.Main().mnuAPP07)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       Assert.True(g.CboBank.Properties.Items.Cast(Of Object)().Contains("BK22"))
+                       Assert.False(g.btnCANCEL.Enabled)
+                       Type(g.TbxCHEQUE_NO, "CQ-22")
+                       g.TbxVCODE.Focus()
+                       Assert.Equal(1234.5D, CDec(g.TbxAMOUNT.EditValue))
+                       Assert.Equal("BK22", g.CboBank.Text)
+                       Assert.True(g.btnCANCEL.Enabled)
+                       Type(g.TbxVCODE, "NO-SUCH")
+                       g.TbxAMOUNT.Focus()
+                       Assert.Equal("ไม่พบรหัสผู้ขายนี้", UI.LastSaid())
+                       Type(g.TbxVCODE, "APV22")
+                       g.TbxAMOUNT.Focus()
+                       Assert.Equal("NAME APV22", g.TbxVNAME.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() g.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CostTransferCopiesTheMonthsWithdrawalsOnceAndRefusesAMissingPeriod()
+        Exec("INSERT INTO PS_WITHDRAW (YEAR, MONTH, GCODE, PCODE, ISSUE_QTY, OBJECT_PRC, ISSUE_TYPE) VALUES " &
+             "(1977, 3, 'G71', 'P71', 2, 10, '1'), (1977, 3, 'G71', 'P71', 3, 20, '1'), (1977, 4, 'G71', 'P71', 1, 5, '1')")
+        Dim f = App.Open(Of COST01)(App.Main().mnuCOST01)
+        Try
+            UI.ClearSaid()
+            Dim transfer = Sub(year As String, bmonth As String, emonth As String)
+                               UI.Run(Sub()
+                                          Type(f.TbxYEAR, year)
+                                          Type(f.TbxBMONTH, bmonth)
+                                          Type(f.TbxEMONTH, emonth)
+                                          f.btnTRANSFER.PerformClick()
+                                      End Sub)
+                           End Sub
+            transfer("1977", "3", "3")
+            transfer("1977", "3", "3")
+            Assert.Equal("ดำเนินการเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal("5.00 80.00 16.00", App.Scalar("SELECT CONVERT(varchar(20), QTY) + ' ' + CONVERT(varchar(20), AMT) + ' ' + CONVERT(varchar(20), PRC) FROM PS_COST WHERE YEAR = 1977 AND MONTH = 3 AND PCODE = 'P71'"))
+            Assert.Equal(1, Count("SELECT count(*) FROM PS_COST WHERE YEAR = 1977 AND PCODE = 'P71'"))
+            UI.ClearSaid()
+            transfer("", "3", "3")
+            transfer("1977", "", "3")
+            transfer("1977", "3", "")
+            Assert.Equal(New String() {"กรุณากรอก ปี ก่อน", "กรุณากรอก เดือนเริ่มต้น ก่อน", "กรุณากรอก เดือนสิ้นสุด ก่อน"}, UI.Said.ToArray())
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CostScreensOpenFromTheMenuAndGiveItBackWhenClosed()
+        Dim main = App.Main()
+        For Each item In New DevExpress.XtraBars.BarItem() {main.mnuCOST, main.mnuCOST02, main.mnuCOST10, main.mnuCOSTX}
+            Dim f = UI.Run(Function()
+                               item.PerformClick()
+                               Return main.ActiveMdiChild
+                           End Function)
+            Assert.Equal(item.Caption.Split(" "c)(0), f.GetType().Name)
+            Assert.False(UI.Run(Function() item.Enabled))
+            UI.Run(Sub() f.Close())
+            Assert.True(UI.Run(Function() item.Enabled))
+        Next
     End Sub
 End Class

@@ -2,7 +2,7 @@
 ' the form, then the rules its code checks.
 
 ''' <summary>Keys, reference rows and typing for the procurement tests.</summary>
-Friend Module Proc
+Friend Module ProcurementKeys
     ''' <summary>A key unique to this run, at most n characters.</summary>
     Public Function PsKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
         Return (prefix & Guid.NewGuid().ToString("N").ToUpper()).Substring(0, n)

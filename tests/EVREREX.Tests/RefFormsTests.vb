@@ -1,23 +1,70 @@
 ' The reference and setup forms (issue 7): each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
-''' <summary>What a user does with the keyboard on these forms: type into a box and move on.</summary>
-Friend Module Keys7
+''' <summary>
+''' The keyboard and mouse steps a user takes on these forms (members, so that they hide the
+''' like-named helpers of other test files).
+''' </summary>
+Public MustInherit Class RefFormTest
+    Private Shared ReadOnly rnd As New Random()
+
     ''' <summary>A key unique to this run, at most n characters.</summary>
-    Public Function NewKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
+    Protected Shared Function NewKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
         Dim s = prefix & Guid.NewGuid().ToString("N").ToUpper()
         Return s.Substring(0, n)
     End Function
 
+    ''' <summary>A four-digit department code no department or subcontractor has yet.</summary>
+    Protected Shared Function NewGCode() As String
+        Do
+            Dim code = rnd.Next(1000, 10000).ToString()
+            If CInt(App.Scalar("SELECT COUNT(*) FROM PS_DEPARTMENT WHERE GCODE = @p0", code)) = 0 AndAlso
+               CInt(App.Scalar("SELECT COUNT(*) FROM PS_SUBCONTRACT WHERE GCODE = @p0", code)) = 0 Then Return code
+        Loop
+    End Function
+
     ''' <summary>Types the text into the box (focused first), then leaves it for the next box.</summary>
-    Public Sub TypeIn(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
-        box.Focus()
+    Protected Shared Sub TypeIn(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
+        box.Select()
         box.Text = text
-        nextBox.Focus()
+        nextBox.Select()
     End Sub
-End Module
+
+    ''' <summary>The part of a grid that takes the focus and the clicks.</summary>
+    Protected Shared Function GridBody(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
+        Return grid.Controls.OfType(Of DataGridView)().First()
+    End Function
+
+    ''' <summary>Picks a grid row the way a user clicks it: the grid takes focus, the row, then the click.</summary>
+    Protected Shared Sub PickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView,
+                                 ByVal table As DataTable, ByVal column As String, ByVal key As String)
+        Dim row = table.Select(column & " = '" & key & "'")(0)
+        Dim inner = GridBody(grid)
+        inner.Focus()
+        view.FocusedRowHandle = view.GetRowHandle(table.Rows.IndexOf(row))
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
+    End Sub
+
+    ''' <summary>Clicks the grid's navigator button with that text ("+" appends a row, "-" removes it).</summary>
+    Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
+        grid.EmbeddedNavigator.Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>Types into the focused row's cell of that field and leaves the cell, as a user does.</summary>
+    Protected Shared Sub TypeCell(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal text As String)
+        Dim inner = GridBody(view.GridControl)
+        inner.Focus()
+        view.FocusedColumn = view.Columns(field)
+        inner.BeginEdit(True)
+        inner.EditingControl.Text = text
+        inner.NotifyCurrentCellDirty(True)
+        view.CloseEditor()
+    End Sub
+End Class
 
 Public Class REF05Tests
+    Inherits RefFormTest
+
     <Fact>
     Public Sub AddedModelIsFoundAgainThroughTheSearchBox()
         Dim main = App.Main()
@@ -117,6 +164,8 @@ Public Class REF05Tests
 End Class
 
 Public Class REF13Tests
+    Inherits RefFormTest
+
     <Fact>
     Public Sub SavedProjectIsFoundAgainThroughItsBox()
         Dim main = App.Main()
@@ -142,8 +191,486 @@ Public Class REF13Tests
                        TypeIn(f.tbxPROJECT.PopupContainerEdit1, proj, f.tbxPROJECT_NAME)
                        Assert.Equal("Project 13", f.tbxPROJECT_NAME.Text)
                        Assert.Equal("Customer 13", f.tbxCNAME.Text)
-                       Assert.Equal("50", f.tbxMAX_PRO.Text)
+                       Assert.Equal("50.00", f.tbxMAX_PRO.Text)
                    End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RequiredFieldsAndUnknownCustomerAreRefused()
+        Dim main = App.Main()
+        Dim proj = NewKey("P")
+        Dim f = App.Open(Of REF13)(main.mnuREF13)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก PROJECT Code", UI.LastSaid())
+                       TypeIn(f.tbxPROJECT.PopupContainerEdit1, proj, f.tbxPROJECT_NAME)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก Project Name", UI.LastSaid())
+                       f.tbxPROJECT_NAME.Text = "Name"
+                       TypeIn(f.tbxCCODE, NewKey("X"), f.tbxMIN_PRO)
+                       Assert.Equal("ไม่พบรหัสลูกค้าที่ระบุ", UI.LastSaid())
+                       Assert.Equal("", f.tbxCCODE.Text)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก CCODE", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PROJECT WHERE PROJECT = @p0", proj)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancelFlagIsSavedWithItsDateAndDeleteAsksFirst()
+        Dim main = App.Main()
+        Dim proj = NewKey("P")
+        App.Scalar("INSERT INTO PS_CUSTOMER (CCODE, CNAME) VALUES (@p0, 'C')", proj)
+        App.Scalar("INSERT INTO PS_PROJECT (PROJECT, PROJECT_NAME, CCODE, MIN_PRO, MAX_PRO) VALUES (@p0, 'N', @p0, 1, 2)", proj)
+        Dim f = App.Open(Of REF13)(main.mnuREF13)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.tbxPROJECT.PopupContainerEdit1, proj, f.tbxPROJECT_NAME)
+                       f.chkCANCEL_FLAG.Checked = True
+                       f.btnSAVE.PerformClick()
+                       TypeIn(f.tbxPROJECT.PopupContainerEdit1, proj, f.tbxPROJECT_NAME)
+                       Assert.True(f.chkCANCEL_FLAG.Checked)
+                       Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), f.tbxCANCEL_DATE.Text)
+                   End Sub)
+            UI.Answer(DialogResult.No)
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.Equal(1, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PROJECT WHERE PROJECT = @p0", proj)))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("", f.tbxPROJECT.Text)
+                   End Sub)
+            Assert.Equal("ลบข้อมูลเรียบร้อย", UI.LastSaid())
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PROJECT WHERE PROJECT = @p0", proj)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class REF17Tests
+    Inherits RefFormTest
+
+    ''' <summary>Fills every box REF17 requires (the code and customer as typed, moving on).</summary>
+    Private Shared Sub FillGoods(ByVal f As REF17, ByVal code As String, ByVal cust As String)
+        TypeIn(f.tbxGOODS_CODE.PopupContainerEdit1, code, f.tbxGOODS_TYPE)
+        f.tbxGOODS_TYPE.Text = "T"
+        f.tbxPART_NO.Text = "PN-1"
+        f.tbxGOODS_NAME.Text = "Goods 17"
+        f.tbxREORDER.Text = "12.5"
+        f.tbxORDER_QTY.Text = "40"
+        TypeIn(f.tbxCUST_CODE, cust, f.tbxST_AREA)
+        f.tbxST_AREA.Text = "A1"
+        f.tbxPCS_CAR.Text = "2"
+        f.tbxPROJECT.Text = "PJ"
+        f.tbxITEM.Text = "3"
+        f.tbxGROUP_PROJECT.Text = "GP"
+        f.tbxGROUP_SERIES.Text = "7"
+        f.tbxGROUP_GOODS.Text = "GG"
+        f.tbxLOT_LEADER.Text = "LL"
+        f.tbxSELLER_CODE.Text = "S1"
+    End Sub
+
+    <Fact>
+    Public Sub SavedGoodsCodeIsFoundAgainThroughItsBox()
+        Dim main = App.Main()
+        Dim code = NewKey("G")
+        Dim cust = NewKey("C")
+        App.Scalar("INSERT INTO PS_CUSTOMER (CCODE, CNAME) VALUES (@p0, 'Customer 17')", cust)
+        Dim f = App.Open(Of REF17)(main.mnuREF17)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       FillGoods(f, code, cust)
+                       Assert.Equal("Customer 17", f.tbxCUST_NAME.Text)
+                       f.chkOUTSIZE_FLAG.Checked = True
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+            UI.Run(Sub()
+                       Assert.Equal("", f.tbxGOODS_NAME.Text)
+                       TypeIn(f.tbxGOODS_CODE.PopupContainerEdit1, code, f.tbxGOODS_TYPE)
+                       Assert.Equal("Goods 17", f.tbxGOODS_NAME.Text)
+                       Assert.Equal("Customer 17", f.tbxCUST_NAME.Text)
+                       Assert.Equal("12.5", f.tbxREORDER.Text)
+                       Assert.Equal("40", f.tbxORDER_QTY.Text)
+                       Assert.True(f.chkOUTSIZE_FLAG.Checked)
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub RequiredFieldsAndUnknownCustomerAreRefusedAndDeleteRemoves()
+        Dim main = App.Main()
+        Dim code = NewKey("G")
+        Dim cust = NewKey("C")
+        App.Scalar("INSERT INTO PS_CUSTOMER (CCODE, CNAME) VALUES (@p0, 'C')", cust)
+        Dim f = App.Open(Of REF17)(main.mnuREF17)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก GOODS CODE", UI.LastSaid())
+                       FillGoods(f, code, cust)
+                       f.tbxSELLER_CODE.Text = ""
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก SELLER CODE", UI.LastSaid())
+                       f.tbxSELLER_CODE.Text = "S1"
+                       TypeIn(f.tbxCUST_CODE, NewKey("X"), f.tbxST_AREA)
+                       Assert.Equal("ไม่พบรหัสลูกค้าที่ระบุ", UI.LastSaid())
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก CUST CODE", UI.LastSaid())
+                       TypeIn(f.tbxCUST_CODE, cust, f.tbxST_AREA)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+                       TypeIn(f.tbxGOODS_CODE.PopupContainerEdit1, code, f.tbxGOODS_TYPE)
+                       f.btnCANCEL.PerformClick()
+                   End Sub)
+            Assert.Equal("ลบข้อมูลเรียบร้อย", UI.LastSaid())
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_GOODS WHERE GOODS_CODE = @p0", code)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class STF02Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub AddedTypeIsListedAndPickedFromTheGrid()
+        Dim main = App.Main()
+        Dim type = NewKey("T", 8)
+        Dim f = App.Open(Of STF02)(main.mnuSTF02)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxType.popupTextbox, type, f.tbxTYPE_NAME)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       f.tbxTYPE_NAME.Text = "Type 02"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       Assert.Equal("ADMIN", f.tbxUSERID.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxTYPE_NAME.Text)
+                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "STF_TYPE", type)
+                       Assert.Equal(type, f.TbxType.Text)
+                       Assert.Equal("Type 02", f.tbxTYPE_NAME.Text)
+                       Assert.Equal("DELETE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("Save Data Completed.", UI.Said(0))
+            Assert.Equal("Type 02", App.Scalar("SELECT TYPE_NAME FROM PS_SPECIAL_STORE_TYPE WHERE STF_TYPE = @p0", type))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFieldsAreRefusedAndDeleteCancelsUntilReUse()
+        Dim main = App.Main()
+        Dim type = NewKey("T", 8)
+        App.Scalar("INSERT INTO PS_SPECIAL_STORE_TYPE (STF_TYPE, TYPE_NAME) VALUES (@p0, 'N')", type)
+        Dim f = App.Open(Of STF02)(main.mnuSTF02)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกรหัสประเภท", UI.LastSaid())
+                       TypeIn(f.TbxType.popupTextbox, NewKey("T", 8), f.tbxTYPE_NAME)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกชื่อประเภทด้วย", UI.LastSaid())
+                       TypeIn(f.TbxType.popupTextbox, type, f.tbxTYPE_NAME)
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("Delete Data Completed.", UI.LastSaid())
+                       Assert.True(f.ChkCancelled.Checked)
+                       Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("Recover Data Completed.", UI.LastSaid())
+                       Assert.False(f.ChkCancelled.Checked)
+                   End Sub)
+            Assert.IsType(Of DBNull)(App.Scalar("SELECT CANCEL_FLAG FROM PS_SPECIAL_STORE_TYPE WHERE STF_TYPE = @p0", type))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class STF01Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub AddedStoreIsListedAndPickedFromTheGrid()
+        Dim main = App.Main()
+        Dim code = NewKey("S")
+        Dim type = NewKey("T", 8)
+        Dim gcode = NewGCode()
+        App.Scalar("INSERT INTO PS_SPECIAL_STORE_TYPE (STF_TYPE, TYPE_NAME) VALUES (@p0, 'Type')", type)
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'Dept 01')", gcode)
+        Dim f = App.Open(Of STF01)(main.mnuSTF01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxSTF_CODE.popupTextbox, code, f.tbxSTF_NAME)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       f.tbxSTF_NAME.Text = "Store 01"
+                       f.tbxSTF_TYPE.EditValue = type
+                       TypeIn(f.tbxSTF_GCODE, gcode, f.tbxSTF_NAME)
+                       Assert.Equal("Dept 01", f.TbxSTF_GName.Text)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxSTF_NAME.Text)
+                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "STF_CODE", code)
+                       Assert.Equal(code, f.TbxSTF_CODE.Text)
+                       Assert.Equal("Store 01", f.tbxSTF_NAME.Text)
+                       Assert.Equal(type, f.tbxSTF_TYPE.EditValue)
+                       Assert.Equal("Dept 01", f.TbxSTF_GName.Text)
+                   End Sub)
+            Assert.Equal("Save Data Completed.", UI.Said(0))
+            Assert.Equal(gcode, App.Scalar("SELECT STF_GCODE FROM PS_SPECIAL_STORE WHERE STF_CODE = @p0", code))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub BadCodesAndEmptyFieldsAreRefused()
+        Dim main = App.Main()
+        Dim gcode = NewGCode()
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME, CANCEL_FLAG) VALUES (@p0, 'Old', '*')", gcode)
+        Dim f = App.Open(Of STF01)(main.mnuSTF01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกรหัสทะเบียน", UI.LastSaid())
+                       TypeIn(f.TbxSTF_CODE.popupTextbox, "ABCDEFGHIJK", f.tbxSTF_NAME)
+                       Assert.Equal("กรอกได้ไม่เกิน 10 ตัวอักษร", UI.LastSaid())
+                       TypeIn(f.TbxSTF_CODE.popupTextbox, NewKey("S"), f.tbxSTF_NAME)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกชื่อทะเบียน", UI.LastSaid())
+                       f.tbxSTF_NAME.Text = "N"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกประเภททะเบียน", UI.LastSaid())
+                       UI.ClearSaid()
+                       TypeIn(f.tbxSTF_GCODE, gcode, f.tbxSTF_NAME)
+                       Assert.Equal({"รหัสหน่วยงานนี้ ยกเลิกแล้ว", "กรอกรหัสหน่วยงาน ไม่ถูกต้อง"}, UI.Said.ToArray())
+                       Assert.Equal("", f.TbxSTF_GName.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub DeleteCancelsTheStoreUntilReUse()
+        Dim main = App.Main()
+        Dim code = NewKey("S")
+        Dim gcode = NewGCode()
+        App.Scalar("INSERT INTO PS_SUBCONTRACT (GCODE, GNAME) VALUES (@p0, 'Sub')", gcode)
+        App.Scalar("INSERT INTO PS_SPECIAL_STORE (STF_CODE, STF_NAME, STF_TYPE, STF_GCODE) VALUES (@p0, 'N', 'T', @p1)", code, gcode)
+        Dim f = App.Open(Of STF01)(main.mnuSTF01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxSTF_CODE.popupTextbox, code, f.tbxSTF_NAME)
+                       Assert.Equal("Sub", f.TbxSTF_GName.Text)
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("Delete Data Completed.", UI.LastSaid())
+                       Assert.True(f.ChkCancelled.Checked)
+                       Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("*", App.Scalar("SELECT CANCEL_FLAG FROM PS_SPECIAL_STORE WHERE STF_CODE = @p0", code))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("Recover Data Completed.", UI.LastSaid())
+                       Assert.Equal("DELETE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.IsType(Of DBNull)(App.Scalar("SELECT CANCEL_FLAG FROM PS_SPECIAL_STORE WHERE STF_CODE = @p0", code))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class PED00Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub DepartmentIsFoundThroughTheSearchBoxAndTheGrid()
+        Dim main = App.Main()
+        Dim gcode = NewGCode()
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME, GPOSITION, GNAME_ENG, USER_ID, UPDATE_TIME) VALUES (@p0, 'แผนก', 'หัวหน้า', 'Dept', 'U1', '2024-03-05')", gcode)
+        Dim f = App.Open(Of PED00)(main.mnuPED00)
+        Try
+            UI.Run(Sub()
+                       TypeIn(f.TbxGCode.popupTextbox, gcode, f.tbxGNAME)
+                       Assert.Equal("แผนก", f.tbxGNAME.Text)
+                       Assert.Equal("Dept", f.tbxGNAME_ENG.Text)
+                       Assert.Equal("05/03/2024", f.tbxUPDATE_DATE.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxGNAME.Text)
+                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "GCODE", gcode)
+                       Assert.Equal(gcode, f.TbxGCode.Text)
+                       Assert.Equal("หัวหน้า", f.tbxGPOSITION.Text)
+                       Assert.Equal("U1", f.tbxUSER_ID.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CodeLongerThanFourIsRefused()
+        Dim main = App.Main()
+        Dim f = App.Open(Of PED00)(main.mnuPED00)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxGCode.popupTextbox, "12345", f.tbxGNAME)
+                       Assert.Equal("กรอกได้ไม่เกิน 4 ตัวอักษร", UI.LastSaid())
+                       Assert.Equal("", f.tbxGNAME.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class COP01Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub SavedListLoadsInItemOrderAndCancelRemovesIt()
+        Dim main = App.Main()
+        Dim gcode = NewGCode()
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'Dept L')", gcode)
+        App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME) VALUES (@p0, 'Washer')", gcode)
+        For i = 11 To 1 Step -1
+            App.Scalar("INSERT INTO PS_COF02 (GCODE, ITEM, PCODE) VALUES (@p0, @p1, @p0)", gcode, i.ToString())
+        Next
+        Dim f = App.Open(Of COP01)(main.mnuCOP01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxGCODE.popupTextbox, NewGCode(), GridBody(f.GridControl1))
+                       Assert.Equal("ไม่มีรหัสหน่วยงานนี้", UI.LastSaid())
+                       TypeIn(f.TbxGCODE.popupTextbox, gcode, GridBody(f.GridControl1))
+                       Assert.Equal("Dept L", f.TbxGNAME.Text)
+                       Assert.Equal(Enumerable.Range(1, 11).Select(Function(i) i.ToString()),
+                                    f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("ITEM").ToString()))
+                       Assert.Equal("Washer", f.DataTable1.Rows(0)("PNAME"))
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       Assert.Equal(0, f.DataTable1.Rows.Count)
+                       Assert.False(f.btnCANCEL.Visible)
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_COF02 WHERE GCODE = @p0", gcode)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    ' Blocked by two faults of the grid stand-in under Mono (reported): ending a cell edit moves the focus
+    ' through the form's first box (the department box, whose Leave clears the list), and a new row is
+    ' not posted when the focus leaves the grid for the Save button.
+    <Fact(Skip:="grid stand-in: a cell edit's end re-enters the first box; a new row is not posted on leaving the grid")>
+    Public Sub ProductListIsSavedAndLoadedAgainInItemOrder()
+        Dim main = App.Main()
+        Dim gcode = NewGCode()
+        Dim p = NewKey("P")
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'Dept C')", gcode)
+        App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME) VALUES (@p0, 'Bolt')", p)
+        ' nine rows already saved, so the list runs past 9
+        For i = 1 To 9
+            App.Scalar("INSERT INTO PS_COF02 (GCODE, ITEM, PCODE) VALUES (@p0, @p1, @p2)", gcode, i.ToString(), p)
+        Next
+        Dim f = App.Open(Of COP01)(main.mnuCOP01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxGCODE.popupTextbox, gcode, GridBody(f.GridControl1))
+                       Assert.Equal("Dept C", f.TbxGNAME.Text)
+                       Assert.Equal(9, f.DataTable1.Rows.Count)
+                       Assert.True(f.btnCANCEL.Visible)
+                       ClickNavigator(f.GridControl1, "+")
+                       TypeCell(f.GridView1, "PCODE", p)
+                       Assert.Equal(p, f.GridView1.GetFocusedRowCellValue("PCODE"))
+                       Assert.Equal("Bolt", f.GridView1.GetFocusedRowCellValue("PNAME"))
+                       Assert.Equal("10", f.GridView1.GetFocusedRowCellValue("ITEM").ToString())
+                       ClickNavigator(f.GridControl1, "+")
+                       TypeCell(f.GridView1, "PCODE", p)
+                       f.btnSAVE.Focus()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       Assert.Equal(11, f.DataTable1.Rows.Count)
+                       Assert.Equal(Enumerable.Range(1, 11).Select(Function(i) i.ToString()),
+                                    f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("ITEM").ToString()))
+                   End Sub)
+            Assert.Equal(11, CInt(App.Scalar("SELECT COUNT(*) FROM PS_COF02 WHERE GCODE = @p0", gcode)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact(Skip:="grid stand-in: a cell edit's end re-enters the first box; a new row is not posted on leaving the grid")>
+    Public Sub BadRowsAreRefusedDeletedRowsRenumberAndCancelEmptiesTheList()
+        Dim main = App.Main()
+        Dim gcode = NewGCode()
+        Dim p = NewKey("P")
+        App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME, CANCEL_FLAG) VALUES (@p0, 'Old', '*')", gcode)
+        App.Scalar("INSERT INTO PS_SUBCONTRACT (GCODE, GNAME) VALUES (@p0, 'Sub C')", gcode)
+        App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME) VALUES (@p0, 'Nut')", p)
+        Dim f = App.Open(Of COP01)(main.mnuCOP01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxGCODE.popupTextbox, NewGCode(), GridBody(f.GridControl1))
+                       Assert.Equal("ไม่มีรหัสหน่วยงานนี้", UI.LastSaid())
+                       ' a cancelled department is found again among the subcontractors
+                       TypeIn(f.TbxGCODE.popupTextbox, gcode, GridBody(f.GridControl1))
+                       Assert.Equal("Sub C", f.TbxGNAME.Text)
+                       Assert.False(f.btnCANCEL.Visible)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก รหัสสินค้า อย่างน้อย 1 รายการ", UI.LastSaid())
+                       ClickNavigator(f.GridControl1, "+")
+                       TypeCell(f.GridView1, "PCODE", "NO-SUCH")
+                       Assert.IsType(Of DBNull)(f.GridView1.GetFocusedRowCellValue("PNAME"))
+                       TypeCell(f.GridView1, "PCODE", "")
+                       f.btnSAVE.Focus()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกข้อมูลในตารางให้ครบถ้วน", UI.LastSaid())
+                       TypeCell(f.GridView1, "PCODE", p)
+                       ClickNavigator(f.GridControl1, "+")
+                       TypeCell(f.GridView1, "PCODE", p)
+                       ClickNavigator(f.GridControl1, "+")
+                       TypeCell(f.GridView1, "PCODE", p)
+                       f.GridView1.FocusedRowHandle = 1
+                       ClickNavigator(f.GridControl1, "-")
+                       Assert.Equal({"1", "2"}, f.DataTable1.Rows.Cast(Of DataRow)().Select(Function(r) r("ITEM").ToString()))
+                       f.btnSAVE.Focus()
+                       f.btnSAVE.PerformClick()
+                       Assert.True(f.btnCANCEL.Visible)
+                   End Sub)
+            Assert.Equal(2, CInt(App.Scalar("SELECT COUNT(*) FROM PS_COF02 WHERE GCODE = @p0", gcode)))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal(0, f.DataTable1.Rows.Count)
+                       Assert.False(f.btnCANCEL.Visible)
+                   End Sub)
+            Assert.Equal("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_COF02 WHERE GCODE = @p0", gcode)))
         Finally
             UI.Run(Sub() f.Close())
         End Try

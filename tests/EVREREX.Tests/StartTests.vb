@@ -15,6 +15,22 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub ExitAsksAndThemeKeepsItsChoice()
+        Dim main = App.Main()
+        UI.ClearSaid()
+        UI.Answer(DialogResult.No)
+        UI.Run(Sub()
+                   main.mnuExit.PerformClick()
+                   Assert.True(main.Visible)
+                   Dim look = CType(main.GetType().GetField("DefaultLookAndFeel1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(main), DevExpress.LookAndFeel.DefaultLookAndFeel)
+                   main.cmbTheme.EditValue = "Blue"
+                   main.cmbTheme.EditValue = ""
+                   Assert.Equal("Blue", look.LookAndFeel.SkinName)
+               End Sub)
+        Assert.Contains("ออกจากโปรแกรม", UI.LastSaid())
+    End Sub
+
+    <Fact>
     Public Sub WrongPasswordSaysSoAndStays()
         App.Main()
         UI.ClearSaid()
