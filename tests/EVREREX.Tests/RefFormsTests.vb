@@ -45,6 +45,12 @@ Public MustInherit Class RefFormTest
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>Presses and releases a key in the box (its KeyUp), as a user does.</summary>
+    Protected Shared Sub PressKeyUp(ByVal box As Control, ByVal key As Keys)
+        box.Select()
+        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
+    End Sub
+
     ''' <summary>Clicks the grid's navigator button with that text ("+" appends a row, "-" removes it).</summary>
     Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
         grid.EmbeddedNavigator.Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = text).PerformClick()
@@ -671,6 +677,45 @@ Public Class COP01Tests
                    End Sub)
             Assert.Equal("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
             Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_COF02 WHERE GCODE = @p0", gcode)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class CALENDARTests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub ProcessDateShowsItsRunsAndPageKeysMoveBetweenDates()
+        Dim main = App.Main()
+        App.Scalar("DELETE FROM PS_CALENDAR WHERE PROCESS_DATE IN ('2097-12-31', '2098-12-31')")
+        App.Scalar("INSERT INTO PS_CALENDAR (PROCESS_DATE, WORK_DATE1, USER_ID1, WORK_DATE2, USER_ID2) VALUES ('2097-12-31', '2098-01-02', 'U1', '2098-01-03', 'U2')")
+        App.Scalar("INSERT INTO PS_CALENDAR (PROCESS_DATE, WORK_DATE1, USER_ID1) VALUES ('2098-12-31', '2099-01-04', 'U3')")
+        Dim f = App.Open(Of CALENDAR)(main.mnuCALENDAR)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxPROCESS_DATE, "31/12/2097", f.TbxWORK_DATE1)
+                       Assert.Equal("02/01/2098", f.TbxWORK_DATE1.Text)
+                       Assert.Equal("U2", f.TbxUSER_ID2.Text)
+                       Assert.Equal("", f.TbxWORK_DATE3.Text)
+                       PressKeyUp(f.TbxPROCESS_DATE, Keys.PageDown)
+                       Assert.Equal("31/12/2098", f.TbxPROCESS_DATE.Text)
+                       Assert.Equal("04/01/2099", f.TbxWORK_DATE1.Text)
+                       Assert.Equal("", f.TbxUSER_ID2.Text)
+                       PressKeyUp(f.TbxPROCESS_DATE, Keys.PageUp)
+                       Assert.Equal("31/12/2097", f.TbxPROCESS_DATE.Text)
+                       Assert.Equal("U1", f.TbxUSER_ID1.Text)
+                   End Sub)
+            Assert.Empty(UI.Said)
+            UI.Run(Sub()
+                       TypeIn(f.TbxPROCESS_DATE, "30/12/2097", f.TbxWORK_DATE1)
+                       Assert.Equal("ไม่มีข้อมูลของวันที่นี้", UI.LastSaid())
+                       Assert.Equal("", f.TbxUSER_ID1.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.TbxPROCESS_DATE.Text)
+                   End Sub)
         Finally
             UI.Run(Sub() f.Close())
         End Try

@@ -94,6 +94,16 @@ Public Class ConfigurationTests
     End Sub
 
     <Fact>
+    Public Sub ServerListOffersTheConfiguredServers()
+        App.Main()
+        UI.Run(Sub()
+                   Dim combo As New DevExpress.XtraEditors.ComboBoxEdit
+                   Configuration.getServerList(combo)
+                   Assert.Equal(New Object() {"LOCAL - THIS MACHINE"}, combo.Properties.Items.Cast(Of Object)().ToArray())
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SelectedBranchMatchesByNameAndUnknownCodeTakesTheFirst()
         UI.Run(Sub()
                    Dim combo As New DevExpress.XtraEditors.ComboBoxEdit
