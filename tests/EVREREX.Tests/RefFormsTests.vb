@@ -721,3 +721,261 @@ Public Class CALENDARTests
         End Try
     End Sub
 End Class
+
+Public Class PERIODTests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub PayDateIsSavedFoundAgainUpdatedAndDeleted()
+        Dim main = App.Main()
+        App.Scalar("DELETE FROM PS_PERIOD WHERE PAY_DATE = '2096-12-25'")
+        Dim f = App.Open(Of PERIOD)(main.mnuPERIOD)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxPay_Date.popupTextbox, "25/12/2096", f.tbxMONTH)
+                       f.tbxMONTH.Text = "11"
+                       f.tbxYEAR.Text = "2096"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxMONTH.Text)
+                       TypeIn(f.TbxPay_Date.popupTextbox, "25/12/2096", f.tbxMONTH)
+                       Assert.Equal("11", f.tbxMONTH.Text)
+                       Assert.Equal("2096", f.tbxYEAR.Text)
+                       f.tbxMONTH.Text = "12"
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal(1, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PERIOD WHERE PAY_DATE = '2096-12-25'")))
+            Assert.Equal(12, CInt(App.Scalar("SELECT MONTH FROM PS_PERIOD WHERE PAY_DATE = '2096-12-25'")))
+            UI.Run(Sub()
+                       f.btnDELETE.PerformClick()
+                       Assert.Equal("", f.tbxMONTH.Text)
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PERIOD WHERE PAY_DATE = '2096-12-25'")))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyFieldsAreRefusedAndAMissingDateIsNotDeleted()
+        Dim main = App.Main()
+        App.Scalar("DELETE FROM PS_PERIOD WHERE PAY_DATE = '2096-11-24'")
+        Dim f = App.Open(Of PERIOD)(main.mnuPERIOD)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกวันที่จ่ายเงิน", UI.LastSaid())
+                       TypeIn(f.TbxPay_Date.popupTextbox, "24/11/2096", f.tbxMONTH)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกเดือนที่จ่าย", UI.LastSaid())
+                       f.tbxMONTH.Text = "11"
+                       f.btnDELETE.PerformClick()
+                       Assert.Equal("กรุณากรอกปีที่จ่าย", UI.LastSaid())
+                       f.tbxYEAR.Text = "2096"
+                       f.btnDELETE.PerformClick()
+                       Assert.StartsWith("ไม่พบข้อมูลดังกล่าวในระบบ", UI.LastSaid())
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class PAYTABLETests
+    Inherits RefFormTest
+
+    Private Shared Sub FillDues(ByVal f As PAYTABLE, ByVal day30 As String)
+        f.tbxDUE30.Text = day30
+        f.tbxDUE60.Text = "05/05/2095"
+        f.tbxDUE90.Text = "05/06/2095"
+        f.tbxDUE120.Text = "05/07/2095"
+        f.tbxDUE150.Text = "05/08/2095"
+    End Sub
+
+    <Fact>
+    Public Sub DueDatesOfAMonthAreSavedFoundAgainUpdatedAndDeleted()
+        Dim main = App.Main()
+        App.Scalar("DELETE FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 3")
+        Dim f = App.Open(Of PAYTABLE)(main.mnuPAYTABLE)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.tbxMYBuy, "03/2095", f.tbxDUE30)
+                       FillDues(f, "05/04/2095")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxDUE90.Text)
+                       TypeIn(f.tbxMYBuy, "03/2095", f.tbxDUE30)
+                       Assert.Equal("05/04/2095", f.tbxDUE30.Text)
+                       Assert.Equal("05/08/2095", f.tbxDUE150.Text)
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       f.tbxDUE30.Text = "06/04/2095"
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal(Date.Parse("2095-04-06"), App.Scalar("SELECT DUE30 FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 3"))
+            UI.Run(Sub()
+                       f.btnDELETE.PerformClick()
+                       Assert.Equal("", f.tbxMYBuy.Text)
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 3")))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmptyDatesAreRefusedAndASecondAddOfTheMonthFails()
+        Dim main = App.Main()
+        App.Scalar("DELETE FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 4")
+        Dim f = App.Open(Of PAYTABLE)(main.mnuPAYTABLE)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกเดือนและปีที่ซื้อในรูปแบบ mm/yyyy", UI.LastSaid())
+                       TypeIn(f.tbxMYBuy, "04/2095", f.tbxDUE30)
+                       FillDues(f, "")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกเครดิต 30 วัน", UI.LastSaid())
+                       f.tbxDUE30.Text = "05/05/2095"
+                       f.tbxDUE150.Text = ""
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอกเครดิต 150 วัน", UI.LastSaid())
+                       f.tbxDUE150.Text = "05/09/2095"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+                       ' saved without leaving the month again: the form adds the month a second time
+                       UI.ClearSaid()
+                       f.btnSAVE.PerformClick()
+                       Assert.NotEqual("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
+                       Assert.NotEqual("", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(1, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 4")))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class BEGINTests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub ChosenPayDateIsStoredAndShownNextTime()
+        Dim main = App.Main()
+        Dim before = App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'PAY_DATE'")
+        App.Scalar("DELETE FROM PS_PERIOD WHERE PAY_DATE IN ('2094-06-15', '2094-07-15', '1999-06-15')")
+        App.Scalar("INSERT INTO PS_PERIOD (PAY_DATE, MONTH, YEAR) VALUES ('2094-06-15', 6, 2094), ('2094-07-15', 7, 2094), ('1999-06-15', 6, 1999)")
+        ' no pay date stored yet: the first save adds it
+        App.Scalar("DELETE FROM CS_LOV_MASTER WHERE PARAM = 'PAY_DATE'")
+        Try
+            For Each choice In {"15/06/2094", "15/07/2094"}
+                Dim f = App.Open(Of BEGIN)(main.mnuBEGIN)
+                Try
+                    UI.ClearSaid()
+                    UI.Run(Sub()
+                               Dim offered = f.CboPaydate.Properties.Items.Cast(Of Object)().Select(Function(i) i.ToString()).ToList()
+                               ' only the pay dates from the working year on are offered
+                               Assert.Contains(choice, offered)
+                               Assert.DoesNotContain("15/06/1999", offered)
+                               Assert.Equal(If(choice = "15/06/2094", "", "15/06/2094"), f.CboPaydate.Text)
+                               f.CboPaydate.EditValue = choice
+                               f.btnSAVE.PerformClick()
+                           End Sub)
+                    Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                Finally
+                    UI.Run(Sub() f.Close())
+                End Try
+                Assert.Equal(choice, App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'PAY_DATE'"))
+            Next
+        Finally
+            App.Scalar("DELETE FROM CS_LOV_MASTER WHERE PARAM = 'PAY_DATE'")
+            App.Scalar("INSERT INTO CS_LOV_MASTER (PARAM, VALUE) VALUES ('PAY_DATE', @p0)", before)
+        End Try
+    End Sub
+End Class
+
+Public Class CHG_MYTests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub SavedMonthYearIsUsedAgainFromTheDatabaseAndApplyOnlySetsThisSession()
+        Dim main = App.Main()
+        Dim month0 = App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'CURRENT_MONTH'")
+        Dim year0 = App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'CURRENT_YEAR'")
+        Dim acc = UI.Run(Function() Tuple.Create(ACC_MONTH, ACC_YEAR))
+        Try
+            Dim f = App.Open(Of CHG_MY)(main.mnuCHG_MY)
+            UI.Run(Sub()
+                       Assert.Equal(acc.Item1.ToString(), f.tbxNewMonth.Text)
+                       Assert.Equal(acc.Item2.ToString(), f.tbxNewYear.Text)
+                       f.tbxNewMonth.Text = "3"
+                       f.tbxNewYear.Text = "2093"
+                       f.tbxSAVE_DB_MY.PerformClick()
+                       Assert.True(f.IsDisposed)
+                       Assert.True(main.mnuCHG_MY.Enabled)
+                       Assert.Equal("3", main.barLblMonth.Caption)
+                       Assert.Equal("2093", main.barLblYear.Caption)
+                   End Sub)
+            Assert.Equal(3, CInt(App.Scalar("SELECT dbo.GET_CURRENT_MONTH()")))
+            Assert.Equal(2093, CInt(App.Scalar("SELECT dbo.GET_CURRENT_year()")))
+
+            f = App.Open(Of CHG_MY)(main.mnuCHG_MY)
+            UI.Run(Sub()
+                       f.tbxNewMonth.Text = "5"
+                       f.tbxNewYear.Text = "2092"
+                       f.btnAPPLY.PerformClick()
+                       Assert.True(f.IsDisposed)
+                       Assert.Equal(5, ACC_MONTH)
+                       Assert.Equal("2092", main.barLblYear.Caption)
+                   End Sub)
+            Assert.Equal(2093, CInt(App.Scalar("SELECT dbo.GET_CURRENT_year()")))
+
+            f = App.Open(Of CHG_MY)(main.mnuCHG_MY)
+            Try
+                UI.Run(Sub()
+                           Assert.Equal("5", f.tbxNewMonth.Text)
+                           f.tbxUSE_DB_MY.PerformClick()
+                           Assert.False(f.IsDisposed)
+                           Assert.Equal("3", f.tbxNewMonth.Text)
+                           Assert.Equal("2093", f.tbxNewYear.Text)
+                           Assert.Equal(2093, ACC_YEAR)
+                           Assert.Equal("3", main.barLblMonth.Caption)
+                       End Sub)
+            Finally
+                UI.Run(Sub() f.Close())
+            End Try
+        Finally
+            App.Scalar("UPDATE CS_LOV_MASTER SET VALUE = @p0 WHERE PARAM = 'CURRENT_MONTH'", month0)
+            App.Scalar("UPDATE CS_LOV_MASTER SET VALUE = @p0 WHERE PARAM = 'CURRENT_YEAR'", year0)
+            UI.Run(Sub()
+                       ACC_MONTH = acc.Item1
+                       ACC_YEAR = acc.Item2
+                       main.barLblMonth.Caption = acc.Item1.ToString()
+                       main.barLblYear.Caption = acc.Item2.ToString()
+                   End Sub)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ApplyWithoutMonthIsRefused()
+        Dim main = App.Main()
+        Dim f = App.Open(Of CHG_MY)(main.mnuCHG_MY)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.tbxNewMonth.Text = ""
+                       f.btnAPPLY.PerformClick()
+                       Assert.Equal("กรุณากรอกเดือนและปี", UI.LastSaid())
+                       Assert.False(f.IsDisposed)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
