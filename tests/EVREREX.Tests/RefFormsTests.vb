@@ -45,6 +45,27 @@ Public MustInherit Class RefFormTest
         GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
     End Sub
 
+    ''' <summary>A member of the program's lookup box by its designer name.</summary>
+    Private Shared Function Part(Of T)(ByVal box As lookupTextBoxStyle, ByVal name As String) As T
+        Return CType(GetType(lookupTextBoxStyle).GetProperty(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(box), T)
+    End Function
+
+    ''' <summary>The codes a lookup box lists in its popup.</summary>
+    Protected Shared Function LookupCodes(ByVal box As lookupTextBoxStyle) As List(Of String)
+        Return Part(Of DataTable)(box, "DataTable1").Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("COL_1"))).ToList()
+    End Function
+
+    ''' <summary>Opens a lookup box's list and double-clicks the row of that code.</summary>
+    Protected Shared Sub LookupPick(ByVal box As lookupTextBoxStyle, ByVal code As String)
+        Part(Of DevExpress.XtraEditors.PopupContainerEdit)(box, "PopupContainerEdit1").ShowPopup()
+        Dim view = Part(Of DevExpress.XtraGrid.Views.Grid.GridView)(box, "GridView1")
+        Dim table = Part(Of DataTable)(box, "DataTable1")
+        Dim inner = GridBody(Part(Of DevExpress.XtraGrid.GridControl)(box, "GridControl1"))
+        inner.Focus()
+        view.FocusedRowHandle = view.GetRowHandle(table.Rows.IndexOf(table.Select("COL_1 = '" & code & "'")(0)))
+        GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
+    End Sub
+
     ''' <summary>Presses and releases a key in the box (its KeyUp), as a user does.</summary>
     Protected Shared Sub PressKeyUp(ByVal box As Control, ByVal key As Keys)
         box.Select()
@@ -977,5 +998,60 @@ Public Class CHG_MYTests
         Finally
             UI.Run(Sub() f.Close())
         End Try
+    End Sub
+End Class
+
+Public Class REF07Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub LookupsListModelsCustomersAndProjectsAndClearReloadsThem()
+        Dim main = App.Main()
+        Dim model = NewKey("M")
+        Dim later = NewKey("M")
+        App.Scalar("INSERT INTO PS_MODEL (MODEL, PROJECT) VALUES (@p0, 'P')", model)
+        App.Scalar("INSERT INTO PS_CUSTOMER (CCODE, CNAME) VALUES (@p0, 'Customer 07')", model)
+        App.Scalar("INSERT INTO PS_PROJECT (PROJECT, PROJECT_NAME) VALUES (@p0, 'Project 07')", model)
+        Dim f = App.Open(Of REF07)(main.mnuREF07)
+        Try
+            UI.Run(Sub()
+                       Assert.Contains(model, LookupCodes(f.tbxMODEL))
+                       Assert.Contains(model, LookupCodes(f.tbxCCODE))
+                       Assert.Contains(model, LookupCodes(f.tbxPROJECT))
+                       LookupPick(f.tbxMODEL, model)
+                       Assert.Equal(model, f.tbxMODEL.Text)
+                   End Sub)
+            App.Scalar("INSERT INTO PS_MODEL (MODEL, PROJECT) VALUES (@p0, 'P')", later)
+            UI.Run(Sub()
+                       Assert.DoesNotContain(later, LookupCodes(f.tbxMODEL))
+                       f.btnCLEAR.PerformClick()
+                       Assert.Equal("", f.tbxMODEL.Text)
+                       Assert.Contains(later, LookupCodes(f.tbxMODEL))
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+Public Class REF03REF06Tests
+    Inherits RefFormTest
+
+    ' Their Save/Cancel/Clear buttons have no handlers in the program: the screens open and close.
+    <Fact>
+    Public Sub ScreensOpenAsMdiChildrenAndReEnableTheirItemOnClose()
+        Dim main = App.Main()
+        Dim r3 = App.Open(Of REF03)(main.mnuREF03)
+        Dim r6 = App.Open(Of REF06)(main.mnuREF06)
+        UI.Run(Sub()
+                   Assert.Same(main, r3.MdiParent)
+                   Assert.Same(main, r6.MdiParent)
+                   Assert.False(main.mnuREF03.Enabled)
+                   Assert.False(main.mnuREF06.Enabled)
+                   r3.Close()
+                   r6.Close()
+                   Assert.True(main.mnuREF03.Enabled)
+                   Assert.True(main.mnuREF06.Enabled)
+               End Sub)
     End Sub
 End Class

@@ -48,4 +48,101 @@ Public Class ReportTests
                    End Try
                End Sub)
     End Sub
+
+    ''' <summary>Every visible report item of the main menu opens its own report, which shows once its
+    ''' parameters are filled.</summary>
+    <Theory>
+    <InlineData("mnuAPR03", "APR03_Report")>
+    <InlineData("mnuAPR03_1", "APR03_1_Report")>
+    <InlineData("mnuAPR04", "APR04_Report")>
+    <InlineData("mnuAPR05", "APR05_Report")>
+    <InlineData("mnuAPR06", "APR06_Report")>
+    <InlineData("mnuAPR07", "APR07_Report")>
+    <InlineData("mnuAPR07B", "APR07B_Report")>
+    <InlineData("mnuAPR08", "APR08_Report")>
+    <InlineData("mnuAPR08B", "APR08B_Report")>
+    <InlineData("mnuAPR09", "APR09_Report")>
+    <InlineData("mnuAPR09A", "APR09A_Report")>
+    <InlineData("mnuAPR11", "APR11_Report")>
+    <InlineData("mnuAPR16A", "APR16A_Report")>
+    <InlineData("mnuAPR16B", "APR16B_Report")>
+    <InlineData("mnuAPR17", "APR17_Report")>
+    <InlineData("mnuAPR19", "APR19_Report")>
+    <InlineData("mnuAPR26", "APR26_Report")>
+    <InlineData("mnuAPR27B", "APR27B_FORM_ALL_Report")>
+    <InlineData("mnuPSR02", "PSR02_Report")>
+    <InlineData("mnuPSR03", "PSR03_Report")>
+    <InlineData("mnuPSR11", "PSR11_Report")>
+    <InlineData("mnuPSR12", "PSR12_Report")>
+    <InlineData("mnuPSR12B", "PSR12B_Report")>
+    <InlineData("mnuPSR13", "PSR13_Report")>
+    <InlineData("mnuPSR14A", "PSR14A_Report")>
+    <InlineData("mnuPSR14B", "PSR14B_Report")>
+    <InlineData("mnuPSR14C", "PSR14C_Report")>
+    <InlineData("mnuPSR14D", "PSR14D_Report")>
+    <InlineData("mnuPSR15", "PSR15_Report")>
+    <InlineData("mnuPSR16", "PSR16_Report")>
+    <InlineData("mnuPSR17", "PSR17_Report")>
+    <InlineData("mnuPSR18", "PSR18_Report")>
+    <InlineData("mnuPSR19", "PSR19_Report")>
+    <InlineData("mnuPSR20A", "PSR20_Report")>
+    <InlineData("mnuPSR22", "PSR22_Report")>
+    <InlineData("mnuPSR24", "PSR24_Report")>
+    <InlineData("mnuPSR26", "PSR26_Report")>
+    <InlineData("mnuPSR27", "PSR27_Report")>
+    <InlineData("mnuPSR28", "PSR28_Report")>
+    <InlineData("mnuPSR28A", "PSR28A_Report")>
+    <InlineData("mnuPSR28B", "PSR28B_Report")>
+    <InlineData("mnuRER04", "RER04_Report")>
+    <InlineData("mnuSTICKER1", "Sticker_Report")>
+    <InlineData("mnuSTR01", "STR01_Report")>
+    <InlineData("mnuSTR01A", "STR01A_Report")>
+    <InlineData("mnuSTR01B", "STR01B_Report")>
+    <InlineData("mnuSTR02", "STR02_Report")>
+    <InlineData("mnuSTR03X", "STR03X_Report")>
+    <InlineData("mnuSTR04", "STR04_Report")>
+    <InlineData("mnuSTR07", "STR07_Report")>
+    <InlineData("mnuSTR08", "STR08_Report")>
+    <InlineData("mnuSTR09", "STR09_Report")>
+    <InlineData("mnuSTR09_1", "STR09_1_Report")>
+    <InlineData("mnuSTR11", "STR11_Report")>
+    <InlineData("mnuSTR12", "STR12_Report")>
+    <InlineData("mnuSTR13", "STR13_Report")>
+    <InlineData("mnuSTR14", "STR14_Report")>
+    <InlineData("mnuSTR15", "STR15_Report")>
+    <InlineData("mnuSTR16", "STR16_Report")>
+    <InlineData("mnuSTR20", "STR20_Report")>
+    <InlineData("mnuSTR22", "STR22_Report")>
+    <InlineData("mnuSTR22C", "STR22C_Report")>
+    <InlineData("mnuSTR23", "STR23_Report")>
+    <InlineData("mnuSTR25", "STR25_Report")>
+    <InlineData("mnuSTR25A", "STR25A_Report")>
+    <InlineData("mnuSTR26", "STR26_Report")>
+    <InlineData("mnuSTR27", "STR27_Report")>
+    <InlineData("mnuSTR31", "STR31_Report")>
+    <InlineData("mnuSTR34", "STR34_Report")>
+    <InlineData("mnuSTR35", "STR35_Report")>
+    <InlineData("mnuSTR36", "STR36_Report")>
+    <InlineData("mnuSTR38", "STR38_Report")>
+    <InlineData("mnuSTR41", "STR41_Report")>
+    <InlineData("mnuSTR50", "STR50_Report")>
+    <InlineData("mnuSTR51", "STR51_Report")>
+    <InlineData("mnuSTR53", "STR53_Report")>
+    <InlineData("mnuSTR54", "STR54_Report")>
+    Public Sub ReportItemShowsItsReport(ByVal item As String, ByVal report As String)
+        Dim main = App.Main()
+        Dim menuItem = CType(GetType(mainMenu).GetProperty(item, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).GetValue(main), DevExpress.XtraBars.BarItem)
+        Dim form = App.Open(Of ReportViewerForm)(menuItem)
+        UI.Run(Sub()
+                   Try
+                       For Each t In form.ReportViewer1.PnlParameter.Controls.OfType(Of DevExpress.XtraEditors.TextEdit)()
+                           If t.Text = "" Then t.Text = "1"
+                       Next
+                       form.ReportViewer1.BtnView.PerformClick()
+                       Assert.Contains("Report: " & report & ".rpt", Shown(form))
+                   Finally
+                       form.Close()
+                   End Try
+               End Sub)
+    End Sub
 End Class

@@ -98,7 +98,7 @@ Public MustInherit Class StoreFormTest
         Loop
     End Function
 
-    ''' <summary>A receipt line as STP01 saves it (the vendor, quantity and price given; no request).</summary>
+    ''' <summary>A receipt line as STP01 saves it, dated its receipt day (taken against line 1 of request ipNo when given).</summary>
     Protected Shared Sub InsertReceiptLine(ByVal refno As String, ByVal item As String, ByVal pcode As String, ByVal gcode As String,
                                            ByVal qty As Decimal, ByVal price As Decimal, Optional ByVal ipNo As String = Nothing)
         App.Scalar("INSERT INTO PS_RECEIVE ([YEAR], [MONTH], REFNO, ITEM, PCODE, PNAME, PSIZE, GCODE, PQTY, PPRC, BAMT, REMAIN_QTY, " &
