@@ -21,6 +21,10 @@ Public Class STP00
             MsgBox(ex.Message)
         End Try
     End Sub
+    Private Sub STP00_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        mainMenu.mnuSTP00.Enabled = True
+    End Sub
+
     Private Sub STP00_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         sqlconn.ConnectionString = GetAccSqlConnString()
         TbxYear.Text = Date.Now.Year.ToString

@@ -78,19 +78,25 @@ CREATE OR REPLACE FUNCTION tds.str(x double precision, len integer DEFAULT 10) R
 
 -- SQL Server converts text to a number or a date where the other side needs it. The program
 --    sends most values as text (AddWithValue of a String, dates as 'yyyy-mm-dd'), also into
---    integer, numeric and datetime columns, so text is stored into them by assignment ...
-CREATE CAST (text AS integer) WITH INOUT AS ASSIGNMENT;
-CREATE CAST (varchar AS integer) WITH INOUT AS ASSIGNMENT;
-CREATE CAST (text AS numeric) WITH INOUT AS ASSIGNMENT;
-CREATE CAST (varchar AS numeric) WITH INOUT AS ASSIGNMENT;
-CREATE CAST (text AS timestamp) WITH INOUT AS ASSIGNMENT;
-CREATE CAST (varchar AS timestamp) WITH INOUT AS ASSIGNMENT;
+--    integer, numeric and datetime columns, so text is stored into them by assignment; an empty
+--    string is 0, or 1900-01-01 for a date, as in SQL Server ...
+CREATE FUNCTION tds.tsql_num(x text) RETURNS text LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT CASE WHEN btrim(x) = '' THEN '0' ELSE x END $$;
+CREATE FUNCTION tds.text_integer(x text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT int4in(textout(tds.tsql_num(x))) $$;
+CREATE FUNCTION tds.text_numeric(x text) RETURNS numeric LANGUAGE sql IMMUTABLE STRICT
+    AS $$ SELECT numeric_in(textout(tds.tsql_num(x)), 0, -1) $$;
+CREATE FUNCTION tds.text_timestamp(x text) RETURNS timestamp LANGUAGE sql STABLE STRICT
+    AS $$ SELECT CASE WHEN btrim(x) = '' THEN timestamp '1900-01-01' ELSE timestamp_in(textout(x), 0, -1) END $$;
+CREATE CAST (text AS integer) WITH FUNCTION tds.text_integer(text) AS ASSIGNMENT;
+CREATE CAST (varchar AS integer) WITH FUNCTION tds.text_integer(text) AS ASSIGNMENT;
+CREATE CAST (text AS numeric) WITH FUNCTION tds.text_numeric(text) AS ASSIGNMENT;
+CREATE CAST (varchar AS numeric) WITH FUNCTION tds.text_numeric(text) AS ASSIGNMENT;
+CREATE CAST (text AS timestamp) WITH FUNCTION tds.text_timestamp(text) AS ASSIGNMENT;
+CREATE CAST (varchar AS timestamp) WITH FUNCTION tds.text_timestamp(text) AS ASSIGNMENT;
 
 -- ... and compared with them: the text side is converted to the other side's type, as SQL
 --    Server does (integer, numeric and datetime rank above varchar there).
--- An empty string is 0 where a number is wanted, as in SQL Server.
-CREATE FUNCTION tds.tsql_num(x text) RETURNS text LANGUAGE sql IMMUTABLE STRICT
-    AS $$ SELECT CASE WHEN btrim(x) = '' THEN '0' ELSE x END $$;
 CREATE FUNCTION tds.tsql_cmp(a integer, b text) RETURNS integer LANGUAGE sql IMMUTABLE STRICT
     AS $$ SELECT btint4cmp(a, tds.tsql_num(b)::integer) $$;
 CREATE FUNCTION tds.tsql_cmp(a text, b integer) RETURNS integer LANGUAGE sql IMMUTABLE STRICT

@@ -42,7 +42,11 @@ Public Class StartTests
                                        stayed = f.Visible
                                        f.Close()
                                    End Sub)
-        UI.Run(Sub() Call New loginForm().ShowDialog())
+        UI.Run(Sub()
+                   Using f As New loginForm
+                       f.ShowDialog()
+                   End Using
+               End Sub)
         Assert.True(stayed)
         Assert.NotEqual("", UI.LastSaid())
         Assert.Equal("ADMIN", CStr(Configuration.LoginUser))

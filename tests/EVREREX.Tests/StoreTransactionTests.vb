@@ -1469,8 +1469,7 @@ Public Class STP00Tests
             Assert.Equal("ADMIN", App.Scalar("SELECT [USER_ID] FROM PS_STORE_YEARMONTH_LOCK WHERE [YEAR] = @p0 AND [MONTH] = 3", year))
         Finally
             UI.Run(Sub() f.Close())
-            ' STP00 does not give its menu item back when it closes (no FormClosed handler).
-            UI.Run(Sub() main.mnuSTP00.Enabled = True)
         End Try
+        Assert.True(UI.Run(Function() main.mnuSTP00.Enabled))
     End Sub
 End Class
