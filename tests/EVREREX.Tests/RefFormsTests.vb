@@ -739,6 +739,8 @@ Public Class CALENDARTests
                    End Sub)
         Finally
             UI.Run(Sub() f.Close())
+            ' Far-future dates would stand as the last processed day for the store forms' tests.
+            App.Scalar("DELETE FROM PS_CALENDAR WHERE PROCESS_DATE IN ('2097-12-31', '2098-12-31')")
         End Try
     End Sub
 End Class

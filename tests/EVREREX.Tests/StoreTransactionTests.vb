@@ -357,9 +357,13 @@ Public Class STP16Tests
     Inherits StoreFormTest
 
     Private Shared Function NewWarehouseAndDepartment() As String()
-        Dim wh = NewKey("W", 3), g = NewKey("D", 6)
+        Dim wh = NewKey("W", 6), g = NewKey("D", 6)
         App.Scalar("INSERT INTO PS_WHCODE (WH_CODE, WH_NAME) VALUES (@p0, 'Store 11')", wh)
         App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'Dept 11')", g)
+        ' On the EVREREX branch the form starts and clears to warehouse S, which must exist there.
+        If Configuration.CFAccountDatabase = "EVREREX" Then
+            App.Scalar("INSERT INTO PS_WHCODE (WH_CODE, WH_NAME) SELECT 'S', 'Store S' WHERE NOT EXISTS (SELECT 1 FROM PS_WHCODE WHERE WH_CODE = 'S')")
+        End If
         Return {wh, g}
     End Function
 
@@ -470,6 +474,7 @@ Public Class STP16Tests
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณาระบุวันที่ขอซื้อ", UI.LastSaid())
                        TypeIn(f.TbxIP_Date, Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR, f.TbxRemark)
+                       f.LlkWH_Code.EditValue = Nothing
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก WH Code ก่อนสั่งบันทึก", UI.LastSaid())
                        f.LlkWH_Code.EditValue = wd(0)
