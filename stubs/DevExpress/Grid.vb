@@ -294,15 +294,25 @@ Namespace DevExpress.XtraGrid
             End Try
         End Sub
 
+        ' Mono hands the focus to the form's next box when the focused cell editor is removed at the end of an
+        ' edit (that box's Enter and Leave then run); the grid keeps the focus, as in .NET.
+        Protected Overrides Sub OnControlRemoved(ByVal e As ControlEventArgs)
+            Dim container = TryCast(GetContainerControl(), ContainerControl)
+            If container IsNot Nothing AndAlso container.ActiveControl Is e.Control Then Focus()
+            MyBase.OnControlRemoved(e)
+        End Sub
+
         Protected Overrides Sub OnMouseDown(ByVal e As MouseEventArgs)
             Dim v = View
             If v IsNot Nothing AndAlso IsCurrentCellInEditMode AndAlso Not v.PostEditor() Then Return
             MyBase.OnMouseDown(e)
         End Sub
 
+        ' Leaving the grid (for a button, say) posts the open editor and stores the focused row, a new row included.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             Dim v = View
             If v IsNot Nothing AndAlso IsCurrentCellInEditMode AndAlso Not v.PostEditor() Then CancelEdit()
+            If v IsNot Nothing Then v.StoreFocusedRow()
             MyBase.OnLeave(e)
         End Sub
 

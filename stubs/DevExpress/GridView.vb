@@ -1070,6 +1070,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return True
         End Function
 
+        ''' <summary>Stores the focused row in its table when the grid loses the focus.</summary>
+        Friend Sub StoreFocusedRow()
+            If _grid Is Nothing OrElse _suppress > 0 Then Return
+            CommitRow(CurrentRowView(), FocusedRowHandle, False)
+            CheckFocusChange()
+        End Sub
+
         ''' <summary>Posts the open editor and stores the focused row in its table.</summary>
         Public Function UpdateCurrentRow() As Boolean
             If Not PostEditor() Then Return False
