@@ -25,7 +25,7 @@ Friend Module StoreData
     ''' <summary>Clicks the grid row whose column holds the value, as a user picks it (the grid takes focus).</summary>
     Public Sub PickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal column As String, ByVal value As String)
         grid.Focus()
-        Dim h = Enumerable.Range(0, view.RowCount).First(Function(i) CStr(view.GetRowCellValue(i, column)) = value)
+        Dim h = Enumerable.Range(0, view.RowCount).First(Function(i) view.GetRowCellValue(i, column).ToString() = value)
         If view.FocusedRowHandle = h Then view.FocusedRowHandle = If(view.RowCount = 1, DevExpress.XtraGrid.GridControl.InvalidRowHandle, If(h = 0, 1, 0))
         grid.Focus()
         view.FocusedRowHandle = h
