@@ -417,6 +417,7 @@ Namespace DevExpress.XtraBars
         End Sub
 
         Private Sub AddStrip(ByVal strip As ToolStrip)
+            strip.Font = New Font("Tahoma", 8.25!)   ' the bars' default font (items without an OwnFont)
             _strips.Add(strip)
             _form.Controls.Add(strip)
         End Sub

@@ -294,11 +294,13 @@ Namespace DevExpress.XtraGrid
             End Try
         End Sub
 
+        Private _leaving As Boolean   ' the focus is leaving the grid: its editor is closed without taking the focus back
+
         ' Mono hands the focus to the form's next box when the focused cell editor is removed at the end of an
         ' edit (that box's Enter and Leave then run); the grid keeps the focus, as in .NET.
         Protected Overrides Sub OnControlRemoved(ByVal e As ControlEventArgs)
             Dim container = TryCast(GetContainerControl(), ContainerControl)
-            If container IsNot Nothing AndAlso container.ActiveControl Is e.Control Then Focus()
+            If Not _leaving AndAlso container IsNot Nothing AndAlso container.ActiveControl Is e.Control Then Focus()
             MyBase.OnControlRemoved(e)
         End Sub
 
@@ -311,7 +313,12 @@ Namespace DevExpress.XtraGrid
         ' Leaving the grid (for a button, say) posts the open editor and stores the focused row, a new row included.
         Protected Overrides Sub OnLeave(ByVal e As EventArgs)
             Dim v = View
-            If v IsNot Nothing AndAlso IsCurrentCellInEditMode AndAlso Not v.PostEditor() Then CancelEdit()
+            _leaving = True
+            Try
+                If v IsNot Nothing AndAlso IsCurrentCellInEditMode AndAlso Not v.PostEditor(True) Then CancelEdit()
+            Finally
+                _leaving = False
+            End Try
             If v IsNot Nothing Then v.StoreFocusedRow()
             MyBase.OnLeave(e)
         End Sub

@@ -1021,13 +1021,14 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         ''' <summary>Validates and posts the open editor. False (editor left open) when the value was refused.</summary>
-        Friend Function PostEditor() As Boolean
+        Friend Function PostEditor(Optional ByVal leaving As Boolean = False) As Boolean
             If _grid Is Nothing OrElse Not _grid.IsCurrentCellInEditMode Then Return True
             Dim cell = _grid.CurrentCell
             If EditorModified(cell) AndAlso Not Validate(cell) Then Return False
             _postValidated = True
             Try
-                Return _grid.EndEdit()
+                ' (Mono's grid takes the focus back at the end of an edit unless it is told the focus is leaving.)
+                Return _grid.EndEdit(If(leaving, DataGridViewDataErrorContexts.LeaveControl, DataGridViewDataErrorContexts.Commit))
             Catch ex As Exception
                 cell.ErrorText = ex.Message
                 Return False

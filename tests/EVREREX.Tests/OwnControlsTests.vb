@@ -1,20 +1,8 @@
 ' The program's own controls and forms (issue 6): the key search box through a form that uses it,
 ' the employee reference PED01 and the month lock PSD00, each opened from its main-menu item.
 
-''' <summary>What a user does on these forms: type into a box and move on, pick from a search box's list.</summary>
+''' <summary>A search box's popup list, as a user picks from it.</summary>
 Public MustInherit Class OwnControlsTest
-    ''' <summary>A key unique to this run, at most n characters.</summary>
-    Protected Shared Function NewKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
-        Return (prefix & Guid.NewGuid().ToString("N").ToUpper()).Substring(0, n)
-    End Function
-
-    ''' <summary>Types the text into the box (focused first), then leaves it for the next box.</summary>
-    Protected Shared Sub TypeIn(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
-        box.Focus()
-        box.Text = text
-        nextBox.Focus()
-    End Sub
-
     ''' <summary>The open popup list of a search box.</summary>
     Protected Shared Function Popup() As Form
         Return Application.OpenForms.Cast(Of Form)().Single(Function(x) x.Name = "textboxSearchPFRFPopup")
@@ -139,7 +127,7 @@ Public Class PSD00Tests
     Inherits OwnControlsTest
     ''' <summary>Clicks the month's tick box in that column of the grid (the cell's content click, as a mouse click does).</summary>
     Private Shared Sub Tick(ByVal f As PSD00, ByVal month As Integer, ByVal field As String)
-        Dim dgv = f.GridControl1.Controls.OfType(Of DataGridView)().First()
+        Dim dgv = GridBody(f.GridControl1)
         dgv.Focus()
         f.GridView1.FocusedRowHandle = month - 1
         f.GridView1.FocusedColumn = f.GridView1.Columns(field)

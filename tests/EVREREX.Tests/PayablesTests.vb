@@ -2,32 +2,26 @@
 ' used as a user does, checked against what reached the database.
 Imports DevExpress.XtraGrid.Views.Grid
 
-' Helpers of the payables tests: setting up rows and using the forms' controls as a user does.
+' Helpers of the payables tests: setting up rows, typing a value, posting a grid cell, reading a report.
 Public MustInherit Class PayablesTest
-    ''' <summary>Runs a statement on the program's database (setting up the rows a job starts from).</summary>
-    Protected Shared Sub Exec(ByVal sql As String, ByVal ParamArray values() As Object)
-        App.Main()
-        App.Scalar(sql, values)
-    End Sub
-
     Protected Shared Sub Bank(ByVal code As String)
-        Exec("INSERT INTO PS_BANK (PS_BANK_CODE, BANK_AC, BANK_NAME) VALUES (@p0, '001-2-' + @p0, 'BANK ' + @p0)", code)
+        App.Scalar("INSERT INTO PS_BANK (PS_BANK_CODE, BANK_AC, BANK_NAME) VALUES (@p0, '001-2-' + @p0, 'BANK ' + @p0)", code)
     End Sub
 
     Protected Shared Sub Vendor(ByVal code As String, Optional ByVal personType As Object = "JURISTIC", Optional ByVal bankCode As String = Nothing)
-        Exec("INSERT INTO PS_VENDER (VCODE, VNAME, VABV, VADR1, TAX_ID, PERSON_TYPE, ACODE, PS_BANK_CODE) " &
-             "VALUES (@p0, 'NAME ' + @p0, @p0, 'ADDR ' + @p0, '0105', @p1, '21100', @p2)", code, If(personType, DBNull.Value),
-             If(CObj(bankCode), DBNull.Value))
+        App.Scalar("INSERT INTO PS_VENDER (VCODE, VNAME, VABV, VADR1, TAX_ID, PERSON_TYPE, ACODE, PS_BANK_CODE) " &
+                   "VALUES (@p0, 'NAME ' + @p0, @p0, 'ADDR ' + @p0, '0105', @p1, '21100', @p2)", code, If(personType, DBNull.Value),
+                   If(CObj(bankCode), DBNull.Value))
     End Sub
 
     ''' <summary>A bill (ACTYPE 0; 1 a credit note) of one item line plus refundable VAT: its amount is
     ''' items + vat.</summary>
     Protected Shared Sub Bill(ByVal psNo As String, ByVal vcode As String, ByVal items As Decimal, ByVal vat As Decimal, ByVal due As Date,
                     Optional ByVal actype As String = "0")
-        Exec("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_DATE, DUE_DATE, VAT_FLAG, VAT_AMT, REFUND_FLAG, YEAR, MONTH) " &
-             "VALUES (@p6, @p0, @p1, @p2, @p2, '*', @p3, '*', @p4, @p5)", psNo, vcode, due, vat, due.Year, due.Month, actype)
-        Exec("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, BAMT, VCODE) VALUES (@p3, @p0, 1, '51100', @p1, @p2)",
-             psNo, items, vcode, actype)
+        App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_DATE, DUE_DATE, VAT_FLAG, VAT_AMT, REFUND_FLAG, YEAR, MONTH) " &
+                   "VALUES (@p6, @p0, @p1, @p2, @p2, '*', @p3, '*', @p4, @p5)", psNo, vcode, due, vat, due.Year, due.Month, actype)
+        App.Scalar("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, BAMT, VCODE) VALUES (@p3, @p0, 1, '51100', @p1, @p2)",
+                   psNo, items, vcode, actype)
     End Sub
 
     ''' <summary>The form's date text (dd/MM/yyyy) as a date.</summary>
@@ -46,20 +40,10 @@ Public MustInherit Class PayablesTest
         CallByName(box, "EditValue", CallType.Let, value)
     End Sub
 
-    ''' <summary>The Enter key let go in the box (its KeyUp).</summary>
-    Protected Shared Sub PressEnter(ByVal box As Control)
-        box.Focus()
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
-            Invoke(box, New Object() {New KeyEventArgs(Keys.Enter)})
-    End Sub
-
-    Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
-        grid.EmbeddedNavigator.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text).PerformClick()
-    End Sub
-
-    ''' <summary>Types text into a cell of the focused row and posts it (the view's ValidatingEditor runs).</summary>
-    Protected Shared Sub TypeCell(ByVal view As GridView, ByVal field As String, ByVal text As String)
-        Dim dgv = view.GridControl.Controls.OfType(Of DataGridView)().First()
+    ''' <summary>Types text into a cell of the focused row and posts it (the view's ValidatingEditor runs),
+    ''' the focus left where it is.</summary>
+    Protected Shared Sub PostCell(ByVal view As GridView, ByVal field As String, ByVal text As String)
+        Dim dgv = GridBody(view.GridControl)
         view.FocusedColumn = view.Columns(field)
         dgv.BeginEdit(True)
         Dim combo = TryCast(dgv.EditingControl, ComboBox)
@@ -99,7 +83,7 @@ Public Class APP05Tests
 
     Private Shared Sub AddBill(ByVal f As APP05, ByVal psNo As String)
         ClickNavigator(f.GridControl1, "+")
-        TypeCell(f.GridView1, "PS_NO", psNo)
+        PostCell(f.GridView1, "PS_NO", psNo)
     End Sub
 
     <Fact>
@@ -423,10 +407,6 @@ End Class
 Public Class APD05Tests
     Inherits PayablesTest
 
-    Private Shared Function InThePeriod(ByVal day As Integer) As String
-        Return day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString()
-    End Function
-
     <Fact>
     Public Sub CertificateIsNumberedFoundAgainByItsNumberPrintedAndCancelled()
         Vendor("APV55")
@@ -436,7 +416,7 @@ Public Class APD05Tests
             Dim whNo = UI.Run(Function()
                                   Type(f.LueVCODE, "APV55")
                                   Assert.Equal("NAME APV55", f.TbxVNAME.Text)
-                                  Type(f.TbxPS_DATE, InThePeriod(10))
+                                  Type(f.TbxPS_DATE, PeriodDay(10))
                                   ' 3% of the base, computed on leaving the box
                                   Type(f.TbxTOTAL_AMT, 2500D)
                                   Type(f.TbxTAX3DESC, "TRANSPORT")
@@ -470,9 +450,9 @@ Public Class APD05Tests
     <Fact>
     Public Sub SaveRefusesMissingVendorDateOrDescriptionAndALockedMonth()
         Vendor("APV56")
-        Exec("INSERT INTO PS_WITHHOLDING_TAX (WH_NO, VCODE, PS_DATE, TOTAL_AMT_1, TAX_AMT_1, TAX1_DESC, PERSON_TYPE) " &
-             "VALUES ('WH-56', 'APV56', '1987-01-10', 100, 1, 'OLD', 'JURISTIC')")
-        Exec("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (1987, 1, '*')")
+        App.Scalar("INSERT INTO PS_WITHHOLDING_TAX (WH_NO, VCODE, PS_DATE, TOTAL_AMT_1, TAX_AMT_1, TAX1_DESC, PERSON_TYPE) " &
+                   "VALUES ('WH-56', 'APV56', '1987-01-10', 100, 1, 'OLD', 'JURISTIC')")
+        App.Scalar("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (1987, 1, '*')")
         Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
         Try
             Dim said = UI.Run(Function()
@@ -485,7 +465,7 @@ Public Class APD05Tests
                                   save()
                                   Type(f.LueVCODE, "APV56")
                                   save()
-                                  Type(f.TbxPS_DATE, InThePeriod(10))
+                                  Type(f.TbxPS_DATE, PeriodDay(10))
                                   Type(f.TbxTOTAL_AMT_1, 100D)
                                   save()
                                   ' a certificate of a locked month is shown but not saved again
@@ -517,12 +497,12 @@ Public Class LedgerRunTests
         Dim period As New Date(ACC_YEAR, ACC_MONTH, 1)
         Dim mon = period.ToString("MMM", Globalization.CultureInfo.InvariantCulture).ToUpper()
         Vendor("APV61")
-        Exec("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL) VALUES ('APV61', @p0, 1000)", ACC_YEAR)
-        If ACC_MONTH > 1 Then Exec("UPDATE PS_DEBIT_LEDGER SET " & period.AddMonths(-1).ToString("MMM", Globalization.CultureInfo.InvariantCulture) & "_BAL = 1000 WHERE VCODE = 'APV61'")
+        App.Scalar("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL) VALUES ('APV61', @p0, 1000)", ACC_YEAR)
+        If ACC_MONTH > 1 Then App.Scalar("UPDATE PS_DEBIT_LEDGER SET " & period.AddMonths(-1).ToString("MMM", Globalization.CultureInfo.InvariantCulture) & "_BAL = 1000 WHERE VCODE = 'APV61'")
         Bill("B61-1", "APV61", 100D, 7D, period)
         Bill("C61-1", "APV61", -50D, 0D, period, actype:="1")
         Bill("B61-0", "APV61", 200D, 14D, period.AddYears(-1))
-        Exec("UPDATE PS_PURCHASE SET PAY_DATE = @p0 WHERE PS_NO = 'B61-0'", period)
+        App.Scalar("UPDATE PS_PURCHASE SET PAY_DATE = @p0 WHERE PS_NO = 'B61-0'", period)
         Dim f = App.Open(Of APP11)(App.Main().mnuAPP11)
         Try
             UI.ClearSaid()
@@ -550,7 +530,7 @@ Public Class LedgerRunTests
     <Fact>
     Public Sub YearCarryOpensTheYearWithLastDecembersBalance()
         Vendor("APV62")
-        Exec("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL, DEC_BAL) VALUES ('APV62', @p0, 10, 500)", ACC_YEAR - 1)
+        App.Scalar("INSERT INTO PS_DEBIT_LEDGER (VCODE, YEAR, BOY_BAL, DEC_BAL) VALUES ('APV62', @p0, 10, 500)", ACC_YEAR - 1)
         Dim f = App.Open(Of APP12)(App.Main().mnuAPP12)
         Try
             UI.ClearSaid()
@@ -582,7 +562,7 @@ Public Class PayFilesAndCostTests
 
     <Fact>
     Public Sub PaymentFileListsThePaymentRowsOnSearchAndClearEmptiesIt()
-        Exec("INSERT INTO PS_PAYMENT (PAY_TYPE, PAY_NO, PAY_ITEM, PAY_DATE, ACTYPE, PS_NO, VCODE) VALUES ('8', 'PN-21', 1, '2024-03-05', '0', 'B-21', 'APV21')")
+        App.Scalar("INSERT INTO PS_PAYMENT (PAY_TYPE, PAY_NO, PAY_ITEM, PAY_DATE, ACTYPE, PS_NO, VCODE) VALUES ('8', 'PN-21', 1, '2024-03-05', '0', 'B-21', 'APV21')")
         Dim f = App.Open(Of APD02)(App.Main().mnuAPD02)
         Try
             UI.Run(Sub()
@@ -604,13 +584,13 @@ Public Class PayFilesAndCostTests
     Public Sub ChequeFilesShowTheChequeOfTheNumberTyped()
         Vendor("APV22")
         Bank("BK22")
-        Exec("INSERT INTO PS_CHEQUE (CHEQUE_NO, PAY_DATE, CHEQUE_DATE, VCODE, VNAME, AMOUNT, CHEQUE_TYPE, BANK_CODE) " &
-             "VALUES ('CQ-22', '2024-03-05', '2024-03-10', 'APV22', 'NAME APV22', 1234.5, 'A', 'BK22')")
+        App.Scalar("INSERT INTO PS_CHEQUE (CHEQUE_NO, PAY_DATE, CHEQUE_DATE, VCODE, VNAME, AMOUNT, CHEQUE_TYPE, BANK_CODE) " &
+                   "VALUES ('CQ-22', '2024-03-05', '2024-03-10', 'APV22', 'NAME APV22', 1234.5, 'A', 'BK22')")
         Dim f = App.Open(Of APD03)(App.Main().mnuAPD03)
         Try
             UI.Run(Sub()
                        Type(f.TbxCHEQUE_NO, "CQ-22")
-                       PressEnter(f.TbxCHEQUE_NO)
+                       PressKey(f.TbxCHEQUE_NO, Keys.Enter, down:=False)
                        Assert.Equal("05/03/2024", f.TbxPAY_DATE.Text)
                        Assert.Equal("10/03/2024", f.TbxCHEQUE_DATE.Text)
                        Assert.Equal("NAME APV22", f.TbxVNAME.Text)
@@ -646,8 +626,8 @@ Public Class PayFilesAndCostTests
 
     <Fact>
     Public Sub CostTransferCopiesTheMonthsWithdrawalsOnceAndRefusesAMissingPeriod()
-        Exec("INSERT INTO PS_WITHDRAW (YEAR, MONTH, GCODE, PCODE, ISSUE_QTY, OBJECT_PRC, ISSUE_TYPE) VALUES " &
-             "(1977, 3, 'G71', 'P71', 2, 10, '1'), (1977, 3, 'G71', 'P71', 3, 20, '1'), (1977, 4, 'G71', 'P71', 1, 5, '1')")
+        App.Scalar("INSERT INTO PS_WITHDRAW (YEAR, MONTH, GCODE, PCODE, ISSUE_QTY, OBJECT_PRC, ISSUE_TYPE) VALUES " &
+                   "(1977, 3, 'G71', 'P71', 2, 10, '1'), (1977, 3, 'G71', 'P71', 3, 20, '1'), (1977, 4, 'G71', 'P71', 1, 5, '1')")
         Dim f = App.Open(Of COST01)(App.Main().mnuCOST01)
         Try
             UI.ClearSaid()

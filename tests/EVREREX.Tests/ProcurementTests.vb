@@ -1,25 +1,8 @@
 ' The procurement forms (issues 8 and 9): each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
-''' <summary>Keys, reference rows and typing for the procurement tests.</summary>
-Friend Module ProcurementKeys
-    ''' <summary>A key unique to this run, at most n characters.</summary>
-    Public Function PsKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
-        Return (prefix & Guid.NewGuid().ToString("N").ToUpper()).Substring(0, n)
-    End Function
-
-    ''' <summary>Types the text into the box (focused first), then leaves it for the next box.</summary>
-    Public Sub PsType(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
-        box.Focus()
-        box.Text = text
-        nextBox.Focus()
-    End Sub
-
-    ''' <summary>A day of the open accounting month as the forms show dates (dd/MM/yyyy).</summary>
-    Public Function PsDay(ByVal day As Integer) As String
-        Return day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
-    End Function
-
+''' <summary>Reference rows and printouts of the procurement tests.</summary>
+Friend Module ProcurementData
     ''' <summary>A purchase type, employee, department and vendor, each under key k.</summary>
     Public Sub PsRefs(ByVal k As String)
         App.Scalar("INSERT INTO PS_PSTYPE (PS_CODE, PS_NAME) VALUES (@p0, 'Type ' + @p0)", k)
@@ -39,17 +22,6 @@ Friend Module ProcurementKeys
         Next
     End Sub
 
-    ''' <summary>Clicks the grid's navigator button with this hint (e.g. "Delete").</summary>
-    Public Sub PsNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal hint As String)
-        grid.EmbeddedNavigator.Items.OfType(Of ToolStripButton)().First(Function(b) b.ToolTipText = hint).PerformClick()
-    End Sub
-
-    ''' <summary>Locks or unlocks the purchase month (PS_YEARMONTH_LOCK, as PSD00 keeps it).</summary>
-    Public Sub PsLockMonth(ByVal locked As Boolean)
-        App.Scalar("DELETE FROM PS_YEARMONTH_LOCK WHERE YEAR = @p0 AND MONTH = @p1", ACC_YEAR, ACC_MONTH)
-        If locked Then App.Scalar("INSERT INTO PS_YEARMONTH_LOCK (YEAR, MONTH, LOCK_FLAG) VALUES (@p0, @p1, '*')", ACC_YEAR, ACC_MONTH)
-    End Sub
-
     ''' <summary>Closes the windows that stand for a printout.</summary>
     Public Sub PsClosePrintouts()
         For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Text.StartsWith("Print - ")).ToList()
@@ -61,11 +33,11 @@ End Module
 Public Class PSP01Tests
     ''' <summary>Header and one line of a new order, typed as a user does (PO number left blank).</summary>
     Private Shared Sub TypeOrder(ByVal f As PSP01, ByVal k As String, ByVal currency As Integer)
-        PsType(f.TbxPO_DATE, PsDay(15), f.TbxNeedDate)
-        PsType(f.TbxPS_CODE.popupTextbox, k, f.TbxRefNo)
-        PsType(f.TbxEmp_Code.popupTextbox, k, f.TbxRefNo)
-        PsType(f.TbxGCode.popupTextbox, k, f.TbxRefNo)
-        PsType(f.TbxVCode.popupTextbox, k, f.TbxRefNo)
+        TypeIn(f.TbxPO_DATE, PeriodDay(15), f.TbxNeedDate)
+        TypeIn(f.TbxPS_CODE.popupTextbox, k, f.TbxRefNo)
+        TypeIn(f.TbxEmp_Code.popupTextbox, k, f.TbxRefNo)
+        TypeIn(f.TbxGCode.popupTextbox, k, f.TbxRefNo)
+        TypeIn(f.TbxVCode.popupTextbox, k, f.TbxRefNo)
         f.CboUnitPrice.SelectedIndex = currency
         f.TbxVAT_PCT.EditValue = 7
         f.GridControl1.Focus()
@@ -81,7 +53,7 @@ Public Class PSP01Tests
     <Fact>
     Public Sub NewOrderIsNumberedSavedFoundAgainPrintedAndCancelled()
         Dim main = App.Main()
-        Dim k = PsKey("P")
+        Dim k = NewKey("P")
         PsRefs(k)
         Dim f = App.Open(Of PSP01)(main.mnuPSP01)
         Dim po As String = ""
@@ -101,9 +73,9 @@ Public Class PSP01Tests
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.TbxVCode.Text)
-                       PsType(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
+                       TypeIn(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
                        Assert.Equal(k, f.TbxVCode.Text)
-                       Assert.Equal(PsDay(15), f.TbxPO_DATE.Text)
+                       Assert.Equal(PeriodDay(15), f.TbxPO_DATE.Text)
                        Assert.Equal(1, f.GridView1.RowCount)
                        Assert.Equal(100D, CDec(f.TbxPS_AMT.EditValue))
                        Assert.Equal(107D, CDec(f.TbxTOTAL_AMT.EditValue))
@@ -126,23 +98,23 @@ Public Class PSP01Tests
     <Fact>
     Public Sub MissingFieldsBadLinesAndUnknownVendorAreRefused()
         Dim main = App.Main()
-        Dim k = PsKey("P")
+        Dim k = NewKey("P")
         PsRefs(k)
         Dim f = App.Open(Of PSP01)(main.mnuPSP01)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
                        TypeOrder(f, k, 1)
-                       PsType(f.TbxVCode.popupTextbox, "NO" & k, f.TbxRefNo)
+                       TypeIn(f.TbxVCode.popupTextbox, "NO" & k, f.TbxRefNo)
                        Assert.Equal("ไม่มีรหัสผู้ขายนี้", UI.LastSaid())
                        Assert.Equal("", f.TbxVCode.Text)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก [สั่งร้าน] ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxVCode.popupTextbox, k, f.TbxRefNo)
+                       TypeIn(f.TbxVCode.popupTextbox, k, f.TbxRefNo)
                        f.TbxPS_CODE.Text = ""
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก ประเภทซื้อ ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxPS_CODE.popupTextbox, k, f.TbxRefNo)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, k, f.TbxRefNo)
                        ' Packs at their price must come to the quantity at its price (within 5).
                        f.GridView1.SetFocusedRowCellValue("PRICE_PER_PACK", 60)
                        f.btnSAVE.PerformClick()
@@ -166,8 +138,8 @@ Public Class PSP01Tests
     <Fact>
     Public Sub RequestLinesAreTakenIntoTheOrderOnce()
         Dim main = App.Main()
-        Dim k = PsKey("Q")
-        Dim ip = PsKey("IP", 10)
+        Dim k = NewKey("Q")
+        Dim ip = NewKey("IP", 10)
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PUNIT, REFER_PRC) VALUES (@p0, 'Prod ' + @p0, 'PC', 12.5)", k)
         For i = 1 To 2
             App.Scalar("INSERT INTO PS_REQUEST (IP_NO, ITEM, PCODE, ORDER_QTY, ORDER_PACK_QTY, ORDER_UNIT) VALUES (@p0, @p1, @p2, 4, 1, 'BOX')", ip, i, k)
@@ -176,7 +148,7 @@ Public Class PSP01Tests
         Try
             UI.ClearSaid()
             UI.Run(Sub()
-                       PsType(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
+                       TypeIn(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
                        f.BtnSearch.PerformClick()
                        Assert.Equal(2, f.GridView2.RowCount)
                        Assert.Equal(50D, CDec(f.GridView2.GetRowCellValue(0, "PAMT")))
@@ -185,7 +157,7 @@ Public Class PSP01Tests
                        Assert.Equal(0, f.GridView2.RowCount)
                        Assert.Equal(100D, CDec(f.TbxPS_AMT.EditValue))
                        ' The same request line cannot be taken twice.
-                       PsType(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
+                       TypeIn(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
                        f.BtnSearch.PerformClick()
                        f.BtnSelectAll.PerformClick()
                        Assert.Equal("รายการนี้ซ้ำกับ item ที่ 1", UI.LastSaid())
@@ -199,7 +171,7 @@ Public Class PSP01Tests
     <Fact>
     Public Sub ApprovedOrderPrintsForTheVendorClosesAndCannotBeCancelledOnceReceived()
         Dim main = App.Main()
-        Dim k = PsKey("P")
+        Dim k = NewKey("P")
         PsRefs(k)
         Dim f = App.Open(Of PSP01)(main.mnuPSP01)
         Try
@@ -213,7 +185,7 @@ Public Class PSP01Tests
             App.Scalar("UPDATE PS_PURCHASE_ORDER SET APPROVE_FLAG = '*', APPROVE_BY = 'ADMIN' WHERE PO_NO = @p0", po)
             App.Scalar("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, PO_NO, PO_ITEM) VALUES ('0', @p0, 1, @p0, '1')", po)
             UI.Run(Sub()
-                       PsType(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
+                       TypeIn(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
                        ' Approved lines are kept as approved.
                        Assert.False(f.GridView1.Columns("PNAME").OptionsColumn.AllowEdit)
                        f.BtnPrint.PerformClick()
@@ -238,7 +210,7 @@ Public Class PSP01Tests
     <Fact>
     Public Sub LockedMonthLeavesTheFormForViewingOnly()
         Dim main = App.Main()
-        PsLockMonth(True)
+        LockMonth("PS_YEARMONTH_LOCK", True)
         Try
             UI.ClearSaid()
             Dim f = App.Open(Of PSP01)(main.mnuPSP01)
@@ -253,7 +225,7 @@ Public Class PSP01Tests
                 UI.Run(Sub() f.Close())
             End Try
         Finally
-            PsLockMonth(False)
+            LockMonth("PS_YEARMONTH_LOCK", False)
         End Try
     End Sub
 End Class
@@ -261,17 +233,17 @@ End Class
 Public Class PSP02Tests
     ''' <summary>The header of a bill from vendor k (credit 30 days), typed as a user does.</summary>
     Private Shared Sub TypeBill(ByVal f As PSP02, ByVal k As String)
-        PsType(f.TbxDO_NO, "DO" & k, f.TbxINV_DATE)
-        PsType(f.TbxINV_DATE, PsDay(10), f.TbxREM)
-        PsType(f.TbxVCode.popupTextbox, k, f.TbxREM)
-        PsType(f.TbxPS_CODE.popupTextbox, k, f.TbxREM)
+        TypeIn(f.TbxDO_NO, "DO" & k, f.TbxINV_DATE)
+        TypeIn(f.TbxINV_DATE, PeriodDay(10), f.TbxREM)
+        TypeIn(f.TbxVCode.popupTextbox, k, f.TbxREM)
+        TypeIn(f.TbxPS_CODE.popupTextbox, k, f.TbxREM)
     End Sub
 
     <Fact>
     Public Sub BillTakesTheOrderLinesSavesReceivesAndIsCancelled()
         Dim main = App.Main()
-        Dim k = PsKey("R")
-        Dim po = PsKey("PO", 9)
+        Dim k = NewKey("R")
+        Dim po = NewKey("PO", 9)
         PsRefs(k)
         App.Scalar("UPDATE PS_VENDER SET VCREDIT = 30 WHERE VCODE = @p0", k)
         PsOrder(k, po, 2)
@@ -286,7 +258,7 @@ Public Class PSP02Tests
                        Assert.Equal("Vendor " & k, f.TbxVName2.Text)
                        Assert.True(f.ChkVAT_FLAG.Checked)
                        Assert.NotEqual("", f.TbxDUE_DATE.Text)
-                       PsType(f.TbxPONo.popupTextbox, po, f.TbxREM)
+                       TypeIn(f.TbxPONo.popupTextbox, po, f.TbxREM)
                        f.BtnSearch.PerformClick()
                        Assert.Equal(2, f.GridView2.RowCount)
                        f.BtnSelectAll.PerformClick()
@@ -303,12 +275,12 @@ Public Class PSP02Tests
             Assert.Equal(2L, CLng(App.Scalar("SELECT COUNT(*) FROM PS_PURCHASE_ITEM WHERE ACTYPE = '0' AND PS_NO = @p0", psNo)))
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
-                       PsType(f.TbxPS_NO.popupTextbox, psNo, f.TbxREM)
+                       TypeIn(f.TbxPS_NO.popupTextbox, psNo, f.TbxREM)
                        Assert.Equal("DO" & k, f.TbxDO_NO.Text)
                        Assert.Equal(2, f.GridView1.RowCount)
                        ' The second line is taken out and the first received at 4 only.
                        f.GridView1.FocusedRowHandle = 1
-                       PsNavigator(f.GridControl1, "Delete")
+                       ClickNavigator(f.GridControl1, "-")
                        Assert.Equal(1, f.GridView1.RowCount)
                        f.GridView1.FocusedRowHandle = 0
                        f.GridView1.SetFocusedRowCellValue("PQTY", 4)
@@ -331,9 +303,9 @@ Public Class PSP02Tests
     <Fact>
     Public Sub WrongTypeOtherVendorsOrderAndLockedMonthAreRefused()
         Dim main = App.Main()
-        Dim k = PsKey("R")
-        Dim other = PsKey("R")
-        Dim po = PsKey("PO", 9)
+        Dim k = NewKey("R")
+        Dim other = NewKey("R")
+        Dim po = NewKey("PO", 9)
         PsRefs(k)
         PsRefs(other)
         App.Scalar("UPDATE PS_VENDER SET VAT_FLAG = NULL, CASH_FLAG = '*' WHERE VCODE = @p0", other)
@@ -348,11 +320,11 @@ Public Class PSP02Tests
                        ' Without VAT the purchase type must be the one that claims no VAT back (NR).
                        Assert.Equal("ต้องกรอกประเภท..คืน VAT ไม่ได้", UI.LastSaid())
                        Assert.Equal("", f.TbxPS_CODE.Text)
-                       PsType(f.TbxVCode.popupTextbox, k, f.TbxREM)
-                       f.TbxDUE_DATE.Text = PsDay(28)
-                       PsType(f.TbxPS_CODE.popupTextbox, k, f.TbxREM)
+                       TypeIn(f.TbxVCode.popupTextbox, k, f.TbxREM)
+                       f.TbxDUE_DATE.Text = PeriodDay(28)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, k, f.TbxREM)
                        Assert.Equal("Type " & k, f.TbxPS_NAME.Text)
-                       PsType(f.TbxPONo.popupTextbox, po, f.TbxREM)
+                       TypeIn(f.TbxPONo.popupTextbox, po, f.TbxREM)
                        f.BtnSearch.PerformClick()
                        f.BtnSelectAll.PerformClick()
                        f.btnSAVE.PerformClick()
@@ -362,7 +334,7 @@ Public Class PSP02Tests
         Finally
             UI.Run(Sub() f.Close())
         End Try
-        PsLockMonth(True)
+        LockMonth("PS_YEARMONTH_LOCK", True)
         Try
             UI.ClearSaid()
             f = App.Open(Of PSP02)(main.mnuPSP02)
@@ -374,7 +346,7 @@ Public Class PSP02Tests
                 UI.Run(Sub() f.Close())
             End Try
         Finally
-            PsLockMonth(False)
+            LockMonth("PS_YEARMONTH_LOCK", False)
         End Try
     End Sub
 End Class
@@ -387,10 +359,10 @@ Public Class PSAPTests
     <Fact>
     Public Sub OrderOverTheLimitIsApprovedTwiceAndWithdrawn()
         Dim main = App.Main()
-        Dim k = PsKey("A")
-        Dim k2 = PsKey("A")
-        Dim big = PsKey("PO", 9)
-        Dim small = PsKey("PO", 9)
+        Dim k = NewKey("A")
+        Dim k2 = NewKey("A")
+        Dim big = NewKey("PO", 9)
+        Dim small = NewKey("PO", 9)
         PsRefs(k)
         PsOrder(k, big, 2)
         PsOrder(k2, small, 1)
@@ -443,20 +415,20 @@ Public Class PSF01Tests
     <Fact>
     Public Sub TypeIsAddedFoundAgainCancelledAndReUsed()
         Dim main = App.Main()
-        Dim code = PsKey("T", 6)
+        Dim code = NewKey("T", 6)
         Dim f = App.Open(Of PSF01)(main.mnuPSF01)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
                        Assert.False(main.mnuPSF01.Enabled)
-                       PsType(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
                        Assert.Equal("ADD", f.btnSAVE.Text)
                        f.TbxPS_NAME.Text = "Repair " & code
                        f.ChkPS_FLAG.Checked = True
                        f.btnSAVE.PerformClick()
                        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
                        f.btnCLEAR.PerformClick()
-                       PsType(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        Assert.Equal("Repair " & code, f.TbxPS_NAME.Text)
                        Assert.True(f.ChkPS_FLAG.Checked)
@@ -478,14 +450,14 @@ Public Class PSF01Tests
     <Fact>
     Public Sub EmptyCodeOrNameIsRefused()
         Dim main = App.Main()
-        Dim code = PsKey("T", 6)
+        Dim code = NewKey("T", 6)
         Dim f = App.Open(Of PSF01)(main.mnuPSF01)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก PS-CODE ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก PS-NAME ก่อนสั่งบันทึก", UI.LastSaid())
                    End Sub)
@@ -499,9 +471,8 @@ End Class
 Public Class PSF02Tests
     ''' <summary>A vendor code the form's mask takes: two letters or digits, then two digits.</summary>
     Private Shared Function VendorCode() As String
-        Dim r As New Random()
         Dim chars = "ABCDEFGHIJKLMNOPQRSTUVWXYZ"
-        Return chars(r.Next(26)) & chars(r.Next(26)) & r.Next(10, 100).ToString()
+        Return chars(RandomNumber(0, 26)) & chars(RandomNumber(0, 26)) & RandomNumber(10, 100).ToString()
     End Function
 
     <Fact>
@@ -516,7 +487,7 @@ Public Class PSF02Tests
                        Assert.False(main.mnuPSF02.Enabled)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก รหัสผู้ขาย ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxVCODE.popupTextbox, code, f.TbxVABV)
+                       TypeIn(f.TbxVCODE.popupTextbox, code, f.TbxVABV)
                        Assert.Equal("ADD", f.btnSAVE.Text)
                        f.TbxVABV.Text = "ABV"
                        f.TbxVNAME.Text = "Vendor " & code
@@ -531,7 +502,7 @@ Public Class PSF02Tests
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.TbxVNAME.Text)
-                       PsType(f.TbxVCODE.popupTextbox, code, f.TbxVABV)
+                       TypeIn(f.TbxVCODE.popupTextbox, code, f.TbxVABV)
                        Assert.Equal("Vendor " & code, f.TbxVNAME.Text)
                        Assert.Equal(30, CInt(Val(f.TbxVCREDIT.Text)))
                        Assert.True(f.ChkVAT_FLAG.Checked)
@@ -559,7 +530,7 @@ Public Class PSF03Tests
     <Fact>
     Public Sub AccountIsAddedListedFoundAgainAndDeleted()
         Dim main = App.Main()
-        Dim code = PsKey("C", 8)
+        Dim code = NewKey("C", 8)
         Dim f = App.Open(Of PSF03)(main.mnuPSF03)
         Try
             UI.ClearSaid()
@@ -568,7 +539,7 @@ Public Class PSF03Tests
                        f.btnCLEAR.PerformClick()
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก รหัสบัญชี ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxACODE.popupTextbox, code, f.TbxANAME)
+                       TypeIn(f.TbxACODE.popupTextbox, code, f.TbxANAME)
                        Assert.Equal("ADD", f.btnSAVE.Text)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก ชื่อบัญชี ก่อนสั่งบันทึก", UI.LastSaid())
@@ -579,7 +550,7 @@ Public Class PSF03Tests
                        Dim handle = f.GridView1.LocateByValue(0, f.GridView1.Columns("ACODE"), code)
                        Assert.NotEqual(DevExpress.XtraGrid.GridControl.InvalidRowHandle, handle)
                        f.btnCLEAR.PerformClick()
-                       PsType(f.TbxACODE.popupTextbox, code, f.TbxANAME)
+                       TypeIn(f.TbxACODE.popupTextbox, code, f.TbxANAME)
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        Assert.Equal("Tools " & code, f.TbxANAME.Text)
                        Assert.Equal(20D, CDec(f.TbxPERCENT_DEPRE.Text))
@@ -599,7 +570,7 @@ Public Class PSF06Tests
     <Fact>
     Public Sub GroupIsAddedPickedFromTheListCancelledAndReUsed()
         Dim main = App.Main()
-        Dim code = PsKey("G", 8)
+        Dim code = NewKey("G", 8)
         Dim f = App.Open(Of PSF06)(main.mnuPSF06)
         Try
             UI.ClearSaid()
@@ -608,7 +579,7 @@ Public Class PSF06Tests
                        f.btnCLEAR.PerformClick()
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก กลุ่มสินค้า ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxGROUP_PCODE, code, f.TbxGROUP_PNAME)
+                       TypeIn(f.TbxGROUP_PCODE, code, f.TbxGROUP_PNAME)
                        Assert.Equal("ADD", f.btnSAVE.Text)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก ชื่อกลุ่มสินค้า ก่อนสั่งบันทึก", UI.LastSaid())
@@ -621,7 +592,7 @@ Public Class PSF06Tests
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        f.btnCANCEL.PerformClick()
                        Assert.Equal("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
-                       PsType(f.TbxGROUP_PCODE, code, f.TbxGROUP_PNAME)
+                       TypeIn(f.TbxGROUP_PCODE, code, f.TbxGROUP_PNAME)
                        Assert.True(f.chkCANCEL_FLAG.Checked)
                        Assert.Equal("RE-USE", f.btnCANCEL.Text)
                        f.btnCANCEL.PerformClick()
@@ -649,14 +620,14 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD01ShowsTheLinesOfAnOrder()
         Dim main = App.Main()
-        Dim k = PsKey("D")
-        Dim po = PsKey("PO", 9)
+        Dim k = NewKey("D")
+        Dim po = NewKey("PO", 9)
         PsOrder(k, po, 2)
         Dim f = App.Open(Of PSD01)(main.mnuPSD01)
         Try
             UI.Run(Sub()
                        Assert.False(main.mnuPSD01.Enabled)
-                       PsType(f.TbxPO_NO.popupTextbox, po, f.btnCLEAR)
+                       TypeIn(f.TbxPO_NO.popupTextbox, po, f.btnCLEAR)
                        Assert.Equal(2, f.GridView1.RowCount)
                        Assert.Equal("Prod " & k, f.GridView1.GetRowCellValue(0, "PNAME").ToString)
                        f.btnCLEAR.PerformClick()
@@ -671,14 +642,14 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD02AndPSD03ShowTheHeaderAndLinesOfADocument()
         Dim main = App.Main()
-        Dim k = PsKey("D")
-        Dim ps = PsKey("9", 9)
+        Dim k = NewKey("D")
+        Dim ps = NewKey("9", 9)
         AddBill(k, ps, DBNull.Value)
         Dim h = App.Open(Of PSD02)(main.mnuPSD02)
         Try
             UI.Run(Sub()
-                       PsType(h.TbxACTYPE, "0", h.TbxPS_NO)
-                       PsType(h.TbxPS_NO.popupTextbox, ps, h.TbxREM)
+                       TypeIn(h.TbxACTYPE, "0", h.TbxPS_NO)
+                       TypeIn(h.TbxPS_NO.popupTextbox, ps, h.TbxREM)
                        Assert.Equal(k, h.TbxVCODE.Text)
                        Assert.Equal("DO" & k, h.TbxDO_NO.Text)
                        Assert.True(h.ChkVAT_FLAG.Checked)
@@ -690,8 +661,8 @@ Public Class PSDTests
         Dim d = App.Open(Of PSD03)(main.mnuPSD03)
         Try
             UI.Run(Sub()
-                       PsType(d.TbxACTYPE, "0", d.TbxPS_NO)
-                       PsType(d.TbxPS_NO.popupTextbox, ps, d.btnCLEAR)
+                       TypeIn(d.TbxACTYPE, "0", d.TbxPS_NO)
+                       TypeIn(d.TbxPS_NO.popupTextbox, ps, d.btnCLEAR)
                        Assert.Equal(1, d.GridView1.RowCount)
                        Assert.Equal("Line " & ps, d.GridView1.GetRowCellValue(0, "PNAME").ToString)
                    End Sub)
@@ -704,13 +675,13 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD04ShowsAVendorsPurchaseTotalsOfTheYear()
         Dim main = App.Main()
-        Dim k = PsKey("D")
+        Dim k = NewKey("D")
         App.Scalar("INSERT INTO PS_PSTOTAL (YEAR, VCODE, GROUP_PCODE, MAR_AMT, DEC_AMT) VALUES (@p0, @p1, 'G1', 300, 1200)", Date.Now.Year, k)
         Dim f = App.Open(Of PSD04)(main.mnuPSD04)
         Try
             UI.Run(Sub()
                        Assert.Equal(Date.Now.Year.ToString, f.TbxYEAR.Text)
-                       PsType(f.TbxVCODE.popupTextbox, k, f.TbxGROUP_PCODE)
+                       TypeIn(f.TbxVCODE.popupTextbox, k, f.TbxGROUP_PCODE)
                        Assert.Equal("G1", f.TbxGROUP_PCODE.Text)
                        Assert.Equal(300D, CDec(f.TbxMAR_AMT.Text))
                        Assert.Equal(1200D, CDec(f.TbxDEC_AMT.Text))
@@ -725,7 +696,7 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD05ListsTheAdjustmentsOfANumber()
         Dim main = App.Main()
-        Dim ps = PsKey("P", 9)
+        Dim ps = NewKey("P", 9)
         App.Scalar("INSERT INTO PS_DEBIT_CREDIT (ACTYPE, PS_NO, POST_TYPE, REF_TYPE, REF_NO) VALUES ('5', @p0, '1', '0', 'OLD')", ps)
         Dim f = App.Open(Of PSD05)(main.mnuPSD05)
         Try
@@ -747,9 +718,9 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD06ListsTheDocumentsOfAVatNumberPrefix()
         Dim main = App.Main()
-        Dim k = PsKey("D")
-        Dim vat = PsKey("V", 9)
-        AddBill(k, PsKey("9", 9), vat)
+        Dim k = NewKey("D")
+        Dim vat = NewKey("V", 9)
+        AddBill(k, NewKey("9", 9), vat)
         Dim f = App.Open(Of PSD06)(main.mnuPSD06)
         Try
             UI.Run(Sub()
@@ -769,8 +740,8 @@ Public Class PSDTests
     <Fact>
     Public Sub PSD08ListsTheNamesOnTheDocuments()
         Dim main = App.Main()
-        Dim k = PsKey("D")
-        Dim ps = PsKey("9", 9)
+        Dim k = NewKey("D")
+        Dim ps = NewKey("9", 9)
         AddBill(k, ps, DBNull.Value)
         Dim f = App.Open(Of PSD08)(main.mnuPSD08)
         Try
@@ -794,7 +765,7 @@ Public Class PSP02ATests
     <Fact>
     Public Sub DescriptionIsFiledUnderItsAccountListedAndCancelled()
         Dim main = App.Main()
-        Dim k = PsKey("E")
+        Dim k = NewKey("E")
         App.Scalar("INSERT INTO PS_ACCCODE (ACODE, ANAME) VALUES (@p0, 'Acc ' + @p0)", k)
         Dim f = App.Open(Of PSP02A)(main.mnuPSP02A)
         Try
@@ -804,9 +775,9 @@ Public Class PSP02ATests
                        f.btnCLEAR.PerformClick()
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก รหัสบัญชี ก่อนสั่งบันทึก", UI.LastSaid())
-                       PsType(f.TbxACODE.popupTextbox, "NO" & k, f.TbxPname)
+                       TypeIn(f.TbxACODE.popupTextbox, "NO" & k, f.TbxPname)
                        Assert.Equal("ไม่มีรหัสบัญชีนี้", UI.LastSaid())
-                       PsType(f.TbxACODE.popupTextbox, k, f.TbxPname)
+                       TypeIn(f.TbxACODE.popupTextbox, k, f.TbxPname)
                        Assert.Equal("Acc " & k, f.TbxANAME.Text)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก รายการ ก่อนสั่งบันทึก", UI.LastSaid())
@@ -838,11 +809,11 @@ Public Class PSP03Tests
     <Fact>
     Public Sub VatNumbersOfTheMonthAreRenumberedByInvoiceDate()
         Dim main = App.Main()
-        Dim k = PsKey("F")
+        Dim k = NewKey("F")
         Dim days = New Integer() {20, 5, 12}
         Dim nos As New List(Of String)
         For Each d In days
-            Dim ps = PsKey("8", 9)
+            Dim ps = NewKey("8", 9)
             nos.Add(ps)
             App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_DATE, INV_DATE, REFUND_FLAG, VAT_NO, YEAR, MONTH) " &
                        "VALUES ('0', @p0, @p1, @p2, @p2, '*', 'X', @p3, @p4)", ps, k, New Date(ACC_YEAR, ACC_MONTH, d), ACC_YEAR, ACC_MONTH)
@@ -864,7 +835,7 @@ Public Class PSP03Tests
         Finally
             UI.Run(Sub() f.Close())
         End Try
-        PsLockMonth(True)
+        LockMonth("PS_YEARMONTH_LOCK", True)
         Try
             f = App.Open(Of PSP03)(main.mnuPSP03)
             Try
@@ -875,7 +846,7 @@ Public Class PSP03Tests
                 UI.Run(Sub() f.Close())
             End Try
         Finally
-            PsLockMonth(False)
+            LockMonth("PS_YEARMONTH_LOCK", False)
         End Try
     End Sub
 End Class
@@ -884,8 +855,8 @@ Public Class PSP04Tests
     <Fact>
     Public Sub LinesOfABillTakeAndGiveBackTheirProductCodes()
         Dim main = App.Main()
-        Dim k = PsKey("G")
-        Dim ps = PsKey("7", 9)
+        Dim k = NewKey("G")
+        Dim ps = NewKey("7", 9)
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME) VALUES (@p0, 'Prod')", k)
         App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE) VALUES ('0', @p0, @p1)", ps, k)
         For i = 1 To 2
@@ -898,11 +869,11 @@ Public Class PSP04Tests
                        Assert.False(main.mnuPSP04.Enabled)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอกตั้งแต่เลขที่รับ", UI.LastSaid())
-                       PsType(f.tbxRefNoFrom, "X" & ps, f.TbxRefNoTo)
+                       TypeIn(f.tbxRefNoFrom, "X" & ps, f.TbxRefNoTo)
                        Assert.Equal("ไม่มีเลขที่รับนี้", UI.LastSaid())
                        Assert.Equal("", f.tbxRefNoFrom.Text)
-                       PsType(f.tbxRefNoFrom, ps, f.TbxRefNoTo)
-                       PsType(f.TbxRefNoTo, ps, f.btnSearch)
+                       TypeIn(f.tbxRefNoFrom, ps, f.TbxRefNoTo)
+                       TypeIn(f.TbxRefNoTo, ps, f.btnSearch)
                        f.btnSearch.PerformClick()
                        Assert.Equal(2, f.GridView1.RowCount)
                        f.GridView1.SetRowCellValue(0, "PCODE", k)
@@ -934,9 +905,9 @@ Public Class PSP05Tests
     <Fact>
     Public Sub StoreLinesOfADayAreTransferredAgainAndRefusedInALockedStoreMonth()
         Dim main = App.Main()
-        Dim k = PsKey("H")
+        Dim k = NewKey("H")
         Dim day = If(Date.Today.Day = 27, 26, 27)
-        Dim ps = (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & day.ToString("00") & "9" & New Random().Next(10, 99).ToString()
+        Dim ps = (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & day.ToString("00") & "9" & RandomNumber(10, 99).ToString()
         Dim refNo = ps.Substring(2, 7)
         ' The day's store lines of an earlier run of this test are taken away first.
         App.Scalar("DELETE FROM PS_PURCHASE_ITEM WHERE PS_NO LIKE @p0 AND PNAME = 'Store line'", ps.Substring(0, 6) & "%")
@@ -952,7 +923,7 @@ Public Class PSP05Tests
                        Assert.False(main.mnuPSP05.Enabled)
                        f.btnPROCESS.PerformClick()
                        Assert.Equal("กรุณากรอกวันที่ ที่ต้องการประมวลผล", UI.LastSaid())
-                       PsType(f.TbxProcessDate, PsDay(day), f.BtnList)
+                       TypeIn(f.TbxProcessDate, PeriodDay(day), f.BtnList)
                        f.BtnList.PerformClick()
                        Assert.Equal(2, f.BandedGridView1.RowCount)
                        f.btnPROCESS.PerformClick()
@@ -990,11 +961,11 @@ Public Class PSP07Tests
     <Fact>
     Public Sub PurchasesOfTheMonthAreTotalledForTheVendor()
         Dim main = App.Main()
-        Dim k = PsKey("J")
+        Dim k = NewKey("J")
         PsRefs(k)
         For Each amt In New Decimal() {100D, 50.5D}
             App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VCODE, PS_AMT, YEAR, MONTH) VALUES ('0', @p0, @p1, @p2, @p3, @p4)",
-                       PsKey("6", 9), k, amt, ACC_YEAR, ACC_MONTH)
+                       NewKey("6", 9), k, amt, ACC_YEAR, ACC_MONTH)
         Next
         Dim f = App.Open(Of PSP_07)(main.mnuPSP07)
         Try
@@ -1020,8 +991,8 @@ Public Class PSP08Tests
     Private Shared Function Prepare(ByVal k As String) As String
         PsRefs(k)
         App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, VAT_NO, YEAR, MONTH) VALUES ('0', @p0, @p1, @p2, @p3)",
-                   PsKey("5", 9), (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & "/0001", ACC_YEAR, ACC_MONTH)
-        Dim po = New Random().Next(100000000, 999999999).ToString()
+                   NewKey("5", 9), (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & "/0001", ACC_YEAR, ACC_MONTH)
+        Dim po = RandomNumber(100000000, 999999999).ToString()
         PsOrder(k, po, 1)
         Return po
     End Function
@@ -1032,10 +1003,10 @@ Public Class PSP08Tests
         f.TbxDATE.Focus()
         f.TbxPS_NO.Focus()
         f.TbxDO_NO.Focus()
-        PsType(f.TbxDO_NO, "CN" & k, f.TbxINV_DATE)
-        PsType(f.TbxINV_DATE, PsDay(10), f.TbxVCODE)
-        PsType(f.TbxVCODE, k, f.TbxDUE_DATE)
-        f.TbxDUE_DATE.Text = PsDay(28)
+        TypeIn(f.TbxDO_NO, "CN" & k, f.TbxINV_DATE)
+        TypeIn(f.TbxINV_DATE, PeriodDay(10), f.TbxVCODE)
+        TypeIn(f.TbxVCODE, k, f.TbxDUE_DATE)
+        f.TbxDUE_DATE.Text = PeriodDay(28)
         f.CboPS_CODE.SelectedIndex = f.CboPS_CODE.Properties.Items.IndexOf(k)
         f.TbxREM.Text = "Returned " & k
         f.GridControl1.Focus()
@@ -1051,7 +1022,7 @@ Public Class PSP08Tests
     <Fact>
     Public Sub CreditNoteIsNumberedSavedCountsOnItsOrderAndIsCancelled()
         Dim main = App.Main()
-        Dim k = PsKey("K")
+        Dim k = NewKey("K")
         Dim po = Prepare(k)
         Dim f = App.Open(Of PSP08)(main.mnuPSP08)
         Dim psNo As String = ""
@@ -1088,7 +1059,7 @@ Public Class PSP08Tests
     <Fact>
     Public Sub PositiveCreditNoteMissingTextAndNumberOutOfTurnAreRefused()
         Dim main = App.Main()
-        Dim k = PsKey("K")
+        Dim k = NewKey("K")
         Dim po = Prepare(k)
         Dim f = App.Open(Of PSP08)(main.mnuPSP08)
         Try
@@ -1103,7 +1074,7 @@ Public Class PSP08Tests
                        Assert.Equal("กรุณากรอก อธิบายรายการ ก่อนสั่งบันทึก", UI.LastSaid())
                        Assert.Equal(0L, CLng(App.Scalar("SELECT COUNT(*) FROM PS_PURCHASE WHERE ACTYPE = '1' AND PS_NO = @p0", psNo)))
                        ' A number two past the last one is out of turn.
-                       PsType(f.TbxPS_NO, psNo.Substring(0, 7) & (Val(f.TbxLAST_NO.Text.Substring(7, 2)) + 2).ToString("00"), f.TbxDO_NO)
+                       TypeIn(f.TbxPS_NO, psNo.Substring(0, 7) & (Val(f.TbxLAST_NO.Text.Substring(7, 2)) + 2).ToString("00"), f.TbxDO_NO)
                        Assert.Equal("ต้องกรอกตามลำดับ", UI.LastSaid())
                    End Sub)
         Finally
@@ -1116,11 +1087,11 @@ Public Class PSP09Tests
     <Fact>
     Public Sub BillIsReversedAndEnteredAgainUnderAdjustmentNumbersOnce()
         Dim main = App.Main()
-        Dim k = PsKey("L")
+        Dim k = NewKey("L")
         PsRefs(k)
         Dim yymm = (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00")
-        Dim old = yymm & "03" & "8" & New Random().Next(10, 99).ToString()
-        Dim po = New Random().Next(100000000, 999999999).ToString()
+        Dim old = yymm & "03" & "8" & RandomNumber(10, 99).ToString()
+        Dim po = RandomNumber(100000000, 999999999).ToString()
         PsOrder(k, po, 1)
         App.Scalar("UPDATE PS_PURCHASE_ORDER SET RCV_QTY = 2 WHERE PO_NO = @p0", po)
         App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, PS_DATE, INV_DATE, DUE_DATE, DO_NO, VCODE, PS_CODE, VAT_FLAG, VAT_PCT, REFUND_FLAG, " &
@@ -1139,7 +1110,7 @@ Public Class PSP09Tests
                        rev = f.TbxR_PS_NO.Text
                        renew = f.TbxPS_NO.Text
                        Assert.Matches("^P" & yymm & "[0-9]{4}$", rev)
-                       PsType(f.TbxPS_NO_Del, old, f.TbxR_PS_NO)
+                       TypeIn(f.TbxPS_NO_Del, old, f.TbxR_PS_NO)
                        Assert.Equal("ต้องการเรียกข้อมูลเก่ามาใส่ในรายการใหม่หรือไม่?", UI.LastSaid())
                        Assert.Equal(k, f.TbxVCODE_Del.Text)
                        Assert.Equal(k, f.TbxVCODE.Text)
@@ -1158,7 +1129,7 @@ Public Class PSP09Tests
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        f.RdoPOST_TYPE.SelectedIndex = 0
-                       PsType(f.TbxPS_NO_Del, old, f.TbxR_PS_NO)
+                       TypeIn(f.TbxPS_NO_Del, old, f.TbxR_PS_NO)
                    End Sub)
             Assert.Equal("เลขที่นี้ได้เคยปรับปรุงโดยยกเลิกไปแล้ว", UI.LastSaid())
         Finally
@@ -1172,7 +1143,7 @@ Public Class ProcurementLockTests
     <Fact>
     Public Sub LockedMonthHidesSaveOnNotesAndAdjustments()
         Dim main = App.Main()
-        PsLockMonth(True)
+        LockMonth("PS_YEARMONTH_LOCK", True)
         Try
             UI.ClearSaid()
             Dim n = App.Open(Of PSP08)(main.mnuPSP08)
@@ -1192,7 +1163,7 @@ Public Class ProcurementLockTests
                        End Sub)
             End Try
         Finally
-            PsLockMonth(False)
+            LockMonth("PS_YEARMONTH_LOCK", False)
         End Try
     End Sub
 End Class

@@ -1,48 +1,22 @@
 ' The reference and setup forms (issue 7): each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
-''' <summary>
-''' The keyboard and mouse steps a user takes on these forms (members, so that they hide the
-''' like-named helpers of other test files).
-''' </summary>
+''' <summary>The steps on these forms beyond FormDriver's: a new department code, a grid row picked by its
+''' key, a lookup box's list.</summary>
 Public MustInherit Class RefFormTest
-    Private Shared ReadOnly rnd As New Random()
-
-    ''' <summary>A key unique to this run, at most n characters.</summary>
-    Protected Shared Function NewKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
-        Dim s = prefix & Guid.NewGuid().ToString("N").ToUpper()
-        Return s.Substring(0, n)
-    End Function
-
     ''' <summary>A four-digit department code no department or subcontractor has yet.</summary>
     Protected Shared Function NewGCode() As String
         Do
-            Dim code = rnd.Next(1000, 10000).ToString()
+            Dim code = RandomNumber(1000, 10000).ToString()
             If CInt(App.Scalar("SELECT COUNT(*) FROM PS_DEPARTMENT WHERE GCODE = @p0", code)) = 0 AndAlso
                CInt(App.Scalar("SELECT COUNT(*) FROM PS_SUBCONTRACT WHERE GCODE = @p0", code)) = 0 Then Return code
         Loop
     End Function
 
-    ''' <summary>Types the text into the box (focused first), then leaves it for the next box.</summary>
-    Protected Shared Sub TypeIn(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
-        box.Select()
-        box.Text = text
-        nextBox.Select()
-    End Sub
-
-    ''' <summary>The part of a grid that takes the focus and the clicks.</summary>
-    Protected Shared Function GridBody(ByVal grid As DevExpress.XtraGrid.GridControl) As DataGridView
-        Return grid.Controls.OfType(Of DataGridView)().First()
-    End Function
-
-    ''' <summary>Picks a grid row the way a user clicks it: the grid takes focus, the row, then the click.</summary>
-    Protected Shared Sub PickRow(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal view As DevExpress.XtraGrid.Views.Grid.GridView,
-                                 ByVal table As DataTable, ByVal column As String, ByVal key As String)
+    ''' <summary>Picks the grid row of that key the way a user clicks it.</summary>
+    Protected Shared Sub PickRow(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal table As DataTable, ByVal column As String, ByVal key As String)
         Dim row = table.Select(column & " = '" & key & "'")(0)
-        Dim inner = GridBody(grid)
-        inner.Focus()
-        view.FocusedRowHandle = view.GetRowHandle(table.Rows.IndexOf(row))
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
+        ClickGridRow(view, view.GetRowHandle(table.Rows.IndexOf(row)))
     End Sub
 
     ''' <summary>A member of the program's lookup box by its designer name.</summary>
@@ -64,28 +38,6 @@ Public MustInherit Class RefFormTest
         inner.Focus()
         view.FocusedRowHandle = view.GetRowHandle(table.Rows.IndexOf(table.Select("COL_1 = '" & code & "'")(0)))
         GetType(Control).GetMethod("OnDoubleClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(inner, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Presses and releases a key in the box (its KeyUp), as a user does.</summary>
-    Protected Shared Sub PressKeyUp(ByVal box As Control, ByVal key As Keys)
-        box.Select()
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(key)})
-    End Sub
-
-    ''' <summary>Clicks the grid's navigator button with that text ("+" appends a row, "-" removes it).</summary>
-    Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
-        grid.EmbeddedNavigator.Items.OfType(Of ToolStripButton)().First(Function(b) b.Text = text).PerformClick()
-    End Sub
-
-    ''' <summary>Types into the focused row's cell of that field and leaves the cell, as a user does.</summary>
-    Protected Shared Sub TypeCell(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal text As String)
-        Dim inner = GridBody(view.GridControl)
-        inner.Focus()
-        view.FocusedColumn = view.Columns(field)
-        inner.BeginEdit(True)
-        inner.EditingControl.Text = text
-        inner.NotifyCurrentCellDirty(True)
-        view.CloseEditor()
     End Sub
 End Class
 
@@ -391,7 +343,7 @@ Public Class STF02Tests
                        Assert.Equal("ADMIN", f.tbxUSERID.Text)
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.tbxTYPE_NAME.Text)
-                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "STF_TYPE", type)
+                       PickRow(f.GridView1, f.DataTable1, "STF_TYPE", type)
                        Assert.Equal(type, f.TbxType.Text)
                        Assert.Equal("Type 02", f.tbxTYPE_NAME.Text)
                        Assert.Equal("DELETE", f.btnCANCEL.Text)
@@ -458,7 +410,7 @@ Public Class STF01Tests
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.tbxSTF_NAME.Text)
-                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "STF_CODE", code)
+                       PickRow(f.GridView1, f.DataTable1, "STF_CODE", code)
                        Assert.Equal(code, f.TbxSTF_CODE.Text)
                        Assert.Equal("Store 01", f.tbxSTF_NAME.Text)
                        Assert.Equal(type, f.tbxSTF_TYPE.EditValue)
@@ -548,7 +500,7 @@ Public Class PED00Tests
                        Assert.Equal("05/03/2024", f.tbxUPDATE_DATE.Text)
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.tbxGNAME.Text)
-                       PickRow(f.GridControl1, f.GridView1, f.DataTable1, "GCODE", gcode)
+                       PickRow(f.GridView1, f.DataTable1, "GCODE", gcode)
                        Assert.Equal(gcode, f.TbxGCode.Text)
                        Assert.Equal("หัวหน้า", f.tbxGPOSITION.Text)
                        Assert.Equal("U1", f.tbxUSER_ID.Text)
@@ -721,11 +673,11 @@ Public Class CALENDARTests
                        Assert.Equal("02/01/2098", f.TbxWORK_DATE1.Text)
                        Assert.Equal("U2", f.TbxUSER_ID2.Text)
                        Assert.Equal("", f.TbxWORK_DATE3.Text)
-                       PressKeyUp(f.TbxPROCESS_DATE, Keys.PageDown)
+                       PressKey(f.TbxPROCESS_DATE, Keys.PageDown, down:=False)
                        Assert.Equal("31/12/2098", f.TbxPROCESS_DATE.Text)
                        Assert.Equal("04/01/2099", f.TbxWORK_DATE1.Text)
                        Assert.Equal("", f.TbxUSER_ID2.Text)
-                       PressKeyUp(f.TbxPROCESS_DATE, Keys.PageUp)
+                       PressKey(f.TbxPROCESS_DATE, Keys.PageUp, down:=False)
                        Assert.Equal("31/12/2097", f.TbxPROCESS_DATE.Text)
                        Assert.Equal("U1", f.TbxUSER_ID1.Text)
                    End Sub)

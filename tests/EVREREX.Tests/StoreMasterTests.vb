@@ -1,21 +1,8 @@
 ' Store master files (STD00 .. STD18): each form's job through the form as the main menu opens it,
 ' then the rules its code checks.
 
-''' <summary>Keys and reference rows the store tests share.</summary>
+''' <summary>Reference rows the store master tests share, and a grid row picked as they pick it.</summary>
 Friend Module StoreData
-    Private ReadOnly rnd As New Random()
-
-    ''' <summary>n random digits, so that each test's keys are its own.</summary>
-    Public Function Digits(ByVal n As Integer) As String
-        SyncLock rnd
-            Dim s = ""
-            For i = 1 To n
-                s &= rnd.Next(10).ToString()
-            Next
-            Return s
-        End SyncLock
-    End Function
-
     ''' <summary>An active ledger type (PS_ACCCODE_LEDGER), added when missing.</summary>
     Public Sub Ledger(ByVal actype As String)
         App.Main()
@@ -31,15 +18,6 @@ Friend Module StoreData
         view.FocusedRowHandle = h
     End Sub
 
-    ''' <summary>Presses and lets go of Enter in the box: the key events the box raises (under Xvfb no
-    ''' window manager gives a form the keyboard, so keys cannot be typed).</summary>
-    Public Sub PressEnter(ByVal box As Control)
-        box.Focus()
-        For Each name In {"OnKeyDown", "OnKeyUp"}
-            GetType(Control).GetMethod(name, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
-        Next
-    End Sub
-
     ''' <summary>An account code (PS_ACCCODE), added when missing.</summary>
     Public Sub Account(ByVal acode As String)
         App.Main()
@@ -52,7 +30,7 @@ Public Class STD01Tests
     Public Sub NewProductIsSavedThenCancelledAndReused()
         StoreData.Ledger("91")
         StoreData.Account("9100")
-        Dim code = "91-" & StoreData.Digits(5) & "-01"
+        Dim code = "91-" & Digits(5) & "-01"
         Dim f = App.Open(Of STD01)(App.Main().mnuSTD01)
         Try
             UI.Run(Sub()
@@ -98,9 +76,9 @@ Public Class STD01Tests
     <Fact>
     Public Sub SaveRefusesAMissingNameOrLedgerTypeAndAUsedCodeIsLocked()
         StoreData.Ledger("91")
-        Dim code = "91-" & StoreData.Digits(5) & "-02"
-        Dim noLedger = "0X-" & StoreData.Digits(5) & "-01"
-        Dim used = "91-" & StoreData.Digits(5) & "-03"
+        Dim code = "91-" & Digits(5) & "-02"
+        Dim noLedger = "0X-" & Digits(5) & "-01"
+        Dim used = "91-" & Digits(5) & "-03"
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, ACTYPE) VALUES (@p0, 'USED', '91')", used)
         App.Scalar("INSERT INTO PS_STOCK_REMAIN (PCODE, YEAR) VALUES (@p0, 2020)", used)
         Dim f = App.Open(Of STD01)(App.Main().mnuSTD01)
@@ -121,9 +99,7 @@ Public Class STD01Tests
                        Assert.False(f.btnSAVE.Visible)
                        Assert.False(f.btnCANCEL.Visible)
 
-                       f.TbxACODE.Focus()
-                       f.TbxACODE.Text = "NOSUCH"
-                       f.TbxPSIZE.Focus()
+                       TypeIn(f.TbxACODE, "NOSUCH", f.TbxPSIZE)
                        Assert.Equal("ไม่มีรหัสบัญชีนี้", UI.LastSaid())
                    End Sub)
             Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PRODUCT_CODE WHERE PCODE IN (@p0, @p1)", code, noLedger)))
@@ -145,7 +121,7 @@ Public Class STD01ATests
     <Fact>
     Public Sub GroupWithItemsIsSavedReloadedAndDeleted()
         StoreData.Ledger("92")
-        Dim group = "92-" & StoreData.Digits(5)
+        Dim group = "92-" & Digits(5)
         Dim f = App.Open(Of STD01A)(App.Main().mnuSTD01A)
         Try
             UI.Run(Sub()
@@ -188,7 +164,7 @@ Public Class STD01ATests
     <Fact>
     Public Sub SaveRefusesMissingHeaderFieldsAndAnItemInUseCannotBeTakenOff()
         StoreData.Ledger("92")
-        Dim group = "92-" & StoreData.Digits(5)
+        Dim group = "92-" & Digits(5)
         For Each item In {"-00", "-01", "-02"}
             App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PUNIT, ACTYPE) VALUES (@p0, @p1, 'EA', '92')", group & item, "ITEM" & item)
         Next
@@ -197,7 +173,7 @@ Public Class STD01ATests
         Try
             UI.Run(Sub()
                        UI.ClearSaid()
-                       f.TbxPCODE.TakeKey("0X-" & StoreData.Digits(5) & "-00")
+                       f.TbxPCODE.TakeKey("0X-" & Digits(5) & "-00")
                        Assert.Equal("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่", UI.LastSaid())
                        Assert.Equal("", f.TbxPCODE.Text)
 
@@ -247,8 +223,8 @@ Public Class STD04Tests
     ''' <summary>STD04 shows the stock file (its Save and Cancel are hidden by the designer).</summary>
     <Fact>
     Public Sub StockOfACodeIsListedAndShownByYearAndEquipmentIsLeftOut()
-        Dim code = "93-" & StoreData.Digits(5) & "-01"
-        Dim tool = "93-" & StoreData.Digits(5) & "-02"
+        Dim code = "93-" & Digits(5) & "-01"
+        Dim tool = "93-" & Digits(5) & "-02"
         App.Main()
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PSIZE) VALUES (@p0, 'GLOVES', 'L')", code)
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, EQUIPMENT_FLAG) VALUES (@p0, 'DRILL', '*')", tool)
@@ -270,9 +246,7 @@ Public Class STD04Tests
                        Assert.Equal("10.00", f.tbxJanQTY.Text)
                        Assert.Equal("05/01/2023", f.TbxLastDate.Text)
 
-                       f.TbxYear.Focus()
-                       f.TbxYear.Text = "2024"
-                       f.TbxMonth.Focus()
+                       TypeIn(f.TbxYear, "2024", f.TbxMonth)
                        Assert.Equal("7.00", f.TbxStockQTY.Text)
                        Assert.Equal("", f.TbxLastDate.Text)
 
@@ -281,9 +255,7 @@ Public Class STD04Tests
                        Assert.Equal("", f.TbxStockQTY.Text)
 
                        UI.ClearSaid()
-                       f.TbxLastVcode.Focus()
-                       f.TbxLastVcode.Text = "NOSUCH"
-                       f.TbxMonth.Focus()
+                       TypeIn(f.TbxLastVcode, "NOSUCH", f.TbxMonth)
                        Assert.Equal("This [VCODE] not Found.", UI.LastSaid())
                    End Sub)
         Finally
@@ -296,8 +268,8 @@ Public Class STD05Tests
     ''' <summary>STD05 shows the personal supply file (its Save and Cancel are hidden by the designer).</summary>
     <Fact>
     Public Sub PersonalItemIsListedAndShownWithItsHolder()
-        Dim objNo = "OB" & StoreData.Digits(6)
-        Dim worker = "SC" & StoreData.Digits(4)
+        Dim objNo = "OB" & Digits(6)
+        Dim worker = "SC" & Digits(4)
         App.Main()
         App.Scalar("INSERT INTO PS_SUBCONTRACT (PCODE, PNAME, GCODE) VALUES (@p0, 'CONTRACTOR A', 'G9')", worker)
         App.Scalar("INSERT INTO PS_PERSON_STUFF (OBJECT_NO, OBJECT_NAME, OBJECT_SIZE, FIRST_PRC, OBJECT_DATE, EMPLOYEE, GCODE, SEC_FLAG, LOSS_FLAG, REM, REMARK, SERIAL_NO) " &
@@ -329,16 +301,14 @@ Public Class STD05Tests
 
     <Fact>
     Public Sub EntryBoxesRefuseCancelledProductsAndUnknownHoldersOrDepartments()
-        Dim cancelled = "94-" & StoreData.Digits(5) & "-01"
+        Dim cancelled = "94-" & Digits(5) & "-01"
         App.Main()
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, CANCEL_FLAG) VALUES (@p0, 'OLD', '*')", cancelled)
         Dim f = App.Open(Of STD05)(App.Main().mnuSTD05)
         Try
             UI.Run(Sub()
                        UI.ClearSaid()
-                       f.TbxPCODE.Focus()
-                       f.TbxPCODE.Text = cancelled
-                       f.TbxObjName.Focus()
+                       TypeIn(f.TbxPCODE, cancelled, f.TbxObjName)
                        Assert.Equal("This [PCODE] not Found.", UI.LastSaid())
                        f.TbxPCODE.Text = ""
                        f.TbxEmployee.Focus()
@@ -348,9 +318,7 @@ Public Class STD05Tests
                        Assert.Equal("This [Employee] not Found.", UI.LastSaid())
                        Assert.Equal("", f.TbxEMPLOYEE_NAME.Text)
                        f.TbxEmployee.Text = ""
-                       f.TbxGCode.Focus()
-                       f.TbxGCode.Text = "NODEPT"
-                       f.TbxRemark.Focus()
+                       TypeIn(f.TbxGCode, "NODEPT", f.TbxRemark)
                        Assert.Equal("This [GCODE] not Found.", UI.LastSaid())
                    End Sub)
         Finally
@@ -363,9 +331,9 @@ Public Class STD03Tests
     ''' <summary>STD03 shows the goods received file (its Save, Cancel and New Item are hidden by the designer).</summary>
     <Fact>
     Public Sub ReceiptItemsAreListedInNumberOrderAndShownWithVendorAndSection()
-        Dim refNo = "R" & StoreData.Digits(7)
-        Dim vendor = "V" & StoreData.Digits(5)
-        Dim section = "S" & StoreData.Digits(3)
+        Dim refNo = "R" & Digits(7)
+        Dim vendor = "V" & Digits(5)
+        Dim section = "S" & Digits(3)
         App.Main()
         App.Scalar("INSERT INTO PS_VENDER (VCODE, VNAME) VALUES (@p0, 'SUPPLIER ONE')", vendor)
         App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'STORE SECTION')", section & "00")
@@ -380,9 +348,7 @@ Public Class STD03Tests
                        Assert.False(f.btnSAVE.Visible)
                        Assert.Equal(Date.Now.Year.ToString, f.TbxYear.Text)
                        f.TbxYear.Text = "2023"
-                       f.TbxRefNo.Focus()
-                       f.TbxRefNo.Text = refNo
-                       f.cmbItem.Focus()
+                       TypeIn(f.TbxRefNo, refNo, f.cmbItem)
                        Assert.Equal({"1", "2", "10"}, f.cmbItem.Properties.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
                        f.cmbItem.SelectedIndex = 2
                        Assert.Equal("GOODS 10", f.TbxPName.Text)
@@ -399,9 +365,7 @@ Public Class STD03Tests
                        Assert.True(f.ChkCancelled.Checked)
 
                        UI.ClearSaid()
-                       f.TbxRefNo.Focus()
-                       f.TbxRefNo.Text = refNo & "X"
-                       f.cmbItem.Focus()
+                       TypeIn(f.TbxRefNo, refNo & "X", f.cmbItem)
                        Assert.Equal("This [Year] & [Ref No] not Found.", UI.LastSaid())
                        Assert.Equal(0, f.cmbItem.Properties.Items.Count)
                    End Sub)
@@ -414,7 +378,7 @@ End Class
 Public Class STD00Tests
     <Fact>
     Public Sub LedgerTypeIsAddedListedCancelledAndReused()
-        Dim code = "L" & StoreData.Digits(5)
+        Dim code = "L" & Digits(5)
         Dim f = App.Open(Of STD00)(App.Main().mnuSTD00)
         Try
             UI.Run(Sub()
@@ -448,8 +412,8 @@ Public Class STD00Tests
 
     <Fact>
     Public Sub SaveNeedsANameAndAGridRowLoadsItsType()
-        Dim a = "L" & StoreData.Digits(5)
-        Dim b = "L" & StoreData.Digits(5)
+        Dim a = "L" & Digits(5)
+        Dim b = "L" & Digits(5)
         App.Main()
         App.Scalar("INSERT INTO PS_ACCCODE_LEDGER (ACTYPE, ACNAME) VALUES (@p0, 'FIRST')", a)
         App.Scalar("INSERT INTO PS_ACCCODE_LEDGER (ACTYPE, ACNAME, CANCEL_FLAG) VALUES (@p0, 'SECOND', '*')", b)
@@ -478,7 +442,7 @@ End Class
 Public Class STD02Tests
     <Fact>
     Public Sub CategoryNeedsANameAndIsAddedListedCancelledAndReused()
-        Dim code = "G" & StoreData.Digits(5)
+        Dim code = "G" & Digits(5)
         Dim f = App.Open(Of STD02)(App.Main().mnuSTD02)
         Try
             UI.Run(Sub()
@@ -515,7 +479,7 @@ End Class
 Public Class STD06Tests
     <Fact>
     Public Sub SlipsOfAMonthAreListedAndEachShowsItsDetail()
-        Dim year = "3" & StoreData.Digits(3)
+        Dim year = "3" & Digits(3)
         App.Main()
         App.Scalar("INSERT INTO PS_WITHDRAW (YEAR, MONTH, REFNO, PCODE, ISSUE_NO, ISSUE_DATE, ISSUE_QTY, ISSUE_TYPE, STF_TYPE, SEC_FLAG, EMPLOYEE) VALUES (@p0, 5, 'A1', 'P-A', 'I1', '2022-05-03', 2, '3', '1', '*', 'E1')", CInt(year))
         App.Scalar("INSERT INTO PS_WITHDRAW (YEAR, MONTH, REFNO, PCODE, ISSUE_NO, ISSUE_QTY, ISSUE_TYPE, STF_TYPE) VALUES (@p0, 5, 'B2', 'P-B', 'I2', 7, '4', '4')", CInt(year))
@@ -524,9 +488,7 @@ Public Class STD06Tests
         Try
             UI.Run(Sub()
                        Assert.Equal(Date.Now.Month.ToString, f.TbxMonth.Text)
-                       f.TbxYear.Focus()
-                       f.TbxYear.Text = year
-                       f.TbxMonth.Focus()
+                       TypeIn(f.TbxYear, year, f.TbxMonth)
                        f.TbxMonth.Text = "5"
                        f.TbxYear.Focus()
                        Assert.Equal({"A1", "B2"}, f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("REFNO"))).ToArray())
@@ -550,7 +512,7 @@ End Class
 Public Class STD07Tests
     <Fact>
     Public Sub TemporaryItemNeedsItsObjectAndIsAddedCancelledAndReused()
-        Dim code = "95-" & StoreData.Digits(5) & "-01"
+        Dim code = "95-" & Digits(5) & "-01"
         Dim f = App.Open(Of STD07)(App.Main().mnuSTD07)
         Try
             UI.Run(Sub()
@@ -590,7 +552,7 @@ End Class
 Public Class STD08Tests
     <Fact>
     Public Sub SubcontractorIsCheckedAddedListedCancelledAndReused()
-        Dim code = "S" & StoreData.Digits(4)
+        Dim code = "S" & Digits(4)
         Dim f = App.Open(Of STD08)(App.Main().mnuSTD08)
         Try
             UI.Run(Sub()
@@ -633,7 +595,7 @@ Public Class STD09Tests
     ''' <summary>STD09 shows the purchase requests (its Save and Cancel are hidden by the designer).</summary>
     <Fact>
     Public Sub RequestItemsAreListedInNumberOrderAndShown()
-        Dim ipNo = "IP" & StoreData.Digits(6)
+        Dim ipNo = "IP" & Digits(6)
         App.Main()
         For Each item In {1, 2, 11}
             App.Scalar("INSERT INTO PS_REQUEST (IP_NO, ITEM, IP_DATE, PCODE, ORDER_QTY, DEP_CODE, PO_REQ_NO, YEAR, MONTH) VALUES (@p0, @p1, '2024-02-09', @p2, 3, 'D1', 'PO9', 2024, 2)", ipNo, item, "P-" & item)
@@ -666,7 +628,7 @@ End Class
 Public Class STD10Tests
     <Fact>
     Public Sub WarehouseNeedsItsFirstUserAndIsAddedCancelledAndReused()
-        Dim code = "W" & StoreData.Digits(5)
+        Dim code = "W" & Digits(5)
         Dim f = App.Open(Of STD10)(App.Main().mnuSTD10)
         Try
             UI.Run(Sub()
@@ -704,7 +666,7 @@ Public Class STD11Tests
     ''' <summary>STD11 shows the last five prices of a product (its Save and Cancel are hidden by the designer).</summary>
     <Fact>
     Public Sub PriceHistoryIsListedShownAndSteppedThrough()
-        Dim group = "96-" & StoreData.Digits(5)
+        Dim group = "96-" & Digits(5)
         App.Main()
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PSIZE) VALUES (@p0, 'BOLT', 'M8')", group & "-01")
         App.Scalar("INSERT INTO PS_PRICE_HISTORY (PCODE, LAST_REFNO1, LAST_PRC1, LAST_DATE1, LAST_VCODE1, LAST_PRC5) VALUES (@p0, 'R1', 2.5, '2024-01-31', 'V1', 1.75)", group & "-01")
@@ -735,16 +697,14 @@ End Class
 Public Class STD12Tests
     <Fact>
     Public Sub TransferredMonthsOfAYearAreListedAndShowWhoRanThem()
-        Dim year = "4" & StoreData.Digits(3)
+        Dim year = "4" & Digits(3)
         App.Main()
         App.Scalar("INSERT INTO PS_STOCK_LOG (UPDATE_YEAR, UPDATE_MONTH, USER_ID, UPDATE_DATE) VALUES (@p0, 2, 'CLERK', '2024-03-01')", CInt(year))
         App.Scalar("INSERT INTO PS_STOCK_LOG (UPDATE_YEAR, UPDATE_MONTH, USER_ID, UPDATE_DATE) VALUES (@p0, 1, 'ADMIN', '2024-02-01')", CInt(year))
         Dim f = App.Open(Of STD12)(App.Main().mnuSTD12)
         Try
             UI.Run(Sub()
-                       f.TbxYear.Focus()
-                       f.TbxYear.Text = year
-                       f.CmbMonth.Focus()
+                       TypeIn(f.TbxYear, year, f.CmbMonth)
                        Assert.Equal({"1", "2"}, f.CmbMonth.Properties.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
                        f.CmbMonth.SelectedIndex = 1
                        Assert.Equal("CLERK", f.tbxUSER_ID.Text)
@@ -762,7 +722,7 @@ End Class
 Public Class STD13Tests
     <Fact>
     Public Sub ConsumablesGroupNeedsANameAndIsAddedListedCancelledAndReused()
-        Dim code = "C" & StoreData.Digits(5)
+        Dim code = "C" & Digits(5)
         Dim f = App.Open(Of STD13)(App.Main().mnuSTD13)
         Try
             UI.Run(Sub()
@@ -800,7 +760,7 @@ End Class
 Public Class STD15Tests
     <Fact>
     Public Sub ReceivingHeadersOfAYearAreListedOnEnter()
-        Dim year = "5" & StoreData.Digits(3)
+        Dim year = "5" & Digits(3)
         App.Main()
         App.Scalar("INSERT INTO PS_RECEIVE_HEADER (YEAR, REFNO, USER_ID, ADJUST_FLAG) VALUES (@p0, 'H1', 'ADMIN', '*')", CInt(year))
         App.Scalar("INSERT INTO PS_RECEIVE_HEADER (YEAR, REFNO, USER_ID) VALUES (@p0, 'H2', 'CLERK')", CInt(year))
@@ -809,7 +769,7 @@ Public Class STD15Tests
             UI.Run(Sub()
                        Assert.Equal(Date.Now.Year.ToString, f.TbxYear.Text)
                        f.TbxYear.Text = year
-                       StoreData.PressEnter(f.TbxYear)
+                       PressKey(f.TbxYear, Keys.Enter)
                        Assert.Equal({"H1", "H2"}, f.DataTable1.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("REFNO"))).OrderBy(Function(s) s).ToArray())
                        f.btnCLEAR.PerformClick()
                        Assert.Equal(0, f.DataTable1.Rows.Count)
@@ -823,7 +783,7 @@ End Class
 Public Class STD18Tests
     <Fact>
     Public Sub PersonalSupplyMovesOfAYearAndTypeAreListedOnEnter()
-        Dim year = "6" & StoreData.Digits(3)
+        Dim year = "6" & Digits(3)
         App.Main()
         App.Scalar("INSERT INTO PS_PERSON_INOUT (YEAR, TRANS_TYPE, REFNO, ITEM, PCODE, QTY, REF_DATE) VALUES (@p0, 'R', 'M1', '1', 'P-1', 2, '2024-04-02')", CInt(year))
         App.Scalar("INSERT INTO PS_PERSON_INOUT (YEAR, TRANS_TYPE, REFNO, ITEM, PCODE, QTY) VALUES (@p0, 'W', 'M2', '1', 'P-2', 1)", CInt(year))
@@ -831,10 +791,10 @@ Public Class STD18Tests
         Try
             UI.Run(Sub()
                        f.TbxYear.Text = year
-                       StoreData.PressEnter(f.TbxYear)
+                       PressKey(f.TbxYear, Keys.Enter)
                        Assert.Equal(0, f.DataTable1.Rows.Count)
                        f.TbxTransType.Text = "R"
-                       StoreData.PressEnter(f.TbxTransType)
+                       PressKey(f.TbxTransType, Keys.Enter)
                        Assert.Equal(1, f.DataTable1.Rows.Count)
                        Assert.Equal("M1|P-1|02/04/2024", String.Join("|", {f.DataTable1.Rows(0)("REFNO"), f.DataTable1.Rows(0)("PCODE"), f.DataTable1.Rows(0)("REF_DATE")}))
                    End Sub)
@@ -849,8 +809,8 @@ Public Class STD14Tests
     ''' hidden by the designer).</summary>
     <Fact>
     Public Sub CarriedForwardItemsAreListedAndShown()
-        Dim refNo = "S" & StoreData.Digits(7)
-        Dim vendor = "V" & StoreData.Digits(5)
+        Dim refNo = "S" & Digits(7)
+        Dim vendor = "V" & Digits(5)
         App.Main()
         App.Scalar("INSERT INTO PS_VENDER (VCODE, VNAME) VALUES (@p0, 'SUPPLIER TWO')", vendor)
         For Each item In {"1", "10", "2"}
@@ -862,9 +822,7 @@ Public Class STD14Tests
                        Assert.False(f.btnSAVE.Visible)
                        Assert.Equal(Date.Now.Year.ToString, f.TbxNewYear.Text)
                        f.TbxNewYear.Text = "2025"
-                       f.TbxRefNo.Focus()
-                       f.TbxRefNo.Text = refNo
-                       f.cmbItem.Focus()
+                       TypeIn(f.TbxRefNo, refNo, f.cmbItem)
                        Assert.Equal({"1", "2", "10"}, f.cmbItem.Properties.Items.Cast(Of Object).Select(Function(o) CStr(o)).ToArray())
                        f.cmbItem.SelectedIndex = 2
                        Assert.Equal("ORDER 10", f.TbxPName.Text)
@@ -873,9 +831,7 @@ Public Class STD14Tests
                        Assert.Equal("5.00", f.TbxRemainQTY.Text)
 
                        UI.ClearSaid()
-                       f.TbxNewYear.Focus()
-                       f.TbxNewYear.Text = "2026"
-                       f.TbxRefNo.Focus()
+                       TypeIn(f.TbxNewYear, "2026", f.TbxRefNo)
                        Assert.Equal("This [New Year] & [Ref No] not Found.", UI.LastSaid())
                        Assert.Equal(0, f.cmbItem.Properties.Items.Count)
                    End Sub)
@@ -888,7 +844,7 @@ End Class
 Public Class STD16Tests
     <Fact>
     Public Sub SpecialOrderLedgerOfAProductIsShownAndAnUnknownCodeIsReported()
-        Dim code = "97-" & StoreData.Digits(5) & "-01"
+        Dim code = "97-" & Digits(5) & "-01"
         App.Main()
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PSIZE) VALUES (@p0, 'PAINT', '5L')", code)
         App.Scalar("INSERT INTO PS_SPECIAL_ORDER_LEDGER (PCODE, MONTH, STOCK_QTY, MAR_QTY, EOY_QTY, USER_ID) VALUES (@p0, 3, 12, 4, 12, 'CLERK')", code)
@@ -916,7 +872,7 @@ End Class
 Public Class STD17Tests
     <Fact>
     Public Sub PersonalSupplyLedgerOfAProductIsShownAndAnUnknownCodeIsReported()
-        Dim code = "98-" & StoreData.Digits(5) & "-01"
+        Dim code = "98-" & Digits(5) & "-01"
         App.Main()
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PSIZE) VALUES (@p0, 'BOOTS', '42')", code)
         App.Scalar("INSERT INTO PS_PERSON_STUFF_LEDGER (PCODE, MONTH, STOCK_QTY, JAN_QTY, AVR_PRC) VALUES (@p0, 1, 6, 6, 350)", code)

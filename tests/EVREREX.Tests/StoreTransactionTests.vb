@@ -1,70 +1,15 @@
 ' The store transaction forms (issue 11): each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
-''' <summary>What a user does on these forms, and the rows they need (the base of the test classes here).</summary>
+''' <summary>The rows these forms need, and a report preview as a user sees it (the base of the test classes here).</summary>
 Public MustInherit Class StoreFormTest
-    Private Shared ReadOnly rnd As New Random()
-
-    ''' <summary>A key unique to this run, at most n characters.</summary>
-    Protected Shared Function NewKey(ByVal prefix As String, Optional ByVal n As Integer = 10) As String
-        Dim s = prefix & Guid.NewGuid().ToString("N").ToUpper()
-        Return s.Substring(0, n)
-    End Function
-
     ''' <summary>A new product code in the program's mask (99-99999-99) with its product row.</summary>
     Protected Shared Function NewProduct(ByVal name As String, Optional ByVal unit As String = "ช") As String
-        Dim pcode As String
-        SyncLock rnd
-            pcode = rnd.Next(10, 99) & "-" & rnd.Next(10000, 99999) & "-" & rnd.Next(10, 99)
-        End SyncLock
+        Dim pcode = RandomNumber(10, 99) & "-" & RandomNumber(10000, 99999) & "-" & RandomNumber(10, 99)
         App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PSIZE, PUNIT, UNIT_TYPE, REFER_PRC, ACODE) " &
                    "VALUES (@p0, @p1, 'L', @p2, 'PCS', 12.5, '51100')", pcode, name, unit)
         Return pcode
     End Function
-
-    ''' <summary>Types the text into the box (focused first), then leaves it for the next box.</summary>
-    Protected Shared Sub TypeIn(ByVal box As Control, ByVal text As String, ByVal nextBox As Control)
-        box.Focus()
-        box.Text = text
-        nextBox.Focus()
-    End Sub
-
-    ''' <summary>Clicks the row with that handle: the grid takes the focus, the row is focused, then the click.</summary>
-    Protected Shared Sub ClickGridRow(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal handle As Integer)
-        Dim dgv = view.GridControl.Controls.OfType(Of DataGridView)().First()
-        dgv.Focus()
-        view.FocusedRowHandle = handle
-        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(dgv, {EventArgs.Empty})
-    End Sub
-
-    ''' <summary>Clicks the grid's navigator button with that text ("+" appends, "-" removes).</summary>
-    Protected Shared Sub ClickNavigator(ByVal grid As DevExpress.XtraGrid.GridControl, ByVal text As String)
-        grid.EmbeddedNavigator.Items.Cast(Of ToolStripItem)().First(Function(i) i.Text = text).PerformClick()
-    End Sub
-
-    ''' <summary>Types into the focused row's cell of that field, as a user does in the grid, and posts it.</summary>
-    Protected Shared Sub TypeCell(ByVal view As DevExpress.XtraGrid.Views.Grid.GridView, ByVal field As String, ByVal text As String)
-        Dim dgv = view.GridControl.Controls.OfType(Of DataGridView)().First()
-        dgv.Focus()
-        view.FocusedColumn = view.Columns(field)
-        dgv.BeginEdit(True)
-        Dim ed = dgv.EditingControl
-        If TypeOf ed Is ComboBox Then
-            Dim cb = DirectCast(ed, ComboBox)
-            cb.SelectedValue = text
-            If cb.SelectedIndex < 0 Then cb.Text = text
-        Else
-            ed.Text = text
-        End If
-        dgv.NotifyCurrentCellDirty(True)
-        view.CloseEditor()
-    End Sub
-
-    ''' <summary>Presses Enter in the box (its KeyDown), as a user ends a typed key.</summary>
-    Protected Shared Sub PressEnter(ByVal box As Control)
-        box.Focus()
-        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
-    End Sub
 
     ''' <summary>Clicks a button that opens a report preview (a modal window named XtraReportPreview) and
     ''' returns what the preview shows: its label texts and its rows; the preview is then closed.</summary>
@@ -90,10 +35,7 @@ Public MustInherit Class StoreFormTest
     ''' <summary>A receipt number of the accounting month and that day not used yet in the year (MMDD + 3 digits).</summary>
     Protected Shared Function NewReceiptNo(ByVal day As Integer) As String
         Do
-            Dim refno As String
-            SyncLock rnd
-                refno = ACC_MONTH.ToString("00") & day.ToString("00") & rnd.Next(500, 999)
-            End SyncLock
+            Dim refno = ACC_MONTH.ToString("00") & day.ToString("00") & RandomNumber(500, 999)
             If CInt(App.Scalar("SELECT COUNT(*) FROM PS_RECEIVE WHERE [YEAR] = @p0 AND REFNO = @p1", ACC_YEAR, refno)) = 0 Then Return refno
         Loop
     End Function
@@ -111,10 +53,7 @@ Public MustInherit Class StoreFormTest
     ''' <summary>A past year no other test uses, for the month-end processes that act on a whole year.</summary>
     Protected Shared Function NewPastYear() As Integer
         Do
-            Dim y As Integer
-            SyncLock rnd
-                y = rnd.Next(1901, 1999)
-            End SyncLock
+            Dim y = RandomNumber(1901, 1999)
             If CInt(App.Scalar("SELECT COUNT(*) FROM PS_STOCK_REMAIN WHERE [YEAR] IN (@p0, @p1)", y, y + 1)) = 0 AndAlso
                CInt(App.Scalar("SELECT COUNT(*) FROM PS_STORE_YEARMONTH_LOCK WHERE [YEAR] = @p0", y)) = 0 Then Return y
         Loop
@@ -124,14 +63,6 @@ Public MustInherit Class StoreFormTest
     Protected Shared Function StockColumn(ByVal pcode As String, ByVal year As Integer, ByVal column As String) As Object
         Return App.Scalar("SELECT " & column & " FROM PS_STOCK_REMAIN WHERE PCODE = @p0 AND [YEAR] = @p1", pcode, year)
     End Function
-
-    ''' <summary>Locks (or unlocks) the store month of the accounting period, as STP00 does.</summary>
-    Protected Shared Sub LockStoreMonth(ByVal locked As Boolean)
-        App.Scalar("DELETE FROM PS_STORE_YEARMONTH_LOCK WHERE [YEAR] = @p0 AND [MONTH] = @p1", ACC_YEAR, ACC_MONTH)
-        If locked Then
-            App.Scalar("INSERT INTO PS_STORE_YEARMONTH_LOCK ([YEAR], [MONTH], LOCK_FLAG) VALUES (@p0, @p1, '*')", ACC_YEAR, ACC_MONTH)
-        End If
-    End Sub
 End Class
 
 Public Class STP01Tests
@@ -303,12 +234,12 @@ Public Class STP01Tests
                        Assert.Equal("กรุณากรอก [รหัสผู้สั่ง] ในตารางให้ครบถ้วน", UI.LastSaid())
                        f.DataTable1.Rows(0)("GCODE") = vg(1)
                    End Sub)
-            LockStoreMonth(True)
+            LockMonth("PS_STORE_YEARMONTH_LOCK", True)
             Try
                 UI.Run(Sub() f.btnSAVE.PerformClick())
                 Assert.Equal("ข้อมูลของ เดือน-ปี นี้ถูกประมวลผลแล้ว ไม่สามารถแก้ไขได้", UI.LastSaid())
             Finally
-                LockStoreMonth(False)
+                LockMonth("PS_STORE_YEARMONTH_LOCK", False)
             End Try
             Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_RECEIVE WHERE VCODE = @p0", vg(0))))
         Finally
@@ -368,7 +299,7 @@ Public Class STP16Tests
     End Function
 
     Private Shared Sub EnterHeader(ByVal f As STP16, ByVal wh As String, ByVal dep As String)
-        TypeIn(f.TbxIP_Date, Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR, f.LlkWH_Code)
+        TypeIn(f.TbxIP_Date, PeriodDay(Date.Today.Day), f.LlkWH_Code)
         f.LlkWH_Code.EditValue = wh
         f.LlkDep_code.Focus()
         f.LlkDep_code.EditValue = dep
@@ -473,7 +404,7 @@ Public Class STP16Tests
             UI.Run(Sub()
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณาระบุวันที่ขอซื้อ", UI.LastSaid())
-                       TypeIn(f.TbxIP_Date, Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR, f.TbxRemark)
+                       TypeIn(f.TbxIP_Date, PeriodDay(Date.Today.Day), f.TbxRemark)
                        f.LlkWH_Code.EditValue = Nothing
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอก WH Code ก่อนสั่งบันทึก", UI.LastSaid())
@@ -495,12 +426,12 @@ Public Class STP16Tests
                        TypeCell(f.GridView1, "ORDER_PACK_QTY", "3")
                        f.GridView1.UpdateCurrentRow()
                    End Sub)
-            LockStoreMonth(True)
+            LockMonth("PS_STORE_YEARMONTH_LOCK", True)
             Try
                 UI.Run(Sub() f.btnSAVE.PerformClick())
                 Assert.Equal("ข้อมูลของ เดือน-ปี นี้ถูกประมวลผลแล้ว ไม่สามารถแก้ไขได้", UI.LastSaid())
             Finally
-                LockStoreMonth(False)
+                LockMonth("PS_STORE_YEARMONTH_LOCK", False)
             End Try
             Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_REQUEST WHERE NO_A = @p0", wd(0))))
         Finally
@@ -578,7 +509,7 @@ Public Class STP07Tests
     Private Shared Sub TakeEmployeeAndItem(ByVal f As STP07, ByVal emp As String, ByVal obj As String)
         TypeIn(f.TbxEmpCode.popupTextbox, emp, f.GTbxOBJECT_NO)
         f.GTbxOBJECT_NO.Text = obj
-        PressEnter(f.GTbxOBJECT_NO)
+        PressKey(f.GTbxOBJECT_NO, Keys.Enter, up:=False)
     End Sub
 
     <Fact>
@@ -653,11 +584,11 @@ Public Class STP07Tests
                        Assert.Equal("วัสดุนี้ชำรุด", UI.LastSaid())
                        Assert.False(f.BtnWithdraw.Enabled)
                        f.GTbxOBJECT_NO.Text = other(2)
-                       PressEnter(f.GTbxOBJECT_NO)
+                       PressKey(f.GTbxOBJECT_NO, Keys.Enter, up:=False)
                        Assert.Equal("รายการนี้มีผู้เบิกไปแล้ว", UI.LastSaid())
                        Assert.False(f.BtnWithdraw.Enabled)
                        f.GTbxOBJECT_NO.Text = k(2)
-                       PressEnter(f.GTbxOBJECT_NO)
+                       PressKey(f.GTbxOBJECT_NO, Keys.Enter, up:=False)
                        f.GTbxREALDATE.Text = ""
                        f.BtnWithdraw.PerformClick()
                        Assert.Equal("กรุณากรอก วันที่เบิกจริง ก่อน", UI.LastSaid())
@@ -855,7 +786,7 @@ Public Class STP06Tests
         Dim tool = NewProduct("Torch")
         App.Scalar("UPDATE PS_PRODUCT_CODE SET EQUIPMENT_FLAG = '*' WHERE PCODE = @p0", tool)
         App.Scalar("INSERT INTO PS_STOCK_REMAIN (PCODE, [YEAR], STOCK_QTY) VALUES (@p0, @p1, 1)", tool, ACC_YEAR)
-        Dim otherType = "9" & New Random().Next(1000000, 9999999)
+        Dim otherType = "9" & RandomNumber(1000000, 9999999)
         Dim f = App.Open(Of STP06)(main.mnuSTP06)
         Try
             UI.ClearSaid()
@@ -893,17 +824,17 @@ Public Class STP06Tests
                        Assert.True(f.BtnGUpdate.Visible)
                        ' A new slip must be dated within two days of today.
                        Dim farDay = If(Date.Today.Day > 15, 1, 28)
-                       f.TbxSDate.Text = farDay.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
+                       f.TbxSDate.Text = PeriodDay(farDay)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("วันที่กรอกต้อง มากกว่าวันที่ปัจจุบัน 2 วัน หรือน้อยกว่าวันที่ปัจจุบัน 2 วัน เท่านั้น", UI.LastSaid())
-                       f.TbxSDate.Text = Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
+                       f.TbxSDate.Text = PeriodDay(Date.Today.Day)
                    End Sub)
-            LockStoreMonth(True)
+            LockMonth("PS_STORE_YEARMONTH_LOCK", True)
             Try
                 UI.Run(Sub() f.btnSAVE.PerformClick())
                 Assert.Equal("ข้อมูลของ เดือน-ปี นี้ถูกประมวลผลแล้ว ไม่สามารถแก้ไขได้", UI.LastSaid())
             Finally
-                LockStoreMonth(False)
+                LockMonth("PS_STORE_YEARMONTH_LOCK", False)
             End Try
             Assert.Equal(3D, Stock(k(3)))
             ' A slip of another issue type is not opened here.
@@ -973,11 +904,6 @@ End Class
 Public Class STP03Tests
     Inherits StoreFormTest
 
-    Private Shared Function Open(ByVal main As mainMenu) As STP03
-        ' The menu asks the user to confirm the checklist first (answered Yes).
-        Return App.Open(Of STP03)(main.mnuSTP03)
-    End Function
-
     <Fact>
     Public Sub DayOfReceiptsIsPostedToStockPersonalItemsAndRequests()
         Dim main = App.Main()
@@ -990,8 +916,9 @@ Public Class STP03Tests
         Dim refno = NewReceiptNo(day)
         InsertReceiptLine(refno, "1", general, "1300", 5, 8, ip)
         InsertReceiptLine(refno, "2", personal, "1300", 2, 300)
-        Dim dateText = day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
-        Dim f = Open(main)
+        Dim dateText = PeriodDay(day)
+        ' The menu asks the user to confirm the checklist first (answered Yes).
+        Dim f = App.Open(Of STP03)(main.mnuSTP03)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
@@ -1025,8 +952,9 @@ Public Class STP03Tests
         Dim general = NewProduct("Glue")
         Dim refno = NewReceiptNo(day)
         InsertReceiptLine(refno, "1", Nothing, "1300", 4, 3)
-        Dim dateText = day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
-        Dim f = Open(main)
+        Dim dateText = PeriodDay(day)
+        ' The menu asks the user to confirm the checklist first (answered Yes).
+        Dim f = App.Open(Of STP03)(main.mnuSTP03)
         Try
             UI.ClearSaid()
             UI.Run(Sub()
@@ -1037,12 +965,12 @@ Public Class STP03Tests
                        Assert.Equal("เลขที่รับ " & refno & " ไอเท็มลำดับที่ 1 ไม่มีรหัสแยกประเภท รับของแล้วยังไม่มีรหัสแยกประเภท โปรดแก้ไขข้อมูลให้ถูกต้องก่อนทำการรับโอน", UI.LastSaid())
                    End Sub)
             App.Scalar("UPDATE PS_RECEIVE SET PCODE = @p2 WHERE [YEAR] = @p0 AND REFNO = @p1", ACC_YEAR, refno, general)
-            LockStoreMonth(True)
+            LockMonth("PS_STORE_YEARMONTH_LOCK", True)
             Try
                 UI.Run(Sub() f.btnPROCESS.PerformClick())
                 Assert.Equal("ข้อมูลของ เดือน-ปี นี้ถูกประมวลผลแล้ว ไม่สามารถแก้ไขได้", UI.LastSaid())
             Finally
-                LockStoreMonth(False)
+                LockMonth("PS_STORE_YEARMONTH_LOCK", False)
             End Try
             Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_STOCK_REMAIN WHERE PCODE = @p0", general)))
             ' A date already posted asks first; No stops and clears the date.
@@ -1066,12 +994,10 @@ Public Class STP08STests
     ''' <summary>A personal item (its number in the form's mask) lent to a new employee by a withdrawal of
     ''' the accounting month's first day: its PS_WITHDRAW line and open tracking row.</summary>
     Private Shared Function NewLentItem() As String()
-        Dim emp = NewKey("E", 8), g = NewKey("G", 8), obj As String
+        Dim emp = NewKey("E", 8), g = NewKey("G", 8)
         Dim pcode = NewProduct("Coat")
-        SyncLock GetType(STP08STests)
-            obj = New Random().Next(100000000, 999999999).ToString() & "-01000"
-        End SyncLock
-        Dim refno = "0101" & "4" & New Random().Next(100, 999)
+        Dim obj = RandomNumber(100000000, 999999999).ToString() & "-01000"
+        Dim refno = "0101" & "4" & RandomNumber(100, 999)
         Dim issued = New Date(ACC_YEAR, ACC_MONTH, 1)
         App.Scalar("INSERT INTO PS_DEPARTMENT (GCODE, GNAME) VALUES (@p0, 'Dept 11')", g)
         App.Scalar("INSERT INTO PS_EMPLOYEE (PCODE, PNAME, GCODE) VALUES (@p0, 'Malee', @p1)", emp, g)
@@ -1079,10 +1005,6 @@ Public Class STP08STests
         App.Scalar("INSERT INTO PS_WITHDRAW (REFNO, [YEAR], ISSUE_TYPE, OBJECT_NO, PCODE, EMPLOYEE, GCODE, ISSUE_DATE, ISSUE_NO) VALUES (@p0, @p1, '4', @p2, @p3, @p4, @p5, @p6, 'I1')", refno, ACC_YEAR, obj, pcode, emp, g, issued)
         App.Scalar("INSERT INTO PS_WITHDRAW_TRACKING (REFNO, [YEAR], OBJECT_NO, PCODE, EMP_CODE, STATUS, WITHDRAW_DATE) VALUES (@p0, @p1, @p2, @p3, @p4, 'WITHDRAW', @p5)", refno, ACC_YEAR, obj, pcode, emp, issued)
         Return {emp, g, obj, pcode}
-    End Function
-
-    Private Shared Function Today() As String
-        Return Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
     End Function
 
     <Fact>
@@ -1094,12 +1016,12 @@ Public Class STP08STests
             UI.ClearSaid()
             UI.Run(Sub()
                        Assert.False(main.mnuSTP08S.Enabled)
-                       TypeIn(f.TbxSDate, Today(), f.TbxOBJECT_NO)
+                       TypeIn(f.TbxSDate, PeriodDay(Date.Today.Day), f.TbxOBJECT_NO)
                        TypeIn(f.TbxOBJECT_NO, k(2), f.rdoType)
                        Assert.Equal(k(0), f.TbxEMP_CODE.Text)
                        Assert.Equal("Malee", f.TbxEMP_NAME.Text)
                        Assert.Equal("Coat", f.TbxOBJECT_NAME.Text)
-                       Assert.Equal(Today(), f.TbxRETURN_DATE.Text)
+                       Assert.Equal(PeriodDay(Date.Today.Day), f.TbxRETURN_DATE.Text)
                        Assert.Equal("คืนวัสดุ", f.btnSAVE.Text)
                        f.ChkDAMAGE_FLAG.Checked = True
                        f.btnSAVE.PerformClick()
@@ -1136,7 +1058,7 @@ Public Class STP08STests
         Try
             UI.ClearSaid()
             UI.Run(Sub()
-                       TypeIn(f.TbxSDate, Today(), f.TbxOBJECT_NO)
+                       TypeIn(f.TbxSDate, PeriodDay(Date.Today.Day), f.TbxOBJECT_NO)
                        TypeIn(f.TbxOBJECT_NO, inStore(2), f.rdoType)
                        Assert.Equal("ของใช้ส่วนตัวนี้ ยังอยู่ใน STORE คืนไม่ได้", UI.LastSaid())
                        Assert.False(f.btnSAVE.Enabled)
@@ -1149,8 +1071,8 @@ Public Class STP08STests
                        f.rdoType.SelectedIndex = 0
                        Assert.True(f.btnSAVE.Enabled)
                        ' A return dated before the withdrawal is refused.
-                       f.TbxISSUE_DATE.Text = "28/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
-                       f.TbxRETURN_DATE.Text = "01/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
+                       f.TbxISSUE_DATE.Text = PeriodDay(28)
+                       f.TbxRETURN_DATE.Text = PeriodDay(1)
                        f.btnSAVE.PerformClick()
                        Assert.Equal("วันที่เบิก ห้ามน้อยกว่า วันที่คืน", UI.LastSaid())
                    End Sub)
@@ -1158,7 +1080,7 @@ Public Class STP08STests
             ' An item already returned to the store is not returned again.
             App.Scalar("UPDATE PS_PERSON_STUFF SET GCODE = '1300', EMPLOYEE = NULL, RETURN_DATE = ISSUE_DATE, RETURN_BY = EMPLOYEE WHERE OBJECT_NO = @p0", k(2))
             UI.Run(Sub()
-                       TypeIn(f.TbxSDate, Today(), f.TbxOBJECT_NO)
+                       TypeIn(f.TbxSDate, PeriodDay(Date.Today.Day), f.TbxOBJECT_NO)
                        TypeIn(f.TbxOBJECT_NO, k(2), f.rdoType)
                        f.btnSAVE.PerformClick()
                        Assert.StartsWith("เลขที่นี้ได้คืนของเรียบร้อยแล้ว", UI.LastSaid())
@@ -1372,7 +1294,7 @@ Public Class STP11_1Tests
         Dim main = App.Main()
         Dim pcode = NewProduct("Saw blade")
         App.Scalar("INSERT INTO PS_STOCK_REMAIN (PCODE, [YEAR], STOCK_QTY, AVR_PRC) VALUES (@p0, @p1, 20, 9)", pcode, ACC_YEAR)
-        Dim counted = Date.Today.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR
+        Dim counted = PeriodDay(Date.Today.Day)
         Dim f = App.Open(Of STP11_1)(main.mnuSTP11_1)
         Try
             UI.ClearSaid()
