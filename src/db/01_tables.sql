@@ -283,7 +283,7 @@ CREATE TABLE PS_GR_PRODUCT_CODE (
 );
 
 CREATE TABLE PS_LOCKDATE (
-    LOCKDATE timestamp,
+    LOCKDATE varchar(10),
     SYS05 varchar
 );
 

@@ -564,7 +564,7 @@ Public Class COP01Tests
     ' Blocked by two faults of the grid stand-in under Mono (reported): ending a cell edit moves the focus
     ' through the form's first box (the department box, whose Leave clears the list), and a new row is
     ' not posted when the focus leaves the grid for the Save button.
-    <Fact(Skip:="grid stand-in: a cell edit's end re-enters the first box; a new row is not posted on leaving the grid")>
+    <Fact>
     Public Sub ProductListIsSavedAndLoadedAgainInItemOrder()
         Dim main = App.Main()
         Dim gcode = NewGCode()
@@ -603,7 +603,7 @@ Public Class COP01Tests
         End Try
     End Sub
 
-    <Fact(Skip:="grid stand-in: a cell edit's end re-enters the first box; a new row is not posted on leaving the grid")>
+    <Fact>
     Public Sub BadRowsAreRefusedDeletedRowsRenumberAndCancelEmptiesTheList()
         Dim main = App.Main()
         Dim gcode = NewGCode()
