@@ -74,3 +74,29 @@ $$;
 CREATE FUNCTION kk_fn_util_isint(p text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$
     SELECT CASE WHEN p ~ '^\s*[-+]?[0-9]{1,9}\s*$' THEN trim(p)::integer END;
 $$;
+
+-- Stored-procedure parameters arrive as text (AddWithValue of a String): these read them.
+-- A text value: trimmed, blank = NULL.
+CREATE OR REPLACE FUNCTION param_txt(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
+    SELECT nullif(trim(p), '')
+$$;
+
+-- A number ('' or NULL = NULL; thousands separators dropped).
+CREATE OR REPLACE FUNCTION param_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
+    SELECT nullif(replace(trim(p), ',', ''), '')::numeric
+$$;
+
+-- A whole number (a year, a month).
+CREATE OR REPLACE FUNCTION param_int(p text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$
+    SELECT nullif(trim(p), '')::integer
+$$;
+
+-- A date sent as 'yyyy-mm-dd' text.
+CREATE OR REPLACE FUNCTION param_date(p text) RETURNS timestamp LANGUAGE sql STABLE AS $$
+    SELECT nullif(trim(p), '')::timestamp
+$$;
+
+-- The time of day as the forms show it (HH24:MI:SS), for tables that keep it as text.
+CREATE OR REPLACE FUNCTION time_of_day() RETURNS varchar LANGUAGE sql STABLE AS $$
+    SELECT to_char(localtimestamp, 'HH24:MI:SS')
+$$;

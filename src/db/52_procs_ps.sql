@@ -4,30 +4,9 @@
 -- are converted here: blank is NULL, dates come as 'yyyy-mm-dd' (ThDate2DBDate). Flags hold '*'
 -- or NULL. An error raises, so a caller inside a SqlTransaction rolls the whole save back.
 
--- PSP01_PRINT marks a printed purchase order: flag, time and user.
-ALTER TABLE PS_PURCHASE_ORDER ADD COLUMN IF NOT EXISTS PRINT_FLAG varchar(10);
-ALTER TABLE PS_PURCHASE_ORDER ADD COLUMN IF NOT EXISTS PRINT_DATE timestamp;
-ALTER TABLE PS_PURCHASE_ORDER ADD COLUMN IF NOT EXISTS PRINT_BY varchar;
-
 -- Conversions of the text the forms send.
-CREATE FUNCTION ps52_text(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '');
-$$;
-
-CREATE FUNCTION ps52_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '')::numeric;
-$$;
-
 CREATE FUNCTION ps52_int(p text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$
     SELECT round(nullif(trim(p), '')::numeric)::integer;
-$$;
-
-CREATE FUNCTION ps52_date(p text) RETURNS timestamp LANGUAGE sql STABLE AS $$
-    SELECT nullif(trim(p), '')::timestamp;
-$$;
-
-CREATE FUNCTION ps52_time() RETURNS varchar LANGUAGE sql STABLE AS $$
-    SELECT to_char(localtimestamp, 'HH24:MI:SS');
 $$;
 
 -- The next purchase VAT number of an accounting month: branch + yy + mm + '/' + four digits,
@@ -56,7 +35,7 @@ CREATE FUNCTION ps52_po_receive(p_po_no text, p_po_item text, p_qty numeric) RET
 LANGUAGE sql AS $$
     UPDATE PS_PURCHASE_ORDER
        SET RCV_QTY = coalesce(RCV_QTY, 0) + coalesce(p_qty, 0)
-     WHERE PO_NO = ps52_text(p_po_no) AND ITEM = ps52_int(p_po_item);
+     WHERE PO_NO = param_txt(p_po_no) AND ITEM = ps52_int(p_po_item);
 $$;
 
 ------------------------------------------------------------------------------------------------
@@ -66,7 +45,7 @@ $$;
 CREATE FUNCTION ps52_line_receive(p_po_no text, p_po_item text, p_qty numeric) RETURNS void
 LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_po_item) IS NOT NULL THEN
+    IF param_txt(p_po_item) IS NOT NULL THEN
         PERFORM ps52_po_receive(p_po_no, p_po_item, p_qty);
     ELSIF trim(p_po_no) ~ '-[0-9]+$' THEN
         PERFORM ps52_po_receive(substring(trim(p_po_no) FROM '^(.*)-[0-9]+$'),
@@ -88,27 +67,27 @@ CREATE FUNCTION psd04_save(p_year text DEFAULT NULL, p_vcode text DEFAULT NULL,
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
     v_year integer := ps52_int(p_year);
-    v_vcode varchar := ps52_text(p_vcode);
+    v_vcode varchar := param_txt(p_vcode);
 BEGIN
     IF v_year IS NULL OR v_vcode IS NULL THEN
         RAISE EXCEPTION 'PSD04_SAVE: YEAR and VCODE are required';
     END IF;
     UPDATE PS_PSTOTAL
-       SET GROUP_PCODE = ps52_text(p_group_pcode),
-           JAN_AMT = ps52_num(p_jan_amt), FEB_AMT = ps52_num(p_feb_amt), MAR_AMT = ps52_num(p_mar_amt),
-           APR_AMT = ps52_num(p_apr_amt), MAY_AMT = ps52_num(p_may_amt), JUN_AMT = ps52_num(p_jun_amt),
-           JUL_AMT = ps52_num(p_jul_amt), AUG_AMT = ps52_num(p_aug_amt), SEP_AMT = ps52_num(p_sep_amt),
-           OCT_AMT = ps52_num(p_oct_amt), NOV_AMT = ps52_num(p_nov_amt), DEC_AMT = ps52_num(p_dec_amt),
-           USER_ID = p_user_id, UPDATE_DATE = localtimestamp, UPDATE_TIME = ps52_time()
+       SET GROUP_PCODE = param_txt(p_group_pcode),
+           JAN_AMT = param_num(p_jan_amt), FEB_AMT = param_num(p_feb_amt), MAR_AMT = param_num(p_mar_amt),
+           APR_AMT = param_num(p_apr_amt), MAY_AMT = param_num(p_may_amt), JUN_AMT = param_num(p_jun_amt),
+           JUL_AMT = param_num(p_jul_amt), AUG_AMT = param_num(p_aug_amt), SEP_AMT = param_num(p_sep_amt),
+           OCT_AMT = param_num(p_oct_amt), NOV_AMT = param_num(p_nov_amt), DEC_AMT = param_num(p_dec_amt),
+           USER_ID = p_user_id, UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE YEAR = v_year AND VCODE = v_vcode;
     IF NOT FOUND THEN
         INSERT INTO PS_PSTOTAL (YEAR, VCODE, GROUP_PCODE, JAN_AMT, FEB_AMT, MAR_AMT, APR_AMT,
                                 MAY_AMT, JUN_AMT, JUL_AMT, AUG_AMT, SEP_AMT, OCT_AMT, NOV_AMT,
                                 DEC_AMT, USER_ID, UPDATE_DATE, UPDATE_TIME)
-        VALUES (v_year, v_vcode, ps52_text(p_group_pcode), ps52_num(p_jan_amt), ps52_num(p_feb_amt),
-                ps52_num(p_mar_amt), ps52_num(p_apr_amt), ps52_num(p_may_amt), ps52_num(p_jun_amt),
-                ps52_num(p_jul_amt), ps52_num(p_aug_amt), ps52_num(p_sep_amt), ps52_num(p_oct_amt),
-                ps52_num(p_nov_amt), ps52_num(p_dec_amt), p_user_id, localtimestamp, ps52_time());
+        VALUES (v_year, v_vcode, param_txt(p_group_pcode), param_num(p_jan_amt), param_num(p_feb_amt),
+                param_num(p_mar_amt), param_num(p_apr_amt), param_num(p_may_amt), param_num(p_jun_amt),
+                param_num(p_jul_amt), param_num(p_aug_amt), param_num(p_sep_amt), param_num(p_oct_amt),
+                param_num(p_nov_amt), param_num(p_dec_amt), p_user_id, localtimestamp, time_of_day());
     END IF;
 END
 $$;
@@ -117,7 +96,7 @@ $$;
 CREATE FUNCTION psd04_delete(p_year text DEFAULT NULL, p_vcode text DEFAULT NULL,
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
-    DELETE FROM PS_PSTOTAL WHERE YEAR = ps52_int(p_year) AND VCODE = ps52_text(p_vcode);
+    DELETE FROM PS_PSTOTAL WHERE YEAR = ps52_int(p_year) AND VCODE = param_txt(p_vcode);
 $$;
 
 ------------------------------------------------------------------------------------------------
@@ -127,11 +106,11 @@ CREATE FUNCTION psf01_save(p_ps_code text DEFAULT NULL, p_ps_name text DEFAULT N
     p_ps_flag text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_ps_code) IS NULL THEN
+    IF param_txt(p_ps_code) IS NULL THEN
         RAISE EXCEPTION 'PSF01_SAVE: PS_CODE is required';
     END IF;
     INSERT INTO PS_PSTYPE (PS_CODE, PS_NAME, PS_FLAG, USER_ID, UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_ps_code), p_ps_name, ps52_text(p_ps_flag), p_user_id, localtimestamp, ps52_time())
+    VALUES (trim(p_ps_code), p_ps_name, param_txt(p_ps_flag), p_user_id, localtimestamp, time_of_day())
     ON CONFLICT (PS_CODE) DO UPDATE
        SET PS_NAME = excluded.PS_NAME, PS_FLAG = excluded.PS_FLAG, USER_ID = excluded.USER_ID,
            UPDATE_DATE = excluded.UPDATE_DATE, UPDATE_TIME = excluded.UPDATE_TIME;
@@ -141,14 +120,14 @@ $$;
 CREATE FUNCTION psf01_delete(p_ps_code text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_PSTYPE SET CANCEL_FLAG = '*', USER_ID = p_user_id, UPDATE_DATE = localtimestamp,
-                         UPDATE_TIME = ps52_time()
+                         UPDATE_TIME = time_of_day()
      WHERE PS_CODE = trim(p_ps_code);
 $$;
 
 CREATE FUNCTION psf01_reuse(p_ps_code text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_PSTYPE SET CANCEL_FLAG = NULL, USER_ID = p_user_id, UPDATE_DATE = localtimestamp,
-                         UPDATE_TIME = ps52_time()
+                         UPDATE_TIME = time_of_day()
      WHERE PS_CODE = trim(p_ps_code);
 $$;
 
@@ -166,20 +145,20 @@ CREATE FUNCTION psf02_save(p_vcode text DEFAULT NULL, p_ps_bank_code text DEFAUL
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_vcode) IS NULL THEN
+    IF param_txt(p_vcode) IS NULL THEN
         RAISE EXCEPTION 'PSF02_SAVE: VCODE is required';
     END IF;
     INSERT INTO PS_VENDER (VCODE, PS_BANK_CODE, TEMP_NAME_FLAG, VABV, GROUP_PCODE, VNAME, VADR1,
                            VADR2, VZIP, VPHONE, VFAX, VPERSON, VCREDIT, PAYEE_FLAG, VAT_FLAG,
                            VAT_PCT, CASH_FLAG, VENDER_TYPE, DOMESTIC_IMPORT, VNAME_ENG, TAX_ID,
                            BRANCH_ID, PERSON_TYPE, USER_ID, UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_vcode), ps52_text(p_ps_bank_code), ps52_text(p_temp_name_flag), ps52_text(p_vabv),
-            ps52_text(p_group_pcode), ps52_text(p_vname), ps52_text(p_vadr1), ps52_text(p_vadr2),
-            ps52_text(p_vzip), ps52_text(p_vphone), ps52_text(p_vfax), ps52_text(p_vperson),
-            ps52_num(p_vcredit), ps52_text(p_payee_flag), ps52_text(p_vat_flag), ps52_num(p_vat_pct),
-            ps52_text(p_cash_flag), ps52_text(p_vender_type), ps52_text(p_domestic_im),
-            ps52_text(p_vname_eng), ps52_text(p_tax_id), ps52_text(p_branch_id),
-            ps52_text(p_person_type), p_user_id, localtimestamp, ps52_time())
+    VALUES (trim(p_vcode), param_txt(p_ps_bank_code), param_txt(p_temp_name_flag), param_txt(p_vabv),
+            param_txt(p_group_pcode), param_txt(p_vname), param_txt(p_vadr1), param_txt(p_vadr2),
+            param_txt(p_vzip), param_txt(p_vphone), param_txt(p_vfax), param_txt(p_vperson),
+            param_num(p_vcredit), param_txt(p_payee_flag), param_txt(p_vat_flag), param_num(p_vat_pct),
+            param_txt(p_cash_flag), param_txt(p_vender_type), param_txt(p_domestic_im),
+            param_txt(p_vname_eng), param_txt(p_tax_id), param_txt(p_branch_id),
+            param_txt(p_person_type), p_user_id, localtimestamp, time_of_day())
     ON CONFLICT (VCODE) DO UPDATE
        SET PS_BANK_CODE = excluded.PS_BANK_CODE, TEMP_NAME_FLAG = excluded.TEMP_NAME_FLAG,
            VABV = excluded.VABV, GROUP_PCODE = excluded.GROUP_PCODE, VNAME = excluded.VNAME,
@@ -197,14 +176,14 @@ $$;
 CREATE FUNCTION psf02_delete(p_vcode text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_VENDER SET CANCEL_FLAG = '*', CANCEL_DATE = localtimestamp, USER_ID = p_user_id,
-                         UPDATE_DATE = localtimestamp, UPDATE_TIME = ps52_time()
+                         UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE VCODE = trim(p_vcode);
 $$;
 
 CREATE FUNCTION psf02_reuse(p_vcode text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_VENDER SET CANCEL_FLAG = NULL, CANCEL_DATE = NULL, USER_ID = p_user_id,
-                         UPDATE_DATE = localtimestamp, UPDATE_TIME = ps52_time()
+                         UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE VCODE = trim(p_vcode);
 $$;
 
@@ -215,11 +194,11 @@ CREATE FUNCTION psf03_save(p_acode text DEFAULT NULL, p_aname text DEFAULT NULL,
     p_percent_depre text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_acode) IS NULL THEN
+    IF param_txt(p_acode) IS NULL THEN
         RAISE EXCEPTION 'PSF03_SAVE: ACODE is required';
     END IF;
     INSERT INTO PS_ACCCODE (ACODE, ANAME, PERCENT_DEPRE)
-    VALUES (trim(p_acode), ps52_text(p_aname), ps52_num(p_percent_depre))
+    VALUES (trim(p_acode), param_txt(p_aname), param_num(p_percent_depre))
     ON CONFLICT (ACODE) DO UPDATE
        SET ANAME = excluded.ANAME, PERCENT_DEPRE = excluded.PERCENT_DEPRE;
 END
@@ -238,12 +217,12 @@ CREATE FUNCTION psf05_save(p_gcode text DEFAULT NULL, p_gname text DEFAULT NULL,
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_gcode) IS NULL THEN
+    IF param_txt(p_gcode) IS NULL THEN
         RAISE EXCEPTION 'PSF05_SAVE: GCODE is required';
     END IF;
     INSERT INTO PS_DEPARTMENT (GCODE, GNAME, GPOSITION, GNAME_ENG, GPOSIT_ENG, USER_ID,
                                UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_gcode), p_gname, p_gposition, ps52_text(p_gname_eng), ps52_text(p_gposit_eng),
+    VALUES (trim(p_gcode), p_gname, p_gposition, param_txt(p_gname_eng), param_txt(p_gposit_eng),
             p_user_id, localtimestamp, localtimestamp)
     ON CONFLICT (GCODE) DO UPDATE
        SET GNAME = excluded.GNAME, GPOSITION = excluded.GPOSITION, GNAME_ENG = excluded.GNAME_ENG,
@@ -273,11 +252,11 @@ CREATE FUNCTION psf06_save(p_group_pcode text DEFAULT NULL, p_group_pname text D
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_group_pcode) IS NULL THEN
+    IF param_txt(p_group_pcode) IS NULL THEN
         RAISE EXCEPTION 'PSF06_SAVE: GROUP_PCODE is required';
     END IF;
     INSERT INTO PS_GR_PRODUCT_CODE (GROUP_PCODE, GROUP_PNAME, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_group_pcode), ps52_text(p_group_pname), p_user_id, localtimestamp)
+    VALUES (trim(p_group_pcode), param_txt(p_group_pname), p_user_id, localtimestamp)
     ON CONFLICT (GROUP_PCODE) DO UPDATE
        SET GROUP_PNAME = excluded.GROUP_PNAME, USER_ID = excluded.USER_ID,
            UPDATE_DATE = excluded.UPDATE_DATE;
@@ -309,12 +288,12 @@ CREATE FUNCTION psp01_gen_po_no_sequence(p_po_date text DEFAULT NULL,
     p_unit_price text DEFAULT NULL, INOUT out_seq text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_date timestamp := coalesce(ps52_date(p_po_date), localtimestamp);
+    v_date timestamp := coalesce(param_date(p_po_date), localtimestamp);
     v_pre text;
     v_last integer;
     v_digits integer := 3;
 BEGIN
-    IF ps52_text(p_unit_price) = 'D' THEN
+    IF param_txt(p_unit_price) = 'D' THEN
         v_pre := to_char(v_date, 'YYMM');
         v_digits := 5;
     ELSE
@@ -356,7 +335,7 @@ CREATE FUNCTION psp01_save(p_po_no text DEFAULT NULL, p_month integer DEFAULT NU
     p_approve_date2 text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_po_no) IS NULL THEN
+    IF param_txt(p_po_no) IS NULL THEN
         RAISE EXCEPTION 'PSP01_SAVE: PO_NO is required';
     END IF;
     INSERT INTO PS_PURCHASE_ORDER (PO_NO, MONTH, YEAR, INPUT_DATE, PO_DATE, PS_CODE, EMP_CODE,
@@ -366,18 +345,18 @@ BEGIN
         CANCEL_FLAG, REM, REQ_ITEM, IP_NO, PAMT, DISCOUNT, ORDER_UNIT, ORDER_PACK_QTY,
         PRICE_PER_PACK, APPROVE_FLAG, APPROVE_BY, APPROVE_DATE, APPROVE_FLAG2, APPROVE_BY2,
         APPROVE_DATE2, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_po_no), p_month, p_year, ps52_date(p_input_date), ps52_date(p_po_date),
-        ps52_text(p_ps_code), ps52_text(p_emp_code), ps52_text(p_gcode), ps52_text(p_po_ref_no),
-        ps52_date(p_need_date), ps52_text(p_vcode), ps52_text(p_unit_price),
-        ps52_text(p_payment_term), ps52_text(p_delivery_place), p_discount_bf_vat, p_vat_pct,
-        p_vat_amt, p_special_discount, p_remark, coalesce(ps52_text(p_mccode), 'GENERAL'),
-        ps52_text(p_ev_flag), ps52_int(p_item), ps52_text(p_pcode), p_pname, p_psize, p_punit,
-        p_pqty, p_pprc, ps52_text(p_job_no), ps52_text(p_mc_no), ps52_text(p_allow_flag),
-        ps52_text(p_order_flag), p_rcv_qty, ps52_text(p_cancel_flag), p_rem, ps52_int(p_req_item),
-        ps52_text(p_ip_no), p_amt, p_discount, ps52_text(p_order_unit), p_order_pack_qty,
-        ps52_num(p_price_per_pack), ps52_text(p_approve_flag), ps52_text(p_approve_by),
-        ps52_date(p_approve_date), ps52_text(p_approve_flag2), ps52_text(p_approve_by2),
-        ps52_date(p_approve_date2), p_user_id, localtimestamp);
+    VALUES (trim(p_po_no), p_month, p_year, param_date(p_input_date), param_date(p_po_date),
+        param_txt(p_ps_code), param_txt(p_emp_code), param_txt(p_gcode), param_txt(p_po_ref_no),
+        param_date(p_need_date), param_txt(p_vcode), param_txt(p_unit_price),
+        param_txt(p_payment_term), param_txt(p_delivery_place), p_discount_bf_vat, p_vat_pct,
+        p_vat_amt, p_special_discount, p_remark, coalesce(param_txt(p_mccode), 'GENERAL'),
+        param_txt(p_ev_flag), ps52_int(p_item), param_txt(p_pcode), p_pname, p_psize, p_punit,
+        p_pqty, p_pprc, param_txt(p_job_no), param_txt(p_mc_no), param_txt(p_allow_flag),
+        param_txt(p_order_flag), p_rcv_qty, param_txt(p_cancel_flag), p_rem, ps52_int(p_req_item),
+        param_txt(p_ip_no), p_amt, p_discount, param_txt(p_order_unit), p_order_pack_qty,
+        param_num(p_price_per_pack), param_txt(p_approve_flag), param_txt(p_approve_by),
+        param_date(p_approve_date), param_txt(p_approve_flag2), param_txt(p_approve_by2),
+        param_date(p_approve_date2), p_user_id, localtimestamp);
 END
 $$;
 
@@ -444,7 +423,7 @@ BEGIN
              GROUP BY O.PO_NO) L
            LEFT JOIN SYS_USER U1 ON U1.USER_ID = L.BY1
            LEFT JOIN SYS_USER U2 ON U2.USER_ID = L.BY2
-     WHERE ps52_text(psap_list.not_approve_only) IS NULL
+     WHERE param_txt(psap_list.not_approve_only) IS NULL
         OR L.F1 IS NULL
         OR (L.F2 IS NULL AND L.LIMIT_AMT IS NOT NULL AND L.PPRC_SUM > L.LIMIT_AMT)
      ORDER BY L.PO_NO;
@@ -472,9 +451,9 @@ CREATE FUNCTION psp02_hsave(p_actype text DEFAULT NULL, p_ps_no text DEFAULT NUL
     p_user_id text DEFAULT NULL, INOUT out_ref_no text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_actype varchar := coalesce(ps52_text(p_actype), '0');
-    v_ps_no varchar := ps52_text(p_ps_no);
-    v_date timestamp := ps52_date(p_ps_date);
+    v_actype varchar := coalesce(param_txt(p_actype), '0');
+    v_ps_no varchar := param_txt(p_ps_no);
+    v_date timestamp := param_date(p_ps_date);
     v_pre text;
     v_last integer;
 BEGIN
@@ -499,14 +478,14 @@ BEGIN
         DISCOUNT_BF_VAT, VAT_AMT, SPECIAL_DISCOUNT, MONTH, YEAR, REM, VAT_REFNO, SERVICE_FLAG,
         INV_DATE, INV_MONTH, INV_YEAR, STAMP_NO, TAX_ONLY_FLAG, BRANCH_CODE, USER_ID, UPDATE_DATE,
         UPDATE_TIME)
-    VALUES (v_actype, v_ps_no, ps52_text(p_vat_no), v_date, ps52_date(p_due_date),
-        ps52_int(p_credit_term), ps52_date(p_bl_date), ps52_text(p_do_no), ps52_text(p_vcode),
-        ps52_text(p_vat_flag), p_vat_pct, ps52_text(p_refund_flag), ps52_text(p_report_flag),
-        ps52_text(p_cash_flag), ps52_text(p_ps_code), p_ps_amt, p_discount_bf_vat, p_vat_amt,
-        p_special_discount, p_month, p_year, p_rem, ps52_text(p_vat_refno),
-        ps52_text(p_service_flag), ps52_date(p_inv_date), ps52_int(p_inv_month),
-        ps52_int(p_inv_year), ps52_text(p_stamp_no), ps52_text(p_tax_only_flag), p_branch_code,
-        p_user_id, localtimestamp, ps52_time())
+    VALUES (v_actype, v_ps_no, param_txt(p_vat_no), v_date, param_date(p_due_date),
+        ps52_int(p_credit_term), param_date(p_bl_date), param_txt(p_do_no), param_txt(p_vcode),
+        param_txt(p_vat_flag), p_vat_pct, param_txt(p_refund_flag), param_txt(p_report_flag),
+        param_txt(p_cash_flag), param_txt(p_ps_code), p_ps_amt, p_discount_bf_vat, p_vat_amt,
+        p_special_discount, p_month, p_year, p_rem, param_txt(p_vat_refno),
+        param_txt(p_service_flag), param_date(p_inv_date), ps52_int(p_inv_month),
+        ps52_int(p_inv_year), param_txt(p_stamp_no), param_txt(p_tax_only_flag), p_branch_code,
+        p_user_id, localtimestamp, time_of_day())
     ON CONFLICT (ACTYPE, PS_NO) DO UPDATE
        SET VAT_NO = excluded.VAT_NO, PS_DATE = excluded.PS_DATE, DUE_DATE = excluded.DUE_DATE,
            CREDIT_TERM = excluded.CREDIT_TERM, BL_DATE = excluded.BL_DATE, DO_NO = excluded.DO_NO,
@@ -524,7 +503,7 @@ BEGIN
 
     DELETE FROM PS_PSVENDER WHERE ACTYPE = v_actype AND PS_NO = v_ps_no;
     INSERT INTO PS_PSVENDER (ACTYPE, PS_NO, VCODE, VNAME, VREF, USER_ID, UPDATE_DATE)
-    VALUES (v_actype, v_ps_no, ps52_text(p_vcode), ps52_text(p_vname), ps52_text(p_vat_refno),
+    VALUES (v_actype, v_ps_no, param_txt(p_vcode), param_txt(p_vname), param_txt(p_vat_refno),
             p_user_id, localtimestamp);
 
     out_ref_no := v_ps_no;
@@ -551,14 +530,14 @@ CREATE FUNCTION psp02_dsave(p_actype text DEFAULT NULL, p_ps_no text DEFAULT NUL
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_actype varchar := coalesce(ps52_text(p_actype), '0');
-    v_ps_no varchar := ps52_text(p_ps_no);
+    v_actype varchar := coalesce(param_txt(p_actype), '0');
+    v_ps_no varchar := param_txt(p_ps_no);
 BEGIN
     IF v_ps_no IS NULL OR ps52_int(p_item) IS NULL THEN
         RAISE EXCEPTION 'PSP02_DSAVE: PS_NO and ITEM are required';
     END IF;
     IF ps52_int(p_olditem) IS NOT NULL THEN
-        PERFORM ps52_po_receive(p_old_po_no, p_old_po_item, -ps52_num(p_oldpqty));
+        PERFORM ps52_po_receive(p_old_po_no, p_old_po_item, -param_num(p_oldpqty));
         DELETE FROM PS_PURCHASE_ITEM
          WHERE ACTYPE = v_actype AND PS_NO = v_ps_no AND ITEM = ps52_int(p_olditem);
     END IF;
@@ -571,15 +550,15 @@ BEGIN
         INV_YEAR, BRANCH_CODE, ACODE, PNAME, PSIZE, PUNIT, PQTY, BAMT, PERCENT, PPRC, PO_NO,
         GCODE, PO_ITEM, IP_NO, REQ_ITEM, STORE_FLAG, PCODE, DISCOUNT, NOT_AMT_FLAG, USER_ID,
         UPDATE_DATE)
-    VALUES (v_actype, v_ps_no, ps52_int(p_item), v_actype || v_ps_no, ps52_date(p_ps_date),
-        ps52_date(p_due_date), ps52_date(p_bl_date), ps52_text(p_do_no), ps52_text(p_vcode),
-        ps52_text(p_vat_flag), p_vat_pct, ps52_text(p_cash_flag), ps52_text(p_ps_code), p_month,
-        p_year, ps52_date(p_inv_date), ps52_int(p_inv_month), ps52_int(p_inv_year), p_branch_code,
-        ps52_text(p_acode), p_pname, p_psize, p_punit, ps52_num(p_pqty), p_bamt, p_percent, p_pprc,
-        ps52_text(p_po_no), ps52_text(p_gcode), ps52_text(p_po_item), ps52_text(p_ip_no),
-        ps52_int(p_req_item), ps52_text(p_store_flag), ps52_text(p_pcode), p_discount,
-        ps52_text(p_not_amt_flag), p_user_id, localtimestamp);
-    PERFORM ps52_po_receive(p_po_no, p_po_item, ps52_num(p_pqty));
+    VALUES (v_actype, v_ps_no, ps52_int(p_item), v_actype || v_ps_no, param_date(p_ps_date),
+        param_date(p_due_date), param_date(p_bl_date), param_txt(p_do_no), param_txt(p_vcode),
+        param_txt(p_vat_flag), p_vat_pct, param_txt(p_cash_flag), param_txt(p_ps_code), p_month,
+        p_year, param_date(p_inv_date), ps52_int(p_inv_month), ps52_int(p_inv_year), p_branch_code,
+        param_txt(p_acode), p_pname, p_psize, p_punit, param_num(p_pqty), p_bamt, p_percent, p_pprc,
+        param_txt(p_po_no), param_txt(p_gcode), param_txt(p_po_item), param_txt(p_ip_no),
+        ps52_int(p_req_item), param_txt(p_store_flag), param_txt(p_pcode), p_discount,
+        param_txt(p_not_amt_flag), p_user_id, localtimestamp);
+    PERFORM ps52_po_receive(p_po_no, p_po_item, param_num(p_pqty));
     PERFORM ps52_refresh_store_flag(v_actype, v_ps_no);
 END
 $$;
@@ -591,12 +570,12 @@ CREATE FUNCTION psp02_cancel(p_actype text DEFAULT NULL, p_ps_no text DEFAULT NU
     p_item text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_actype varchar := coalesce(ps52_text(p_actype), '0');
+    v_actype varchar := coalesce(param_txt(p_actype), '0');
 BEGIN
     IF ps52_int(p_item) IS NULL THEN
         RETURN;
     END IF;
-    PERFORM ps52_po_receive(p_po, p_po_item, -ps52_num(p_qty));
+    PERFORM ps52_po_receive(p_po, p_po_item, -param_num(p_qty));
     DELETE FROM PS_PURCHASE_ITEM
      WHERE ACTYPE = v_actype AND PS_NO = trim(p_ps_no) AND ITEM = ps52_int(p_item);
     PERFORM ps52_refresh_store_flag(v_actype, trim(p_ps_no));
@@ -611,7 +590,7 @@ CREATE FUNCTION psp02a_save(p_acode text DEFAULT NULL, p_pname text DEFAULT NULL
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ps52_text(p_acode) IS NULL OR ps52_text(p_pname) IS NULL THEN
+    IF param_txt(p_acode) IS NULL OR param_txt(p_pname) IS NULL THEN
         RAISE EXCEPTION 'PSP02A_SAVE: ACODE and PNAME are required';
     END IF;
     UPDATE PS_ACODE_DESC SET ACODE = trim(p_acode), USER_ID = p_user_id,
@@ -646,7 +625,7 @@ BEGIN
     END IF;
     UPDATE PS_PURCHASE P
        SET VAT_NO = N.NEW_NO, USER_ID = p_user_id, UPDATE_DATE = localtimestamp,
-           UPDATE_TIME = ps52_time()
+           UPDATE_TIME = time_of_day()
       FROM (SELECT ACTYPE, PS_NO,
                    coalesce(BRANCH_CODE, '') || right(lpad(v_year::text, 4, '0'), 2)
                    || lpad(v_month::text, 2, '0') || '/'
@@ -669,10 +648,10 @@ CREATE FUNCTION psp04_proc001(p_ps_no text DEFAULT NULL, p_actype text DEFAULT N
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_actype varchar := coalesce(ps52_text(p_actype), '0');
+    v_actype varchar := coalesce(param_txt(p_actype), '0');
 BEGIN
     UPDATE PS_PURCHASE_ITEM
-       SET PCODE = ps52_text(p_pcode), STORE_FLAG = ps52_text(p_storeflag), USER_ID = p_user_id,
+       SET PCODE = param_txt(p_pcode), STORE_FLAG = param_txt(p_storeflag), USER_ID = p_user_id,
            UPDATE_DATE = localtimestamp
      WHERE ACTYPE = v_actype AND PS_NO = trim(p_ps_no) AND ITEM = ps52_int(p_item);
     IF NOT FOUND THEN
@@ -687,7 +666,7 @@ CREATE FUNCTION psp04_proc002(p_actype text DEFAULT NULL, p_ps_no text DEFAULT N
     p_item text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_actype varchar := coalesce(ps52_text(p_actype), '0');
+    v_actype varchar := coalesce(param_txt(p_actype), '0');
 BEGIN
     UPDATE PS_PURCHASE_ITEM
        SET PCODE = NULL, STORE_FLAG = NULL, USER_ID = p_user_id, UPDATE_DATE = localtimestamp
@@ -712,8 +691,8 @@ CREATE FUNCTION psp05_process(p_ref_no text DEFAULT NULL, p_item text DEFAULT NU
     p_ps_item text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_ref varchar := ps52_text(p_ref_no);
-    v_item varchar := ps52_text(p_item);
+    v_ref varchar := param_txt(p_ref_no);
+    v_item varchar := param_txt(p_item);
     v_ip_no varchar;
     v_ip_item integer;
 BEGIN
@@ -722,29 +701,29 @@ BEGIN
     END IF;
     SELECT I.IP_NO, I.REQ_ITEM INTO v_ip_no, v_ip_item
       FROM PS_PURCHASE_ITEM I
-     WHERE I.ACTYPE = ps52_text(p_actype) AND I.PS_NO = ps52_text(p_ps_no)
+     WHERE I.ACTYPE = param_txt(p_actype) AND I.PS_NO = param_txt(p_ps_no)
        AND I.ITEM = ps52_int(p_ps_item);
 
     UPDATE PS_RECEIVE
-       SET INVDATE = ps52_date(p_inv_date), INVNO = ps52_text(p_do_no), VCODE = ps52_text(p_vcode),
+       SET INVDATE = param_date(p_inv_date), INVNO = param_txt(p_do_no), VCODE = param_txt(p_vcode),
            PNAME = p_pname, PSIZE = p_psize,
-           REMAIN_QTY = coalesce(REMAIN_QTY, 0) + coalesce(ps52_num(p_pqty), 0) - coalesce(PQTY, 0),
-           PQTY = ps52_num(p_pqty), BAMT = ps52_num(p_bamt), PERCENT = ps52_num(p_percent),
-           PPRC = ps52_num(p_pprc), GCODE = ps52_text(p_gcode), PUNIT = p_punit,
-           PCODE = ps52_text(p_pcode), ACODE = ps52_text(p_acode), MONTH = p_month,
-           CASH_FLAG = ps52_text(p_cash_flag), ORDERNO = ps52_text(p_po_no),
-           PAMT = ps52_num(p_pamt), DUEDATE = ps52_date(p_due_date), IP_NO = v_ip_no,
+           REMAIN_QTY = coalesce(REMAIN_QTY, 0) + coalesce(param_num(p_pqty), 0) - coalesce(PQTY, 0),
+           PQTY = param_num(p_pqty), BAMT = param_num(p_bamt), PERCENT = param_num(p_percent),
+           PPRC = param_num(p_pprc), GCODE = param_txt(p_gcode), PUNIT = p_punit,
+           PCODE = param_txt(p_pcode), ACODE = param_txt(p_acode), MONTH = p_month,
+           CASH_FLAG = param_txt(p_cash_flag), ORDERNO = param_txt(p_po_no),
+           PAMT = param_num(p_pamt), DUEDATE = param_date(p_due_date), IP_NO = v_ip_no,
            IP_ITEM = v_ip_item, USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE REFNO = v_ref AND ITEM = v_item AND YEAR = p_year;
     IF NOT FOUND THEN
         INSERT INTO PS_RECEIVE (REFNO, ITEM, YEAR, MONTH, INVDATE, INVNO, VCODE, PNAME, PSIZE,
             PQTY, REMAIN_QTY, BAMT, PERCENT, PPRC, GCODE, PUNIT, PCODE, ACODE, CASH_FLAG, ORDERNO,
             PAMT, DUEDATE, IP_NO, IP_ITEM, USER_ID, UPDATE_DATE)
-        VALUES (v_ref, v_item, p_year, p_month, ps52_date(p_inv_date), ps52_text(p_do_no),
-            ps52_text(p_vcode), p_pname, p_psize, ps52_num(p_pqty), ps52_num(p_pqty),
-            ps52_num(p_bamt), ps52_num(p_percent), ps52_num(p_pprc), ps52_text(p_gcode), p_punit,
-            ps52_text(p_pcode), ps52_text(p_acode), ps52_text(p_cash_flag), ps52_text(p_po_no),
-            ps52_num(p_pamt), ps52_date(p_due_date), v_ip_no, v_ip_item, p_user_id,
+        VALUES (v_ref, v_item, p_year, p_month, param_date(p_inv_date), param_txt(p_do_no),
+            param_txt(p_vcode), p_pname, p_psize, param_num(p_pqty), param_num(p_pqty),
+            param_num(p_bamt), param_num(p_percent), param_num(p_pprc), param_txt(p_gcode), p_punit,
+            param_txt(p_pcode), param_txt(p_acode), param_txt(p_cash_flag), param_txt(p_po_no),
+            param_num(p_pamt), param_date(p_due_date), v_ip_no, v_ip_item, p_user_id,
             localtimestamp);
     END IF;
 END
@@ -760,7 +739,7 @@ RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
     v_year integer := ps52_int(p_year);
     v_month integer := ps52_int(p_month);
-    v_vcode varchar := ps52_text(p_vcode);
+    v_vcode varchar := param_txt(p_vcode);
     v_col text;
     v_rows integer;
     r record;
@@ -783,13 +762,13 @@ BEGIN
         EXECUTE format('UPDATE PS_PSTOTAL SET %I = $1, GROUP_PCODE = coalesce($2, GROUP_PCODE), '
                        'USER_ID = $3, UPDATE_DATE = localtimestamp, UPDATE_TIME = $4 '
                        'WHERE YEAR = $5 AND VCODE = $6', v_col)
-            USING r.AMT, r.GROUP_PCODE, p_user_id, ps52_time(), v_year, r.VCODE;
+            USING r.AMT, r.GROUP_PCODE, p_user_id, time_of_day(), v_year, r.VCODE;
         GET DIAGNOSTICS v_rows = ROW_COUNT;
         IF v_rows = 0 THEN
             EXECUTE format('INSERT INTO PS_PSTOTAL (YEAR, VCODE, GROUP_PCODE, %I, USER_ID, '
                            'UPDATE_DATE, UPDATE_TIME) VALUES ($1, $2, $3, $4, $5, localtimestamp, $6)',
                            v_col)
-                USING v_year, r.VCODE, r.GROUP_PCODE, r.AMT, p_user_id, ps52_time();
+                USING v_year, r.VCODE, r.GROUP_PCODE, r.AMT, p_user_id, time_of_day();
         END IF;
     END LOOP;
 END
@@ -806,21 +785,21 @@ CREATE FUNCTION ps52_doc_header(p_branch_code text, p_date text, p_month integer
     p_ps_amt text, p_vat_amt text, p_user_id text)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_inv timestamp := ps52_date(p_inv_date);
+    v_inv timestamp := param_date(p_inv_date);
 BEGIN
-    IF ps52_text(p_actype) IS NULL OR ps52_text(p_ps_no) IS NULL THEN
+    IF param_txt(p_actype) IS NULL OR param_txt(p_ps_no) IS NULL THEN
         RAISE EXCEPTION 'ACTYPE and PS_NO are required';
     END IF;
     INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, BRANCH_CODE, PS_DATE, MONTH, YEAR, DO_NO, VAT_REFNO,
         INV_DATE, INV_MONTH, INV_YEAR, VCODE, DUE_DATE, VAT_FLAG, VAT_PCT, REFUND_FLAG,
         REPORT_FLAG, VAT_NO, CASH_FLAG, PS_CODE, SERVICE_FLAG, REM, PS_AMT, VAT_AMT, USER_ID,
         UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_actype), trim(p_ps_no), p_branch_code, ps52_date(p_date), p_month, p_year,
-        ps52_text(p_do_no), ps52_text(p_vat_refno), v_inv, extract(month FROM v_inv),
-        extract(year FROM v_inv), ps52_text(p_vcode), ps52_date(p_due_date), ps52_text(p_vat_flag),
-        ps52_num(p_vat_pct), ps52_text(p_refund_flag), ps52_text(p_vat_flag), ps52_text(p_vat_no),
-        ps52_text(p_cash_flag), ps52_text(p_ps_code), ps52_text(p_service_flag), ps52_text(p_rem),
-        ps52_num(p_ps_amt), ps52_num(p_vat_amt), p_user_id, localtimestamp, ps52_time())
+    VALUES (trim(p_actype), trim(p_ps_no), p_branch_code, param_date(p_date), p_month, p_year,
+        param_txt(p_do_no), param_txt(p_vat_refno), v_inv, extract(month FROM v_inv),
+        extract(year FROM v_inv), param_txt(p_vcode), param_date(p_due_date), param_txt(p_vat_flag),
+        param_num(p_vat_pct), param_txt(p_refund_flag), param_txt(p_vat_flag), param_txt(p_vat_no),
+        param_txt(p_cash_flag), param_txt(p_ps_code), param_txt(p_service_flag), param_txt(p_rem),
+        param_num(p_ps_amt), param_num(p_vat_amt), p_user_id, localtimestamp, time_of_day())
     ON CONFLICT (ACTYPE, PS_NO) DO UPDATE
        SET BRANCH_CODE = excluded.BRANCH_CODE, PS_DATE = excluded.PS_DATE, MONTH = excluded.MONTH,
            YEAR = excluded.YEAR, DO_NO = excluded.DO_NO, VAT_REFNO = excluded.VAT_REFNO,
@@ -834,8 +813,8 @@ BEGIN
            UPDATE_DATE = excluded.UPDATE_DATE, UPDATE_TIME = excluded.UPDATE_TIME;
     DELETE FROM PS_PSVENDER WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no);
     INSERT INTO PS_PSVENDER (ACTYPE, PS_NO, VCODE, VNAME, VREF, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_actype), trim(p_ps_no), ps52_text(p_vcode), ps52_text(p_vname2),
-            ps52_text(p_vat_refno), p_user_id, localtimestamp);
+    VALUES (trim(p_actype), trim(p_ps_no), param_txt(p_vcode), param_txt(p_vname2),
+            param_txt(p_vat_refno), p_user_id, localtimestamp);
     PERFORM ps52_line_receive(PO_NO, PO_ITEM, -PQTY)
        FROM PS_PURCHASE_ITEM WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no);
     DELETE FROM PS_PURCHASE_ITEM WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no);
@@ -849,7 +828,7 @@ CREATE FUNCTION ps52_doc_line(p_branch_code text, p_actype text, p_ps_no text, p
     p_pqty text, p_bamt text, p_percent text, p_pprc text, p_po_no text, p_gcode text)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_inv timestamp := ps52_date(p_inv_date);
+    v_inv timestamp := param_date(p_inv_date);
 BEGIN
     IF NOT EXISTS (SELECT 1 FROM PS_PURCHASE WHERE ACTYPE = trim(p_actype) AND PS_NO = trim(p_ps_no)) THEN
         RAISE EXCEPTION 'no document % of type % for its line', p_ps_no, p_actype;
@@ -859,13 +838,13 @@ BEGIN
         INV_MONTH, INV_YEAR, ACODE, PNAME, PSIZE, PUNIT, PQTY, BAMT, PERCENT, PPRC, PO_NO, GCODE,
         USER_ID, UPDATE_DATE)
     VALUES (trim(p_actype), trim(p_ps_no), ps52_int(p_item), trim(p_actype) || trim(p_ps_no),
-        p_branch_code, ps52_date(p_ps_date), ps52_date(p_due_date), ps52_text(p_do_no),
-        ps52_text(p_vcode), ps52_text(p_vat_flag), ps52_num(p_vat_pct), ps52_text(p_cash_flag),
-        ps52_text(p_ps_code), p_month, p_year, v_inv, extract(month FROM v_inv),
-        extract(year FROM v_inv), ps52_text(p_acode), p_pname, p_psize, p_punit, ps52_num(p_pqty),
-        ps52_num(p_bamt), ps52_num(p_percent), ps52_num(p_pprc), ps52_text(p_po_no),
-        ps52_text(p_gcode), p_user_id, localtimestamp);
-    PERFORM ps52_line_receive(p_po_no, NULL, ps52_num(p_pqty));
+        p_branch_code, param_date(p_ps_date), param_date(p_due_date), param_txt(p_do_no),
+        param_txt(p_vcode), param_txt(p_vat_flag), param_num(p_vat_pct), param_txt(p_cash_flag),
+        param_txt(p_ps_code), p_month, p_year, v_inv, extract(month FROM v_inv),
+        extract(year FROM v_inv), param_txt(p_acode), p_pname, p_psize, p_punit, param_num(p_pqty),
+        param_num(p_bamt), param_num(p_percent), param_num(p_pprc), param_txt(p_po_no),
+        param_txt(p_gcode), p_user_id, localtimestamp);
+    PERFORM ps52_line_receive(p_po_no, NULL, param_num(p_pqty));
 END
 $$;
 
@@ -938,8 +917,8 @@ CREATE FUNCTION psp09_del_oldps(p_branch_code text DEFAULT NULL, p_actype intege
 RETURNS TABLE ("NEW_VAT_NO" varchar) LANGUAGE plpgsql AS $$
 DECLARE
     v_actype varchar := p_actype::text;
-    v_new varchar := ps52_text(p_ps_no_update);
-    v_del varchar := ps52_text(p_ps_no_del);
+    v_new varchar := param_txt(p_ps_no_update);
+    v_del varchar := param_txt(p_ps_no_del);
     v_old PS_PURCHASE%ROWTYPE;
     v_vat varchar;
 BEGIN
@@ -969,11 +948,11 @@ BEGIN
         USER_ID, UPDATE_DATE, UPDATE_TIME)
     VALUES (v_actype, v_new, v_old.BL_DATE, p_branch_code, v_old.CASH_FLAG, v_old.CREDIT_TERM,
         -v_old.DISCOUNT_BF_VAT, v_old.DO_NO, v_old.DUE_DATE, v_old.INV_DATE, v_old.INV_MONTH,
-        v_old.INV_YEAR, p_month, -v_old.PS_AMT, v_old.PS_CODE, ps52_date(p_ps_date),
+        v_old.INV_YEAR, p_month, -v_old.PS_AMT, v_old.PS_CODE, param_date(p_ps_date),
         v_old.REFUND_FLAG, v_old.REM, v_old.REPORT_FLAG, v_old.SERVICE_FLAG,
         -v_old.SPECIAL_DISCOUNT, v_old.STAMP_NO, v_old.STORE_FLAG, v_old.TAX_ONLY_FLAG,
         -v_old.VAT_AMT, v_old.VAT_FLAG, v_vat, v_old.VAT_PCT, v_old.VAT_REFNO, v_old.VCODE,
-        p_year, p_user_id, localtimestamp, ps52_time());
+        p_year, p_user_id, localtimestamp, time_of_day());
 
     INSERT INTO PS_PSVENDER (ACTYPE, PS_NO, VCODE, VNAME, VREF, USER_ID, UPDATE_DATE)
     SELECT v_actype, v_new, VCODE, VNAME, VREF, p_user_id, localtimestamp
@@ -987,7 +966,7 @@ BEGIN
     SELECT v_actype, v_new, ITEM, v_actype || v_new, ACODE, -BAMT, BL_DATE, p_branch_code,
         CASH_FLAG, -DISCOUNT, DO_NO, DUE_DATE, GCODE, INV_DATE, INV_MONTH, INV_YEAR, IP_NO,
         p_month, NOT_AMT_FLAG, PCODE, PERCENT, PNAME, PO_ITEM, PO_NO, PPRC, -PQTY, PSIZE, PS_CODE,
-        ps52_date(p_ps_date), PUNIT, REQ_ITEM, STORE_FLAG, SUB_PO, VAT_FLAG, VAT_PCT, VCODE,
+        param_date(p_ps_date), PUNIT, REQ_ITEM, STORE_FLAG, SUB_PO, VAT_FLAG, VAT_PCT, VCODE,
         p_year, p_user_id, localtimestamp
       FROM PS_PURCHASE_ITEM WHERE ACTYPE = v_actype AND PS_NO = v_del;
     PERFORM ps52_line_receive(PO_NO, PO_ITEM, -PQTY)
@@ -995,7 +974,7 @@ BEGIN
 
     INSERT INTO PS_DEBIT_CREDIT (ACTYPE, PS_NO, PS_DATE, POST_TYPE, REF_TYPE, REF_NO, REF_DATE,
                                  USER_ID, UPDATE_DATE)
-    VALUES ('5', v_new, ps52_date(p_ps_date), '1', v_actype, v_del, v_old.PS_DATE, p_user_id,
+    VALUES ('5', v_new, param_date(p_ps_date), '1', v_actype, v_del, v_old.PS_DATE, p_user_id,
             localtimestamp);
 
     RETURN QUERY SELECT v_vat;
@@ -1017,14 +996,14 @@ CREATE FUNCTION psp09_header(p_branch_code text DEFAULT NULL, p_date text DEFAUL
 RETURNS TABLE ("NEW_VAT_NO" varchar) LANGUAGE plpgsql AS $$
 DECLARE
     v_actype varchar := p_actype::text;
-    v_ps_no varchar := ps52_text(p_ps_no);
-    v_vat varchar := ps52_text(p_vat_no);
+    v_ps_no varchar := param_txt(p_ps_no);
+    v_vat varchar := param_txt(p_vat_no);
 BEGIN
     IF v_vat IS NOT NULL AND EXISTS (SELECT 1 FROM PS_PURCHASE
                                       WHERE VAT_NO = v_vat AND YEAR = p_year AND MONTH = p_month
                                         AND NOT (ACTYPE = v_actype AND PS_NO = v_ps_no)) THEN
         v_vat := ps52_next_vat_no(p_year, p_month, p_branch_code);
-    ELSIF v_vat IS NULL AND ps52_text(p_refund_flag) = '*' THEN
+    ELSIF v_vat IS NULL AND param_txt(p_refund_flag) = '*' THEN
         v_vat := ps52_next_vat_no(p_year, p_month, p_branch_code);
     END IF;
     PERFORM ps52_doc_header(p_branch_code, p_date, p_month, p_year, v_actype, v_ps_no, p_do_no,
@@ -1033,7 +1012,7 @@ BEGIN
         p_user_id);
     DELETE FROM PS_DEBIT_CREDIT WHERE ACTYPE = '5' AND PS_NO = v_ps_no;
     INSERT INTO PS_DEBIT_CREDIT (ACTYPE, PS_NO, PS_DATE, POST_TYPE, REF_TYPE, USER_ID, UPDATE_DATE)
-    VALUES ('5', v_ps_no, ps52_date(p_date), '2', v_actype, p_user_id, localtimestamp);
+    VALUES ('5', v_ps_no, param_date(p_date), '2', v_actype, p_user_id, localtimestamp);
     RETURN QUERY SELECT v_vat;
 END
 $$;

@@ -12,30 +12,6 @@
 --       record (the form then clears and reloads its lookup list without it).
 -- Every write records the user (p_USER_ID) and the time in USER_ID / UPDATE_DATE.
 
--- The stock levels REF05 and REF17 read back into boxes whose masks take whole numbers only
--- ([0-9]+, [1-9]\d*) are whole numbers; REF17's re-order point takes up to two decimals as typed.
-ALTER TABLE PS_MODEL ALTER COLUMN RE_ORDER TYPE integer;
-ALTER TABLE PS_MODEL ALTER COLUMN MIN_PRO TYPE integer;
-ALTER TABLE PS_MODEL ALTER COLUMN MAX_PRO TYPE integer;
-ALTER TABLE PS_MODEL ALTER COLUMN SAFETY_ST TYPE integer;
-ALTER TABLE PS_GOODS ALTER COLUMN ORDER_QTY TYPE integer;
-ALTER TABLE PS_GOODS ALTER COLUMN PCS_CAR TYPE integer;
-ALTER TABLE PS_GOODS ALTER COLUMN REORDER TYPE numeric;
-
--- COP01 lists a department's products ORDER BY ITEM and renumbers them by that order when a row is
--- deleted; ITEM is the row number, so it sorts as a number (10 after 9).
-ALTER TABLE PS_COF02 ALTER COLUMN ITEM TYPE integer USING ITEM::integer;
-
--- A text value: trimmed, blank = NULL.
-CREATE OR REPLACE FUNCTION ref_txt(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '')
-$$;
-
--- A number sent as text ('' or NULL = NULL; thousands separators dropped).
-CREATE OR REPLACE FUNCTION ref_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(replace(trim(p), ',', ''), '')::numeric
-$$;
-
 -- A flag: '*' when set, else NULL.
 CREATE OR REPLACE FUNCTION ref_flag(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
     SELECT CASE WHEN trim(p) = '*' THEN '*' END
@@ -60,7 +36,7 @@ CREATE OR REPLACE FUNCTION ref05_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_model) IS NULL THEN
+    IF param_txt(p_model) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [รุ่น] ก่อนบันทึกข้อมูล';
     END IF;
     IF p_action = 'A' THEN
@@ -70,19 +46,19 @@ BEGIN
     ELSIF p_action IS DISTINCT FROM 'U' THEN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
-    UPDATE PS_MODEL SET PROJECT = ref_txt(p_project), CCODE = ref_txt(p_ccode),
-                        LOT_CHR = ref_txt(p_lot_chr), CAR_NAME = ref_txt(p_car_name),
-                        CODE_GROUP = ref_txt(p_code_group), RE_ORDER = ref_num(p_re_order),
-                        MIN_PRO = ref_num(p_min_pro), MAX_PRO = ref_num(p_max_pro),
-                        SAFETY_ST = ref_num(p_safety_st), USER_ID = p_user_id,
+    UPDATE PS_MODEL SET PROJECT = param_txt(p_project), CCODE = param_txt(p_ccode),
+                        LOT_CHR = param_txt(p_lot_chr), CAR_NAME = param_txt(p_car_name),
+                        CODE_GROUP = param_txt(p_code_group), RE_ORDER = param_num(p_re_order),
+                        MIN_PRO = param_num(p_min_pro), MAX_PRO = param_num(p_max_pro),
+                        SAFETY_ST = param_num(p_safety_st), USER_ID = p_user_id,
                         UPDATE_DATE = localtimestamp(0)
     WHERE MODEL = trim(p_model);
     IF NOT FOUND THEN
         INSERT INTO PS_MODEL (MODEL, PROJECT, CCODE, LOT_CHR, CAR_NAME, CODE_GROUP, RE_ORDER,
                               MIN_PRO, MAX_PRO, SAFETY_ST, USER_ID, UPDATE_DATE)
-        VALUES (trim(p_model), ref_txt(p_project), ref_txt(p_ccode), ref_txt(p_lot_chr),
-                ref_txt(p_car_name), ref_txt(p_code_group), ref_num(p_re_order), ref_num(p_min_pro),
-                ref_num(p_max_pro), ref_num(p_safety_st), p_user_id, localtimestamp(0));
+        VALUES (trim(p_model), param_txt(p_project), param_txt(p_ccode), param_txt(p_lot_chr),
+                param_txt(p_car_name), param_txt(p_code_group), param_num(p_re_order), param_num(p_min_pro),
+                param_num(p_max_pro), param_num(p_safety_st), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -132,13 +108,13 @@ CREATE OR REPLACE FUNCTION ref13_save(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_project) IS NULL THEN
+    IF param_txt(p_project) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก PROJECT Code';
     END IF;
     INSERT INTO PS_PROJECT (PROJECT, PROJECT_NAME, CCODE, MAX_PRO, MIN_PRO, CANCEL_FLAG, CANCEL_DATE,
                             USER_ID, UPDATE_DATE)
-    VALUES (trim(p_project), ref_txt(p_project_name), ref_txt(p_ccode), ref_num(p_max_pro),
-            ref_num(p_min_pro), ref_flag(p_cancel_flag),
+    VALUES (trim(p_project), param_txt(p_project_name), param_txt(p_ccode), param_num(p_max_pro),
+            param_num(p_min_pro), ref_flag(p_cancel_flag),
             CASE WHEN ref_flag(p_cancel_flag) = '*' THEN current_date END,
             p_user_id, localtimestamp(0))
     ON CONFLICT (PROJECT) DO UPDATE SET
@@ -189,18 +165,18 @@ CREATE OR REPLACE FUNCTION ref17_save(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_goods_code) IS NULL THEN
+    IF param_txt(p_goods_code) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก GOODS CODE';
     END IF;
     INSERT INTO PS_GOODS (GOODS_CODE, GOODS_TYPE, PART_NO, GOODS_NAME, OUTSIZE_FLAG, REORDER,
                           ORDER_QTY, CUST_CODE, ST_AREA, PCS_CAR, PROJECT, ITEM, GROUP_PROJECT,
                           GROUP_SERIES, GROUP_GOODS, LOT_LEADER, SELLER_CODE, CANCEL_FLAG,
                           CANCEL_DATE, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_goods_code), ref_txt(p_goods_type), ref_txt(p_part_no), ref_txt(p_goods_name),
-            ref_flag(p_outsize_flag), ref_num(p_reorder), ref_num(p_order_qty), ref_txt(p_cust_code),
-            ref_txt(p_st_area), ref_num(p_pcs_car), ref_txt(p_project), ref_txt(p_item),
-            ref_txt(p_group_project), ref_txt(p_group_series), ref_txt(p_group_goods),
-            ref_txt(p_lot_leader), ref_txt(p_seller_code), ref_flag(p_cancel_flag),
+    VALUES (trim(p_goods_code), param_txt(p_goods_type), param_txt(p_part_no), param_txt(p_goods_name),
+            ref_flag(p_outsize_flag), param_num(p_reorder), param_num(p_order_qty), param_txt(p_cust_code),
+            param_txt(p_st_area), param_num(p_pcs_car), param_txt(p_project), param_txt(p_item),
+            param_txt(p_group_project), param_txt(p_group_series), param_txt(p_group_goods),
+            param_txt(p_lot_leader), param_txt(p_seller_code), ref_flag(p_cancel_flag),
             CASE WHEN ref_flag(p_cancel_flag) = '*' THEN current_date END,
             p_user_id, localtimestamp(0))
     ON CONFLICT (GOODS_CODE) DO UPDATE SET
@@ -243,11 +219,11 @@ CREATE OR REPLACE FUNCTION stf01_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_stf_code) IS NULL THEN
+    IF param_txt(p_stf_code) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอกรหัสทะเบียน';
     END IF;
     INSERT INTO PS_SPECIAL_STORE (STF_CODE, STF_NAME, STF_TYPE, STF_GCODE, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_stf_code), ref_txt(p_stf_name), ref_txt(p_stf_type), ref_txt(p_stf_gcode),
+    VALUES (trim(p_stf_code), param_txt(p_stf_name), param_txt(p_stf_type), param_txt(p_stf_gcode),
             p_user_id, localtimestamp(0))
     ON CONFLICT (STF_CODE) DO UPDATE SET
         STF_NAME = excluded.STF_NAME, STF_TYPE = excluded.STF_TYPE, STF_GCODE = excluded.STF_GCODE,
@@ -293,11 +269,11 @@ CREATE OR REPLACE FUNCTION stf02_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_stf_type) IS NULL THEN
+    IF param_txt(p_stf_type) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอกรหัสประเภท';
     END IF;
     INSERT INTO PS_SPECIAL_STORE_TYPE (STF_TYPE, TYPE_NAME, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_stf_type), ref_txt(p_type_name), p_user_id, localtimestamp(0))
+    VALUES (trim(p_stf_type), param_txt(p_type_name), p_user_id, localtimestamp(0))
     ON CONFLICT (STF_TYPE) DO UPDATE SET
         TYPE_NAME = excluded.TYPE_NAME, USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
 END
@@ -344,13 +320,13 @@ CREATE OR REPLACE FUNCTION ped00_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_gcode) IS NULL THEN
+    IF param_txt(p_gcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก GCODE';
     END IF;
     INSERT INTO PS_DEPARTMENT (GCODE, GNAME, GPOSITION, GNAME_ENG, GPOSIT_ENG, USER_ID,
                                UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_gcode), ref_txt(p_gname), ref_txt(p_gposition), ref_txt(p_gname_eng),
-            ref_txt(p_gposit_eng), p_user_id, localtimestamp(0), localtimestamp(0))
+    VALUES (trim(p_gcode), param_txt(p_gname), param_txt(p_gposition), param_txt(p_gname_eng),
+            param_txt(p_gposit_eng), p_user_id, localtimestamp(0), localtimestamp(0))
     ON CONFLICT (GCODE) DO UPDATE SET
         GNAME = excluded.GNAME, GPOSITION = excluded.GPOSITION, GNAME_ENG = excluded.GNAME_ENG,
         GPOSIT_ENG = excluded.GPOSIT_ENG, USER_ID = excluded.USER_ID,
@@ -398,11 +374,11 @@ CREATE OR REPLACE FUNCTION ref22_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF ref_txt(p_mcgroup) IS NULL THEN
+    IF param_txt(p_mcgroup) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอกรหัสกลุ่มเครื่องจักร';
     END IF;
     INSERT INTO PS_MC_GROUP (MCGROUP, MCGROUP_NAME, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_mcgroup), ref_txt(p_mcgroup_name), p_user_id, localtimestamp(0))
+    VALUES (trim(p_mcgroup), param_txt(p_mcgroup_name), p_user_id, localtimestamp(0))
     ON CONFLICT (MCGROUP) DO UPDATE SET
         MCGROUP_NAME = excluded.MCGROUP_NAME, USER_ID = excluded.USER_ID,
         UPDATE_DATE = excluded.UPDATE_DATE;

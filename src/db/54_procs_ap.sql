@@ -16,53 +16,9 @@
 --   APP11_PROCESS  the month's A/P ledger (PS_DEBIT_LEDGER) per vendor; APP12 carries balances.
 -- A bill's amount is computed as APP05 computes it (ap_doc_amount).
 
--- Voucher lines of the payments (the account side of the GL posting). VOUCHER_TYPE 'D' = the
--- combined voucher (APP05_VOUCHER_DATA), 'M' = the main voucher and 'E' = the EV (current account)
--- voucher (APP05_VOUCHER_MAIN / _EV). LINE_TYPE: AP (a paid bill, REF_NO = its PS_NO), BANK
--- (REF_NO = bank code), WHT (withholding tax), CURRENT (current account).
-CREATE TABLE IF NOT EXISTS PS_VOUCHER (
-    BRANCH_CODE varchar NOT NULL,
-    VOUCHER_TYPE varchar(10) NOT NULL,
-    PS_NO varchar NOT NULL,
-    ITEM integer NOT NULL,
-    PAY_DATE timestamp,
-    VCODE varchar,
-    LINE_TYPE varchar(10),
-    REF_NO varchar,
-    ACTYPE varchar,
-    DR_AMT numeric(18,2),
-    CR_AMT numeric(18,2),
-    USER_ID varchar,
-    UPDATE_DATE timestamp,
-    PRIMARY KEY (BRANCH_CODE, VOUCHER_TYPE, PS_NO, ITEM)
-);
-
--- The COST file (the COST screen's fields): store withdrawals per year, month, department, material
--- and issue type, filled by COST01_EXEC.
-CREATE TABLE IF NOT EXISTS PS_COST (
-    YEAR integer,
-    MONTH integer,
-    GCODE varchar,
-    PCODE varchar,
-    QTY numeric(18,2),
-    PRC numeric(18,2),
-    AMT numeric(18,2),
-    CVT_AMT numeric(18,2),
-    ISSUE_TYPE varchar,
-    GROUP_PCODE varchar,
-    GROUP_DEP varchar,
-    USER_ID varchar,
-    UPDATE_DATE timestamp
-);
-
--- A number sent as text ('' or NULL = NULL; thousands separators dropped).
-CREATE OR REPLACE FUNCTION ap_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(replace(trim(p), ',', ''), '')::numeric
-$$;
-
 -- An amount sent as text; a blank box is 0.
 CREATE OR REPLACE FUNCTION ap_amt(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT coalesce(ap_num(p), 0)
+    SELECT coalesce(param_num(p), 0)
 $$;
 
 -- APD04 totals the amounts of a ledger row with Val(), which refuses NULL: the ledger's amounts
@@ -390,7 +346,7 @@ CREATE OR REPLACE FUNCTION app02_save(
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
     UPDATE PS_PURCHASE
-    SET DO_NO = nullif(trim(p_do_no), ''), PS_AMT = ap_num(p_ps_amt), VAT_AMT = ap_num(p_vat_amt),
+    SET DO_NO = nullif(trim(p_do_no), ''), PS_AMT = param_num(p_ps_amt), VAT_AMT = param_num(p_vat_amt),
         USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0), UPDATE_TIME = to_char(localtimestamp, 'HH24:MI:SS')
     WHERE ACTYPE = '8' AND PS_NO = trim(p_ps_no);
     IF NOT FOUND THEN
@@ -517,7 +473,7 @@ BEGIN
     INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, PS_DATE, PAY_DATE, DO_NO, VCODE, PS_AMT, VAT_AMT,
                              CURRENT_FLAG, GL_FLAG, YEAR, MONTH, USER_ID, UPDATE_DATE, UPDATE_TIME)
     VALUES ('8', trim(p_pay_no), v_date, v_date, nullif(trim(p_do_no), ''), trim(p_vcode),
-            ap_num(p_ps_amt), ap_num(p_vat_amt), nullif(p_current_flag, ''), nullif(p_gl_flag, ''),
+            param_num(p_ps_amt), param_num(p_vat_amt), nullif(p_current_flag, ''), nullif(p_gl_flag, ''),
             extract(year FROM v_date)::integer, extract(month FROM v_date)::integer,
             p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI:SS'))
     ON CONFLICT (ACTYPE, PS_NO) DO UPDATE SET

@@ -14,26 +14,6 @@
 -- Values come as text (numbers as typed, dates as 'yyyy-mm-dd' from ThDate2DBDate, flags '*' or
 -- NULL); a blank text is NULL.
 
--- A number sent as text ('' or NULL = NULL; thousands separators dropped).
-CREATE OR REPLACE FUNCTION std_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(replace(trim(p), ',', ''), '')::numeric
-$$;
-
--- A whole number sent as text (a year, a month).
-CREATE OR REPLACE FUNCTION std_int(p text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '')::integer
-$$;
-
--- A date sent as 'yyyy-mm-dd' text.
-CREATE OR REPLACE FUNCTION std_date(p text) RETURNS timestamp LANGUAGE sql STABLE AS $$
-    SELECT nullif(trim(p), '')::timestamp
-$$;
-
--- A text value: trimmed, blank = NULL.
-CREATE OR REPLACE FUNCTION std_txt(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '')
-$$;
-
 -------------------------------------------------------------------------------------------------
 -- STD00: ledger types (PS_ACCCODE_LEDGER).
 
@@ -45,7 +25,7 @@ CREATE OR REPLACE FUNCTION std00_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_actype) IS NULL THEN
+    IF param_txt(p_actype) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [รหัสบัญชีแยกประเภท] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -55,12 +35,12 @@ BEGIN
     ELSIF p_action IS DISTINCT FROM 'U' THEN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
-    UPDATE PS_ACCCODE_LEDGER SET ACNAME = std_txt(p_acname), USER_ID = p_user_id,
+    UPDATE PS_ACCCODE_LEDGER SET ACNAME = param_txt(p_acname), USER_ID = p_user_id,
                                  UPDATE_DATE = localtimestamp(0)
     WHERE ACTYPE = trim(p_actype);
     IF NOT FOUND THEN
         INSERT INTO PS_ACCCODE_LEDGER (ACTYPE, ACNAME, USER_ID, UPDATE_DATE)
-        VALUES (trim(p_actype), std_txt(p_acname), p_user_id, localtimestamp(0));
+        VALUES (trim(p_actype), param_txt(p_acname), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -105,16 +85,16 @@ CREATE OR REPLACE FUNCTION std01_save(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_pcode) IS NULL THEN
+    IF param_txt(p_pcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก รหัสสินค้า ก่อนสั่งบันทึก';
     END IF;
     INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PNAME_ENG, PSIZE, PSIZE_ENG, ACODE, ACTYPE, PSHELF,
                                  PSHELF_ENG, PUNIT, PUNIT_ENG, EQUIPMENT_FLAG, REFER_PRC, GROUP_PCODE,
                                  USER_ID, UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_pcode), std_txt(p_pname), std_txt(p_pname_eng), std_txt(p_psize),
-            std_txt(p_psize_eng), std_txt(p_acode), std_txt(p_actype), std_txt(p_pshelf),
-            std_txt(p_pshelf_eng), std_txt(p_punit), std_txt(p_punit_eng), std_txt(p_equipment_flag),
-            std_num(p_refer_prc), std_txt(p_group_pcode),
+    VALUES (trim(p_pcode), param_txt(p_pname), param_txt(p_pname_eng), param_txt(p_psize),
+            param_txt(p_psize_eng), param_txt(p_acode), param_txt(p_actype), param_txt(p_pshelf),
+            param_txt(p_pshelf_eng), param_txt(p_punit), param_txt(p_punit_eng), param_txt(p_equipment_flag),
+            param_num(p_refer_prc), param_txt(p_group_pcode),
             p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI:SS'))
     ON CONFLICT (PCODE) DO UPDATE SET
         PNAME = excluded.PNAME, PNAME_ENG = excluded.PNAME_ENG, PSIZE = excluded.PSIZE,
@@ -171,16 +151,16 @@ CREATE OR REPLACE FUNCTION std01a_save(
     p_asset_code text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_pcode) IS NULL THEN
+    IF param_txt(p_pcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก PCODE';
     END IF;
     INSERT INTO PS_PRODUCT_CODE (PCODE, ACTYPE, PNAME, PNAME_ENG, PSIZE, PSIZE_ENG, ACODE, PSHELF,
                                  PSHELF_ENG, PUNIT, PUNIT_ENG, EQUIPMENT_FLAG, CANCEL_FLAG, CANCEL_DATE,
                                  REFER_PRC, ASSET_CODE, USER_ID, UPDATE_DATE, UPDATE_TIME)
-    VALUES (trim(p_pcode), left(trim(p_pcode), 2), std_txt(p_pname), std_txt(p_pname_eng),
-            std_txt(p_psize), std_txt(p_psize_eng), std_txt(p_acode), std_txt(p_pshelf),
-            std_txt(p_pshelf_eng), std_txt(p_punit), std_txt(p_punit_eng), std_txt(p_equipment_flag),
-            std_txt(p_cancel_flag), std_date(p_cancel_date), std_num(p_refer_prc), std_txt(p_asset_code),
+    VALUES (trim(p_pcode), left(trim(p_pcode), 2), param_txt(p_pname), param_txt(p_pname_eng),
+            param_txt(p_psize), param_txt(p_psize_eng), param_txt(p_acode), param_txt(p_pshelf),
+            param_txt(p_pshelf_eng), param_txt(p_punit), param_txt(p_punit_eng), param_txt(p_equipment_flag),
+            param_txt(p_cancel_flag), param_date(p_cancel_date), param_num(p_refer_prc), param_txt(p_asset_code),
             p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI:SS'))
     ON CONFLICT (PCODE) DO UPDATE SET
         PNAME = excluded.PNAME, PNAME_ENG = excluded.PNAME_ENG, PSIZE = excluded.PSIZE,
@@ -214,7 +194,7 @@ CREATE OR REPLACE FUNCTION std02_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_pgroup) IS NULL THEN
+    IF param_txt(p_pgroup) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [รหัสหมวด] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -224,12 +204,12 @@ BEGIN
     ELSIF p_action IS DISTINCT FROM 'U' THEN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
-    UPDATE PS_PGROUP SET PGROUP_NAME = std_txt(p_pgroupname), USER_ID = p_user_id,
+    UPDATE PS_PGROUP SET PGROUP_NAME = param_txt(p_pgroupname), USER_ID = p_user_id,
                          UPDATE_DATE = localtimestamp(0)
     WHERE PGROUP = trim(p_pgroup);
     IF NOT FOUND THEN
         INSERT INTO PS_PGROUP (PGROUP, PGROUP_NAME, USER_ID, UPDATE_DATE)
-        VALUES (trim(p_pgroup), std_txt(p_pgroupname), p_user_id, localtimestamp(0));
+        VALUES (trim(p_pgroup), param_txt(p_pgroupname), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -283,9 +263,9 @@ CREATE OR REPLACE FUNCTION std03_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_year integer := std_int(p_year);
+    v_year integer := param_int(p_year);
 BEGIN
-    IF v_year IS NULL OR std_txt(p_refno) IS NULL OR std_txt(p_item) IS NULL THEN
+    IF v_year IS NULL OR param_txt(p_refno) IS NULL OR param_txt(p_item) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [ปี] [เลขที่รับสินค้า] และ [รายการที่] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -297,13 +277,13 @@ BEGIN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
     UPDATE PS_RECEIVE R SET
-        INVDATE = std_date(p_invdate), INVNO = std_txt(p_invno), VCODE = std_txt(p_vcode),
-        PNAME = std_txt(p_pname), PSIZE = std_txt(p_psize), PQTY = std_num(p_pqty),
-        REMAIN_QTY = std_num(p_remainqty), BAMT = std_num(p_bamt), PERCENT = std_num(p_percent),
-        PPRC = std_num(p_pprc), PAYOUT_FLAG = std_txt(p_payoutflag), GCODE = std_txt(p_gcode),
-        PUNIT = std_txt(p_punit), PCODE = std_txt(p_pcode), ACODE = std_txt(p_acode),
-        MONTH = std_int(p_month), CASH_FLAG = std_txt(p_cashflag),
-        COMPLETE_FLAG = std_txt(p_completeflag), COMPLETE_DATE = std_date(p_completedate),
+        INVDATE = param_date(p_invdate), INVNO = param_txt(p_invno), VCODE = param_txt(p_vcode),
+        PNAME = param_txt(p_pname), PSIZE = param_txt(p_psize), PQTY = param_num(p_pqty),
+        REMAIN_QTY = param_num(p_remainqty), BAMT = param_num(p_bamt), PERCENT = param_num(p_percent),
+        PPRC = param_num(p_pprc), PAYOUT_FLAG = param_txt(p_payoutflag), GCODE = param_txt(p_gcode),
+        PUNIT = param_txt(p_punit), PCODE = param_txt(p_pcode), ACODE = param_txt(p_acode),
+        MONTH = param_int(p_month), CASH_FLAG = param_txt(p_cashflag),
+        COMPLETE_FLAG = param_txt(p_completeflag), COMPLETE_DATE = param_date(p_completedate),
         USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
     WHERE R.YEAR = v_year AND R.REFNO = trim(p_refno) AND R.ITEM = trim(p_item);
     IF NOT FOUND THEN
@@ -311,12 +291,12 @@ BEGIN
                                 REMAIN_QTY, BAMT, PERCENT, PPRC, PAYOUT_FLAG, GCODE, PUNIT, PCODE,
                                 ACODE, MONTH, CASH_FLAG, COMPLETE_FLAG, COMPLETE_DATE, USER_ID,
                                 UPDATE_DATE)
-        VALUES (v_year, trim(p_refno), trim(p_item), std_date(p_invdate), std_txt(p_invno),
-                std_txt(p_vcode), std_txt(p_pname), std_txt(p_psize), std_num(p_pqty),
-                std_num(p_remainqty), std_num(p_bamt), std_num(p_percent), std_num(p_pprc),
-                std_txt(p_payoutflag), std_txt(p_gcode), std_txt(p_punit), std_txt(p_pcode),
-                std_txt(p_acode), std_int(p_month), std_txt(p_cashflag), std_txt(p_completeflag),
-                std_date(p_completedate), p_user_id, localtimestamp(0));
+        VALUES (v_year, trim(p_refno), trim(p_item), param_date(p_invdate), param_txt(p_invno),
+                param_txt(p_vcode), param_txt(p_pname), param_txt(p_psize), param_num(p_pqty),
+                param_num(p_remainqty), param_num(p_bamt), param_num(p_percent), param_num(p_pprc),
+                param_txt(p_payoutflag), param_txt(p_gcode), param_txt(p_punit), param_txt(p_pcode),
+                param_txt(p_acode), param_int(p_month), param_txt(p_cashflag), param_txt(p_completeflag),
+                param_date(p_completedate), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -331,7 +311,7 @@ CREATE OR REPLACE FUNCTION std03_proc002(
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_RECEIVE R SET CANCEL_FLAG = '*', USER_ID = std03_proc002.p_user_id,
                             UPDATE_DATE = localtimestamp(0)
-    WHERE R.YEAR = std_int(std03_proc002.year) AND R.REFNO = trim(std03_proc002.refno)
+    WHERE R.YEAR = param_int(std03_proc002.year) AND R.REFNO = trim(std03_proc002.refno)
       AND R.ITEM = trim(std03_proc002.item);
 $$;
 
@@ -344,7 +324,7 @@ CREATE OR REPLACE FUNCTION std03_proc003(
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_RECEIVE R SET CANCEL_FLAG = NULL, USER_ID = std03_proc003.p_user_id,
                             UPDATE_DATE = localtimestamp(0)
-    WHERE R.YEAR = std_int(std03_proc003.year) AND R.REFNO = trim(std03_proc003.refno)
+    WHERE R.YEAR = param_int(std03_proc003.year) AND R.REFNO = trim(std03_proc003.refno)
       AND R.ITEM = trim(std03_proc003.item);
 $$;
 
@@ -396,9 +376,9 @@ CREATE OR REPLACE FUNCTION std04_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_year integer := std_int(p_year);
+    v_year integer := param_int(p_year);
 BEGIN
-    IF std_txt(p_pcode) IS NULL OR v_year IS NULL THEN
+    IF param_txt(p_pcode) IS NULL OR v_year IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [รหัสแยกประเภท] และ [ปี] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -414,16 +394,16 @@ BEGIN
         MAY_PRC, JUN_QTY, JUN_PRC, JUL_QTY, JUL_PRC, AUG_QTY, AUG_PRC, SEP_QTY, SEP_PRC, OCT_QTY,
         OCT_PRC, NOV_QTY, NOV_PRC, DEC_QTY, DEC_PRC, EOY_QTY, EOY_PRC, USER_ID, UPDATE_DATE)
     VALUES (
-        trim(p_pcode), v_year, std_int(p_month), std_num(p_stockqty), std_num(p_avrprc),
-        std_num(p_lastprc), std_date(p_lastdate), std_txt(p_lastvcode), std_num(p_reorder),
-        std_num(p_orderqty), std_num(p_stdprc),
-        std_num(p_janqty), std_num(p_janprc), std_num(p_febqty), std_num(p_febprc),
-        std_num(p_marqty), std_num(p_marprc), std_num(p_aprqty), std_num(p_aprprc),
-        std_num(p_mayqty), std_num(p_mayprc), std_num(p_junqty), std_num(p_junprc),
-        std_num(p_julqty), std_num(p_julprc), std_num(p_augqty), std_num(p_augprc),
-        std_num(p_sepqty), std_num(p_sepprc), std_num(p_octqty), std_num(p_octprc),
-        std_num(p_novqty), std_num(p_novprc), std_num(p_decqty), std_num(p_decprc),
-        std_num(p_eoyqty), std_num(p_eoyprc), p_user_id, localtimestamp(0))
+        trim(p_pcode), v_year, param_int(p_month), param_num(p_stockqty), param_num(p_avrprc),
+        param_num(p_lastprc), param_date(p_lastdate), param_txt(p_lastvcode), param_num(p_reorder),
+        param_num(p_orderqty), param_num(p_stdprc),
+        param_num(p_janqty), param_num(p_janprc), param_num(p_febqty), param_num(p_febprc),
+        param_num(p_marqty), param_num(p_marprc), param_num(p_aprqty), param_num(p_aprprc),
+        param_num(p_mayqty), param_num(p_mayprc), param_num(p_junqty), param_num(p_junprc),
+        param_num(p_julqty), param_num(p_julprc), param_num(p_augqty), param_num(p_augprc),
+        param_num(p_sepqty), param_num(p_sepprc), param_num(p_octqty), param_num(p_octprc),
+        param_num(p_novqty), param_num(p_novprc), param_num(p_decqty), param_num(p_decprc),
+        param_num(p_eoyqty), param_num(p_eoyprc), p_user_id, localtimestamp(0))
     ON CONFLICT (PCODE, YEAR) DO UPDATE SET
         MONTH = excluded.MONTH, STOCK_QTY = excluded.STOCK_QTY, AVR_PRC = excluded.AVR_PRC,
         LAST_PRC = excluded.LAST_PRC, LAST_DATE = excluded.LAST_DATE, LAST_VCODE = excluded.LAST_VCODE,
@@ -449,7 +429,7 @@ CREATE OR REPLACE FUNCTION std04_proc002(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
     DELETE FROM PS_STOCK_REMAIN S
-    WHERE S.PCODE = trim(std04_proc002.pcode) AND S.YEAR = std_int(std04_proc002.p_year);
+    WHERE S.PCODE = trim(std04_proc002.pcode) AND S.YEAR = param_int(std04_proc002.p_year);
 $$;
 
 -------------------------------------------------------------------------------------------------
@@ -479,7 +459,7 @@ CREATE OR REPLACE FUNCTION std05_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_objno) IS NULL THEN
+    IF param_txt(p_objno) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [เลขที่วัสดุ] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -493,11 +473,11 @@ BEGIN
                                  OBJECT_DATE, OBJECT_VCODE, ISSUE_NO, ISSUE_DATE, EMPLOYEE, GCODE,
                                  SEC_FLAG, RETURN_DATE, DAMAGE_FLAG, LOSS_FLAG, REM, REMARK, USER_ID,
                                  UPDATE_DATE)
-    VALUES (trim(p_objno), std_txt(p_pcode), std_txt(p_objname), std_txt(p_objsize),
-            std_num(p_oldprc), std_num(p_newprc), std_date(p_objdate), std_txt(p_objvcode),
-            std_txt(p_issueno), std_date(p_issuedate), std_txt(p_employee), std_txt(p_gcode),
-            std_txt(p_secflag), std_date(p_returndate), std_txt(p_damageflag), std_txt(p_lossflag),
-            NULL, std_txt(p_remark), p_user_id, localtimestamp(0))
+    VALUES (trim(p_objno), param_txt(p_pcode), param_txt(p_objname), param_txt(p_objsize),
+            param_num(p_oldprc), param_num(p_newprc), param_date(p_objdate), param_txt(p_objvcode),
+            param_txt(p_issueno), param_date(p_issuedate), param_txt(p_employee), param_txt(p_gcode),
+            param_txt(p_secflag), param_date(p_returndate), param_txt(p_damageflag), param_txt(p_lossflag),
+            NULL, param_txt(p_remark), p_user_id, localtimestamp(0))
     ON CONFLICT (OBJECT_NO) DO UPDATE SET
         PCODE = excluded.PCODE, OBJECT_NAME = excluded.OBJECT_NAME, OBJECT_SIZE = excluded.OBJECT_SIZE,
         FIRST_PRC = excluded.FIRST_PRC, CURRENT_PRC = excluded.CURRENT_PRC,
@@ -542,7 +522,7 @@ CREATE OR REPLACE FUNCTION std07_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_pcode) IS NULL THEN
+    IF param_txt(p_pcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [PCODE] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -553,13 +533,13 @@ BEGIN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
     UPDATE PS_TEMP_STUFF SET
-        OBJECT_NO = std_txt(p_object_no), OBJECT_NAME = std_txt(p_object_name),
-        OBJECT_SIZE = std_txt(p_object_size), FIRST_PRC = std_num(p_first_prc),
-        CURRENT_PRC = std_num(p_current_prc), DAMAGE_FLAG = std_txt(p_damage_flag),
-        OBJECT_DATE = std_date(p_object_date), OBJECT_VCODE = std_txt(p_object_vcode),
-        ISSUE_NO = std_txt(p_issue_no), ISSUE_DATE = std_date(p_issue_date),
-        EMPLOYEE = std_txt(p_employee), GCODE = std_txt(p_gcode), SEC_FLAG = std_txt(p_sec_flag),
-        LOSS_FLAG = std_txt(p_loss_flag), RETURN_DATE = std_date(p_return_date),
+        OBJECT_NO = param_txt(p_object_no), OBJECT_NAME = param_txt(p_object_name),
+        OBJECT_SIZE = param_txt(p_object_size), FIRST_PRC = param_num(p_first_prc),
+        CURRENT_PRC = param_num(p_current_prc), DAMAGE_FLAG = param_txt(p_damage_flag),
+        OBJECT_DATE = param_date(p_object_date), OBJECT_VCODE = param_txt(p_object_vcode),
+        ISSUE_NO = param_txt(p_issue_no), ISSUE_DATE = param_date(p_issue_date),
+        EMPLOYEE = param_txt(p_employee), GCODE = param_txt(p_gcode), SEC_FLAG = param_txt(p_sec_flag),
+        LOSS_FLAG = param_txt(p_loss_flag), RETURN_DATE = param_date(p_return_date),
         USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
     WHERE PCODE = trim(p_pcode);
     IF NOT FOUND THEN
@@ -567,11 +547,11 @@ BEGIN
                                    DAMAGE_FLAG, OBJECT_DATE, OBJECT_VCODE, ISSUE_NO, ISSUE_DATE,
                                    EMPLOYEE, GCODE, SEC_FLAG, LOSS_FLAG, RETURN_DATE, USER_ID,
                                    UPDATE_DATE)
-        VALUES (trim(p_pcode), std_txt(p_object_no), std_txt(p_object_name), std_txt(p_object_size),
-                std_num(p_first_prc), std_num(p_current_prc), std_txt(p_damage_flag),
-                std_date(p_object_date), std_txt(p_object_vcode), std_txt(p_issue_no),
-                std_date(p_issue_date), std_txt(p_employee), std_txt(p_gcode), std_txt(p_sec_flag),
-                std_txt(p_loss_flag), std_date(p_return_date), p_user_id, localtimestamp(0));
+        VALUES (trim(p_pcode), param_txt(p_object_no), param_txt(p_object_name), param_txt(p_object_size),
+                param_num(p_first_prc), param_num(p_current_prc), param_txt(p_damage_flag),
+                param_date(p_object_date), param_txt(p_object_vcode), param_txt(p_issue_no),
+                param_date(p_issue_date), param_txt(p_employee), param_txt(p_gcode), param_txt(p_sec_flag),
+                param_txt(p_loss_flag), param_date(p_return_date), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -608,18 +588,18 @@ CREATE OR REPLACE FUNCTION std08_proc001(
 RETURNS void LANGUAGE plpgsql AS $$
 #variable_conflict use_column
 BEGIN
-    IF std_txt(std08_proc001.pcode) IS NULL THEN
+    IF param_txt(std08_proc001.pcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก PCODE';
     END IF;
     UPDATE PS_SUBCONTRACT S SET
-        PNAME = std_txt(std08_proc001.pname), GCODE = std_txt(std08_proc001.gcode),
-        GNAME = std_txt(std08_proc001.gname), CANCEL_FLAG = std_txt(std08_proc001.cancel_flag),
+        PNAME = param_txt(std08_proc001.pname), GCODE = param_txt(std08_proc001.gcode),
+        GNAME = param_txt(std08_proc001.gname), CANCEL_FLAG = param_txt(std08_proc001.cancel_flag),
         USER_ID = std08_proc001.user_id, UPDATE_TIME = localtimestamp(0)
     WHERE S.PCODE = trim(std08_proc001.pcode);
     IF NOT FOUND THEN
         INSERT INTO PS_SUBCONTRACT (PCODE, PNAME, GCODE, GNAME, CANCEL_FLAG, USER_ID, UPDATE_TIME)
-        VALUES (trim(std08_proc001.pcode), std_txt(std08_proc001.pname), std_txt(std08_proc001.gcode),
-                std_txt(std08_proc001.gname), std_txt(std08_proc001.cancel_flag),
+        VALUES (trim(std08_proc001.pcode), param_txt(std08_proc001.pname), param_txt(std08_proc001.gcode),
+                param_txt(std08_proc001.gname), param_txt(std08_proc001.cancel_flag),
                 std08_proc001.user_id, localtimestamp(0));
     END IF;
 END
@@ -664,7 +644,7 @@ CREATE OR REPLACE FUNCTION std10_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_whcode) IS NULL THEN
+    IF param_txt(p_whcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [WH Code] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -676,8 +656,8 @@ BEGIN
     END IF;
     INSERT INTO PS_WHCODE (WH_CODE, WH_NAME, USER01, USER02, USER03, USER04, USER05, USER06, USER07,
                            USER08, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_whcode), std_txt(p_whname), std_txt(p_user1), std_txt(p_user2), std_txt(p_user3),
-            std_txt(p_user4), std_txt(p_user5), std_txt(p_user6), std_txt(p_user7), std_txt(p_user8),
+    VALUES (trim(p_whcode), param_txt(p_whname), param_txt(p_user1), param_txt(p_user2), param_txt(p_user3),
+            param_txt(p_user4), param_txt(p_user5), param_txt(p_user6), param_txt(p_user7), param_txt(p_user8),
             p_user_id, localtimestamp(0))
     ON CONFLICT (WH_CODE) DO UPDATE SET
         WH_NAME = excluded.WH_NAME, USER01 = excluded.USER01, USER02 = excluded.USER02,
@@ -738,7 +718,7 @@ CREATE OR REPLACE FUNCTION std11_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_pcode) IS NULL THEN
+    IF param_txt(p_pcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [PCODE] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -755,11 +735,11 @@ BEGIN
         UPDATE_DATE, UPDATE_TIME)
     VALUES (
         trim(p_pcode),
-        std_txt(p_last_refno1), std_num(p_last_prc1), std_date(p_last_date1), std_txt(p_last_vcode1),
-        std_txt(p_last_refno2), std_num(p_last_prc2), std_date(p_last_date2), std_txt(p_last_vcode2),
-        std_txt(p_last_refno3), std_num(p_last_prc3), std_date(p_last_date3), std_txt(p_last_vcode3),
-        std_txt(p_last_refno4), std_num(p_last_prc4), std_date(p_last_date4), std_txt(p_last_vcode4),
-        std_txt(p_last_refno5), std_num(p_last_prc5), std_date(p_last_date5), std_txt(p_last_vcode5),
+        param_txt(p_last_refno1), param_num(p_last_prc1), param_date(p_last_date1), param_txt(p_last_vcode1),
+        param_txt(p_last_refno2), param_num(p_last_prc2), param_date(p_last_date2), param_txt(p_last_vcode2),
+        param_txt(p_last_refno3), param_num(p_last_prc3), param_date(p_last_date3), param_txt(p_last_vcode3),
+        param_txt(p_last_refno4), param_num(p_last_prc4), param_date(p_last_date4), param_txt(p_last_vcode4),
+        param_txt(p_last_refno5), param_num(p_last_prc5), param_date(p_last_date5), param_txt(p_last_vcode5),
         p_user_id, localtimestamp(0), to_char(localtimestamp, 'HH24:MI'))
     ON CONFLICT (PCODE) DO UPDATE SET
         LAST_REFNO1 = excluded.LAST_REFNO1, LAST_PRC1 = excluded.LAST_PRC1,
@@ -808,7 +788,7 @@ CREATE OR REPLACE FUNCTION std13_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 BEGIN
-    IF std_txt(p_grouppcode) IS NULL THEN
+    IF param_txt(p_grouppcode) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [รหัสกลุ่ม] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -819,7 +799,7 @@ BEGIN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
     INSERT INTO PS_WASTE_PGROUP (GROUP_PCODE, GROUP_PNAME, GROUP_DEP, USER_ID, UPDATE_DATE)
-    VALUES (trim(p_grouppcode), std_txt(p_grouppname), std_txt(p_groupdep), p_user_id, localtimestamp(0))
+    VALUES (trim(p_grouppcode), param_txt(p_grouppname), param_txt(p_groupdep), p_user_id, localtimestamp(0))
     ON CONFLICT (GROUP_PCODE) DO UPDATE SET
         GROUP_PNAME = excluded.GROUP_PNAME, GROUP_DEP = excluded.GROUP_DEP,
         USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
@@ -877,9 +857,9 @@ CREATE OR REPLACE FUNCTION std14_proc001(
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_newyear integer := std_int(p_newyear);
+    v_newyear integer := param_int(p_newyear);
 BEGIN
-    IF v_newyear IS NULL OR std_txt(p_refno) IS NULL OR std_txt(p_item) IS NULL THEN
+    IF v_newyear IS NULL OR param_txt(p_refno) IS NULL OR param_txt(p_item) IS NULL THEN
         RAISE EXCEPTION 'กรุณากรอก [ปียกมา ปีใหม่] [เลขที่รับสินค้า] และ [รายการที่] ก่อนกดปุ่ม Save';
     END IF;
     IF p_action = 'A' THEN
@@ -891,13 +871,13 @@ BEGIN
         RAISE EXCEPTION 'Unknown save action [%].', p_action;
     END IF;
     UPDATE PS_RECEIVE_SPECIAL R SET
-        YEAR = std_int(p_year), INVDATE = std_date(p_invdate), INVNO = std_txt(p_invno),
-        VCODE = std_txt(p_vcode), PNAME = std_txt(p_pname), PSIZE = std_txt(p_psize),
-        PQTY = std_num(p_pqty), REMAIN_QTY = std_num(p_remainqty), BAMT = std_num(p_bamt),
-        PERCENT = std_num(p_percent), PPRC = std_num(p_pprc), PAYOUT_FLAG = std_txt(p_payoutflag),
-        GCODE = std_txt(p_gcode), PUNIT = std_txt(p_punit), PCODE = std_txt(p_pcode),
-        ACODE = std_txt(p_acode), MONTH = std_int(p_month), CASH_FLAG = std_txt(p_cashflag),
-        COMPLETE_FLAG = std_txt(p_completeflag), COMPLETE_DATE = std_date(p_completedate),
+        YEAR = param_int(p_year), INVDATE = param_date(p_invdate), INVNO = param_txt(p_invno),
+        VCODE = param_txt(p_vcode), PNAME = param_txt(p_pname), PSIZE = param_txt(p_psize),
+        PQTY = param_num(p_pqty), REMAIN_QTY = param_num(p_remainqty), BAMT = param_num(p_bamt),
+        PERCENT = param_num(p_percent), PPRC = param_num(p_pprc), PAYOUT_FLAG = param_txt(p_payoutflag),
+        GCODE = param_txt(p_gcode), PUNIT = param_txt(p_punit), PCODE = param_txt(p_pcode),
+        ACODE = param_txt(p_acode), MONTH = param_int(p_month), CASH_FLAG = param_txt(p_cashflag),
+        COMPLETE_FLAG = param_txt(p_completeflag), COMPLETE_DATE = param_date(p_completedate),
         USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
     WHERE R.NEW_YEAR = v_newyear AND R.REFNO = trim(p_refno) AND R.ITEM = trim(p_item);
     IF NOT FOUND THEN
@@ -905,12 +885,12 @@ BEGIN
                                         PSIZE, PQTY, REMAIN_QTY, BAMT, PERCENT, PPRC, PAYOUT_FLAG,
                                         GCODE, PUNIT, PCODE, ACODE, MONTH, CASH_FLAG, COMPLETE_FLAG,
                                         COMPLETE_DATE, USER_ID, UPDATE_DATE)
-        VALUES (v_newyear, std_int(p_year), trim(p_refno), trim(p_item), std_date(p_invdate),
-                std_txt(p_invno), std_txt(p_vcode), std_txt(p_pname), std_txt(p_psize),
-                std_num(p_pqty), std_num(p_remainqty), std_num(p_bamt), std_num(p_percent),
-                std_num(p_pprc), std_txt(p_payoutflag), std_txt(p_gcode), std_txt(p_punit),
-                std_txt(p_pcode), std_txt(p_acode), std_int(p_month), std_txt(p_cashflag),
-                std_txt(p_completeflag), std_date(p_completedate), p_user_id, localtimestamp(0));
+        VALUES (v_newyear, param_int(p_year), trim(p_refno), trim(p_item), param_date(p_invdate),
+                param_txt(p_invno), param_txt(p_vcode), param_txt(p_pname), param_txt(p_psize),
+                param_num(p_pqty), param_num(p_remainqty), param_num(p_bamt), param_num(p_percent),
+                param_num(p_pprc), param_txt(p_payoutflag), param_txt(p_gcode), param_txt(p_punit),
+                param_txt(p_pcode), param_txt(p_acode), param_int(p_month), param_txt(p_cashflag),
+                param_txt(p_completeflag), param_date(p_completedate), p_user_id, localtimestamp(0));
     END IF;
 END
 $$;
@@ -924,7 +904,7 @@ CREATE OR REPLACE FUNCTION std14_proc002(
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_RECEIVE_SPECIAL R SET CANCEL_FLAG = '*', USER_ID = std14_proc002.p_user_id,
                                     UPDATE_DATE = localtimestamp(0)
-    WHERE R.NEW_YEAR = std_int(std14_proc002.p_newyear) AND R.REFNO = trim(std14_proc002.refno)
+    WHERE R.NEW_YEAR = param_int(std14_proc002.p_newyear) AND R.REFNO = trim(std14_proc002.refno)
       AND R.ITEM = trim(std14_proc002.item);
 $$;
 
@@ -937,6 +917,6 @@ CREATE OR REPLACE FUNCTION std14_proc003(
 RETURNS void LANGUAGE sql AS $$
     UPDATE PS_RECEIVE_SPECIAL R SET CANCEL_FLAG = NULL, USER_ID = std14_proc003.p_user_id,
                                     UPDATE_DATE = localtimestamp(0)
-    WHERE R.NEW_YEAR = std_int(std14_proc003.p_newyear) AND R.REFNO = trim(std14_proc003.refno)
+    WHERE R.NEW_YEAR = param_int(std14_proc003.p_newyear) AND R.REFNO = trim(std14_proc003.refno)
       AND R.ITEM = trim(std14_proc003.item);
 $$;

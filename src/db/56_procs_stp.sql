@@ -24,24 +24,8 @@
 ------------------------------------------------------------------------------------------------
 -- Conversions of the text the forms send.
 
-CREATE FUNCTION stp56_text(p text) RETURNS varchar LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(trim(p), '');
-$$;
-
-CREATE FUNCTION stp56_num(p text) RETURNS numeric LANGUAGE sql IMMUTABLE AS $$
-    SELECT nullif(replace(trim(p), ',', ''), '')::numeric;
-$$;
-
 CREATE FUNCTION stp56_int(p text) RETURNS integer LANGUAGE sql IMMUTABLE AS $$
-    SELECT round(stp56_num(p))::integer;
-$$;
-
-CREATE FUNCTION stp56_date(p text) RETURNS timestamp LANGUAGE sql STABLE AS $$
-    SELECT nullif(trim(p), '')::timestamp;
-$$;
-
-CREATE FUNCTION stp56_time() RETURNS varchar LANGUAGE sql STABLE AS $$
-    SELECT to_char(localtimestamp, 'HH24:MI:SS');
+    SELECT round(param_num(p))::integer;
 $$;
 
 -- The order of a receipt line's ITEM: '1'..'9', then 'A' for the tenth (STP01's numbering), then
@@ -54,7 +38,7 @@ $$;
 CREATE FUNCTION stp56_next_withdraw_no(p_year integer, p_date timestamp, p_type text)
 RETURNS varchar LANGUAGE plpgsql AS $$
 DECLARE
-    v_pre text := to_char(p_date, 'MMDD') || coalesce(stp56_text(p_type), '0');
+    v_pre text := to_char(p_date, 'MMDD') || coalesce(param_txt(p_type), '0');
     v_last integer;
 BEGIN
     IF p_year IS NULL OR p_date IS NULL THEN
@@ -110,7 +94,7 @@ $$;
 CREATE FUNCTION stp56_request_receive(p_ip_no text, p_item text, p_qty numeric) RETURNS void
 LANGUAGE sql AS $$
     UPDATE PS_REQUEST SET RCV_QTY = coalesce(RCV_QTY, 0) + p_qty
-     WHERE IP_NO = stp56_text(p_ip_no) AND ITEM = stp56_int(p_item) AND coalesce(p_qty, 0) <> 0;
+     WHERE IP_NO = param_txt(p_ip_no) AND ITEM = stp56_int(p_item) AND coalesce(p_qty, 0) <> 0;
 $$;
 
 -- Closes a personal item's open withdrawal (tracking row) as returned: STATUS RETURN, DAMAGE or
@@ -122,8 +106,8 @@ DECLARE
     v_count integer;
 BEGIN
     UPDATE PS_WITHDRAW_TRACKING T
-       SET STATUS = CASE WHEN stp56_text(p_damage_flag) = '*' THEN 'DAMAGE'
-                         WHEN stp56_text(p_loss_flag) = '*' THEN 'LOSS' ELSE 'RETURN' END,
+       SET STATUS = CASE WHEN param_txt(p_damage_flag) = '*' THEN 'DAMAGE'
+                         WHEN param_txt(p_loss_flag) = '*' THEN 'LOSS' ELSE 'RETURN' END,
            RETURN_DATE = coalesce(p_return_date, localtimestamp(0)),
            RETURN_NO = stp56_next_return_no(p_return_date),
            USER_ID = p_user_id, UPDATE_TIME = localtimestamp
@@ -178,10 +162,10 @@ CREATE FUNCTION stp01_save(p_year text DEFAULT NULL, p_refno text DEFAULT NULL,
 LANGUAGE plpgsql AS $$
 DECLARE
     v_year integer := stp56_int(p_year);
-    v_refno varchar := stp56_text(p_refno);
-    v_item varchar := stp56_text(p_item);
-    v_pqty numeric := coalesce(stp56_num(p_pqty), 0);
-    v_ip_no varchar := stp56_text(p_ip_no);
+    v_refno varchar := param_txt(p_refno);
+    v_item varchar := param_txt(p_item);
+    v_pqty numeric := coalesce(param_num(p_pqty), 0);
+    v_ip_no varchar := param_txt(p_ip_no);
     v_ip_item integer := stp56_int(p_order_item);
     v_old PS_RECEIVE%ROWTYPE;
 BEGIN
@@ -201,15 +185,15 @@ BEGIN
     IF v_old.RECORD_NUMBER IS NOT NULL THEN
         PERFORM stp56_request_receive(v_old.IP_NO, v_old.IP_ITEM::text, -coalesce(v_old.PQTY, 0));
         UPDATE PS_RECEIVE
-           SET ITEM = v_item, MONTH = stp56_int(p_month), INVDATE = stp56_date(p_invdate),
-               INVNO = stp56_text(p_invno), VCODE = stp56_text(p_vcode), PNAME = p_pname,
-               PSIZE = p_psize, PQTY = v_pqty, BAMT = stp56_num(p_bamt),
-               PERCENT = stp56_num(p_percent), GCODE = stp56_text(p_gcode), PUNIT = p_punit,
-               ORDERNO = stp56_text(p_orderno), IP_NO = v_ip_no, IP_ITEM = v_ip_item,
-               CASH_FLAG = stp56_text(p_cash_flag), PAMT = stp56_num(p_pamt),
-               PPRC = stp56_num(p_pprc), REMAIN_QTY = stp56_num(p_remain_qty),
-               STAMP_NO = stp56_text(p_stamp_no), TRANS_NO = stp56_text(p_trans_no),
-               PCODE = stp56_text(p_pcode), SERIAL = stp56_text(p_serial),
+           SET ITEM = v_item, MONTH = stp56_int(p_month), INVDATE = param_date(p_invdate),
+               INVNO = param_txt(p_invno), VCODE = param_txt(p_vcode), PNAME = p_pname,
+               PSIZE = p_psize, PQTY = v_pqty, BAMT = param_num(p_bamt),
+               PERCENT = param_num(p_percent), GCODE = param_txt(p_gcode), PUNIT = p_punit,
+               ORDERNO = param_txt(p_orderno), IP_NO = v_ip_no, IP_ITEM = v_ip_item,
+               CASH_FLAG = param_txt(p_cash_flag), PAMT = param_num(p_pamt),
+               PPRC = param_num(p_pprc), REMAIN_QTY = param_num(p_remain_qty),
+               STAMP_NO = param_txt(p_stamp_no), TRANS_NO = param_txt(p_trans_no),
+               PCODE = param_txt(p_pcode), SERIAL = param_txt(p_serial),
                USER_ID = p_user_id, UPDATE_DATE = localtimestamp
          WHERE RECORD_NUMBER = v_old.RECORD_NUMBER;
     ELSE
@@ -217,13 +201,13 @@ BEGIN
                                 BAMT, PERCENT, GCODE, PUNIT, ORDERNO, IP_NO, IP_ITEM, CASH_FLAG,
                                 PAMT, PPRC, REMAIN_QTY, STAMP_NO, TRANS_NO, PCODE, SERIAL, USER_ID,
                                 UPDATE_DATE)
-        VALUES (v_year, stp56_int(p_month), v_refno, v_item, stp56_date(p_invdate),
-                stp56_text(p_invno), stp56_text(p_vcode), p_pname, p_psize, v_pqty,
-                stp56_num(p_bamt), stp56_num(p_percent), stp56_text(p_gcode), p_punit,
-                stp56_text(p_orderno), v_ip_no, v_ip_item, stp56_text(p_cash_flag),
-                stp56_num(p_pamt), stp56_num(p_pprc), coalesce(stp56_num(p_remain_qty), v_pqty),
-                stp56_text(p_stamp_no), stp56_text(p_trans_no), stp56_text(p_pcode),
-                stp56_text(p_serial), p_user_id, localtimestamp);
+        VALUES (v_year, stp56_int(p_month), v_refno, v_item, param_date(p_invdate),
+                param_txt(p_invno), param_txt(p_vcode), p_pname, p_psize, v_pqty,
+                param_num(p_bamt), param_num(p_percent), param_txt(p_gcode), p_punit,
+                param_txt(p_orderno), v_ip_no, v_ip_item, param_txt(p_cash_flag),
+                param_num(p_pamt), param_num(p_pprc), coalesce(param_num(p_remain_qty), v_pqty),
+                param_txt(p_stamp_no), param_txt(p_trans_no), param_txt(p_pcode),
+                param_txt(p_serial), p_user_id, localtimestamp);
     END IF;
     PERFORM stp56_request_receive(v_ip_no, v_ip_item::text, v_pqty);
     out_ref_no := v_refno;
@@ -240,7 +224,7 @@ DECLARE
     v_old PS_RECEIVE%ROWTYPE;
 BEGIN
     SELECT * INTO v_old FROM PS_RECEIVE
-     WHERE YEAR = stp56_int(p_year) AND REFNO = stp56_text(p_refno) AND ITEM = stp56_text(p_item);
+     WHERE YEAR = stp56_int(p_year) AND REFNO = param_txt(p_refno) AND ITEM = param_txt(p_item);
     IF NOT FOUND THEN
         RETURN;
     END IF;
@@ -259,10 +243,10 @@ CREATE FUNCTION stp02_proc001(p_year integer DEFAULT NULL, p_refno text DEFAULT 
     p_item text DEFAULT NULL, p_pcode text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_pcode varchar := stp56_text(p_pcode);
+    v_pcode varchar := param_txt(p_pcode);
 BEGIN
     IF EXISTS (SELECT 1 FROM PS_RECEIVE
-               WHERE YEAR = p_year AND REFNO = stp56_text(p_refno) AND ITEM = stp56_text(p_item)
+               WHERE YEAR = p_year AND REFNO = param_txt(p_refno) AND ITEM = param_txt(p_item)
                  AND COMPLETE_FLAG = '*' AND PCODE IS DISTINCT FROM v_pcode) THEN
         RAISE EXCEPTION 'Receipt % item % is already in stock; its product code cannot change', p_refno, p_item;
     END IF;
@@ -270,7 +254,7 @@ BEGIN
        SET PCODE = v_pcode,
            ACODE = (SELECT P.ACODE FROM PS_PRODUCT_CODE P WHERE P.PCODE = v_pcode),
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
-     WHERE R.YEAR = p_year AND R.REFNO = stp56_text(p_refno) AND R.ITEM = stp56_text(p_item)
+     WHERE R.YEAR = p_year AND R.REFNO = param_txt(p_refno) AND R.ITEM = param_txt(p_item)
        AND R.COMPLETE_FLAG IS DISTINCT FROM '*';
 END
 $$;
@@ -289,7 +273,7 @@ $$;
 CREATE FUNCTION stp03_exec_1(p_process_date text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_date timestamp := date_trunc('day', stp56_date(p_process_date));
+    v_date timestamp := date_trunc('day', param_date(p_process_date));
     v_today timestamp := current_date::timestamp;
 BEGIN
     IF v_date IS NULL THEN
@@ -332,11 +316,11 @@ CREATE FUNCTION stp06_save(p_issue_date text DEFAULT NULL, p_employee text DEFAU
 LANGUAGE plpgsql AS $$
 DECLARE
     v_year integer := p_year::integer;
-    v_date timestamp := stp56_date(p_issue_date);
-    v_type varchar := coalesce(stp56_text(p_issue_type), '3');
-    v_refno varchar := stp56_text(p_refno);
-    v_pcode varchar := stp56_text(p_pcode);
-    v_qty numeric := coalesce(stp56_num(p_issue_qty), 0);
+    v_date timestamp := param_date(p_issue_date);
+    v_type varchar := coalesce(param_txt(p_issue_type), '3');
+    v_refno varchar := param_txt(p_refno);
+    v_pcode varchar := param_txt(p_pcode);
+    v_qty numeric := coalesce(param_num(p_issue_qty), 0);
     v_old PS_WITHDRAW%ROWTYPE;
 BEGIN
     IF v_year IS NULL OR v_date IS NULL OR v_pcode IS NULL THEN
@@ -351,14 +335,14 @@ BEGIN
         PERFORM stp56_stock_take(v_old.PCODE, v_old.YEAR, -coalesce(v_old.ISSUE_QTY, 0), p_user_id);
         UPDATE PS_WITHDRAW
            SET ITEM = stp56_int(p_item), ISSUE_DATE = v_date, MONTH = p_month::integer,
-               PCODE = v_pcode, ISSUE_QTY = v_qty, OBJECT_PRC = stp56_num(p_object_prc),
-               ISSUE_ACODE = stp56_text(p_acode), EMPLOYEE = stp56_text(p_employee),
-               GCODE = stp56_text(p_gcode), MCCODE = stp56_text(p_mccode),
-               STF_TYPE = stp56_text(p_stf_type), JOB_NO = stp56_text(p_job_no),
-               SEC_FLAG = stp56_text(p_sec_flag), SUBMAKER_FLAG = stp56_text(p_submaker_flag),
-               ISSUE_TYPE = v_type, REFNO2 = stp56_text(p_refno2),
-               REALDATE = stp56_date(p_realdate), USER_ID = p_user_id,
-               UPDATE_DATE = localtimestamp, UPDATE_TIME = stp56_time()
+               PCODE = v_pcode, ISSUE_QTY = v_qty, OBJECT_PRC = param_num(p_object_prc),
+               ISSUE_ACODE = param_txt(p_acode), EMPLOYEE = param_txt(p_employee),
+               GCODE = param_txt(p_gcode), MCCODE = param_txt(p_mccode),
+               STF_TYPE = param_txt(p_stf_type), JOB_NO = param_txt(p_job_no),
+               SEC_FLAG = param_txt(p_sec_flag), SUBMAKER_FLAG = param_txt(p_submaker_flag),
+               ISSUE_TYPE = v_type, REFNO2 = param_txt(p_refno2),
+               REALDATE = param_date(p_realdate), USER_ID = p_user_id,
+               UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
          WHERE RECORD_NUMBER = v_old.RECORD_NUMBER;
     ELSE
         INSERT INTO PS_WITHDRAW (REFNO, YEAR, MONTH, ITEM, ISSUE_DATE, PCODE, ISSUE_QTY, OBJECT_PRC,
@@ -366,10 +350,10 @@ BEGIN
                                  SUBMAKER_FLAG, ISSUE_TYPE, REFNO2, REALDATE, USER_ID, UPDATE_DATE,
                                  UPDATE_TIME)
         VALUES (v_refno, v_year, p_month::integer, stp56_int(p_item), v_date, v_pcode, v_qty,
-                stp56_num(p_object_prc), stp56_text(p_acode), stp56_text(p_employee),
-                stp56_text(p_gcode), stp56_text(p_mccode), stp56_text(p_stf_type),
-                stp56_text(p_job_no), stp56_text(p_sec_flag), stp56_text(p_submaker_flag), v_type,
-                stp56_text(p_refno2), stp56_date(p_realdate), p_user_id, localtimestamp, stp56_time());
+                param_num(p_object_prc), param_txt(p_acode), param_txt(p_employee),
+                param_txt(p_gcode), param_txt(p_mccode), param_txt(p_stf_type),
+                param_txt(p_job_no), param_txt(p_sec_flag), param_txt(p_submaker_flag), v_type,
+                param_txt(p_refno2), param_date(p_realdate), p_user_id, localtimestamp, time_of_day());
     END IF;
     PERFORM stp56_stock_take(v_pcode, v_year, v_qty, p_user_id);
     out_ref_no := v_refno;
@@ -384,8 +368,8 @@ DECLARE
     r record;
 BEGIN
     FOR r IN DELETE FROM PS_WITHDRAW
-              WHERE REFNO = stp56_text(p_refno) AND YEAR = p_year::integer
-                AND PCODE = stp56_text(p_pcode)
+              WHERE REFNO = param_txt(p_refno) AND YEAR = p_year::integer
+                AND PCODE = param_txt(p_pcode)
              RETURNING PCODE, YEAR, ISSUE_QTY LOOP
         PERFORM stp56_stock_take(r.PCODE, r.YEAR, -coalesce(r.ISSUE_QTY, 0), p_user_id);
     END LOOP;
@@ -406,12 +390,12 @@ CREATE FUNCTION stp07_withdraw(INOUT p_refno text DEFAULT NULL, p_issue_no text 
     p_serial_no text DEFAULT NULL, p_user_id text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_object varchar := stp56_text(p_object_no);
+    v_object varchar := param_txt(p_object_no);
     v_year integer := stp56_int(p_year);
-    v_date timestamp := coalesce(stp56_date(p_issue_date), current_date::timestamp);
+    v_date timestamp := coalesce(param_date(p_issue_date), current_date::timestamp);
     v_stuff PS_PERSON_STUFF%ROWTYPE;
 BEGIN
-    IF v_object IS NULL OR stp56_text(p_employee) IS NULL OR v_year IS NULL THEN
+    IF v_object IS NULL OR param_txt(p_employee) IS NULL OR v_year IS NULL THEN
         RAISE EXCEPTION 'STP07_WITHDRAW: OBJECT_NO, EMPLOYEE and YEAR are required';
     END IF;
     SELECT * INTO v_stuff FROM PS_PERSON_STUFF WHERE OBJECT_NO = v_object FOR UPDATE;
@@ -426,22 +410,22 @@ BEGIN
     INSERT INTO PS_WITHDRAW (REFNO, YEAR, MONTH, ITEM, ISSUE_DATE, ISSUE_NO, PCODE, OBJECT_NO,
                              EMPLOYEE, GCODE, ISSUE_QTY, OBJECT_PRC, SEC_FLAG, ISSUE_ACODE,
                              ISSUE_TYPE, REALDATE, USER_ID, UPDATE_DATE, UPDATE_TIME)
-    VALUES (p_refno, v_year, stp56_int(p_month), 1, v_date, stp56_text(p_issue_no),
-            coalesce(stp56_text(p_pcode), v_stuff.PCODE), v_object, stp56_text(p_employee),
-            stp56_text(p_gcode), 1, stp56_num(p_object_prc), stp56_text(p_sec_flag),
-            stp56_text(p_acode), '4', stp56_date(p_realdate), p_user_id, localtimestamp, stp56_time());
+    VALUES (p_refno, v_year, stp56_int(p_month), 1, v_date, param_txt(p_issue_no),
+            coalesce(param_txt(p_pcode), v_stuff.PCODE), v_object, param_txt(p_employee),
+            param_txt(p_gcode), 1, param_num(p_object_prc), param_txt(p_sec_flag),
+            param_txt(p_acode), '4', param_date(p_realdate), p_user_id, localtimestamp, time_of_day());
     INSERT INTO PS_WITHDRAW_TRACKING (REFNO, YEAR, EMP_CODE, STATUS, WITHDRAW_DATE, PCODE,
                                       OBJECT_NO, ISSUE_NO, ISSUE_ACODE, SEC_FLAG, CURRENT_PRC,
                                       USER_ID, UPDATE_TIME)
-    VALUES (p_refno, v_year, stp56_text(p_employee), 'WITHDRAW', v_date,
-            coalesce(stp56_text(p_pcode), v_stuff.PCODE), v_object, stp56_text(p_issue_no),
-            stp56_text(p_acode), stp56_text(p_sec_flag), stp56_num(p_object_prc), p_user_id,
+    VALUES (p_refno, v_year, param_txt(p_employee), 'WITHDRAW', v_date,
+            coalesce(param_txt(p_pcode), v_stuff.PCODE), v_object, param_txt(p_issue_no),
+            param_txt(p_acode), param_txt(p_sec_flag), param_num(p_object_prc), p_user_id,
             localtimestamp);
     UPDATE PS_PERSON_STUFF
-       SET EMPLOYEE = stp56_text(p_employee), GCODE = stp56_text(p_gcode),
-           ISSUE_NO = stp56_text(p_issue_no), ISSUE_DATE = v_date,
-           SEC_FLAG = stp56_text(p_sec_flag), REMARK = stp56_text(p_remark),
-           SERIAL_NO = stp56_text(p_serial_no), RETURN_DATE = NULL, RETURN_BY = NULL,
+       SET EMPLOYEE = param_txt(p_employee), GCODE = param_txt(p_gcode),
+           ISSUE_NO = param_txt(p_issue_no), ISSUE_DATE = v_date,
+           SEC_FLAG = param_txt(p_sec_flag), REMARK = param_txt(p_remark),
+           SERIAL_NO = param_txt(p_serial_no), RETURN_DATE = NULL, RETURN_BY = NULL,
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE OBJECT_NO = v_object;
 END
@@ -456,18 +440,18 @@ CREATE FUNCTION stp07_return(p_refno text DEFAULT NULL, p_year text DEFAULT NULL
     p_return_date text DEFAULT NULL, p_remark text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_object varchar := stp56_text(p_object_no);
-    v_date timestamp := coalesce(stp56_date(p_return_date), current_date::timestamp);
+    v_object varchar := param_txt(p_object_no);
+    v_date timestamp := coalesce(param_date(p_return_date), current_date::timestamp);
 BEGIN
-    IF stp56_close_tracking(v_object, stp56_text(p_refno), stp56_int(p_year), p_damage_flag,
+    IF stp56_close_tracking(v_object, param_txt(p_refno), stp56_int(p_year), p_damage_flag,
                             p_loss_flag, v_date, p_user_id) = 0 THEN
         RAISE EXCEPTION 'Withdrawal % of item % is not open', p_refno, v_object;
     END IF;
     UPDATE PS_PERSON_STUFF
        SET GCODE = '1300', EMPLOYEE = NULL,
-           DAMAGE_FLAG = stp56_text(p_damage_flag), LOSS_FLAG = stp56_text(p_loss_flag),
-           RETURN_DATE = v_date, RETURN_BY = stp56_text(p_employee),
-           REMARK = coalesce(stp56_text(p_remark), REMARK),
+           DAMAGE_FLAG = param_txt(p_damage_flag), LOSS_FLAG = param_txt(p_loss_flag),
+           RETURN_DATE = v_date, RETURN_BY = param_txt(p_employee),
+           REMARK = coalesce(param_txt(p_remark), REMARK),
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE OBJECT_NO = v_object;
 END
@@ -479,8 +463,8 @@ CREATE FUNCTION stp07_cancel_withdraw(p_refno text DEFAULT NULL, p_year text DEF
     p_object_no text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_object varchar := stp56_text(p_object_no);
-    v_refno varchar := stp56_text(p_refno);
+    v_object varchar := param_txt(p_object_no);
+    v_refno varchar := param_txt(p_refno);
     v_year integer := stp56_int(p_year);
 BEGIN
     UPDATE PS_WITHDRAW_TRACKING
@@ -510,8 +494,8 @@ CREATE FUNCTION stp08s_proc001(p_object_no text DEFAULT NULL, p_issue_no text DE
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_object varchar := stp56_text(p_object_no);
-    v_date timestamp := coalesce(stp56_date(p_return_date), current_date::timestamp);
+    v_object varchar := param_txt(p_object_no);
+    v_date timestamp := coalesce(param_date(p_return_date), current_date::timestamp);
     v_stuff PS_PERSON_STUFF%ROWTYPE;
 BEGIN
     SELECT * INTO v_stuff FROM PS_PERSON_STUFF WHERE OBJECT_NO = v_object FOR UPDATE;
@@ -523,9 +507,9 @@ BEGIN
     PERFORM stp56_close_tracking(v_object, NULL, NULL, p_damage_flag, p_loss_flag, v_date, p_user_id);
     UPDATE PS_PERSON_STUFF
        SET GCODE = '1300', EMPLOYEE = NULL,
-           DAMAGE_FLAG = stp56_text(p_damage_flag), LOSS_FLAG = stp56_text(p_loss_flag),
-           RETURN_DATE = v_date, RETURN_BY = coalesce(stp56_text(p_employee), v_stuff.EMPLOYEE),
-           REMARK = stp56_text(p_remark), SERIAL_NO = stp56_text(p_serial_no),
+           DAMAGE_FLAG = param_txt(p_damage_flag), LOSS_FLAG = param_txt(p_loss_flag),
+           RETURN_DATE = v_date, RETURN_BY = coalesce(param_txt(p_employee), v_stuff.EMPLOYEE),
+           REMARK = param_txt(p_remark), SERIAL_NO = param_txt(p_serial_no),
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE OBJECT_NO = v_object;
 END
@@ -542,16 +526,16 @@ CREATE FUNCTION stp08s_proc002(p_object_no text DEFAULT NULL, p_issue_no text DE
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_object varchar := stp56_text(p_object_no);
+    v_object varchar := param_txt(p_object_no);
 BEGIN
     UPDATE PS_PERSON_STUFF
-       SET EMPLOYEE = coalesce(stp56_text(p_employee), RETURN_BY),
-           GCODE = coalesce(stp56_text(p_gcode), GCODE),
-           ISSUE_NO = stp56_text(p_issue_no), SEC_FLAG = stp56_text(p_sec_flag),
-           CURRENT_PRC = coalesce(stp56_num(p_current_prc), CURRENT_PRC),
-           DAMAGE_FLAG = stp56_text(p_damage_flag), LOSS_FLAG = stp56_text(p_loss_flag),
-           RETURN_DATE = stp56_date(p_return_date), RETURN_BY = NULL,
-           REMARK = stp56_text(p_remark), SERIAL_NO = stp56_text(p_serial_no),
+       SET EMPLOYEE = coalesce(param_txt(p_employee), RETURN_BY),
+           GCODE = coalesce(param_txt(p_gcode), GCODE),
+           ISSUE_NO = param_txt(p_issue_no), SEC_FLAG = param_txt(p_sec_flag),
+           CURRENT_PRC = coalesce(param_num(p_current_prc), CURRENT_PRC),
+           DAMAGE_FLAG = param_txt(p_damage_flag), LOSS_FLAG = param_txt(p_loss_flag),
+           RETURN_DATE = param_date(p_return_date), RETURN_BY = NULL,
+           REMARK = param_txt(p_remark), SERIAL_NO = param_txt(p_serial_no),
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE OBJECT_NO = v_object;
     IF NOT FOUND THEN
@@ -578,12 +562,12 @@ CREATE FUNCTION stp11_proc001(p_pcode text DEFAULT NULL, p_stockqty text DEFAULT
     p_year text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_qty numeric := coalesce(stp56_num(p_stockqty), 0);
+    v_qty numeric := coalesce(param_num(p_stockqty), 0);
 BEGIN
     UPDATE PS_STOCK_REMAIN
        SET STOCK_QTY = v_qty, JAN_QTY = v_qty, JAN_PRC = coalesce(JAN_PRC, AVR_PRC),
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
-     WHERE PCODE = stp56_text(p_pcode) AND YEAR = stp56_int(p_year);
+     WHERE PCODE = param_txt(p_pcode) AND YEAR = stp56_int(p_year);
     IF NOT FOUND THEN
         RAISE EXCEPTION 'Product % has no stock record for %', p_pcode, p_year;
     END IF;
@@ -600,10 +584,10 @@ CREATE FUNCTION stp11_1_proc001(p_pcode text DEFAULT NULL, p_old_st_qty text DEF
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_pcode varchar := stp56_text(p_pcode);
+    v_pcode varchar := param_txt(p_pcode);
     v_year integer := stp56_int(p_year);
-    v_qty numeric := coalesce(stp56_num(p_st_qty), 0);
-    v_date timestamp := date_trunc('day', stp56_date(p_sdate));
+    v_qty numeric := coalesce(param_num(p_st_qty), 0);
+    v_date timestamp := date_trunc('day', param_date(p_sdate));
     v_month integer;
     v_col text;
 BEGIN
@@ -619,7 +603,7 @@ BEGIN
      WHERE PCODE = v_pcode AND YEAR = v_year AND ST_DATE = v_date;
     IF NOT FOUND THEN
         INSERT INTO PS_STOCK_HISTORY (PCODE, YEAR, ST_DATE, OLD_QTY, ST_QTY)
-        VALUES (v_pcode, v_year, v_date, stp56_num(p_old_st_qty), v_qty);
+        VALUES (v_pcode, v_year, v_date, param_num(p_old_st_qty), v_qty);
     END IF;
     IF coalesce(upper(trim(p_monthbf)), 'N') NOT IN ('N', '') THEN
         v_month := stp56_int(p_monthbf);
@@ -629,7 +613,7 @@ BEGIN
         v_col := (ARRAY['jan','feb','mar','apr','may','jun','jul','aug','sep','oct','nov','dec'])[v_month];
         EXECUTE format('UPDATE PS_STOCK_REMAIN SET %I = $1, %I = $2, USER_ID2 = $3, UPDATE_DATE2 = localtimestamp '
                        'WHERE PCODE = $4 AND YEAR = $5', v_col || '_qty', v_col || '_prc')
-          USING v_qty, stp56_num(p_pprc), p_user_id, v_pcode,
+          USING v_qty, param_num(p_pprc), p_user_id, v_pcode,
                 coalesce(nullif(stp56_int(nullif(upper(trim(p_yearbf)), 'N')), 0), v_year);
     END IF;
 END
@@ -643,8 +627,8 @@ CREATE FUNCTION stp13_proc001(p_begincode text DEFAULT NULL, p_endcode text DEFA
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_from varchar := nullif(stp56_text(p_begincode), '0');
-    v_to varchar := nullif(stp56_text(p_endcode), '0');
+    v_from varchar := nullif(param_txt(p_begincode), '0');
+    v_to varchar := nullif(param_txt(p_endcode), '0');
 BEGIN
     UPDATE PS_PERSON_STUFF S
        SET GCODE = E.GCODE, USER_ID = p_user_id, UPDATE_DATE = localtimestamp
@@ -668,9 +652,9 @@ CREATE FUNCTION stp16_gen_ip_no_sequence(p_wh_code text DEFAULT NULL, p_ip_date 
     INOUT out_seq text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_date timestamp := coalesce(stp56_date(p_ip_date), current_date::timestamp);
+    v_date timestamp := coalesce(param_date(p_ip_date), current_date::timestamp);
     v_pre text := right((extract(year FROM v_date)::integer + 543)::text, 2) || to_char(v_date, 'MMDD')
-                  || coalesce(stp56_text(p_wh_code), '');
+                  || coalesce(param_txt(p_wh_code), '');
     v_last integer;
 BEGIN
     PERFORM pg_advisory_xact_lock(hashtext('STP16_GEN_IP_NO_SEQUENCE'));
@@ -689,8 +673,8 @@ CREATE FUNCTION stp16_gen_po_no_sequence(p_dep_code text DEFAULT NULL, p_ip_date
     INOUT out_seq text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_date timestamp := coalesce(stp56_date(p_ip_date), current_date::timestamp);
-    v_pre text := coalesce(stp56_text(p_dep_code), '')
+    v_date timestamp := coalesce(param_date(p_ip_date), current_date::timestamp);
+    v_pre text := coalesce(param_txt(p_dep_code), '')
                   || right((extract(year FROM v_date)::integer + 543)::text, 2) || to_char(v_date, 'MM');
     v_last integer;
 BEGIN
@@ -719,7 +703,7 @@ CREATE FUNCTION stp16_save(p_action text DEFAULT NULL, p_ip_no text DEFAULT NULL
     p_cancel_order_flag text DEFAULT NULL, p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
-    v_ip_no varchar := stp56_text(p_ip_no);
+    v_ip_no varchar := param_txt(p_ip_no);
     v_item integer := stp56_int(p_item);
 BEGIN
     IF v_ip_no IS NULL OR v_item IS NULL THEN
@@ -727,17 +711,17 @@ BEGIN
     END IF;
     IF upper(trim(p_action)) = 'U' THEN
         UPDATE PS_REQUEST
-           SET ITEM = v_item, PO_REQ_NO = stp56_text(p_po_no), IP_DATE = stp56_date(p_ip_date),
-               DEL_DATE = stp56_date(p_del_date), WH_CODE = stp56_text(p_wh_code),
-               NO_A = stp56_text(p_wh_code), DEP_CODE = stp56_text(p_dep_code),
-               REMARK = stp56_text(p_remark), VCODE = stp56_text(p_vcode), MONTH = p_month,
-               YEAR = p_year, PCODE = stp56_text(p_pcode), PNAME = p_pname, PSIZE = p_psize,
-               STOCK_QTY = stp56_num(p_stock_qty), ORDER_QTY = stp56_num(p_order_qty),
-               ORDER_PACK_QTY = stp56_num(p_order_pack_qty), ORDER_UNIT = stp56_text(p_order_unit),
-               LAST_PRC = stp56_num(p_last_prc), LAST_DATE = stp56_date(p_last_date),
-               LAST_VCODE = stp56_text(p_last_vcode), REM = p_rem,
-               ORDER_FLAG = stp56_text(p_order_flag),
-               CANCEL_ORDER_FLAG = stp56_text(p_cancel_order_flag),
+           SET ITEM = v_item, PO_REQ_NO = param_txt(p_po_no), IP_DATE = param_date(p_ip_date),
+               DEL_DATE = param_date(p_del_date), WH_CODE = param_txt(p_wh_code),
+               NO_A = param_txt(p_wh_code), DEP_CODE = param_txt(p_dep_code),
+               REMARK = param_txt(p_remark), VCODE = param_txt(p_vcode), MONTH = p_month,
+               YEAR = p_year, PCODE = param_txt(p_pcode), PNAME = p_pname, PSIZE = p_psize,
+               STOCK_QTY = param_num(p_stock_qty), ORDER_QTY = param_num(p_order_qty),
+               ORDER_PACK_QTY = param_num(p_order_pack_qty), ORDER_UNIT = param_txt(p_order_unit),
+               LAST_PRC = param_num(p_last_prc), LAST_DATE = param_date(p_last_date),
+               LAST_VCODE = param_txt(p_last_vcode), REM = p_rem,
+               ORDER_FLAG = param_txt(p_order_flag),
+               CANCEL_ORDER_FLAG = param_txt(p_cancel_order_flag),
                USER_ID = p_user_id, UPDATE_DATE = localtimestamp
          WHERE IP_NO = v_ip_no AND ITEM = coalesce(stp56_int(p_old_item), v_item);
         IF FOUND THEN
@@ -748,13 +732,13 @@ BEGIN
                             REMARK, VCODE, MONTH, YEAR, PCODE, PNAME, PSIZE, STOCK_QTY, ORDER_QTY,
                             ORDER_PACK_QTY, ORDER_UNIT, LAST_PRC, LAST_DATE, LAST_VCODE, REM,
                             ORDER_FLAG, CANCEL_ORDER_FLAG, USER_ID, UPDATE_DATE)
-    VALUES (v_ip_no, v_item, stp56_text(p_po_no), stp56_date(p_ip_date), stp56_date(p_del_date),
-            stp56_text(p_wh_code), stp56_text(p_wh_code), stp56_text(p_dep_code),
-            stp56_text(p_remark), stp56_text(p_vcode), p_month, p_year, stp56_text(p_pcode),
-            p_pname, p_psize, stp56_num(p_stock_qty), stp56_num(p_order_qty),
-            stp56_num(p_order_pack_qty), stp56_text(p_order_unit), stp56_num(p_last_prc),
-            stp56_date(p_last_date), stp56_text(p_last_vcode), p_rem, stp56_text(p_order_flag),
-            stp56_text(p_cancel_order_flag), p_user_id, localtimestamp);
+    VALUES (v_ip_no, v_item, param_txt(p_po_no), param_date(p_ip_date), param_date(p_del_date),
+            param_txt(p_wh_code), param_txt(p_wh_code), param_txt(p_dep_code),
+            param_txt(p_remark), param_txt(p_vcode), p_month, p_year, param_txt(p_pcode),
+            p_pname, p_psize, param_num(p_stock_qty), param_num(p_order_qty),
+            param_num(p_order_pack_qty), param_txt(p_order_unit), param_num(p_last_prc),
+            param_date(p_last_date), param_txt(p_last_vcode), p_rem, param_txt(p_order_flag),
+            param_txt(p_cancel_order_flag), p_user_id, localtimestamp);
 END
 $$;
 
@@ -762,8 +746,8 @@ $$;
 CREATE FUNCTION stp16_delete(p_ip_no text DEFAULT NULL, p_item text DEFAULT NULL,
     p_user_id text DEFAULT NULL)
 RETURNS void LANGUAGE sql AS $$
-    DELETE FROM PS_REQUEST_ITEM WHERE IP_NO = stp56_text(p_ip_no) AND ITEM = stp56_int(p_item);
-    DELETE FROM PS_REQUEST WHERE IP_NO = stp56_text(p_ip_no) AND ITEM = stp56_int(p_item);
+    DELETE FROM PS_REQUEST_ITEM WHERE IP_NO = param_txt(p_ip_no) AND ITEM = stp56_int(p_item);
+    DELETE FROM PS_REQUEST WHERE IP_NO = param_txt(p_ip_no) AND ITEM = stp56_int(p_item);
 $$;
 
 ------------------------------------------------------------------------------------------------
@@ -826,7 +810,7 @@ CREATE FUNCTION stp04_gen_sequence(p_date integer DEFAULT NULL, p_month integer 
 LANGUAGE plpgsql AS $$
 BEGIN
     o_refno := stp56_next_withdraw_no(p_year, make_date(p_year, p_month, p_date)::timestamp,
-                                      coalesce(stp56_text(p_issue_type), '1'));
+                                      coalesce(param_txt(p_issue_type), '1'));
 END
 $$;
 
@@ -835,7 +819,7 @@ CREATE FUNCTION stp05_gen_sequence(p_date integer DEFAULT NULL, p_month integer 
 LANGUAGE plpgsql AS $$
 BEGIN
     o_refno := stp56_next_withdraw_no(p_year, make_date(p_year, p_month, p_date)::timestamp,
-                                      coalesce(stp56_text(p_issue_type), '2'));
+                                      coalesce(param_txt(p_issue_type), '2'));
 END
 $$;
 
@@ -844,7 +828,7 @@ CREATE FUNCTION stp07_gen_sequence(p_date integer DEFAULT NULL, p_month integer 
 LANGUAGE plpgsql AS $$
 BEGIN
     o_refno := stp56_next_withdraw_no(p_year, make_date(p_year, p_month, p_date)::timestamp,
-                                      coalesce(stp56_text(p_issue_type), '4'));
+                                      coalesce(param_txt(p_issue_type), '4'));
 END
 $$;
 
@@ -860,9 +844,9 @@ CREATE FUNCTION stp04_save(p_refno text DEFAULT NULL, p_issue_date text DEFAULT 
     p_user_id text DEFAULT NULL, INOUT out_ref_no text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_refno varchar := stp56_text(p_refno);
-    v_object varchar := stp56_text(p_object_no);
-    v_qty numeric := coalesce(stp56_num(p_issue_qty), 0);
+    v_refno varchar := param_txt(p_refno);
+    v_object varchar := param_txt(p_object_no);
+    v_qty numeric := coalesce(param_num(p_issue_qty), 0);
     v_old PS_WITHDRAW%ROWTYPE;
     r record;
 BEGIN
@@ -879,15 +863,15 @@ BEGIN
         RETURNING RECORD_NUMBER INTO v_old.RECORD_NUMBER;
     END IF;
     UPDATE PS_WITHDRAW
-       SET MONTH = p_month, ITEM = stp56_int(p_item), ISSUE_DATE = stp56_date(p_issue_date),
-           PCODE = stp56_text(p_pcode), OBJECT_NO = v_object, ISSUE_QTY = v_qty,
-           OBJECT_PRC = stp56_num(p_object_prc), ISSUE_ACODE = stp56_text(p_acode),
-           EMPLOYEE = stp56_text(p_employee), GCODE = stp56_text(p_gcode),
-           MCCODE = stp56_text(p_mccode), STF_TYPE = stp56_text(p_stf_type),
-           JOB_NO = stp56_text(p_job_no), SEC_FLAG = stp56_text(p_sec_flag),
-           SUBMAKER_FLAG = stp56_text(p_submaker_flag),
-           ISSUE_TYPE = coalesce(stp56_text(p_issue_type), '1'), USER_ID = p_user_id,
-           UPDATE_DATE = localtimestamp, UPDATE_TIME = stp56_time()
+       SET MONTH = p_month, ITEM = stp56_int(p_item), ISSUE_DATE = param_date(p_issue_date),
+           PCODE = param_txt(p_pcode), OBJECT_NO = v_object, ISSUE_QTY = v_qty,
+           OBJECT_PRC = param_num(p_object_prc), ISSUE_ACODE = param_txt(p_acode),
+           EMPLOYEE = param_txt(p_employee), GCODE = param_txt(p_gcode),
+           MCCODE = param_txt(p_mccode), STF_TYPE = param_txt(p_stf_type),
+           JOB_NO = param_txt(p_job_no), SEC_FLAG = param_txt(p_sec_flag),
+           SUBMAKER_FLAG = param_txt(p_submaker_flag),
+           ISSUE_TYPE = coalesce(param_txt(p_issue_type), '1'), USER_ID = p_user_id,
+           UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE RECORD_NUMBER = v_old.RECORD_NUMBER;
     r := stp56_receipt_of_type1(v_object);
     PERFORM stp56_receipt_take(r.r_year, r.r_refno, r.r_item, v_qty);
@@ -906,8 +890,8 @@ DECLARE
     r record;
 BEGIN
     FOR w IN DELETE FROM PS_WITHDRAW
-              WHERE REFNO = stp56_text(p_refno) AND YEAR = stp56_int(p_year)
-                AND OBJECT_NO = stp56_text(p_object_no)
+              WHERE REFNO = param_txt(p_refno) AND YEAR = stp56_int(p_year)
+                AND OBJECT_NO = param_txt(p_object_no)
              RETURNING OBJECT_NO, ISSUE_QTY LOOP
         r := stp56_receipt_of_type1(w.OBJECT_NO);
         PERFORM stp56_receipt_take(r.r_year, r.r_refno, r.r_item, -coalesce(w.ISSUE_QTY, 0));
@@ -928,10 +912,10 @@ CREATE FUNCTION stp05_save(p_refno text DEFAULT NULL, p_main_object_no text DEFA
     p_user_id text DEFAULT NULL, INOUT out_ref_no text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_refno varchar := stp56_text(p_refno);
-    v_object varchar := stp56_text(p_object_no);
-    v_date timestamp := stp56_date(p_issue_date);
-    v_sec varchar := stp56_text(coalesce(p_sec_flag, gsec));
+    v_refno varchar := param_txt(p_refno);
+    v_object varchar := param_txt(p_object_no);
+    v_date timestamp := param_date(p_issue_date);
+    v_sec varchar := param_txt(coalesce(p_sec_flag, gsec));
     v_rec integer;
     r record;
 BEGIN
@@ -943,26 +927,26 @@ BEGIN
        AND (RECORD_NUMBER = stp56_int(p_record_no) OR OBJECT_NO = v_object)
      ORDER BY (RECORD_NUMBER = stp56_int(p_record_no)) DESC LIMIT 1;
     IF v_rec IS NULL THEN
-        r := stp56_receipt_of_type2(coalesce(stp56_text(p_main_object_no), v_object));
+        r := stp56_receipt_of_type2(coalesce(param_txt(p_main_object_no), v_object));
         PERFORM stp56_receipt_take(r.r_year, r.r_refno, r.r_item, 1);
         INSERT INTO PS_WITHDRAW (REFNO, YEAR, ISSUE_TYPE, ISSUE_QTY, OBJECT_NO)
-        VALUES (v_refno, p_year, coalesce(stp56_text(p_issue_type), '2'), 1, v_object)
+        VALUES (v_refno, p_year, coalesce(param_txt(p_issue_type), '2'), 1, v_object)
         RETURNING RECORD_NUMBER INTO v_rec;
     END IF;
     UPDATE PS_WITHDRAW
        SET MONTH = p_month, ITEM = stp56_int(p_item), ISSUE_DATE = v_date,
-           ISSUE_NO = stp56_text(p_issue_no), PCODE = stp56_text(p_pcode), OBJECT_NO = v_object,
-           ISSUE_QTY = coalesce(stp56_num(p_issue_qty), 1), OBJECT_PRC = stp56_num(p_object_prc),
-           ISSUE_ACODE = stp56_text(p_acode), EMPLOYEE = stp56_text(p_employee),
-           GCODE = stp56_text(p_gcode), SEC_FLAG = v_sec, USER_ID = p_user_id,
-           UPDATE_DATE = localtimestamp, UPDATE_TIME = stp56_time()
+           ISSUE_NO = param_txt(p_issue_no), PCODE = param_txt(p_pcode), OBJECT_NO = v_object,
+           ISSUE_QTY = coalesce(param_num(p_issue_qty), 1), OBJECT_PRC = param_num(p_object_prc),
+           ISSUE_ACODE = param_txt(p_acode), EMPLOYEE = param_txt(p_employee),
+           GCODE = param_txt(p_gcode), SEC_FLAG = v_sec, USER_ID = p_user_id,
+           UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE RECORD_NUMBER = v_rec;
     INSERT INTO PS_PERSON_STUFF (OBJECT_NO, PCODE, OBJECT_NAME, OBJECT_SIZE, FIRST_PRC, CURRENT_PRC,
                                  OBJECT_DATE, EMPLOYEE, GCODE, ISSUE_NO, ISSUE_DATE, SEC_FLAG,
                                  USER_ID, UPDATE_DATE)
-    VALUES (v_object, stp56_text(p_pcode), p_object_name, p_object_size, stp56_num(p_object_prc),
-            stp56_num(p_object_prc), v_date, stp56_text(p_employee), stp56_text(p_gcode),
-            stp56_text(p_issue_no), v_date, v_sec, p_user_id, localtimestamp)
+    VALUES (v_object, param_txt(p_pcode), p_object_name, p_object_size, param_num(p_object_prc),
+            param_num(p_object_prc), v_date, param_txt(p_employee), param_txt(p_gcode),
+            param_txt(p_issue_no), v_date, v_sec, p_user_id, localtimestamp)
     ON CONFLICT (OBJECT_NO) DO UPDATE
        SET EMPLOYEE = excluded.EMPLOYEE, GCODE = excluded.GCODE, ISSUE_NO = excluded.ISSUE_NO,
            ISSUE_DATE = excluded.ISSUE_DATE, SEC_FLAG = excluded.SEC_FLAG,
@@ -981,7 +965,7 @@ DECLARE
     r record;
 BEGIN
     FOR w IN DELETE FROM PS_WITHDRAW
-              WHERE REFNO = stp56_text(p_refno) AND YEAR = p_year AND OBJECT_NO = stp56_text(p_object_no)
+              WHERE REFNO = param_txt(p_refno) AND YEAR = p_year AND OBJECT_NO = param_txt(p_object_no)
              RETURNING OBJECT_NO LOOP
         r := stp56_receipt_of_type2(w.OBJECT_NO);
         PERFORM stp56_receipt_take(r.r_year, r.r_refno, r.r_item, -1);
@@ -1003,9 +987,9 @@ CREATE FUNCTION stp07_save(p_refno text DEFAULT NULL, p_issue_no text DEFAULT NU
     INOUT out_ref_no text DEFAULT NULL)
 LANGUAGE plpgsql AS $$
 DECLARE
-    v_refno varchar := stp56_text(p_refno);
-    v_object varchar := stp56_text(p_object_no);
-    v_date timestamp := stp56_date(p_issue_date);
+    v_refno varchar := param_txt(p_refno);
+    v_object varchar := param_txt(p_object_no);
+    v_date timestamp := param_date(p_issue_date);
     v_old PS_WITHDRAW%ROWTYPE;
     v_stuff PS_PERSON_STUFF%ROWTYPE;
 BEGIN
@@ -1031,37 +1015,37 @@ BEGIN
     END IF;
     IF v_old.RECORD_NUMBER IS NULL THEN
         INSERT INTO PS_WITHDRAW (REFNO, YEAR, ISSUE_TYPE, OBJECT_NO)
-        VALUES (v_refno, p_year, coalesce(stp56_text(p_issue_type), '4'), v_object)
+        VALUES (v_refno, p_year, coalesce(param_txt(p_issue_type), '4'), v_object)
         RETURNING RECORD_NUMBER INTO v_old.RECORD_NUMBER;
     END IF;
     UPDATE PS_WITHDRAW
        SET MONTH = p_month, ITEM = coalesce(stp56_int(p_item), 1), ISSUE_DATE = v_date,
-           ISSUE_NO = stp56_text(p_issue_no), PCODE = stp56_text(p_pcode), OBJECT_NO = v_object,
-           ISSUE_QTY = coalesce(stp56_num(p_issue_qty), 1), OBJECT_PRC = stp56_num(p_object_prc),
-           ISSUE_ACODE = stp56_text(p_acode), EMPLOYEE = stp56_text(p_employee),
-           GCODE = stp56_text(p_gcode), SEC_FLAG = stp56_text(p_sec_flag),
-           SUBMAKER_FLAG = stp56_text(p_submaker_flag), USER_ID = p_user_id,
-           UPDATE_DATE = localtimestamp, UPDATE_TIME = stp56_time()
+           ISSUE_NO = param_txt(p_issue_no), PCODE = param_txt(p_pcode), OBJECT_NO = v_object,
+           ISSUE_QTY = coalesce(param_num(p_issue_qty), 1), OBJECT_PRC = param_num(p_object_prc),
+           ISSUE_ACODE = param_txt(p_acode), EMPLOYEE = param_txt(p_employee),
+           GCODE = param_txt(p_gcode), SEC_FLAG = param_txt(p_sec_flag),
+           SUBMAKER_FLAG = param_txt(p_submaker_flag), USER_ID = p_user_id,
+           UPDATE_DATE = localtimestamp, UPDATE_TIME = time_of_day()
      WHERE RECORD_NUMBER = v_old.RECORD_NUMBER;
     UPDATE PS_WITHDRAW_TRACKING
-       SET EMP_CODE = stp56_text(p_employee), WITHDRAW_DATE = v_date, PCODE = stp56_text(p_pcode),
-           ISSUE_NO = stp56_text(p_issue_no), ISSUE_ACODE = stp56_text(p_acode),
-           SEC_FLAG = stp56_text(p_sec_flag), CURRENT_PRC = stp56_num(p_object_prc),
+       SET EMP_CODE = param_txt(p_employee), WITHDRAW_DATE = v_date, PCODE = param_txt(p_pcode),
+           ISSUE_NO = param_txt(p_issue_no), ISSUE_ACODE = param_txt(p_acode),
+           SEC_FLAG = param_txt(p_sec_flag), CURRENT_PRC = param_num(p_object_prc),
            USER_ID = p_user_id, UPDATE_TIME = localtimestamp
      WHERE REFNO = v_refno AND YEAR = p_year AND OBJECT_NO = v_object AND STATUS = 'WITHDRAW';
     IF NOT FOUND THEN
         INSERT INTO PS_WITHDRAW_TRACKING (REFNO, YEAR, EMP_CODE, STATUS, WITHDRAW_DATE, PCODE,
                                           OBJECT_NO, ISSUE_NO, ISSUE_ACODE, SEC_FLAG, CURRENT_PRC,
                                           USER_ID, UPDATE_TIME)
-        VALUES (v_refno, p_year, stp56_text(p_employee), 'WITHDRAW', v_date, stp56_text(p_pcode),
-                v_object, stp56_text(p_issue_no), stp56_text(p_acode), stp56_text(p_sec_flag),
-                stp56_num(p_object_prc), p_user_id, localtimestamp);
+        VALUES (v_refno, p_year, param_txt(p_employee), 'WITHDRAW', v_date, param_txt(p_pcode),
+                v_object, param_txt(p_issue_no), param_txt(p_acode), param_txt(p_sec_flag),
+                param_num(p_object_prc), p_user_id, localtimestamp);
     END IF;
     UPDATE PS_PERSON_STUFF
-       SET EMPLOYEE = stp56_text(p_employee), GCODE = stp56_text(p_gcode),
-           ISSUE_NO = stp56_text(p_issue_no), ISSUE_DATE = v_date,
-           SEC_FLAG = stp56_text(p_sec_flag), REMARK = stp56_text(p_remark),
-           SERIAL_NO = stp56_text(p_serial_no), RETURN_DATE = NULL, RETURN_BY = NULL,
+       SET EMPLOYEE = param_txt(p_employee), GCODE = param_txt(p_gcode),
+           ISSUE_NO = param_txt(p_issue_no), ISSUE_DATE = v_date,
+           SEC_FLAG = param_txt(p_sec_flag), REMARK = param_txt(p_remark),
+           SERIAL_NO = param_txt(p_serial_no), RETURN_DATE = NULL, RETURN_BY = NULL,
            USER_ID = p_user_id, UPDATE_DATE = localtimestamp
      WHERE OBJECT_NO = v_object;
     out_ref_no := v_refno;
@@ -1076,8 +1060,8 @@ DECLARE
     w record;
 BEGIN
     FOR w IN DELETE FROM PS_WITHDRAW
-              WHERE REFNO = stp56_text(p_refno) AND YEAR = p_year::integer
-                AND OBJECT_NO = stp56_text(p_object_no)
+              WHERE REFNO = param_txt(p_refno) AND YEAR = p_year::integer
+                AND OBJECT_NO = param_txt(p_object_no)
              RETURNING OBJECT_NO, REFNO, YEAR LOOP
         PERFORM stp56_release_stuff(w.OBJECT_NO, w.REFNO, w.YEAR, p_user_id);
     END LOOP;
