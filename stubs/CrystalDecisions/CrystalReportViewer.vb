@@ -1,6 +1,6 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.Windows.Forms): a plain replacement written for this program.
 ' CrystalReportViewer renders no layout: it shows what the program gave the report it displays: the report's
-' name, each parameter with its value, the logon of its tables, and the rows of each data source in a grid.
+' name, each parameter with its value and the logon of its tables.
 Imports CrystalDecisions.CrystalReports.Engine
 Imports CrystalDecisions.Shared
 
@@ -14,19 +14,14 @@ Namespace CrystalDecisions.Windows.Forms
         Private ReadOnly toolStrip As New ToolStrip
         Private ReadOnly printButton As New ToolStripButton("Print")
         Private ReadOnly summary As New TextBox
-        Private ReadOnly dataPanel As New Panel
 
         Public Sub New()
             summary.Multiline = True
             summary.ReadOnly = True
             summary.ScrollBars = ScrollBars.Vertical
-            summary.Dock = DockStyle.Top
-            summary.Height = 120
-            dataPanel.Dock = DockStyle.Fill
-            dataPanel.AutoScroll = True
+            summary.Dock = DockStyle.Fill
             toolStrip.Items.Add(printButton)
             AddHandler printButton.Click, AddressOf PrintButton_Click
-            Controls.Add(dataPanel)
             Controls.Add(summary)
             Controls.Add(toolStrip)
         End Sub
@@ -86,9 +81,6 @@ Namespace CrystalDecisions.Windows.Forms
         End Sub
 
         Private Sub ShowReport()
-            While dataPanel.Controls.Count > 0
-                dataPanel.Controls(0).Dispose()
-            End While
             Dim report As ReportDocument = TryCast(_reportSource, ReportDocument)
             If report Is Nothing Then
                 summary.Text = ""
@@ -102,33 +94,7 @@ Namespace CrystalDecisions.Windows.Forms
                 Next
             End If
             summary.Text = Describe(report)
-            summary.Height = Math.Min(300, (summary.Lines.Length + 1) * summary.Font.Height + 8)
-            ' Added last-first, since each docks to the top below the ones before it.
-            For i As Integer = report.DataSources.Count - 1 To 0 Step -1
-                Dim source As Object = report.DataSources(i)
-                Dim grid As New DataGridView
-                grid.ReadOnly = True
-                grid.AllowUserToAddRows = False
-                grid.Dock = DockStyle.Top
-                grid.Height = 220
-                grid.DataSource = source
-                Dim caption As New Label
-                caption.Dock = DockStyle.Top
-                caption.AutoSize = False
-                caption.Height = 20
-                caption.Text = "Data: " & SourceName(source)
-                dataPanel.Controls.Add(grid)
-                dataPanel.Controls.Add(caption)
-            Next
         End Sub
-
-        Private Shared Function SourceName(ByVal source As Object) As String
-            Dim table As DataTable = TryCast(source, DataTable)
-            If table IsNot Nothing Then
-                Return table.TableName & " (" & table.Rows.Count & " rows)"
-            End If
-            Return source.GetType().Name
-        End Function
 
         ''' <summary>The lines the viewer shows: report name, parameters with values, table logon.</summary>
         Private Shared Function Describe(ByVal report As ReportDocument) As String

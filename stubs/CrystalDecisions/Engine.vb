@@ -1,6 +1,6 @@
 ' Stand-in for Crystal Reports (CrystalDecisions.CrystalReports.Engine): a plain replacement written for this
 ' program. A report here reads no .rpt file and renders nothing: it keeps what the program hands it (its
-' name, parameter values, data sources, table logon, print options) for CrystalReportViewer to show.
+' name, parameter values, table logon, print options) for CrystalReportViewer to show.
 Imports CrystalDecisions.Shared
 
 Namespace CrystalDecisions.CrystalReports.Engine
@@ -9,7 +9,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
         Inherits System.ComponentModel.Component
 
         Private _database As Database
-        Friend ReadOnly DataSources As New List(Of Object)
 
         Public ReadOnly Property DataDefinition As New DataDefinition
         Public ReadOnly Property ReportDefinition As New ReportDefinition
@@ -53,18 +52,6 @@ Namespace CrystalDecisions.CrystalReports.Engine
             value.Value = val
             field.CurrentValues.Clear()
             field.CurrentValues.Add(value)
-        End Sub
-
-        ''' <summary>Keeps the report's data: each table of a DataSet, or the DataTable/list given.</summary>
-        Public Sub SetDataSource(ByVal dataSource As Object)
-            DataSources.Clear()
-            If TypeOf dataSource Is DataSet Then
-                For Each table As DataTable In CType(dataSource, DataSet).Tables
-                    DataSources.Add(table)
-                Next
-            ElseIf dataSource IsNot Nothing Then
-                DataSources.Add(dataSource)
-            End If
         End Sub
 
         ''' <summary>The stand-in reads no database, so there is nothing to verify.</summary>
