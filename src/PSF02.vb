@@ -17,6 +17,7 @@ Public Class PSF02
         TbxVABV.Text = ""
         TbxGROUP_PCODE.Text = ""
         TbxVNAME.Text = ""
+        TbxVNAMEENG.Text = ""
         TbxVADR1.Text = ""
         TbxVADR2.Text = ""
         TbxVZIP.Text = ""

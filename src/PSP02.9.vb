@@ -172,6 +172,7 @@ Partial Public Class PSP02
         DataTable1.AcceptChanges()
 
         RearrangeItem(DataTable1, "ITEM")
+        CALC_PS()
     End Sub
 
     Private Sub BtnSelect_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSelect.Click
@@ -208,6 +209,7 @@ Partial Public Class PSP02
 
         RearrangeItem(DataTable3, "ITEM")
         RearrangeItem(DataTable1, "ITEM")
+        CALC_PS()
     End Sub
 
     Private Sub GridView2_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView2.CellValueChanged

@@ -842,7 +842,7 @@ BEGIN
         param_txt(p_vcode), param_txt(p_vat_flag), param_num(p_vat_pct), param_txt(p_cash_flag),
         param_txt(p_ps_code), p_month, p_year, v_inv, extract(month FROM v_inv),
         extract(year FROM v_inv), param_txt(p_acode), p_pname, p_psize, p_punit, param_num(p_pqty),
-        param_num(p_bamt), param_num(p_percent), param_num(p_pprc), param_txt(p_po_no),
+        param_num(p_bamt), coalesce(param_num(p_percent), 0), param_num(p_pprc), param_txt(p_po_no),
         param_txt(p_gcode), p_user_id, localtimestamp);
     PERFORM ps52_line_receive(p_po_no, NULL, param_num(p_pqty));
 END

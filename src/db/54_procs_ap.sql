@@ -186,7 +186,7 @@ $$;
 -- APD05 / APD0501 (and APP05): the withholding-tax certificate (PS_WITHHOLDING_TAX).
 
 -- APD05_SAVE: saves a certificate; p_WH_NO (InputOutput) comes back with its number. A blank
--- number takes the payment's certificate when p_PAY_NO already has one, else the next number:
+-- number is a new certificate (APP05 sends its payment's) and takes the next number:
 -- @BRANCH + @YM (two-digit Buddhist year) + a 5-digit running number, e.g. '16700001'.
 CREATE OR REPLACE FUNCTION apd05_save(
     INOUT p_wh_no text DEFAULT NULL,
@@ -232,10 +232,6 @@ BEGIN
         RAISE EXCEPTION 'กรุณากรอก [วันที่หักภาษี ณ ที่จ่าย] ก่อนบันทึกข้อมูล';
     END IF;
     p_wh_no := nullif(trim(p_wh_no), '');
-    IF p_wh_no IS NULL AND nullif(trim(p_pay_no), '') IS NOT NULL THEN
-        SELECT WH_NO INTO p_wh_no FROM PS_WITHHOLDING_TAX WHERE PAY_NO = trim(p_pay_no)
-        ORDER BY WH_NO LIMIT 1;
-    END IF;
     IF p_wh_no IS NULL THEN
         v_prefix := coalesce(trim(branch), '') || coalesce(trim(ym), '');
         SELECT coalesce(max(substr(WH_NO, length(v_prefix) + 1)::integer), 0) + 1 INTO v_seq

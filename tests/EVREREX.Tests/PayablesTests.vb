@@ -410,10 +410,16 @@ Public Class APD05Tests
     <Fact>
     Public Sub CertificateIsNumberedFoundAgainByItsNumberPrintedAndCancelled()
         Vendor("APV55")
+        Vendor("APV54")
+        App.Scalar("INSERT INTO PS_WITHHOLDING_TAX (WH_NO, PAY_NO, VCODE, PS_DATE, TAX_AMT) VALUES ('WH-54', 'PAY-54', 'APV54', GETDATE(), 30)")
         Dim f = App.Open(Of APD05)(App.Main().mnuAPD05)
         Try
             UI.ClearSaid()
             Dim whNo = UI.Run(Function()
+                                  ' a payment's certificate loaded, then Clear: Save makes a new one
+                                  Type(f.TbxWH_NO, "WH-54")
+                                  f.TbxPS_DATE.Focus()
+                                  f.btnCLEAR.PerformClick()
                                   Type(f.LueVCODE, "APV55")
                                   Assert.Equal("NAME APV55", f.TbxVNAME.Text)
                                   Type(f.TbxPS_DATE, PeriodDay(10))
@@ -427,7 +433,8 @@ Public Class APD05Tests
             Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
             ' numbered: branch, two-digit Buddhist year, running number
             Assert.Matches("^[12]?" & (ACC_YEAR + 543).ToString().Substring(2, 2) & "[0-9]{5}$", whNo)
-            Assert.Equal(75D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND VCODE = 'APV55' AND TAX3_DESC = 'TRANSPORT'", whNo)))
+            Assert.Equal(75D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = @p0 AND VCODE = 'APV55' AND TAX3_DESC = 'TRANSPORT' AND PAY_NO IS NULL", whNo)))
+            Assert.Equal(30D, CDec(App.Scalar("SELECT TAX_AMT FROM PS_WITHHOLDING_TAX WHERE WH_NO = 'WH-54' AND VCODE = 'APV54' AND PAY_NO = 'PAY-54'")))
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        Assert.Null(f.LueVCODE.EditValue)

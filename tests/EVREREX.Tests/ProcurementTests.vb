@@ -261,6 +261,8 @@ Public Class PSP02Tests
                        TypeIn(f.TbxPONo.popupTextbox, po, f.TbxREM)
                        f.BtnSearch.PerformClick()
                        Assert.Equal(2, f.GridView2.RowCount)
+                       f.BtnSelect.PerformClick()
+                       Assert.Equal(200D, CDec(f.TbxPS_AMT.EditValue))
                        f.BtnSelectAll.PerformClick()
                        Assert.Equal(2, f.GridView1.RowCount)
                        Assert.Equal(0, f.GridView2.RowCount)
@@ -271,6 +273,8 @@ Public Class PSP02Tests
             Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
             Dim today = CDate(App.Scalar("SELECT PS_DATE FROM PS_PURCHASE WHERE ACTYPE = '0' AND PS_NO = @p0", psNo))
             Assert.Equal(today.ToString("yyMMdd"), psNo.Substring(0, 6))
+            Assert.Equal(400D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '0' AND PS_NO = @p0", psNo)))
+            Assert.Equal(28D, CDec(App.Scalar("SELECT VAT_AMT FROM PS_PURCHASE WHERE ACTYPE = '0' AND PS_NO = @p0", psNo)))
             Assert.Equal(10D, CDec(App.Scalar("SELECT RCV_QTY FROM PS_PURCHASE_ORDER WHERE PO_NO = @p0 AND ITEM = 2", po)))
             Assert.Equal(2L, CLng(App.Scalar("SELECT COUNT(*) FROM PS_PURCHASE_ITEM WHERE ACTYPE = '0' AND PS_NO = @p0", psNo)))
             UI.Run(Sub()
@@ -491,6 +495,7 @@ Public Class PSF02Tests
                        Assert.Equal("ADD", f.btnSAVE.Text)
                        f.TbxVABV.Text = "ABV"
                        f.TbxVNAME.Text = "Vendor " & code
+                       f.TbxVNAMEENG.Text = "Eng " & code
                        f.TbxVCREDIT.Text = "30"
                        f.ChkVAT_FLAG.Checked = True
                        f.TbxVAT_PCT.Text = "7"
@@ -502,6 +507,7 @@ Public Class PSF02Tests
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        f.btnCLEAR.PerformClick()
                        Assert.Equal("", f.TbxVNAME.Text)
+                       Assert.Equal("", f.TbxVNAMEENG.Text)
                        TypeIn(f.TbxVCODE.popupTextbox, code, f.TbxVABV)
                        Assert.Equal("Vendor " & code, f.TbxVNAME.Text)
                        Assert.Equal(30, CInt(Val(f.TbxVCREDIT.Text)))
@@ -1040,6 +1046,8 @@ Public Class PSP08Tests
                    End Sub)
             Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
             Assert.Equal(-100D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '1' AND PS_NO = @p0", psNo)))
+            ' The "%" cell was left empty: the line's percent is 0.
+            Assert.Equal(0D, CDec(App.Scalar("SELECT [PERCENT] FROM PS_PURCHASE_ITEM WHERE ACTYPE = '1' AND PS_NO = @p0", psNo)))
             Assert.Equal(2D, CDec(App.Scalar("SELECT RCV_QTY FROM PS_PURCHASE_ORDER WHERE PO_NO = @p0 AND ITEM = 1", po)))
             UI.Run(Sub()
                        Assert.Equal(1, f.GridView1.RowCount)

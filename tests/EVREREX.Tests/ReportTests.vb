@@ -27,6 +27,19 @@ Public Class ReportTests
                        form.Close()
                    End Try
                End Sub)
+        ' APR19 offers the menu's YEAR and MONTH; a year typed over the default reaches the report.
+        form = App.Open(Of ReportViewerForm)(main.mnuAPR19)
+        UI.Run(Sub()
+                   Try
+                       Assert.Equal(ACC_MONTH.ToString, Editor(form, "MONTH").Text)
+                       Editor(form, "YEAR").Text = "2020"
+                       form.ReportViewer1.BtnView.PerformClick()
+                       Assert.Contains("YEAR = 2020", Shown(form))
+                       Assert.Contains("MONTH = " & ACC_MONTH, Shown(form))
+                   Finally
+                       form.Close()
+                   End Try
+               End Sub)
     End Sub
 
     <Fact>
