@@ -118,7 +118,84 @@ Public Class APP07
     End Sub
 
     Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
+        If TbxCHEQUE_NO.Text.Trim = "" Then
+            MsgBox("กรุณากรอก [หมายเลขใน Cheque] ก่อนบันทึกข้อมูล")
+            TbxCHEQUE_NO.Focus()
+            Exit Sub
+        End If
+        If TbxCHEQUE_DATE.Text.Trim = "" Then
+            MsgBox("กรุณากรอก [วันที่ใน Cheque] ก่อนบันทึกข้อมูล")
+            TbxCHEQUE_DATE.Focus()
+            Exit Sub
+        End If
+        If TbxVCODE.Text.Trim = "" Then
+            MsgBox("กรุณากรอก [รหัสผู้ขาย] ก่อนบันทึกข้อมูล")
+            TbxVCODE.Focus()
+            Exit Sub
+        End If
+        If TbxAMOUNT.Text.Trim = "" Then
+            MsgBox("กรุณากรอก [จำนวนเงิน] ก่อนบันทึกข้อมูล")
+            TbxAMOUNT.Focus()
+            Exit Sub
+        End If
+        If CboType.Text.Trim = "" Then
+            MsgBox("กรุณากรอก [ประเภทของ Cheque] ก่อนบันทึกข้อมูล")
+            CboType.Focus()
+            Exit Sub
+        End If
 
+        Try
+            sqlconn.Open()
+
+            Dim cmm As SqlCommand = sqlconn.CreateCommand
+            ' The cheque of that number is replaced when it exists, else added.
+            cmm.CommandType = CommandType.StoredProcedure
+            cmm.CommandText = "[APP07_SAVE]"
+            cmm.Parameters.AddWithValue("@p_CHEQUE_NO", TbxCHEQUE_NO.Text.Trim)
+            cmm.Parameters.AddWithValue("@p_PAY_DATE", ThDate2DBDate(TbxPAY_DATE.Text.Trim))
+            cmm.Parameters.AddWithValue("@p_CHEQUE_DATE", ThDate2DBDate(TbxCHEQUE_DATE.Text.Trim))
+            cmm.Parameters.AddWithValue("@p_VCODE", TbxVCODE.Text.Trim)
+            cmm.Parameters.AddWithValue("@p_VNAME", TbxVNAME.Text.Trim)
+            cmm.Parameters.AddWithValue("@p_AMOUNT", TbxAMOUNT.Text.Trim)
+            cmm.Parameters.AddWithValue("@p_CHEQUE_TYPE", CboType.Text.Trim)
+            cmm.Parameters.AddWithValue("@p_BANK_CODE", CboBank.Text.Trim)
+            cmm.ExecuteNonQuery()
+            msgOK("บันทึกข้อมูลเรียบร้อยแล้ว")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            sqlconn.Close()
+        End Try
+        ' Reloaded so that Cancel is offered for the cheque just stored.
+        LoadDetail()
+    End Sub
+
+    Private Sub btnCANCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCANCEL.Click
+        If msgQA("ต้องการลบ Cheque หมายเลข " & TbxCHEQUE_NO.Text.Trim & " หรือไม่ ?") = Windows.Forms.DialogResult.Yes Then
+            Try
+                sqlconn.Open()
+
+                Dim cmm As SqlCommand = sqlconn.CreateCommand
+                cmm.CommandType = CommandType.StoredProcedure
+                cmm.CommandText = "[APP07_DELETE]"
+                cmm.Parameters.AddWithValue("@p_CHEQUE_NO", TbxCHEQUE_NO.Text.Trim)
+                cmm.ExecuteNonQuery()
+                msgOK("ลบข้อมูลเรียบร้อยแล้ว")
+            Catch ex As Exception
+                MsgBox(ex.Message)
+            Finally
+                sqlconn.Close()
+            End Try
+            ClearControl()
+            TbxCHEQUE_NO.Text = ""
+            TbxCHEQUE_NO.Focus()
+        End If
+    End Sub
+
+    Private Sub btnCLEAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLEAR.Click
+        ClearControl()
+        TbxCHEQUE_NO.Text = ""
+        TbxCHEQUE_NO.Focus()
     End Sub
 
 

@@ -1265,3 +1265,15 @@ CREATE TABLE PS_COST (
     USER_ID varchar,
     UPDATE_DATE timestamp
 );
+
+-- Employees who damaged goods (COST10): the amount charged to an employee of a department in a year.
+CREATE TABLE PS_COST_DAMAGE (
+    YEAR integer NOT NULL,
+    GCODE varchar NOT NULL,
+    EMPLOYEE varchar NOT NULL,
+    AMT numeric(18,2),
+    CVT_AMT numeric(18,2),
+    USER_ID varchar,
+    UPDATE_DATE timestamp,
+    PRIMARY KEY (YEAR, GCODE, EMPLOYEE)
+);

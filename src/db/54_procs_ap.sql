@@ -1,5 +1,5 @@
 -- Stored procedures of the payables and costing screens (APD04, APD05/APD0501, APP02, APP03, APP04,
--- APP05, APP11, APP12, COST01), written as PostgreSQL functions under the callers' names and
+-- APP05, APP07, APP11, APP12, COST, COST01, COST10), written as PostgreSQL functions under the callers' names and
 -- parameter names (called in named notation; every parameter DEFAULT NULL; OUTPUT parameters are
 -- INOUT).
 --
@@ -955,5 +955,131 @@ BEGIN
     FROM PS_WITHDRAW W
     WHERE W.YEAR = v_year AND W.MONTH BETWEEN v_b AND v_e
     GROUP BY W.YEAR, W.MONTH, W.GCODE, W.PCODE, W.ISSUE_TYPE;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- APP07: the cheque file (PS_CHEQUE, one row per cheque number).
+
+-- APP07_SAVE: adds the cheque, or replaces the one of that number; dates come as 'yyyy-mm-dd'.
+CREATE OR REPLACE FUNCTION app07_save(
+    p_cheque_no text DEFAULT NULL,
+    p_pay_date text DEFAULT NULL,
+    p_cheque_date text DEFAULT NULL,
+    p_vcode text DEFAULT NULL,
+    p_vname text DEFAULT NULL,
+    p_amount text DEFAULT NULL,
+    p_cheque_type text DEFAULT NULL,
+    p_bank_code text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF param_txt(p_cheque_no) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก [หมายเลขใน Cheque] ก่อนบันทึกข้อมูล';
+    END IF;
+    DELETE FROM PS_CHEQUE WHERE CHEQUE_NO = trim(p_cheque_no);
+    INSERT INTO PS_CHEQUE (CHEQUE_NO, PAY_DATE, CHEQUE_DATE, VCODE, VNAME, AMOUNT, CHEQUE_TYPE, BANK_CODE)
+    VALUES (trim(p_cheque_no), param_date(p_pay_date), param_date(p_cheque_date), param_txt(p_vcode),
+            param_txt(p_vname), param_num(p_amount), param_txt(p_cheque_type), param_txt(p_bank_code));
+END
+$$;
+
+-- APP07_DELETE: deletes the cheque of that number.
+CREATE OR REPLACE FUNCTION app07_delete(
+    p_cheque_no text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_CHEQUE WHERE CHEQUE_NO = trim(p_cheque_no);
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- COST: one row of the COST file (PS_COST) by year, month, GCODE, PCODE and ISSUE_TYPE.
+
+-- COST_SAVE: updates the row of those keys with the values on screen, or adds it.
+CREATE OR REPLACE FUNCTION cost_save(
+    p_year text DEFAULT NULL,
+    p_month text DEFAULT NULL,
+    p_gcode text DEFAULT NULL,
+    p_pcode text DEFAULT NULL,
+    p_issue_type text DEFAULT NULL,
+    p_qty text DEFAULT NULL,
+    p_prc text DEFAULT NULL,
+    p_amt text DEFAULT NULL,
+    p_cvt_amt text DEFAULT NULL,
+    p_group_pcode text DEFAULT NULL,
+    p_group_dep text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF param_int(p_year) IS NULL OR param_int(p_month) IS NULL OR param_txt(p_gcode) IS NULL
+       OR param_txt(p_pcode) IS NULL OR param_txt(p_issue_type) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก [ปี], [เดือน], [GCODE], [PCODE] และ [ISSUE-TYPE] ก่อนบันทึกข้อมูล';
+    END IF;
+    UPDATE PS_COST SET QTY = param_num(p_qty), PRC = param_num(p_prc), AMT = param_num(p_amt),
+           CVT_AMT = param_num(p_cvt_amt), GROUP_PCODE = param_txt(p_group_pcode),
+           GROUP_DEP = param_txt(p_group_dep), USER_ID = p_user_id, UPDATE_DATE = localtimestamp(0)
+    WHERE YEAR = param_int(p_year) AND MONTH = param_int(p_month) AND GCODE = trim(p_gcode)
+      AND PCODE = trim(p_pcode) AND ISSUE_TYPE = trim(p_issue_type);
+    IF NOT FOUND THEN
+        INSERT INTO PS_COST (YEAR, MONTH, GCODE, PCODE, ISSUE_TYPE, QTY, PRC, AMT, CVT_AMT,
+                             GROUP_PCODE, GROUP_DEP, USER_ID, UPDATE_DATE)
+        VALUES (param_int(p_year), param_int(p_month), trim(p_gcode), trim(p_pcode), trim(p_issue_type),
+                param_num(p_qty), param_num(p_prc), param_num(p_amt), param_num(p_cvt_amt),
+                param_txt(p_group_pcode), param_txt(p_group_dep), p_user_id, localtimestamp(0));
+    END IF;
+END
+$$;
+
+-- COST_DELETE: deletes the row of those keys.
+CREATE OR REPLACE FUNCTION cost_delete(
+    p_year text DEFAULT NULL,
+    p_month text DEFAULT NULL,
+    p_gcode text DEFAULT NULL,
+    p_pcode text DEFAULT NULL,
+    p_issue_type text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_COST
+    WHERE YEAR = param_int(p_year) AND MONTH = param_int(p_month) AND GCODE = trim(p_gcode)
+      AND PCODE = trim(p_pcode) AND ISSUE_TYPE = trim(p_issue_type);
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- COST10: employees who damaged goods (PS_COST_DAMAGE, one row per year, GCODE and employee).
+
+-- COST10_SAVE: adds or replaces the employee's row with the amounts on screen.
+CREATE OR REPLACE FUNCTION cost10_save(
+    p_year text DEFAULT NULL,
+    p_gcode text DEFAULT NULL,
+    p_employee text DEFAULT NULL,
+    p_amt text DEFAULT NULL,
+    p_cvt_amt text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    IF param_int(p_year) IS NULL OR param_txt(p_gcode) IS NULL OR param_txt(p_employee) IS NULL THEN
+        RAISE EXCEPTION 'กรุณากรอก [ปี], [EMPLOYEE] และ [GCODE] ก่อนบันทึกข้อมูล';
+    END IF;
+    INSERT INTO PS_COST_DAMAGE (YEAR, GCODE, EMPLOYEE, AMT, CVT_AMT, USER_ID, UPDATE_DATE)
+    VALUES (param_int(p_year), trim(p_gcode), trim(p_employee), param_num(p_amt), param_num(p_cvt_amt),
+            p_user_id, localtimestamp(0))
+    ON CONFLICT (YEAR, GCODE, EMPLOYEE) DO UPDATE SET
+        AMT = excluded.AMT, CVT_AMT = excluded.CVT_AMT,
+        USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- COST10_DELETE: deletes the employee's row.
+CREATE OR REPLACE FUNCTION cost10_delete(
+    p_year text DEFAULT NULL,
+    p_gcode text DEFAULT NULL,
+    p_employee text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_COST_DAMAGE
+    WHERE YEAR = param_int(p_year) AND GCODE = trim(p_gcode) AND EMPLOYEE = trim(p_employee);
 END
 $$;

@@ -618,7 +618,43 @@ Public Class PayFilesAndCostTests
                        Type(g.TbxVCODE, "APV22")
                        g.TbxAMOUNT.Focus()
                        Assert.Equal("NAME APV22", g.TbxVNAME.Text)
+                       ' the loaded cheque is stored again with what was changed
+                       Type(g.TbxAMOUNT, 2000D)
+                       Type(g.CboType, "2")
+                       g.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       ' a new cheque: refused without its date, then stored
+                       g.btnCLEAR.PerformClick()
+                       Assert.False(g.btnCANCEL.Enabled)
+                       Type(g.TbxCHEQUE_NO, "CQ-23")
+                       Type(g.TbxPAY_DATE, "06/03/2024")
+                       Type(g.TbxVCODE, "APV22")
+                       Type(g.TbxAMOUNT, 300D)
+                       Type(g.CboType, "1")
+                       Type(g.CboBank, "BK22")
+                       g.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [วันที่ใน Cheque] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                       Type(g.TbxCHEQUE_DATE, "11/03/2024")
+                       g.btnSAVE.PerformClick()
                    End Sub)
+            Assert.Equal("2000.00 2 BK22", App.Scalar("SELECT CONVERT(varchar(20), AMOUNT) + ' ' + CHEQUE_TYPE + ' ' + BANK_CODE FROM PS_CHEQUE WHERE CHEQUE_NO = 'CQ-22'"))
+            Assert.Equal("300.00 APV22 NAME APV22", App.Scalar("SELECT CONVERT(varchar(20), AMOUNT) + ' ' + VCODE + ' ' + VNAME FROM PS_CHEQUE WHERE CHEQUE_NO = 'CQ-23' AND CHEQUE_DATE = '2024-03-11' AND CHEQUE_TYPE = '1'"))
+            ' found again by its number; deleted only when the question is answered Yes
+            UI.Run(Sub()
+                       g.btnCLEAR.PerformClick()
+                       Type(g.TbxCHEQUE_NO, "CQ-23")
+                       g.TbxPAY_DATE.Focus()
+                       Assert.Equal("11/03/2024", g.TbxCHEQUE_DATE.Text)
+                       Assert.Equal(300D, CDec(g.TbxAMOUNT.EditValue))
+                       UI.Answer(DialogResult.No)
+                       g.btnCANCEL.PerformClick()
+                       Assert.Equal("ต้องการลบ Cheque หมายเลข CQ-23 หรือไม่ ?", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(1, Count("SELECT count(*) FROM PS_CHEQUE WHERE CHEQUE_NO = 'CQ-23'"))
+            UI.Run(Sub() g.btnCANCEL.PerformClick())
+            Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_CHEQUE WHERE CHEQUE_NO = 'CQ-23'"))
+            Assert.Equal("", UI.Run(Function() g.TbxCHEQUE_NO.Text & g.TbxVCODE.Text))
         Finally
             UI.Run(Sub() g.Close())
         End Try
@@ -667,5 +703,118 @@ Public Class PayFilesAndCostTests
             UI.Run(Sub() f.Close())
             Assert.True(UI.Run(Function() item.Enabled))
         Next
+    End Sub
+End Class
+
+''' <summary>The COST file (COST): one PS_COST row by year, month, GCODE, PCODE and issue type.</summary>
+Public Class COSTTests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub CostRowsAreAddedFoundAgainByTheirKeysUpdatedAndDeleted()
+        Dim f = App.Open(Of COST)(App.Main().mnuCOST)
+        Try
+            UI.ClearSaid()
+            Dim keys = Sub(pcode As String, issueType As String)
+                           Type(f.tbxMONTH, "3")
+                           Type(f.tbxYEAR, "1978")
+                           Type(f.tbxGCODE, "G81")
+                           Type(f.tbxPCODE, pcode)
+                           Type(f.tbxISSUE_TYPE, issueType)
+                           f.tbxQTY.Focus()
+                       End Sub
+            UI.Run(Sub()
+                       keys("P81", "1")
+                       Type(f.tbxQTY, "4")
+                       Type(f.tbxPRC, "2.5")
+                       Type(f.tbxAMT, "10")
+                       Type(f.tbxCVT_AMT, "10")
+                       Type(f.tbxGROUP_PCODE, "P8")
+                       Type(f.tbxGROUP_DEP, "G8")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       f.btnCLEAR.PerformClick()
+                       keys("P82", "")
+                       Type(f.tbxQTY, "1")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [ISSUE-TYPE] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                       Type(f.tbxISSUE_TYPE, "2")
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal("4.00 2.50 10.00 10.00 P8 G8 ADMIN", App.Scalar("SELECT CONVERT(varchar(20), QTY) + ' ' + CONVERT(varchar(20), PRC) + ' ' + CONVERT(varchar(20), AMT) + ' ' + CONVERT(varchar(20), CVT_AMT) + ' ' + GROUP_PCODE + ' ' + GROUP_DEP + ' ' + USER_ID FROM PS_COST WHERE YEAR = 1978 AND MONTH = 3 AND GCODE = 'G81' AND PCODE = 'P81' AND ISSUE_TYPE = '1'"))
+            Assert.Equal(1D, CDec(App.Scalar("SELECT QTY FROM PS_COST WHERE YEAR = 1978 AND PCODE = 'P82' AND ISSUE_TYPE = '2'")))
+            ' the keys bring the row back; saved again it is updated, not added; deleted after asking
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       keys("P81", "1")
+                       Assert.Equal(4D, CDec(f.tbxQTY.Text))
+                       Assert.Equal("G8", f.tbxGROUP_DEP.Text)
+                       Type(f.tbxAMT, "12")
+                       f.btnSAVE.PerformClick()
+                       UI.Answer(DialogResult.No)
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("ต้องการลบข้อมูลนี้ใช่หรือไม่ ?", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(12D, CDec(App.Scalar("SELECT AMT FROM PS_COST WHERE YEAR = 1978 AND PCODE = 'P81'")))
+            Assert.Equal(2, Count("SELECT count(*) FROM PS_COST WHERE YEAR = 1978 AND GCODE = 'G81'"))
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_COST WHERE YEAR = 1978 AND PCODE = 'P81'"))
+            Assert.Equal("", UI.Run(Function() f.tbxPCODE.Text & f.tbxQTY.Text))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
+
+''' <summary>Employees who damaged goods (COST10): one PS_COST_DAMAGE row by year, GCODE and employee.</summary>
+Public Class COST10Tests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub DamageRecordsAreStoredFoundAgainByTheirKeysAndDeleted()
+        Dim f = App.Open(Of COST10)(App.Main().mnuCOST10)
+        Try
+            UI.ClearSaid()
+            Dim keys = Sub(employee As String)
+                           Type(f.tbxYEAR, "1979")
+                           Type(f.TextEdit1, employee)
+                           Type(f.tbxGCODE, "G91")
+                           f.TextEdit2.Focus()
+                       End Sub
+            UI.Run(Sub()
+                       keys("E91")
+                       Type(f.TextEdit2, "150")
+                       Type(f.TextEdit3, "150")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       f.btnCLEAR.PerformClick()
+                       keys("")
+                       Type(f.TextEdit2, "80")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [EMPLOYEE] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                       Type(f.TextEdit1, "E92")
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal("150.00 150.00 ADMIN", App.Scalar("SELECT CONVERT(varchar(20), AMT) + ' ' + CONVERT(varchar(20), CVT_AMT) + ' ' + USER_ID FROM PS_COST_DAMAGE WHERE YEAR = 1979 AND GCODE = 'G91' AND EMPLOYEE = 'E91'"))
+            Assert.Equal(80D, CDec(App.Scalar("SELECT AMT FROM PS_COST_DAMAGE WHERE YEAR = 1979 AND GCODE = 'G91' AND EMPLOYEE = 'E92'")))
+            ' the keys bring the record back; deleted only when the question is answered Yes
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       keys("E91")
+                       Assert.Equal(150D, CDec(f.TextEdit2.Text))
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       UI.Answer(DialogResult.No)
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("ต้องการลบข้อมูลของพนักงาน E91 หรือไม่ ?", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(2, Count("SELECT count(*) FROM PS_COST_DAMAGE WHERE YEAR = 1979 AND GCODE = 'G91'"))
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(0, Count("SELECT count(*) FROM PS_COST_DAMAGE WHERE EMPLOYEE = 'E91'"))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
     End Sub
 End Class
