@@ -1265,3 +1265,71 @@ CREATE TABLE PS_COST (
     USER_ID varchar,
     UPDATE_DATE timestamp
 );
+
+-- REF03 material codes (XXX-9999); cancelled = CANCEL_FLAG '*' with CANCEL_DATE, as REF05 keeps it.
+CREATE TABLE PS_MATERIAL (
+    MAT_CODE varchar,
+    KIND varchar,
+    TYPE varchar,
+    SPEC varchar,
+    THICKNESS numeric,
+    CANCEL_FLAG varchar(10),
+    CANCEL_DATE timestamp,
+    USER_ID varchar,
+    UPDATE_DATE timestamp,
+    PRIMARY KEY (MAT_CODE)
+);
+
+-- REF06 stamped parts: the part, its steel, cutting steps 1-6 and pressing steps 1-10 (a line each).
+CREATE TABLE PS_PART (
+    PART_CODE varchar,
+    PART_NUMBER varchar,
+    PART_NAME1 varchar,
+    PART_NAME2 varchar,
+    CCODE varchar,
+    PROCESS numeric,
+    SPEC varchar,
+    THICKNESS numeric,
+    BASE_SPEC varchar,
+    BASE_THICKNESS numeric,
+    NONIMAL_WEIGHT numeric,
+    FROM_CODE varchar,
+    LAST_SIZE varchar,
+    LAST_WT numeric,
+    LAST_PCS numeric,
+    CUT_SIZE1 varchar, CUT_MC1 varchar, CUT_WT1 numeric, CUT_PCS1 numeric, CUT_SPH1 numeric, LOC_TIME1 numeric, CUT_TIME1 numeric,
+    CUT_SIZE2 varchar, CUT_MC2 varchar, CUT_WT2 numeric, CUT_PCS2 numeric, CUT_SPH2 numeric, LOC_TIME2 numeric, CUT_TIME2 numeric,
+    CUT_SIZE3 varchar, CUT_MC3 varchar, CUT_WT3 numeric, CUT_PCS3 numeric, CUT_SPH3 numeric, LOC_TIME3 numeric, CUT_TIME3 numeric,
+    CUT_SIZE4 varchar, CUT_MC4 varchar, CUT_WT4 numeric, CUT_PCS4 numeric, CUT_SPH4 numeric, LOC_TIME4 numeric, CUT_TIME4 numeric,
+    CUT_SIZE5 varchar, CUT_MC5 varchar, CUT_WT5 numeric, CUT_PCS5 numeric, CUT_SPH5 numeric, LOC_TIME5 numeric, CUT_TIME5 numeric,
+    CUT_SIZE6 varchar, CUT_MC6 varchar, CUT_WT6 numeric, CUT_PCS6 numeric, CUT_SPH6 numeric, LOC_TIME6 numeric, CUT_TIME6 numeric,
+    PRO1 varchar, DIE1 varchar, PS_MC1 varchar, PS_SPH1 numeric, SETUP1 numeric, SETDWN1 numeric, PS_TIME1 numeric,
+    PRO2 varchar, DIE2 varchar, PS_MC2 varchar, PS_SPH2 numeric, SETUP2 numeric, SETDWN2 numeric, PS_TIME2 numeric,
+    PRO3 varchar, DIE3 varchar, PS_MC3 varchar, PS_SPH3 numeric, SETUP3 numeric, SETDWN3 numeric, PS_TIME3 numeric,
+    PRO4 varchar, DIE4 varchar, PS_MC4 varchar, PS_SPH4 numeric, SETUP4 numeric, SETDWN4 numeric, PS_TIME4 numeric,
+    PRO5 varchar, DIE5 varchar, PS_MC5 varchar, PS_SPH5 numeric, SETUP5 numeric, SETDWN5 numeric, PS_TIME5 numeric,
+    PRO6 varchar, DIE6 varchar, PS_MC6 varchar, PS_SPH6 numeric, SETUP6 numeric, SETDWN6 numeric, PS_TIME6 numeric,
+    PRO7 varchar, DIE7 varchar, PS_MC7 varchar, PS_SPH7 numeric, SETUP7 numeric, SETDWN7 numeric, PS_TIME7 numeric,
+    PRO8 varchar, DIE8 varchar, PS_MC8 varchar, PS_SPH8 numeric, SETUP8 numeric, SETDWN8 numeric, PS_TIME8 numeric,
+    PRO9 varchar, DIE9 varchar, PS_MC9 varchar, PS_SPH9 numeric, SETUP9 numeric, SETDWN9 numeric, PS_TIME9 numeric,
+    PRO10 varchar, DIE10 varchar, PS_MC10 varchar, PS_SPH10 numeric, SETUP10 numeric, SETDWN10 numeric, PS_TIME10 numeric,
+    CANCEL_FLAG varchar(10),
+    USER_ID varchar,
+    UPDATE_DATE timestamp,
+    PRIMARY KEY (PART_CODE)
+);
+
+-- REF07 product structure: a REF06 part used in a REF05 model; cancelled = CANCEL_FLAG '*' with CANCEL_DATE.
+CREATE TABLE PS_PRODUCT_STRUCTURE (
+    MODEL varchar,
+    PART_CODE varchar,
+    ITEM varchar,
+    CCODE varchar,
+    PROJECT varchar,
+    PCS_CAR integer,
+    CANCEL_FLAG varchar(10),
+    CANCEL_DATE timestamp,
+    USER_ID varchar,
+    UPDATE_DATE timestamp,
+    PRIMARY KEY (MODEL, PART_CODE)
+);

@@ -986,26 +986,176 @@ Public Class REF07Tests
             UI.Run(Sub() f.Close())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub TwoPartsOfAModelAreSavedAndFoundAgainAndDeleteAsksFirst()
+        Dim main = App.Main()
+        Dim model = NewKey("M")
+        Dim p1 = NewKey("P")
+        Dim p2 = NewKey("P")
+        App.Scalar("INSERT INTO PS_MODEL (MODEL, PROJECT) VALUES (@p0, @p0)", model)
+        App.Scalar("INSERT INTO PS_CUSTOMER (CCODE, CNAME) VALUES (@p0, 'Customer 07')", model)
+        App.Scalar("INSERT INTO PS_PROJECT (PROJECT, PROJECT_NAME) VALUES (@p0, 'Project 07')", model)
+        Dim f = App.Open(Of REF07)(main.mnuREF07)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       LookupPick(f.tbxMODEL, model)
+                       TypeIn(f.tbxPART_CODE, p1, f.tbxPCS_CAR)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       f.tbxITEM.Text = "1"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [จำนวนชิ้นต่อคัน] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PRODUCT_STRUCTURE WHERE MODEL = @p0", model)))
+            UI.Run(Sub()
+                       f.tbxPCS_CAR.Text = "2"
+                       LookupPick(f.tbxCCODE, model)
+                       LookupPick(f.tbxPROJECT, model)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("Save Data Completed.", UI.LastSaid())
+                       TypeIn(f.tbxPART_CODE, p2, f.tbxPCS_CAR)
+                       Assert.Equal("", f.tbxITEM.Text)
+                       f.tbxPCS_CAR.Text = "4" : f.tbxITEM.Text = "2"
+                       f.btnSAVE.PerformClick()
+                       f.btnCLEAR.PerformClick()
+                       LookupPick(f.tbxMODEL, model)
+                       TypeIn(f.tbxPART_CODE, p1, f.tbxPCS_CAR)
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       Assert.Equal("2", f.tbxPCS_CAR.Text)
+                       Assert.Equal("1", f.tbxITEM.Text)
+                       Assert.Equal(model, f.tbxCCODE.Text)
+                       Assert.Equal(model, f.tbxPROJECT.Text)
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       Assert.Equal("DELETE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("2|4", App.Scalar("SELECT ITEM + '|' + CONVERT(VARCHAR(10), PCS_CAR) FROM PS_PRODUCT_STRUCTURE WHERE MODEL = @p0 AND PART_CODE = @p1", model, p2))
+            UI.Answer(DialogResult.No)
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.IsType(Of DBNull)(App.Scalar("SELECT CANCEL_FLAG FROM PS_PRODUCT_STRUCTURE WHERE MODEL = @p0 AND PART_CODE = @p1", model, p1))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.True(f.chkCANCEL_FLAG.Checked)
+                       Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("*", App.Scalar("SELECT CANCEL_FLAG FROM PS_PRODUCT_STRUCTURE WHERE MODEL = @p0 AND PART_CODE = @p1", model, p1))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
 End Class
 
-Public Class REF03REF06Tests
+Public Class REF03Tests
     Inherits RefFormTest
 
-    ' Their Save/Cancel/Clear buttons have no handlers in the program: the screens open and close.
     <Fact>
-    Public Sub ScreensOpenAsMdiChildrenAndReEnableTheirItemOnClose()
+    Public Sub TwoMaterialsAreSavedAndFoundAgainAndDeleteAsksFirst()
         Dim main = App.Main()
-        Dim r3 = App.Open(Of REF03)(main.mnuREF03)
-        Dim r6 = App.Open(Of REF06)(main.mnuREF06)
-        UI.Run(Sub()
-                   Assert.Same(main, r3.MdiParent)
-                   Assert.Same(main, r6.MdiParent)
-                   Assert.False(main.mnuREF03.Enabled)
-                   Assert.False(main.mnuREF06.Enabled)
-                   r3.Close()
-                   r6.Close()
-                   Assert.True(main.mnuREF03.Enabled)
-                   Assert.True(main.mnuREF06.Enabled)
-               End Sub)
+        Dim m1 = "SPC-" & Digits(4)
+        Dim m2 = "ALU-" & Digits(4)
+        Dim f = App.Open(Of REF03)(main.mnuREF03)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.tbxMAT_CODE, m1, f.tbxKIND)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       f.tbxKIND.Text = "Ferrous" : f.tbxTYPE.Text = "Cold roll" : f.tbxSPEC.Text = "SPCC"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [ความหนา] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_MATERIAL WHERE MAT_CODE = @p0", m1)))
+            UI.Run(Sub()
+                       f.tbxTHICKNESS.Text = "0.5"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("Save Data Completed.", UI.LastSaid())
+                       f.btnCLEAR.PerformClick()
+                       TypeIn(f.tbxMAT_CODE, m2, f.tbxKIND)
+                       f.tbxKIND.Text = "Non-ferrous" : f.tbxTYPE.Text = "Hot roll" : f.tbxSPEC.Text = "GI" : f.tbxTHICKNESS.Text = "1.15"
+                       f.btnSAVE.PerformClick()
+                       f.btnCLEAR.PerformClick()
+                       TypeIn(f.tbxMAT_CODE, m1, f.tbxKIND)
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       Assert.Equal("Ferrous", f.tbxKIND.Text)
+                       Assert.Equal("Cold roll", f.tbxTYPE.Text)
+                       Assert.Equal("SPCC", f.tbxSPEC.Text)
+                       Assert.Equal("0.50", f.tbxTHICKNESS.Text)
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), f.tbxUPDATE_DATE.Text)
+                       Assert.Equal("DELETE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("Non-ferrous|Hot roll|GI|1.15", App.Scalar("SELECT KIND + '|' + TYPE + '|' + SPEC + '|' + CONVERT(VARCHAR(10), THICKNESS) FROM PS_MATERIAL WHERE MAT_CODE = @p0", m2))
+            UI.Answer(DialogResult.No)
+            UI.Run(Sub() f.btnCANCEL.PerformClick())
+            Assert.IsType(Of DBNull)(App.Scalar("SELECT CANCEL_FLAG FROM PS_MATERIAL WHERE MAT_CODE = @p0", m1))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.True(f.chkCANCEL_FLAG.Checked)
+                       Assert.Equal(Date.Today.ToString("dd/MM/yyyy"), f.tbxCANCEL_DATE.Text)
+                       Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("Delete Data Completed.", UI.LastSaid())
+            Assert.Equal("*", App.Scalar("SELECT CANCEL_FLAG FROM PS_MATERIAL WHERE MAT_CODE = @p0", m1))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+        UI.Run(Sub() Assert.True(main.mnuREF03.Enabled))
+    End Sub
+End Class
+
+Public Class REF06Tests
+    Inherits RefFormTest
+
+    <Fact>
+    Public Sub TwoPartsAreSavedWithTheirStepsAndFoundAgainAndDeleteCancels()
+        Dim main = App.Main()
+        Dim p1 = NewKey("P")
+        Dim p2 = NewKey("P")
+        Dim f = App.Open(Of REF06)(main.mnuREF06)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.tbxPART_CODE, p1, f.tbxPART_NUMBER)
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       f.tbxPART_NAME1.Text = "BRACKET"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก [PART NUMBER] ก่อนบันทึกข้อมูล", UI.LastSaid())
+                   End Sub)
+            Assert.Equal(0, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PART WHERE PART_CODE = @p0", p1)))
+            UI.Run(Sub()
+                       f.tbxPART_NUMBER.Text = "61100-001" : f.CCODE.Text = "C01" : f.tbxTHICKNESS.Text = "1.2"
+                       f.tbxCUT_SIZE1.Text = "1219x2438" : f.tbxCUT_PCS6.Text = "40"
+                       f.tbxPRO1.Text = "BLANK" : f.tbxPS_TIME10.Text = "3.5"
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("Save Data Completed.", UI.LastSaid())
+                       f.btnCLEAR.PerformClick()
+                       TypeIn(f.tbxPART_CODE, p2, f.tbxPART_NUMBER)
+                       f.tbxPART_NUMBER.Text = "61100-002" : f.tbxPART_NAME1.Text = "PLATE" : f.tbxDIE10.Text = "D-10"
+                       f.btnSAVE.PerformClick()
+                       f.btnCLEAR.PerformClick()
+                       TypeIn(f.tbxPART_CODE, p1, f.tbxPART_NUMBER)
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
+                       Assert.Equal("61100-001", f.tbxPART_NUMBER.Text)
+                       Assert.Equal("BRACKET", f.tbxPART_NAME1.Text)
+                       Assert.Equal("C01", f.CCODE.Text)
+                       Assert.Equal("1.2", f.tbxTHICKNESS.Text)
+                       Assert.Equal("1219x2438", f.tbxCUT_SIZE1.Text)
+                       Assert.Equal("40", f.tbxCUT_PCS6.Text)
+                       Assert.Equal("BLANK", f.tbxPRO1.Text)
+                       Assert.Equal("3.5", f.tbxPS_TIME10.Text)
+                       Assert.Equal("", f.tbxDIE10.Text)
+                       Assert.Equal("ADMIN", f.tbxUSER_ID.Text)
+                       Assert.Equal("DELETE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("PLATE|D-10", App.Scalar("SELECT PART_NAME1 + '|' + DIE10 FROM PS_PART WHERE PART_CODE = @p0", p2))
+            Assert.Equal(3.5D, App.Scalar("SELECT PS_TIME10 FROM PS_PART WHERE PART_CODE = @p0", p1))
+            UI.Run(Sub()
+                       f.btnCANCEL.PerformClick()
+                       Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                   End Sub)
+            Assert.Equal("*", App.Scalar("SELECT CANCEL_FLAG FROM PS_PART WHERE PART_CODE = @p0", p1))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+        UI.Run(Sub() Assert.True(main.mnuREF06.Enabled))
     End Sub
 End Class
