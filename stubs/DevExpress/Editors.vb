@@ -1103,6 +1103,10 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New()
             UseVisualStyleBackColor = True
+            ' The caption on one line, cut where it does not fit, as DevExpress draws it: Mono's button wraps a
+            ' long caption and, too low for two lines, draws none. Mono keeps its button's text flags in this field.
+            Dim flags = GetType(ButtonBase).GetField("text_format_flags", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If flags IsNot Nothing Then flags.SetValue(Me, CType(flags.GetValue(Me), TextFormatFlags) Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
         End Sub
 
         Public ReadOnly Property Appearance As AppearanceObject

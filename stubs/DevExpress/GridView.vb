@@ -516,12 +516,14 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Dim oldCombo = TryCast(dc, DataGridViewComboBoxColumn), newCombo = TryCast(fresh, DataGridViewComboBoxColumn)
                 If oldCombo IsNot Nothing AndAlso newCombo IsNot Nothing Then
                     oldCombo.DataSource = Nothing
-                    oldCombo.Items.Clear()
                     If newCombo.DataSource IsNot Nothing Then
                         oldCombo.ValueMember = newCombo.ValueMember
                         oldCombo.DisplayMember = newCombo.DisplayMember
                         oldCombo.DataSource = newCombo.DataSource
                     Else
+                        ' Only here: a bound column's items come from its DataSource, and Mono hands a change
+                        ' of them on to the open cell editor, failing there when it has nothing selected.
+                        oldCombo.Items.Clear()
                         For Each o As Object In newCombo.Items
                             oldCombo.Items.Add(o)
                         Next

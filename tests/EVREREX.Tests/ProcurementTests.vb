@@ -55,6 +55,7 @@ Public Class PSP01Tests
         Dim main = App.Main()
         Dim k = NewKey("P")
         PsRefs(k)
+        App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME) VALUES (@p0, 'Prod ' + @p0)", k)
         Dim f = App.Open(Of PSP01)(main.mnuPSP01)
         Dim po As String = ""
         Try
@@ -62,6 +63,8 @@ Public Class PSP01Tests
             UI.Run(Sub()
                        Assert.False(main.mnuPSP01.Enabled)
                        TypeOrder(f, k, 0)
+                       TypeCell(f.GridView1, "PCODE", k)
+                       Assert.Empty(UI.Said)
                        Assert.Equal("Vendor " & k, f.TbxVABV.Text)
                        Assert.Equal("Type " & k, f.TbxPS_NAME.Text)
                        f.btnSAVE.PerformClick()
