@@ -1265,3 +1265,18 @@ CREATE TABLE PS_COST (
     USER_ID varchar,
     UPDATE_DATE timestamp
 );
+
+-- Temporary cost material codes of a year and month (COSTX): GCODE = รหัส, AMT = ราคา, PRC = ราคา/หน่วย.
+CREATE TABLE PS_COST_TEMP (
+    YEAR integer NOT NULL,
+    MONTH integer NOT NULL,
+    GCODE varchar NOT NULL,
+    UNIT varchar,
+    GROUP_CODE varchar,
+    QTY numeric(18,2),
+    AMT numeric(18,2),
+    PRC numeric(18,2),
+    USER_ID varchar,
+    UPDATE_DATE timestamp,
+    PRIMARY KEY (YEAR, MONTH, GCODE)
+);

@@ -1,5 +1,5 @@
 -- Stored procedures of the payables and costing screens (APD04, APD05/APD0501, APP02, APP03, APP04,
--- APP05, APP11, APP12, COST01), written as PostgreSQL functions under the callers' names and
+-- APP05, APP11, APP12, COST01, COSTX), written as PostgreSQL functions under the callers' names and
 -- parameter names (called in named notation; every parameter DEFAULT NULL; OUTPUT parameters are
 -- INOUT).
 --
@@ -955,5 +955,45 @@ BEGIN
     FROM PS_WITHDRAW W
     WHERE W.YEAR = v_year AND W.MONTH BETWEEN v_b AND v_e
     GROUP BY W.YEAR, W.MONTH, W.GCODE, W.PCODE, W.ISSUE_TYPE;
+END
+$$;
+
+-------------------------------------------------------------------------------------------------
+-- COSTX: temporary cost material codes (PS_COST_TEMP, one row per year, month and code).
+
+-- COSTX_SAVE: adds the code's row of the year and month, or replaces it with the values on screen.
+CREATE OR REPLACE FUNCTION costx_save(
+    p_year text DEFAULT NULL,
+    p_month text DEFAULT NULL,
+    p_gcode text DEFAULT NULL,
+    p_unit text DEFAULT NULL,
+    p_group_code text DEFAULT NULL,
+    p_qty text DEFAULT NULL,
+    p_amt text DEFAULT NULL,
+    p_prc text DEFAULT NULL,
+    p_user_id text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    INSERT INTO PS_COST_TEMP (YEAR, MONTH, GCODE, UNIT, GROUP_CODE, QTY, AMT, PRC, USER_ID, UPDATE_DATE)
+    VALUES (param_int(p_year), param_int(p_month), param_txt(p_gcode), param_txt(p_unit),
+            param_txt(p_group_code), param_num(p_qty), param_num(p_amt), param_num(p_prc),
+            p_user_id, localtimestamp(0))
+    ON CONFLICT (YEAR, MONTH, GCODE) DO UPDATE SET
+        UNIT = excluded.UNIT, GROUP_CODE = excluded.GROUP_CODE, QTY = excluded.QTY, AMT = excluded.AMT,
+        PRC = excluded.PRC, USER_ID = excluded.USER_ID, UPDATE_DATE = excluded.UPDATE_DATE;
+END
+$$;
+
+-- COSTX_DELETE: deletes the code's row of the year and month; with no code (Cancel), all the
+-- year and month's rows.
+CREATE OR REPLACE FUNCTION costx_delete(
+    p_year text DEFAULT NULL,
+    p_month text DEFAULT NULL,
+    p_gcode text DEFAULT NULL)
+RETURNS void LANGUAGE plpgsql AS $$
+BEGIN
+    DELETE FROM PS_COST_TEMP
+    WHERE YEAR = param_int(p_year) AND MONTH = param_int(p_month)
+      AND (param_txt(p_gcode) IS NULL OR GCODE = param_txt(p_gcode));
 END
 $$;

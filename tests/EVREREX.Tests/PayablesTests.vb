@@ -669,3 +669,84 @@ Public Class PayFilesAndCostTests
         Next
     End Sub
 End Class
+
+''' <summary>COST02 writes the COST rows of a year and months to a data file.</summary>
+Public Class COST02Tests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub ExecuteWritesEachDepartmentsQuantityAndAveragePriceToTheFileAndRefusesAMissingFileName()
+        App.Scalar("INSERT INTO PS_COST (YEAR, MONTH, GCODE, PCODE, QTY, AMT) VALUES " &
+                   "(1976, 3, 'G61', 'P61', 2, 20), (1976, 4, 'G61', 'P61', 3, 40), (1976, 4, 'G62', 'P62', 1, 5), (1976, 5, 'G61', 'P61', 9, 9)")
+        Dim file = IO.Path.GetTempFileName()
+        Dim f = App.Open(Of COST02)(App.Main().mnuCOST02)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.UC_CMB_MONTH1.cmbMonth.Text = "3"
+                       f.UC_CMB_MONTH2.cmbMonth.Text = "4"
+                       Type(f.tbxYEAR, "1976")
+                       Type(f.TextEdit1, "1")
+                       Type(f.TextEdit2, file)
+                       f.btnTRANSFER.PerformClick()
+                   End Sub)
+            Assert.Equal("ดำเนินการเรียบร้อยแล้ว 2 รายการ", UI.LastSaid())
+            Assert.Equal(New String() {"G61,P61,5.00,12.00", "G62,P62,1.00,5.00"}, IO.File.ReadAllLines(file))
+            UI.Run(Sub()
+                       f.btnCLEAR.PerformClick()
+                       Type(f.tbxYEAR, "1976")
+                       Type(f.TextEdit1, "2")
+                       f.btnTRANSFER.PerformClick()
+                   End Sub)
+            Assert.Equal("กรุณากรอก เก็บลงแฟ้ม ก่อน", UI.LastSaid())
+        Finally
+            UI.Run(Sub() f.Close())
+            IO.File.Delete(file)
+        End Try
+    End Sub
+End Class
+
+''' <summary>COSTX keeps temporary cost material codes of a year and month.</summary>
+Public Class COSTXTests
+    Inherits PayablesTest
+
+    <Fact>
+    Public Sub CodesNumberedFromTheStartCodeAreStoredListedAndDeletedAndAMissingYearIsRefused()
+        Const row = "SELECT UNIT + ' ' + ISNULL(GROUP_CODE, '-') + ' ' + CONVERT(varchar(20), QTY) + ' ' + ISNULL(CONVERT(varchar(20), AMT), '-') FROM PS_COST_TEMP WHERE YEAR = 1975 AND MONTH = 6 AND GCODE = @p0"
+        Dim f = App.Open(Of COSTX)(App.Main().mnuCOSTX)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.UC_CMB_MONTH1.cmbMonth.Text = "6"
+                       Type(f.tbxYEAR, "1975")
+                       Type(f.TextEdit1, "KG")
+                       Type(f.TextEdit2, "T0009")
+                       Type(f.TextEdit9, "G1")
+                       Assert.Equal("T0009 KG", f.tbxGCODE.Text & " " & f.TextEdit8.Text)
+                       Type(f.TextEdit10, "2")
+                       Type(f.TextEdit11, "30")
+                       Type(f.TextEdit12, "15")
+                       f.SimpleButton1.PerformClick()
+                       Assert.Equal("T0010 KG", f.tbxGCODE.Text & " " & f.TextEdit8.Text)
+                       Type(f.TextEdit10, "1")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal(2, f.GridView1.RowCount)
+                   End Sub)
+            Assert.Equal("KG G1 2.00 30.00", App.Scalar(row, "T0009"))
+            Assert.Equal("KG - 1.00 -", App.Scalar(row, "T0010"))
+            UI.Run(Sub()
+                       ClickGridRow(f.GridView1, 0)
+                       Assert.Equal("T0009 15.00 ADMIN", f.tbxGCODE.Text & " " & f.TextEdit12.Text & " " & f.tbxUSER_ID.Text)
+                       f.SimpleButton2.PerformClick()
+                       Type(f.tbxYEAR, "")
+                       f.SimpleButton1.PerformClick()
+                   End Sub)
+            Assert.Equal(New String() {"บันทึกข้อมูลเรียบร้อยแล้ว", "บันทึกข้อมูลเรียบร้อยแล้ว", "ต้องการลบข้อมูลนี้ใช่หรือไม่ ?",
+                                       "ลบข้อมูลเรียบร้อยแล้ว", "กรุณากรอก ปี ก่อน"}, UI.Said.ToArray())
+            Assert.Equal("T0010", App.Scalar("SELECT GCODE FROM PS_COST_TEMP WHERE YEAR = 1975"))
+            Assert.Equal(1, Count("SELECT count(*) FROM PS_COST_TEMP WHERE YEAR = 1975"))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+End Class
