@@ -562,8 +562,8 @@ Public Class LedgerRunTests
     End Sub
 End Class
 
-''' <summary>The payment, cheque and cost files that only show what is stored (APD02, APD03, APP07) and
-''' the cost screens (COST01 transfers; COST, COST02, COST10, COSTX have no work yet).</summary>
+''' <summary>The payment and cheque files (APD02 and APD03 show what is stored, APP07 keeps cheques) and
+''' the cost screens (COST01 transfers; each opens from the menu and gives it back).</summary>
 Public Class PayFilesAndCostTests
     Inherits PayablesTest
 
