@@ -26,7 +26,7 @@ Public Class REF03
         tbxUSER_ID.Text = "" : tbxUPDATE_DATE.Text = ""
 
         btnSAVE.Text = "ADD"
-        btnCANCEL.Visible = False
+        btnCANCEL.Enabled = False
     End Sub
 #End Region
 
@@ -51,7 +51,7 @@ Public Class REF03
                 ' btnCANCEL_Click picks its action by this caption.
                 btnSAVE.Text = "UPDATE"
                 btnCANCEL.Text = IIf(chkCANCEL_FLAG.Checked, "RE-USE", "DELETE")
-                btnCANCEL.Visible = True
+                btnCANCEL.Enabled = True
             End If
             sdr.Close()
         Catch ex As Exception

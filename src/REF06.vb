@@ -45,7 +45,7 @@ Partial Public Class REF06
         tbxUSER_ID.Text = "" : tbxUPDATE_DATE.Text = ""
 
         btnSAVE.Text = "ADD"
-        btnCANCEL.Visible = False
+        btnCANCEL.Enabled = False
     End Sub
 
     Private Sub LoadDetail()
@@ -99,7 +99,7 @@ Partial Public Class REF06
                 ' A cancelled part ("*") shows only in the caption, which btnCANCEL_Click acts on.
                 btnSAVE.Text = "UPDATE"
                 btnCANCEL.Text = IIf(sdr.Item("CANCEL_FLAG").ToString = "*", "RE-USE", "DELETE")
-                btnCANCEL.Visible = True
+                btnCANCEL.Enabled = True
             End If
             sdr.Close()
         Catch ex As Exception

@@ -40,7 +40,7 @@ Public Class REF07
         chkCANCEL_FLAG.Checked = False
 
         btnSAVE.Text = "ADD"
-        btnCANCEL.Visible = False
+        btnCANCEL.Enabled = False
     End Sub
     Private Sub btnCLEAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLEAR.Click
         clearData()
@@ -84,7 +84,7 @@ Public Class REF07
                 ' btnCANCEL_Click picks its action by this caption.
                 btnSAVE.Text = "UPDATE"
                 btnCANCEL.Text = IIf(chkCANCEL_FLAG.Checked, "RE-USE", "DELETE")
-                btnCANCEL.Visible = True
+                btnCANCEL.Enabled = True
             End If
             sdr.Close()
 
