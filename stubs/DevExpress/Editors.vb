@@ -376,7 +376,7 @@ Namespace DevExpress.XtraEditors
             RaiseEvent QueryPopUp(Me, ce)
             If ce.Cancel Then Return
             If mDropDown Is Nothing Then
-                mDropDown = New ToolStripDropDown With {.AutoClose = True, .Padding = Padding.Empty}
+                mDropDown = New PopupDropDown With {.AutoClose = True, .Padding = Padding.Empty}
                 AddHandler mDropDown.Closing, AddressOf DropDownClosing
             End If
             If mDropDown.Items.Count = 0 OrElse CType(mDropDown.Items(0), ToolStripControlHost).Control IsNot pc Then
@@ -406,6 +406,17 @@ Namespace DevExpress.XtraEditors
         Public Sub ClosePopup()
             If mDropDown IsNot Nothing AndAlso mDropDown.Visible Then mDropDown.Close(ToolStripDropDownCloseReason.CloseCalled)
         End Sub
+
+        ''' <summary>Mono's ToolStripDropDown keeps the keyboard (every key goes to it) after a Close() until it is
+        ''' dismissed; once closed, the Escape key's path dismisses it and the keys reach the form again.</summary>
+        Private Class PopupDropDown
+            Inherits ToolStripDropDown
+
+            Protected Overrides Sub OnClosed(e As ToolStripDropDownClosedEventArgs)
+                MyBase.OnClosed(e)
+                ProcessDialogKey(Keys.Escape)
+            End Sub
+        End Class
     End Class
 
     ''' <summary>The panel a PopupContainerEdit drops down. Hidden until a popup shows it.</summary>
