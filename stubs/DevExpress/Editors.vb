@@ -407,6 +407,12 @@ Namespace DevExpress.XtraEditors
             If mDropDown IsNot Nothing AndAlso mDropDown.Visible Then mDropDown.Close(ToolStripDropDownCloseReason.CloseCalled)
         End Sub
 
+        ' The drop-down is a window of its own: it goes with its editor, not with a finalizer after the display is gone.
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing AndAlso mDropDown IsNot Nothing Then mDropDown.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+
         ''' <summary>Mono's ToolStripDropDown keeps the keyboard (every key goes to it) after a Close() until it is
         ''' dismissed; once closed, the Escape key's path dismisses it and the keys reach the form again.</summary>
         Private Class PopupDropDown

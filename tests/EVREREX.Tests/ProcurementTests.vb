@@ -264,6 +264,7 @@ Public Class PSP02Tests
                        TypeIn(f.TbxPONo.popupTextbox, po, f.TbxREM)
                        f.BtnSearch.PerformClick()
                        Assert.Equal(2, f.GridView2.RowCount)
+                       ClickGridRow(f.GridView2, 0)
                        f.BtnSelect.PerformClick()
                        Assert.Equal(200D, CDec(f.TbxPS_AMT.EditValue))
                        f.BtnSelectAll.PerformClick()
@@ -285,8 +286,9 @@ Public Class PSP02Tests
                        TypeIn(f.TbxPS_NO.popupTextbox, psNo, f.TbxREM)
                        Assert.Equal("DO" & k, f.TbxDO_NO.Text)
                        Assert.Equal(2, f.GridView1.RowCount)
-                       ' The second line is taken out and the first received at 4 only.
-                       f.GridView1.FocusedRowHandle = 1
+                       ' The second order line is taken out and the first received at 4 only (the search lists
+                       ' the order's lines in no set order).
+                       f.GridView1.FocusedRowHandle = If(CInt(f.GridView1.GetRowCellValue(0, "PO_ITEM")) = 2, 0, 1)
                        ClickNavigator(f.GridControl1, "-")
                        Assert.Equal(1, f.GridView1.RowCount)
                        f.GridView1.FocusedRowHandle = 0
