@@ -126,9 +126,8 @@ Public Class PAYTABLE
             sqlconn.Close()
         End Try
 
-        ' exist and the audit boxes are not refreshed here, so a second Save without leaving
-        ' tbxMYBuy repeats the same statement.
         If success Then
+            exist = True
             msgOK("บันทึกข้อมูลเรียบร้อย")
         End If
     End Sub

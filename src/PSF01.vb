@@ -10,6 +10,7 @@ Public Class PSF01
     Private Sub ClearControl()
         TbxPS_NAME.Text = ""
         ChkPS_FLAG.Checked = False
+        ChkCancelled.Checked = False
         tbxUSER_ID.Text = ""
         tbxUPDATE_DATE.Text = ""
 

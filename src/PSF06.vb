@@ -165,6 +165,7 @@ Public Class PSF06
 
     Private Sub BtnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLEAR.Click
         ClearControl()
+        LoadTable()
     End Sub
 
     Private Sub btnCANCEL_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCANCEL.Click

@@ -445,6 +445,10 @@ Public Class PSF01Tests
                        Assert.Equal("ยกเลิกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
                        Assert.True(f.ChkCancelled.Checked)
                        Assert.Equal("RE-USE", f.btnCANCEL.Text)
+                       f.btnCLEAR.PerformClick()
+                       Assert.False(f.ChkCancelled.Checked)
+                       TypeIn(f.TbxPS_CODE.popupTextbox, code, f.TbxPS_NAME)
+                       Assert.True(f.ChkCancelled.Checked)
                    End Sub)
             Assert.Equal("*", App.Scalar("SELECT CANCEL_FLAG FROM PS_PSTYPE WHERE PS_CODE = @p0", code))
             UI.Run(Sub() f.btnCANCEL.PerformClick())
@@ -597,6 +601,10 @@ Public Class PSF06Tests
                        f.TbxGROUP_PNAME.Text = "Group " & code
                        f.btnSAVE.PerformClick()
                        Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+                       f.btnCLEAR.PerformClick()
+                       TypeIn(f.TbxGROUP_PCODE, code, f.TbxGROUP_PNAME)
+                       Assert.Equal("Group " & code, f.TbxGROUP_PNAME.Text)
+                       Assert.Equal("UPDATE", f.btnSAVE.Text)
                        f.GridView1.FocusedRowHandle = 0
                        f.GridView1.FocusedRowHandle = f.GridView1.LocateByValue(0, f.GridView1.Columns("GROUP_PCODE"), code)
                        Assert.Equal("Group " & code, f.TbxGROUP_PNAME.Text)

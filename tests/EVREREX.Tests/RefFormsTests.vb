@@ -804,7 +804,7 @@ Public Class PAYTABLETests
     End Sub
 
     <Fact>
-    Public Sub EmptyDatesAreRefusedAndASecondAddOfTheMonthFails()
+    Public Sub EmptyDatesAreRefusedAndASecondSaveOfANewMonthUpdatesIt()
         Dim main = App.Main()
         App.Scalar("DELETE FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 4")
         Dim f = App.Open(Of PAYTABLE)(main.mnuPAYTABLE)
@@ -824,13 +824,14 @@ Public Class PAYTABLETests
                        f.tbxDUE150.Text = "05/09/2095"
                        f.btnSAVE.PerformClick()
                        Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
-                       ' saved without leaving the month again: the form adds the month a second time
+                       ' saved again without leaving the month: the month now exists and is updated
                        UI.ClearSaid()
+                       f.tbxDUE150.Text = "06/09/2095"
                        f.btnSAVE.PerformClick()
-                       Assert.NotEqual("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
-                       Assert.NotEqual("", UI.LastSaid())
+                       Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
                    End Sub)
             Assert.Equal(1, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 4")))
+            Assert.Equal(Date.Parse("2095-09-06"), App.Scalar("SELECT DUE150 FROM PS_PAYTABLE WHERE PS_YEAR = 2095 AND PS_MONTH = 4"))
         Finally
             UI.Run(Sub() f.Close())
         End Try
