@@ -34,8 +34,8 @@ Public Class APD03
             Dim dr As SqlClient.SqlDataReader
             dr = sqlcomm.ExecuteReader()
 
-            ' Only the first matching row is shown; with no match, the fields keep what they
-            ' showed before.
+            ' Only the first matching row is shown; with no match, the fields are left empty.
+            ClearControl()
             If dr.Read Then
                 Me.TbxCHEQUE_NO.Text = dr("CHEQUE_NO").ToString
                 Me.TbxPAY_DATE.Text = dr("PAY_DATE").ToString
