@@ -109,8 +109,11 @@ Partial Public Class APD04
                 btnSAVE.Text = "UPDATE"
                 btnCANCEL.Visible = True
             Else
-                ' On a miss the other fields are not cleared. They keep whatever was on screen and
-                ' will be sent as the new row if the user saves.
+                ' On a miss the amounts are cleared; the two keys and the vendor's name stay, so a
+                ' new row starts empty instead of taking the amounts last shown.
+                Dim sVNAME As String = TbxVNAME.Text
+                ClearControl()
+                TbxVNAME.Text = sVNAME
                 btnSAVE.Text = "ADD"
                 btnCANCEL.Visible = False
 

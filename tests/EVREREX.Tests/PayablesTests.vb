@@ -253,6 +253,14 @@ Public Class APD04Tests
                        ' the year's totals: opening balance plus the monthly balances
                        Assert.Equal(50D, CDec(f.TbxTOTAL_BAMT.EditValue))
                        Assert.Equal(220D, CDec(f.TbxTOTAL_BAL.EditValue))
+                       ' a year without a row starts empty: the amounts shown are not taken into it
+                       Type(f.TbxYEAR, (Date.Now.Year + 1).ToString)
+                       f.TbxBOY_BAL.Focus()
+                       Assert.Equal("ADD", f.btnSAVE.Text)
+                       Assert.Equal("NAME APV41", f.TbxVNAME.Text)
+                       Assert.Equal("", f.TbxJAN_BAMT.Text)
+                       Type(f.TbxYEAR, Date.Now.Year.ToString)
+                       f.TbxBOY_BAL.Focus()
                        f.btnCANCEL.PerformClick()
                    End Sub)
             Assert.Equal("ลบข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
