@@ -16,7 +16,7 @@ Partial Public Class APD05
         TbxTOTAL_AMT_10.EditValue = 0.0 : TbxTAX_AMT_10.EditValue = 0.0
         TbxTOTAL_AMT_15.EditValue = 0.0 : TbxTAX_AMT_15.EditValue = 0.0
 
-        TbxName.Text = "" : TbxDesc.Text = "" : TbxPayNo.Text = ""
+        TbxName.Text = "" : TbxDesc.Text = "" : TbxTaxID.Text = "" : TbxPayNo.Text = ""
         TbxTAX1DESC.Text = "" : TbxTAX2DESC.Text = "" : TbxTAX3DESC.Text = ""
         TbxTAX5DESC.Text = "" : TbxTAX10DESC.Text = "" : TbxTAX15DESC.Text = ""
 
