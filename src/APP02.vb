@@ -36,7 +36,7 @@ Public Class APP02
             Return False
         End If
         ' The payment plus the tax must equal the total. For example, 9700 + 300 must equal 10000.
-        If Val(TbxPAY_AMT.EditValue.ToString) + Val(TbxTAX_AMT.EditValue.ToString) <> Val(TbxTOTAL_AMT.EditValue.ToString) Then
+        If CDec(Val(TbxPAY_AMT.EditValue.ToString)) + CDec(Val(TbxTAX_AMT.EditValue.ToString)) <> CDec(Val(TbxTOTAL_AMT.EditValue.ToString)) Then
             MsgBox("จำนวนเงินในบิลไม่ตรงกับที่จ่าย")
             TbxTAX_AMT.Focus()
             Return False

@@ -409,6 +409,29 @@ Public Class PayRunTests
             UI.Run(Sub() g.Close())
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PaymentAndTaxWithSatangThatAddUpToTheBillsAreSaved()
+        Dim d = PayDate()
+        Dim payNo = "P" & d.ToString("yyMMdd") & "APV33"
+        Bank("BK33") : Vendor("APV33", bankCode:="BK33")
+        Bill("B33-1", "APV33", 1000.19D, 0D, d)
+        Process()
+        Dim f = App.Open(Of APP02)(App.Main().mnuAPP02)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       f.CboVCODE.SelectedItem = "APV33"
+                       f.TbxTAX_AMT.EditValue = 30.01D
+                       f.TbxPAY_AMT.EditValue = 970.18D
+                       f.btnSAVE.PerformClick()
+                   End Sub)
+            Assert.Equal("บันทึกข้อมูลเรียบร้อยแล้ว", UI.LastSaid())
+            Assert.Equal(970.18D, CDec(App.Scalar("SELECT PS_AMT FROM PS_PURCHASE WHERE ACTYPE = '8' AND PS_NO = @p0", payNo)))
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
 End Class
 
 ''' <summary>The withholding-tax certificate (APD05).</summary>
