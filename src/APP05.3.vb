@@ -136,7 +136,7 @@ Partial Public Class APP05
                 Total = Total + Val(DtRow.Item("AMOUNT").ToString)
             End If
         Next
-        TbxTotalItem.EditValue = DataTable1.Rows.Count.ToString
+        TbxTotalItem.EditValue = DataTable1.Select().Length.ToString
         TbxTotalAmount.EditValue = Total
     End Sub
 
@@ -347,7 +347,7 @@ Partial Public Class APP05
             Return False
         End If
 
-        If DataTable1.Rows.Count = 0 Then
+        If DataTable1.Select().Length = 0 Then
             MsgBox("กรุณากรอก รายการ ก่อนสั่งบันทึก")
             Return False
         End If

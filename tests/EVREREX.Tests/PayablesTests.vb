@@ -132,6 +132,11 @@ Public Class APP05Tests
                        f.BtnPrint.PerformClick()
                        Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
                        Assert.Equal("APR27B_FORM_Report WH_NO=" & whNo, Shown(f.ReportViewerMini1))
+                       ' the bill taken off the loaded payment is no longer counted: nothing is left to save
+                       ClickNavigator(f.GridControl1, "-")
+                       Assert.Equal(0, CInt(f.TbxTotalItem.EditValue))
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก รายการ ก่อนสั่งบันทึก", UI.LastSaid())
                    End Sub)
         Finally
             UI.Run(Sub() f.Close())
