@@ -408,7 +408,7 @@ Partial Public Class APP05
 
         ' Enter on a non-empty PS_NO cell commits the editor and adds a new row. Focus stays on
         ' PS_NO so the next document number can be typed at once.
-        If e.KeyCode = Keys.Enter And GridView1.FocusedColumn Is GridView1.Columns.Item("PS_NO") And GridView1.GetFocusedRowCellValue("PS_NO").ToString <> "" Then
+        If e.KeyCode = Keys.Enter AndAlso GridView1.FocusedColumn Is GridView1.Columns.Item("PS_NO") AndAlso GridView1.GetFocusedRowCellValue("PS_NO") IsNot Nothing AndAlso GridView1.GetFocusedRowCellValue("PS_NO").ToString <> "" Then
             GridView1.CloseEditor()
             GridView1.AddNewRow()
 
@@ -479,8 +479,9 @@ Partial Public Class APP05
                         e.Valid = True
                         CalTotal()
                     Else
-                        ' No matching document leaves ACTYPE and AMOUNT of the row unchanged.
+                        ' A number with no matching document is refused; the row keeps its ACTYPE and AMOUNT.
                         ' Finally still closes the connection.
+                        e.Valid = False
                         Exit Sub
                     End If
                 Catch ex As Exception

@@ -155,6 +155,8 @@ Public Class APP05Tests
                                                  f.btnSAVE.PerformClick()
                                                  texts.Add(UI.LastSaid())
                                              End Sub
+                                  ' a key in the empty grid does nothing
+                                  PressKey(GridBody(f.GridControl1), Keys.Enter)
                                   save()
                                   f.TbxVCODE.EditValue = "APV52"
                                   save()
