@@ -71,9 +71,9 @@ Public Class CALENDAR
 
                 sqlcmd.CommandText = " SELECT TOP 1 convert(varchar(10),PROCESS_DATE,103) PROCESS_DATE " & _
                                      "  FROM PS_CALENDAR " & _
-                                     "  WHERE convert(varchar(10),PROCESS_DATE,103) < @PROCESS_DATE " & _
+                                     "  WHERE PROCESS_DATE < @PROCESS_DATE " & _
                                      "  ORDER BY PROCESS_DATE DESC "
-                sqlcmd.Parameters.AddWithValue("@PROCESS_DATE", TbxPROCESS_DATE.Text)
+                sqlcmd.Parameters.AddWithValue("@PROCESS_DATE", DateFunction.ThDate2DBDate(TbxPROCESS_DATE.Text.Trim))
                 Dim dr As SqlClient.SqlDataReader = sqlcmd.ExecuteReader()
 
                 ' With no earlier date the box keeps its text and the details for that date are
@@ -100,9 +100,9 @@ Public Class CALENDAR
 
                 sqlcmd.CommandText = " SELECT TOP 1 convert(varchar(10),PROCESS_DATE,103) PROCESS_DATE " & _
                                      "  FROM PS_CALENDAR " & _
-                                     "  WHERE convert(varchar(10),PROCESS_DATE,103) > @PROCESS_DATE " & _
+                                     "  WHERE PROCESS_DATE > @PROCESS_DATE " & _
                                      "  ORDER BY PROCESS_DATE ASC "
-                sqlcmd.Parameters.AddWithValue("@PROCESS_DATE", TbxPROCESS_DATE.Text)
+                sqlcmd.Parameters.AddWithValue("@PROCESS_DATE", DateFunction.ThDate2DBDate(TbxPROCESS_DATE.Text.Trim))
                 Dim dr As SqlClient.SqlDataReader = sqlcmd.ExecuteReader()
 
                 ' With no later date the box keeps its text and the details for that date are
