@@ -52,10 +52,10 @@ Public Class CHG_MY
     End Sub
 
     Private Sub tbxSAVE_DB_MY_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tbxSAVE_DB_MY.Click
-        ' Val returns 0 for blank or non-numeric text, so this never throws. Apply instead uses
-        ' Convert.ToInt16, which throws on bad text.
-        ACC_MONTH = CInt(Val(tbxNewMonth.Text))
-        ACC_YEAR = CInt(Val(tbxNewYear.Text))
+        If tbxNewMonth.Text = "" Or tbxNewYear.Text = "" Then
+            msgErr("กรุณากรอกเดือนและปี")
+            Exit Sub
+        End If
 
         Try
             sqlconn.Open()
@@ -83,11 +83,17 @@ Public Class CHG_MY
 
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
 
-        ' Runs after Finally on both the success and the error path.
+        ' Val returns 0 for blank or non-numeric text, so this never throws. Apply instead uses
+        ' Convert.ToInt16, which throws on bad text.
+        ACC_MONTH = CInt(Val(tbxNewMonth.Text))
+        ACC_YEAR = CInt(Val(tbxNewYear.Text))
+
+        ' Runs after Finally on the success path only.
         mainMenu.barLblMonth.Caption = ACC_MONTH.ToString
         mainMenu.barLblYear.Caption = ACC_YEAR.ToString
         Me.Close()

@@ -941,6 +941,7 @@ Public Class CHG_MYTests
     <Fact>
     Public Sub ApplyWithoutMonthIsRefused()
         Dim main = App.Main()
+        Dim month0 = App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'CURRENT_MONTH'")
         Dim f = App.Open(Of CHG_MY)(main.mnuCHG_MY)
         Try
             UI.ClearSaid()
@@ -949,9 +950,16 @@ Public Class CHG_MYTests
                        f.btnAPPLY.PerformClick()
                        Assert.Equal("กรุณากรอกเดือนและปี", UI.LastSaid())
                        Assert.False(f.IsDisposed)
+                       ' saving an empty month to the database is refused the same way
+                       UI.ClearSaid()
+                       f.tbxSAVE_DB_MY.PerformClick()
+                       Assert.Equal("กรุณากรอกเดือนและปี", UI.LastSaid())
+                       Assert.False(f.IsDisposed)
                    End Sub)
+            Assert.Equal(month0, App.Scalar("SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = 'CURRENT_MONTH'"))
         Finally
-            UI.Run(Sub() f.Close())
+            App.Scalar("UPDATE CS_LOV_MASTER SET VALUE = @p0 WHERE PARAM = 'CURRENT_MONTH'", month0)
+            UI.Run(Sub() If Not f.IsDisposed Then f.Close())
         End Try
     End Sub
 End Class
