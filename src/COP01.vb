@@ -11,6 +11,7 @@ Imports System.Data.SqlClient
 
 Public Class COP01
     Private sqlconn As New System.Data.SqlClient.SqlConnection
+    Private saveSucceeded As Boolean = False
 
     Private Function FindMaxItem(ByVal DT As DataTable, ByVal ItemColName As String) As Integer
         Dim ItemNo As Integer = 0
@@ -133,6 +134,7 @@ Public Class COP01
     Private Sub SaveData()
 
         Try
+            saveSucceeded = False
             sqlconn.Open()
             Dim sqltran As SqlTransaction = sqlconn.BeginTransaction
             Dim comm_del As SqlCommand = sqlconn.CreateCommand
@@ -160,6 +162,7 @@ Public Class COP01
             Next
 
             sqltran.Commit()
+            saveSucceeded = True
 
             MsgBox("บันทึกข้อมูลเรียบร้อยแล้ว")
 
@@ -231,7 +234,7 @@ Public Class COP01
         If ValidateSave() Then
             SaveData()
             ' Reloading shows the stored list and updates the Cancel button.
-            LoadDetail()
+            If saveSucceeded Then LoadDetail()
         End If
     End Sub
 
@@ -292,6 +295,8 @@ Public Class COP01
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.ErrorText = ex.Message
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
