@@ -193,7 +193,9 @@ Module Configuration
                     config = cfgfile.GetString("DATABASE_" & i.ToString("00"), "DESCRIPTION", "")
                     ' When the head office section matched, three fixed names follow it even
                     ' if they have no section of their own.
-                    If CFDescription.ToString() = "SAMRONG - HEAD OFFICE" Or CFDescription.ToString() = "WINTER - WELLGROW" Then
+                    If CFDescription Is Nothing Then
+                        ComboEdit.Properties.Items.Add(config)
+                    ElseIf CFDescription.ToString() = "SAMRONG - HEAD OFFICE" Or CFDescription.ToString() = "WINTER - WELLGROW" Then
                         If config = "SAMRONG - HEAD OFFICE" Then
                             ComboEdit.Properties.Items.Add(config)
                             ComboEdit.Properties.Items.Add("WELLGROW - BRANCH1")
