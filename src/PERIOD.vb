@@ -34,14 +34,14 @@ Public Class PERIOD
                                         "ORDER BY CONVERT(datetime, [PAY_DATE], 20) ASC"
         Dim sqlSearchDownKey As String = "SELECT TOP 1 CONVERT(VARCHAR(10), [PAY_DATE], 103) PAY_DATE " & _
                                          "FROM PS_PERIOD " & _
-                                         "WHERE CONVERT(VARCHAR(10), [PAY_DATE], 103) > '_@KEY' " & _
+                                         "WHERE CONVERT(datetime, CONVERT(VARCHAR(10), [PAY_DATE], 103), 103) > CONVERT(datetime, '_@KEY', 103) " & _
                                          "ORDER BY CONVERT(datetime, [PAY_DATE], 20) ASC"
         Dim sqlSearchLastKey As String = "SELECT TOP 1 CONVERT(VARCHAR(10), [PAY_DATE], 103) PAY_DATE " & _
                                          "FROM PS_PERIOD " & _
                                          "ORDER BY CONVERT(datetime, [PAY_DATE], 20) DESC"
         Dim sqlSearchUpKey As String = "SELECT TOP 1 CONVERT(VARCHAR(10), [PAY_DATE], 103) PAY_DATE " & _
                                        "FROM PS_PERIOD " & _
-                                       "WHERE CONVERT(VARCHAR(10), [PAY_DATE], 103) < '_@KEY' " & _
+                                       "WHERE CONVERT(datetime, CONVERT(VARCHAR(10), [PAY_DATE], 103), 103) < CONVERT(datetime, '_@KEY', 103) " & _
                                        "ORDER BY CONVERT(datetime, [PAY_DATE], 20) DESC"
         Dim sqlGetDataMsg As String = "SELECT CONVERT(VARCHAR(10), [PAY_DATE], 103) PAY_DATE " & _
                                       "FROM PS_PERIOD " & _
