@@ -172,10 +172,9 @@ Public Class PSD04
     End Sub
     '-------------------------------------------------------
     Private Sub TbxYEAR_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TbxYEAR.Leave
-        ' Leaving the year box loads only when the group code is also filled in. ClearControl
-        ' empties the group code, so right after a clear, leaving this box only clears the fields
-        ' again.
-        If TbxYEAR.Text.Trim <> "" And TbxVCODE.Text.Trim <> "" And TbxGROUP_PCODE.Text.Trim <> "" Then
+        ' Leaving the year box needs just the year and vendor, and reloads the record even when
+        ' the group code is empty.
+        If TbxYEAR.Text.Trim <> "" And TbxVCODE.Text.Trim <> "" Then
             Call ClearControl()
             Call LoadDetail()
         Else

@@ -705,6 +705,11 @@ Public Class PSDTests
                        Assert.Equal(300D, CDec(f.TbxMAR_AMT.Text))
                        Assert.Equal(1200D, CDec(f.TbxDEC_AMT.Text))
                        Assert.Equal("", f.TbxJAN_AMT.Text)
+                       TypeIn(f.TbxYEAR, (Date.Now.Year + 1).ToString, f.TbxGROUP_PCODE)
+                       Assert.Equal("", f.TbxMAR_AMT.Text)
+                       ' Back to the year of the record, with the group code now empty.
+                       TypeIn(f.TbxYEAR, Date.Now.Year.ToString, f.TbxGROUP_PCODE)
+                       Assert.Equal(300D, CDec(f.TbxMAR_AMT.Text))
                    End Sub)
         Finally
             UI.Run(Sub() f.Close())
