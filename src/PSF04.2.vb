@@ -188,7 +188,7 @@ Partial Public Class PSF04
 
             If Reader.Read Then
 
-                TbxPCODE.EditValue = Reader.Item("PCODE").ToString.Trim
+                TbxPCODE.EditValue = Reader.Item("PCODE").ToString
 
                 TbxPNAME.Text = Reader.Item("PNAME").ToString.Trim
 
