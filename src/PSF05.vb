@@ -44,6 +44,7 @@ Public Class PSF05
                 TbxGPOSIT_ENG.Text = sdr.Item("GPOSIT_ENG").ToString
                 tbxUSER_ID.Text = sdr.Item("USER_ID").ToString
                 tbxUPDATE_DATE.Text = sdr.Item("UPDATE_DATE").ToString
+                tbxCANCEL_DATE.Text = sdr.Item("CANCEL_DATE").ToString
                 ' A CANCEL_FLAG of "*" marks the department as cancelled; any other value, NULL
                 ' included, leaves the box unchecked.
                 chkCANCEL_FLAG.Checked = IIf(sdr.Item("CANCEL_FLAG").ToString = "*", True, False)
