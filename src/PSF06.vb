@@ -145,9 +145,9 @@ Public Class PSF06
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        ' -999999 is the grid's invalid row handle, raised when no row has focus, so there is no
+        ' InvalidRowHandle is the grid's invalid row handle, raised when no row has focus, so there is no
         ' row to show.
-        If e.FocusedRowHandle <> -999999 Then
+        If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' Maps the view handle back to the DataTable row index, which can differ once the grid
             ' is sorted.
             Dim row As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.FocusedRowHandle))
