@@ -103,7 +103,7 @@ Partial Public Class PSP01
                                             "   , PO.EV_FLAG " & vbCrLf &
                                             " from PS_PURCHASE_ORDER PO LEFT JOIN CS_MACHINE_CODE M ON PO.MC_CODE = M.MC_CODE " & vbCrLf &
                                             " 		, PS_PSTYPE T, PS_EMPLOYEE E, PS_DEPARTMENT D, PS_VENDER V,  " & vbCrLf &
-                                            " 	   (SELECT CASE WHEN (APPROVE_FLAG = '*' and APPROVE_FLAG2 = '*' and EXCEED = 'Y') OR (APPROVE_FLAG = '*') THEN 'Y'  " & vbCrLf &
+                                            " 	   (SELECT CASE WHEN (APPROVE_FLAG = '*' and APPROVE_FLAG2 = '*' and EXCEED = 'Y') OR (APPROVE_FLAG = '*' and EXCEED = 'N') THEN 'Y'  " & vbCrLf &
                                             " 					ELSE 'N' END APPROVED  " & vbCrLf &
                                             " 		FROM (SELECT AMOUNT, APPROVE_FLAG, APPROVE_FLAG2, UNIT_PRICE,  " & vbCrLf &
                                             " 						CASE WHEN AMOUNT > (SELECT VALUE FROM CS_LOV_MASTER WHERE PARAM = CASE UNIT_PRICE   " & vbCrLf &

@@ -211,6 +211,37 @@ Public Class PSP01Tests
     End Sub
 
     <Fact>
+    Public Sub OrderOverTheLimitPrintsForTheVendorOnlyOnceApprovedTwice()
+        Dim main = App.Main()
+        Dim k = NewKey("P")
+        Dim po = NewKey("PO", 9)
+        PsRefs(k)
+        PsOrder(k, po, 1)
+        App.Scalar("UPDATE PS_PURCHASE_ORDER SET APPROVE_FLAG = '*', INPUT_DATE = PO_DATE WHERE PO_NO = @p0", po)
+        App.Scalar("DELETE FROM CS_LOV_MASTER WHERE PARAM = 'APPROVE_THB'")
+        App.Scalar("INSERT INTO CS_LOV_MASTER (PARAM, VALUE) VALUES ('APPROVE_THB', '10')")
+        Dim f = App.Open(Of PSP01)(main.mnuPSP01)
+        Try
+            UI.Run(Sub()
+                       TypeIn(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
+                       f.BtnPrint.PerformClick()
+                       Assert.Equal(1, f.GridView1.RowCount)
+                       Assert.False(f.BtnPrintPO.Enabled)
+                   End Sub)
+            App.Scalar("UPDATE PS_PURCHASE_ORDER SET APPROVE_FLAG2 = '*' WHERE PO_NO = @p0", po)
+            UI.Run(Sub()
+                       f.XtraTabControl1.SelectedTabPage = f.XtraTabPage1
+                       TypeIn(f.TbxPO_NO.popupTextbox, po, f.TbxPO_DATE)
+                       f.BtnPrint.PerformClick()
+                       Assert.True(f.BtnPrintPO.Enabled)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+            App.Scalar("DELETE FROM CS_LOV_MASTER WHERE PARAM = 'APPROVE_THB'")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LockedMonthLeavesTheFormForViewingOnly()
         Dim main = App.Main()
         LockMonth("PS_YEARMONTH_LOCK", True)
