@@ -8,9 +8,10 @@ Partial Public Class PSP01
         sqlconn.ConnectionString = GetAccSqlConnString()
         ReportViewerMini1.CrystalReportViewer1.ShowPrintButton = False
         ClearControl()
-        ' The day comes from today, while the month and year come from the accounting period. For
-        ' example, day 7 in accounting month 3 gives "07/03/" followed by the four-digit year.
-        TbxDATE.Text = Date.Now.Day.ToString("00") + "/" + ACC_MONTH.ToString("00") + "/" + ACC_YEAR.ToString("0000")
+        ' The day comes from today, capped at the last day of the accounting month, while the month
+        ' and year come from the accounting period. For example, day 7 in accounting month 3 gives
+        ' "07/03/" followed by the four-digit year.
+        TbxDATE.Text = Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + "/" + ACC_MONTH.ToString("00") + "/" + ACC_YEAR.ToString("0000")
 
         TbxPO_NO.InitControlDistinct(sqlconn, "PO_NO", "PS_PURCHASE_ORDER")
         TbxPO_NO.popupTextbox.BackColor = Color.PeachPuff
@@ -101,8 +102,9 @@ Partial Public Class PSP01
             Exit Sub
         End If
 
-        ' Only the month and year are compared with the accounting period. The day only has to be
-        ' numeric.
+        ' Only the month and year are compared with the accounting period. The day has to exist
+        ' in that month.
+        Dim xDay As Integer = CInt(TbxDATE.Text.Trim.Substring(0, 2))
         Dim xMonth As Integer = CInt(TbxDATE.Text.Trim.Substring(3, 2))
         Dim xYear As Integer = CInt(TbxDATE.Text.Trim.Substring(6, 4))
         If xMonth <> ACC_MONTH Then
@@ -116,6 +118,11 @@ Partial Public Class PSP01
         If xYear <> ACC_YEAR Then
             MessageBox.Show("กรอกปี ไม่ตรงกับในระบบ")
             TbxDATE.Text = ""
+            TbxDATE.Focus()
+            Exit Sub
+        End If
+        If xDay < 1 Or xDay > Date.DaysInMonth(xYear, xMonth) Then
+            msgErr("กรุณากรอกข้อมูลในรูปแบบวันที่")
             TbxDATE.Focus()
             Exit Sub
         End If
@@ -141,6 +148,7 @@ Partial Public Class PSP01
             Exit Sub
         End If
 
+        Dim xDay As Integer = CInt(TbxPO_DATE.Text.Trim.Substring(0, 2))
         Dim xMonth As Integer = CInt(TbxPO_DATE.Text.Trim.Substring(3, 2))
         Dim xYear As Integer = CInt(TbxPO_DATE.Text.Trim.Substring(6, 4))
         If xMonth <> ACC_MONTH Then
@@ -152,6 +160,11 @@ Partial Public Class PSP01
         If xYear <> ACC_YEAR Then
             MessageBox.Show("กรอกปี ไม่ตรงกับในระบบ")
             TbxPO_DATE.Text = ""
+            TbxPO_DATE.Focus()
+            Exit Sub
+        End If
+        If xDay < 1 Or xDay > Date.DaysInMonth(xYear, xMonth) Then
+            msgErr("กรุณากรอกข้อมูลในรูปแบบวันที่")
             TbxPO_DATE.Focus()
             Exit Sub
         End If
@@ -326,17 +339,9 @@ Partial Public Class PSP01
         If e.Column Is GridView1.Columns.Item("PCODE") Then
             If GridView1.Columns.Item("PCODE").ToString <> "" Then
                 Dim newrow As DataRow = Nothing
-                ' Handle -999998 is read through the view. Other handles are mapped to DataTable1
-                ' by data source index, and a deleted row is read through the view instead.
-                If e.RowHandle = -999998 Then
-                    newrow = GridView1.GetDataRow(e.RowHandle)
-                Else
-                    If DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle)).RowState = DataRowState.Deleted Then
-                        newrow = GridView1.GetDataRow(e.RowHandle)
-                    Else
-                        newrow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-                    End If
-                End If
+                ' Every handle, the new-item row's too, is read through the view, since the data
+                ' source index does not count deleted rows.
+                newrow = GridView1.GetDataRow(e.RowHandle)
 
                 Try
                     sqlconn.Open()
@@ -382,15 +387,7 @@ Partial Public Class PSP01
                 Dim rPQTY As DataRow = Nothing
 
 
-                If e.RowHandle = -999998 Then
-                    rPQTY = GridView1.GetDataRow(e.RowHandle)
-                Else
-                    If DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle)).RowState = DataRowState.Deleted Then
-                        rPQTY = GridView1.GetDataRow(e.RowHandle)
-                    Else
-                        rPQTY = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-                    End If
-                End If
+                rPQTY = GridView1.GetDataRow(e.RowHandle)
 
                 ' Val turns an empty or DBNull cell into 0. For example, 12 at 3.50 gives 42.
                 rPQTY("PAMT") = Val(rPQTY("PQTY").ToString) * Val(rPQTY("PPRC").ToString)
@@ -408,15 +405,7 @@ Partial Public Class PSP01
 
                 Dim rPACK_QTY As DataRow = Nothing
 
-                If e.RowHandle = -999998 Then
-                    rPACK_QTY = GridView1.GetDataRow(e.RowHandle)
-                Else
-                    If DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle)).RowState = DataRowState.Deleted Then
-                        rPACK_QTY = GridView1.GetDataRow(e.RowHandle)
-                    Else
-                        rPACK_QTY = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-                    End If
-                End If
+                rPACK_QTY = GridView1.GetDataRow(e.RowHandle)
 
                 ' The pack pair writes the same PAMT as the quantity pair, so whichever pair was
                 ' edited last decides the amount. For example, 4 packs at 120 give 480.
@@ -461,6 +450,7 @@ Partial Public Class PSP01
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                e.Valid = False
             Finally
                 sqlconn.Close()
             End Try
@@ -478,7 +468,7 @@ Partial Public Class PSP01
                     newrow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                 Else
                     If GridView1.FocusedRowHandle > -1 Then
-                        Dim row As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+                        Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                         ' A line that has received any quantity cannot be removed. Setting
                         ' e.Handled stops the navigator's own delete.
                         If Val(row("RCV_QTY").ToString) > 0 Then

@@ -55,9 +55,9 @@ Partial Public Class PSP08
         ' Only the day can be typed, from 01 to 31. Month and year are fixed to the accounting
         ' period.
         TbxDATE.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
-        ' The default is today's day number inside the accounting month and year, not today's full
-        ' date.
-        TbxDATE.Text = DateTime.Now.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
+        ' The default is today's day number, capped at the last day of the accounting month, inside
+        ' the accounting month and year, not today's full date.
+        TbxDATE.Text = Math.Min(DateTime.Now.Day, DateTime.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
         ClearControl()
         SetPSNoMask()
 
