@@ -14,7 +14,7 @@ Partial Public Class PSP01
     Private Sub GridView2_CellValueChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView2.CellValueChanged
 
         If e.Column Is GridView2.Columns("PQTY") Or e.Column Is GridView2.Columns("PPRC") Then
-            If Not GridView2.Columns("PQTY").ToString = "" And Not GridView2.Columns("PPRC").ToString = "" Then
+            If Not Convert.ToString(GridView2.GetRowCellValue(e.RowHandle, "PQTY")) = "" And Not Convert.ToString(GridView2.GetRowCellValue(e.RowHandle, "PPRC")) = "" Then
                 Dim ndr As DataRow = Nothing
                 ' The new-item row has no position in DataTable2 yet, so it is read through the
                 ' view. Existing rows are mapped to their data-source index.
@@ -28,7 +28,7 @@ Partial Public Class PSP01
             End If
         End If
         If e.Column Is GridView2.Columns("ORDER_PACK_QTY") Or e.Column Is GridView2.Columns("PRICE_PER_PACK") Then
-            If Not GridView2.Columns("ORDER_PACK_QTY").ToString = "" And Not GridView2.Columns("PRICE_PER_PACK").ToString = "" Then
+            If Not Convert.ToString(GridView2.GetRowCellValue(e.RowHandle, "ORDER_PACK_QTY")) = "" And Not Convert.ToString(GridView2.GetRowCellValue(e.RowHandle, "PRICE_PER_PACK")) = "" Then
                 Dim ndr As DataRow = Nothing
                 If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                     ndr = GridView2.GetDataRow(e.RowHandle)
@@ -68,6 +68,7 @@ Partial Public Class PSP01
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -100,7 +101,7 @@ Partial Public Class PSP01
                         ndr.Item("REQ_ITEM").ToString = DataTable1.Rows(j).Item("REQ_ITEM").ToString Then
                         MessageBox.Show("รายการนี้ซ้ำกับ item ที่ " & DataTable1.Rows(j).Item("ITEM").ToString, "คำเตือน", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        Exit Sub
+                        GoTo RemoveSelected
                     End If
                 End If
             Next
@@ -110,6 +111,7 @@ Partial Public Class PSP01
             DataTable1.ImportRow(ndr)
             selectItem.Add(ndr)
         Next
+RemoveSelected:
         ' Rows are removed only after the loop. Removing them inside the loop would shift the
         ' DataTable2 indexes that the selected row handles point to.
         For Each ndr As DataRow In selectItem
@@ -140,7 +142,7 @@ Partial Public Class PSP01
                         row.Item("REQ_ITEM").ToString = DataTable1.Rows(j).Item("REQ_ITEM").ToString Then
                         MessageBox.Show("รายการนี้ซ้ำกับ item ที่ " & DataTable1.Rows(j).Item("ITEM").ToString, "คำเตือน", _
                                         MessageBoxButtons.OK, MessageBoxIcon.Warning)
-                        Exit Sub
+                        GoTo RemoveSelected
                     End If
                 End If
             Next
@@ -148,6 +150,7 @@ Partial Public Class PSP01
             DataTable1.ImportRow(row)
             selectItem.Add(row)
         Next
+RemoveSelected:
         ' Removal is deferred for the same reason. Removing rows while i counts up to Rows.Count -
         ' 1 would skip the row that slides into the removed slot.
         For Each row As DataRow In selectItem
@@ -388,6 +391,7 @@ Partial Public Class PSP01
             sqldr.Close()
         Catch ex As Exception
             MsgBox(ex.Message)
+            Exit Sub
         Finally
             sqlconn.Close()
         End Try
@@ -410,6 +414,7 @@ Partial Public Class PSP01
                         MsgBox("ลบข้อมูลเรียบร้อยแล้ว")
                     Catch ex As Exception
                         MsgBox(ex.Message)
+                        Exit Sub
                     Finally
                         sqlconn.Close()
                     End Try

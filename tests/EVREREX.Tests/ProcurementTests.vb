@@ -172,6 +172,41 @@ Public Class PSP01Tests
     End Sub
 
     <Fact>
+    Public Sub LinesBeforeATakenRequestLineAreMovedAndAFreshLineTakesAQuantity()
+        Dim main = App.Main()
+        Dim k = NewKey("Q")
+        Dim ip = NewKey("IP", 10)
+        App.Scalar("INSERT INTO PS_PRODUCT_CODE (PCODE, PNAME, PUNIT, REFER_PRC) VALUES (@p0, 'Prod ' + @p0, 'PC', 12.5)", k)
+        For i = 1 To 2
+            App.Scalar("INSERT INTO PS_REQUEST (IP_NO, ITEM, PCODE, ORDER_QTY, ORDER_PACK_QTY, ORDER_UNIT) VALUES (@p0, @p1, @p2, 4, 1, 'BOX')", ip, i, k)
+        Next
+        Dim f = App.Open(Of PSP01)(main.mnuPSP01)
+        Try
+            UI.ClearSaid()
+            UI.Run(Sub()
+                       TypeIn(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
+                       f.BtnSearch.PerformClick()
+                       ClickGridRow(f.GridView2, 1)
+                       f.BtnSelect.PerformClick()
+                       Assert.Equal("2", f.GridView1.GetRowCellValue(0, "REQ_ITEM").ToString)
+                       ' Line 1 is taken, then line 2 is refused as already in the order.
+                       TypeIn(f.TbxReqNo.popupTextbox, ip, f.TbxRefNo)
+                       f.BtnSearch.PerformClick()
+                       f.BtnSelectAll.PerformClick()
+                       Assert.Equal("รายการนี้ซ้ำกับ item ที่ 1", UI.LastSaid())
+                       Assert.Equal(2, f.GridView1.RowCount)
+                       Assert.Equal(1, f.GridView2.RowCount)
+                       Assert.Equal(100D, CDec(f.TbxPS_AMT.EditValue))
+                       ' A fresh request line takes a quantity before it has a price.
+                       ClickNavigator(f.GridControl2, "+")
+                       f.GridView2.SetFocusedRowCellValue("PQTY", 3)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ApprovedOrderPrintsForTheVendorClosesAndCannotBeCancelledOnceReceived()
         Dim main = App.Main()
         Dim k = NewKey("P")
