@@ -228,6 +228,7 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
             Dim myreader_02 As SqlDataReader = cmd_02.ExecuteReader
             If myreader_02.Read Then
                 SAVE_PO_NO = myreader_02("PO_NO").ToString
+                SAVE_ITEM = myreader_02("PO_ITEM").ToString
                 minusQty = Val(myreader_02("MINUS_QTY").ToString)
             End If
             myreader_02.Close()
@@ -254,9 +255,9 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
             sqlconn.Close()
         End Try
 
-        ' Only a quantity already stored for this line against the same order is taken back out. A
-        ' new line, or one stored against another order, subtracts nothing.
-        If SAVE_PO_NO = po_no Then
+        ' Only a quantity already stored for this line against the same order line is taken back out. A
+        ' new line, or one stored against another order line, subtracts nothing.
+        If SAVE_PO_NO = po_no And Val(SAVE_ITEM) = po_item Then
             SPI_PQTY = minusQty
         End If
 
@@ -297,32 +298,32 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
                 ' then 05/05/2024.
                 If Val(TbxVCREDIT.Text.Trim) = 30 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(1)
                     dateExp_02 = dateExp_02.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 60 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(2)
                     dateExp_02 = dateExp_02.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 90 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(3)
                     dateExp_02 = dateExp_02.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 120 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(4)
                     dateExp_02 = dateExp_02.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 150 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(5)
                     dateExp_02 = dateExp_02.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 300 Then
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddMonths(10)
                     dateExp_02 = dateExp_02.AddDays(4)
                 Else
@@ -330,7 +331,7 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
                     ' Invoice 15/03/2024 on 45 days gives 01/04 + 45 = 16/05/2024. Val returns 0
                     ' for non-numeric text, which leaves the 1st itself.
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     dateExp_02 = dateExp_02.AddDays(Val(TbxVCREDIT.Text.Trim))
                 End If
                 TbxDUE_DATE.Text = dateExp_02.ToString("dd/MM/yyyy", New CultureInfo("en-US"))
@@ -343,7 +344,7 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
                     Dim dateExp As Date
                     Dim billDate As Date = Date.Parse(ThDate2DBDate(TbxBLDate.Text.Trim), New CultureInfo("en-US"))
                     dateExp = billDate.AddMonths(1)
-                    dateExp = dateExp.AddDays((billDate.Day - 1) * -1)
+                    dateExp = dateExp.AddDays((dateExp.Day - 1) * -1)
                     ' Listed import terms end on the last day of a month. BL 10/03/2024 on 30 days
                     ' goes to 01/04, then 01/05, then back one day to 30/04/2024. On 60 days it
                     ' gives 31/05/2024.
@@ -382,7 +383,7 @@ vbTab & ", PO.PO_NO PO, PO.PO_ITEM PO_ITEM, PO.GCODE, PO.PPRC, PO.ITEM OLDITEM, 
                     Dim dateExp_02 As Date
                     Dim billDate_02 As Date = Date.Parse(ThDate2DBDate(TbxINV_DATE.Text.Trim), New CultureInfo("en-US"))
                     dateExp_02 = billDate_02.AddMonths(1)
-                    dateExp_02 = dateExp_02.AddDays((billDate_02.Day - 1) * -1)
+                    dateExp_02 = dateExp_02.AddDays((dateExp_02.Day - 1) * -1)
                     If Val(TbxVCREDIT.Text.Trim) = 30 Then
                         dateExp_02 = dateExp_02.AddMonths(1)
                         dateExp_02 = dateExp_02.AddDays(19)

@@ -249,6 +249,7 @@ Partial Public Class PSP02
 
             Dim MINUS_OLD_QTY, MINUS_OLD_PQTY, RECEIVE_QTY As Decimal
             Dim EDIT_PO_NO As String
+            Dim EDIT_PO_ITEM As String = ""
             Dim RECEIVE_PO_NO As String
             Dim PO_QTY As Decimal
 
@@ -275,7 +276,7 @@ Partial Public Class PSP02
                         sqlconn.Open()
                         Dim cmd As SqlCommand = sqlconn.CreateCommand
                         cmd.CommandText = " SELECT isnull(POI.PQTY,0) MINUS_QTY, " & _
-                                                "POI.PO_NO  " & _
+                                                "POI.PO_NO, POI.PO_ITEM  " & _
                                                 "FROM PS_PURCHASE_ITEM POI  " & _
                                                 "WHERE POI.PS_NO = @PS_NO  AND POI.ITEM = @ITEM "
                         cmd.Parameters.AddWithValue("@PS_NO", TbxPS_NO.Text.Trim)
@@ -284,6 +285,7 @@ Partial Public Class PSP02
                         Dim dr As SqlDataReader = cmd.ExecuteReader
                         If dr.Read Then
                             EDIT_PO_NO = dr("PO_NO").ToString
+                            EDIT_PO_ITEM = dr("PO_ITEM").ToString
                             MINUS_OLD_QTY = CDec(dr("MINUS_QTY").ToString)
                         End If
                         dr.Close()
@@ -318,10 +320,10 @@ Partial Public Class PSP02
                     sqlconn.Close()
                 End Try
 
-                ' The saved quantity is subtracted only if the saved line points at the same PO.
-                ' If the line was moved to another PO, its old quantity was counted against a
-                ' different order.
-                If EDIT_PO_NO = drv("PO").ToString Then
+                ' The saved quantity is subtracted only if the saved line points at the same PO and
+                ' PO line. If the line was moved to another order line, its old quantity counted
+                ' against a different order line.
+                If EDIT_PO_NO = drv("PO").ToString And Val(EDIT_PO_ITEM) = Val(drv("PO_ITEM").ToString) Then
                     MINUS_OLD_PQTY = MINUS_OLD_QTY
                 End If
 

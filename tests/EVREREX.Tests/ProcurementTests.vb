@@ -309,6 +309,24 @@ Public Class PSP02Tests
     End Sub
 
     <Fact>
+    Public Sub DueDateOfAnInvoiceOnTheLastDayStartsFromTheFirstOfTheNextMonth()
+        Dim main = App.Main()
+        Dim k = NewKey("R")
+        PsRefs(k)
+        App.Scalar("UPDATE PS_VENDER SET VCREDIT = 30 WHERE VCODE = @p0", k)
+        Dim f = App.Open(Of PSP02)(main.mnuPSP02)
+        Try
+            UI.Run(Sub()
+                       TypeIn(f.TbxVCode.popupTextbox, k, f.TbxREM)
+                       TypeIn(f.TbxINV_DATE, "31/01/2024", f.TbxREM)
+                       Assert.Equal("05/03/2024", f.TbxDUE_DATE.Text)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BillTakesTheOrderLinesSavesReceivesAndIsCancelled()
         Dim main = App.Main()
         Dim k = NewKey("R")
