@@ -163,6 +163,7 @@ Partial Public Class PSP02
 
                         Catch ex As Exception
                             MsgBox(ex.Message)
+                            Return False
                         Finally
                             sqlconn.Close()
 
@@ -202,6 +203,7 @@ Partial Public Class PSP02
 
                         Catch ex As Exception
                             MsgBox(ex.Message)
+                            Return False
                         Finally
                             sqlconn.Close()
 
