@@ -69,7 +69,8 @@ Partial Public Class PSP02
         ' request twice does not double the lines.
         Dim duplicate_flag As Boolean = False
         For i As Integer = 0 To DataTable1.Rows.Count - 1
-          If DataTable1.Rows(i).Item("PO").ToString = row.Item("PO").ToString And _
+          If DataTable1.Rows(i).RowState <> DataRowState.Deleted AndAlso _
+             DataTable1.Rows(i).Item("PO").ToString = row.Item("PO").ToString AndAlso _
              DataTable1.Rows(i).Item("PO_ITEM").ToString = row.Item("PO_ITEM").ToString Then
             duplicate_flag = True
           End If
@@ -98,7 +99,7 @@ Partial Public Class PSP02
     ClearControl()
 
     TbxPONO_from_request.InitControlDistinct(sqlconn, "PO_REQ_NO", "PS_REQUEST")
-    TbxPS_DATE.Text = String.Format("{0:00}/{1:00}/{2:0000}", DateTime.Now.Day, ACC_MONTH, ACC_YEAR)
+    TbxPS_DATE.Text = String.Format("{0:00}/{1:00}/{2:0000}", Math.Min(DateTime.Now.Day, DateTime.DaysInMonth(ACC_YEAR, ACC_MONTH)), ACC_MONTH, ACC_YEAR)
     TbxPS_NO.InitControlCustom(sqlconn, "PS_NO", "", SearchQueryTemplatePCODE, CountItemTemplatePCODE, GetTopQryTemplatePCODE, GetUpQryTemplatePCODE, GetLastQryTemplatePCODE, GetDownQryTemplatePCODE, IsExistQryTemplatePCODE)
     TbxPS_NO.popupTextbox.BackColor = Color.PeachPuff
     TbxPS_CODE.InitControl(sqlconn, "PS_CODE", "PS_CODE, PS_NAME", "PS_PSTYPE")
@@ -249,38 +250,38 @@ Partial Public Class PSP02
                 ' and the due date box is left as it was.
                 Dim invDate As DateTime = DateTime.Parse(ThDate2DBDate(TbxINV_DATE.Text.Trim), New System.Globalization.CultureInfo("en-US"))
                 ' The form keeps any due date already present; a new one is worked out only when
-                ' the box is blank. For the listed terms it goes to the next month, back by
-                ' (invoice day − 1), forward by terms/30 months, then adds 4 days. For example, 30
+                ' the box is blank. For the listed terms it goes to the next month, back to
+                ' day 1, forward by terms/30 months, then adds 4 days. For example, 30
                 ' days from day 15 of month M gives day 1 of M+1, then day 1 of M+2, then day 5 of
                 ' M+2.
                 If Val(TbxVCREDIT.Text.Trim) = 30 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(1)
                   dueDate = dueDate.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 60 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(2)
                   dueDate = dueDate.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 90 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(3)
                   dueDate = dueDate.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 120 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(4)
                   dueDate = dueDate.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 150 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(5)
                   dueDate = dueDate.AddDays(4)
                 ElseIf Val(TbxVCREDIT.Text.Trim) = 300 Then
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddMonths(10)
                   dueDate = dueDate.AddDays(4)
                 Else
@@ -288,7 +289,7 @@ Partial Public Class PSP02
                   ' days from day 15 of month M gives day 1 of M+1 plus 45 days, and 0 days gives
                   ' day 1 of M+1.
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   dueDate = dueDate.AddDays(Val(TbxVCREDIT.Text.Trim))
                 End If
                 TbxDUE_DATE.Text = dueDate.ToString("dd/MM/yyyy", New System.Globalization.CultureInfo("en-US"))
@@ -302,7 +303,7 @@ Partial Public Class PSP02
                   Dim dueDate As DateTime
                   Dim blDate As DateTime = DateTime.Parse(ThDate2DBDate(TbxBLDate.Text.Trim), New System.Globalization.CultureInfo("en-US"))
                   dueDate = blDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((blDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   If Val(TbxVCREDIT.Text.Trim) = 30 Then
                     dueDate = dueDate.AddMonths(1)
                     dueDate = dueDate.AddDays((dueDate.Day - 1) * -1).AddDays(-1)
@@ -337,7 +338,7 @@ Partial Public Class PSP02
                   Dim dueDate As DateTime
                   Dim invDate As DateTime = DateTime.Parse(ThDate2DBDate(TbxINV_DATE.Text.Trim), New System.Globalization.CultureInfo("en-US"))
                   dueDate = invDate.AddMonths(1)
-                  dueDate = dueDate.AddDays((invDate.Day - 1) * -1)
+                  dueDate = dueDate.AddDays((dueDate.Day - 1) * -1)
                   If Val(TbxVCREDIT.Text.Trim) = 30 Then
                     dueDate = dueDate.AddMonths(1)
                     dueDate = dueDate.AddDays(19)
@@ -463,7 +464,7 @@ Partial Public Class PSP02
 
     ' A grid row not yet committed to DataTable1 is not in the loop above. It is added here and
     ' taken to be the focused row.
-    If GridView1.RowCount > DataTable1.Rows.Count Then
+    If GridView1.GetDataRow(GridView1.FocusedRowHandle) IsNot Nothing AndAlso GridView1.GetDataRow(GridView1.FocusedRowHandle).RowState = DataRowState.Detached Then
       Dim row As DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
       Dim dRowSumAmt As Decimal = Math.Round((Val(row.Item("BAMT").ToString) * (100 - Val(row.Item("PCT").ToString))) / 100 - Val(row.Item("DISCOUNT").ToString), 2, MidpointRounding.AwayFromZero)
       amount += dRowSumAmt

@@ -442,6 +442,33 @@ Public Class PSP02Tests
             LockMonth("PS_YEARMONTH_LOCK", False)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub NewLineCountsInTheTotalAfterALineIsTakenOut()
+        Dim main = App.Main()
+        Dim k = NewKey("R")
+        Dim po = NewKey("PO", 9)
+        PsRefs(k)
+        PsOrder(k, po, 2)
+        Dim f = App.Open(Of PSP02)(main.mnuPSP02)
+        Try
+            UI.Run(Sub()
+                       TypeBill(f, k)
+                       TypeIn(f.TbxPONo.popupTextbox, po, f.TbxREM)
+                       f.BtnSearch.PerformClick()
+                       f.BtnSelectAll.PerformClick()
+                       f.GridView1.FocusedRowHandle = 0
+                       ClickNavigator(f.GridControl1, "-")
+                       Assert.Equal(200D, CDec(f.TbxPS_AMT.EditValue))
+                       f.GridControl1.Focus()
+                       f.GridView1.AddNewRow()
+                       TypeCell(f.GridView1, "BAMT", "50")
+                       Assert.Equal(250D, CDec(f.TbxPS_AMT.EditValue))
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
 End Class
 
 Public Class PSAPTests
