@@ -6,13 +6,9 @@ Partial Public Class PSP02
     Private Sub GridView1_CellValueChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.CellValueChangedEventArgs) Handles GridView1.CellValueChanged
         If e.Column Is GridView1.Columns("ACODE") Then
             Dim R As DataRow
-            ' The new-item row is not yet in DataTable1.Rows, so it is taken from the view. Any
-            ' other row is mapped to its index in DataTable1.
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            ' The row is taken from the view by its handle; the new-item row is not yet in
+            ' DataTable1.Rows.
+            R = GridView1.GetDataRow(e.RowHandle)
             Try
                 sqlconn.Open()
                 Dim cmd As SqlClient.SqlCommand
@@ -42,11 +38,7 @@ Partial Public Class PSP02
 
         If e.Column Is GridView1.Columns("PRODUCT_CODE") Then
             Dim R As DataRow
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            R = GridView1.GetDataRow(e.RowHandle)
             Try
                 sqlconn.Open()
                 Dim cmd As SqlClient.SqlCommand
@@ -78,11 +70,7 @@ Partial Public Class PSP02
         ' row returned is used.
         If e.Column Is GridView1.Columns("PNAME") Then
             Dim R As DataRow
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            R = GridView1.GetDataRow(e.RowHandle)
 
             Try
                 sqlconn.Open()
@@ -110,11 +98,7 @@ Partial Public Class PSP02
 
         If e.Column Is GridView1.Columns("PPRC") Then
             Dim R As DataRow
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            R = GridView1.GetDataRow(e.RowHandle)
             ' An entered price is treated as the gross unit price. The next block also handles
             ' PPRC, so it replaces that price with the net FAMT / PQTY once the discounts are
             ' applied.
@@ -126,11 +110,7 @@ Partial Public Class PSP02
         If e.Column Is GridView1.Columns("BAMT") Or e.Column Is GridView1.Columns("PCT") Or e.Column Is GridView1.Columns("PQTY") Or e.Column Is GridView1.Columns("PPRC") Or e.Column Is GridView1.Columns("DISCOUNT") Then
             Dim R As DataRow
             Dim dblFAMT As Decimal
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            R = GridView1.GetDataRow(e.RowHandle)
             ' The net amount is the gross amount less the percent, then less the flat discount.
             ' For example, 1000 * (100 - 5) / 100 - 50 = 900. With PQTY 10, PPRC then becomes 90,
             ' the net unit price.
@@ -152,15 +132,12 @@ Partial Public Class PSP02
             ' that reason.
             If e.Value.ToString = "" Then Exit Sub
             Dim R As DataRow
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                R = GridView1.GetDataRow(e.RowHandle)
-            Else
-                R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            R = GridView1.GetDataRow(e.RowHandle)
             If R("PO").ToString = "" Or R("PO_ITEM").ToString = "" Then Exit Sub
 
             Dim OLD_PQTY, QTY_OLD, OPQTY, PO_QTY As Decimal
             Dim OLD_PONO, OPONO As String
+            Dim OLD_POITEM As String = ""
             OLD_PQTY = 0
             QTY_OLD = 0
             OLD_PONO = ""
@@ -180,7 +157,7 @@ Partial Public Class PSP02
                         ' Reads the quantity and PO this purchase saved earlier for the same ITEM
                         ' number. ISNULL turns a NULL quantity into 0 so the CDec below does not
                         ' fail.
-                        cmd.CommandText = " SELECT isnull(POI.PQTY,0) MINUS_QTY, POI.PO_NO " _
+                        cmd.CommandText = " SELECT isnull(POI.PQTY,0) MINUS_QTY, POI.PO_NO, POI.PO_ITEM " _
                                         & " FROM PS_PURCHASE_ITEM POI " _
                                         & " WHERE POI.PS_NO = @PS_NO " _
                                         & " AND POI.ITEM = @ITEM "
@@ -189,6 +166,7 @@ Partial Public Class PSP02
                         Dim zdr As SqlClient.SqlDataReader = cmd.ExecuteReader
                         If zdr.Read Then
                             OLD_PONO = zdr("PO_NO").ToString
+                            OLD_POITEM = zdr("PO_ITEM").ToString
                             QTY_OLD = CDec(zdr("MINUS_QTY").ToString)
                         End If
                         zdr.Close()
@@ -228,11 +206,11 @@ Partial Public Class PSP02
                     sqlconn.Close()
                 End Try
                 '----------- check po -------------
-                If OLD_PONO = R("PO").ToString Then
+                If OLD_PONO = R("PO").ToString And Val(OLD_POITEM) = Val(R("PO_ITEM").ToString) Then
                     OLD_PQTY = QTY_OLD
                 End If
                 ' Warns when the units already received on the PO, plus this row's quantity, minus
-                ' what this purchase saved earlier for the same PO, exceed the ordered quantity by
+                ' what this purchase saved earlier for the same PO line, exceed the ordered quantity by
                 ' more than 10%. For example, with 100 ordered, 80 received, 35 entered and 10
                 ' saved earlier, the total is 80 + 35 - 10 = 105, which is within the limit of
                 ' 110. The check only shows a message and never undoes the entry.
@@ -286,6 +264,7 @@ Partial Public Class PSP02
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -300,8 +279,8 @@ Partial Public Class PSP02
             Else
                 ' The order is looked up only once both PO and PO_ITEM hold values. Until then the
                 ' edit is accepted without any check.
-                If GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO").ToString = "" Or _
-                    GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO_ITEM").ToString = "" Then Exit Sub
+                If If(GridView1.FocusedColumn Is GridView1.Columns("PO"), e.Value, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO")).ToString = "" Or _
+                    If(GridView1.FocusedColumn Is GridView1.Columns("PO_ITEM"), e.Value, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO_ITEM")).ToString = "" Then Exit Sub
                 Try
                     sqlconn.Open()
                     Dim cmd As SqlClient.SqlCommand
@@ -310,8 +289,8 @@ Partial Public Class PSP02
                                     & " FROM PS_PURCHASE_ORDER P " _
                                     & " WHERE P.PO_NO = @PO_NO " _
                                     & " AND P.ITEM = @ITEM "
-                    cmd.Parameters.AddWithValue("@PO_NO", GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO"))
-                    cmd.Parameters.AddWithValue("@ITEM", GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO_ITEM"))
+                    cmd.Parameters.AddWithValue("@PO_NO", If(GridView1.FocusedColumn Is GridView1.Columns("PO"), e.Value, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO")))
+                    cmd.Parameters.AddWithValue("@ITEM", If(GridView1.FocusedColumn Is GridView1.Columns("PO_ITEM"), e.Value, GridView1.GetRowCellValue(GridView1.FocusedRowHandle, "PO_ITEM")))
 
                     Dim dr As SqlClient.SqlDataReader = cmd.ExecuteReader
                     If dr.Read Then
@@ -338,6 +317,7 @@ Partial Public Class PSP02
 
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -371,6 +351,7 @@ Partial Public Class PSP02
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -393,7 +374,7 @@ Partial Public Class PSP02
                         R = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                         R.Delete()
                     Else
-                        R = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+                        R = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                         ' Rows flagged "*" are copied to DataTable2 before they are taken out of
                         ' DataTable1. Other rows are only marked deleted, or dropped if they were
                         ' never saved.
@@ -416,9 +397,9 @@ Partial Public Class PSP02
     End Sub
 
     Private Sub DataTable1_TableNewRow(ByVal sender As Object, ByVal e As System.Data.DataTableNewRowEventArgs) Handles DataTable1.TableNewRow
-        ' Past MAXITEM rows only a message is shown. The row is still created, but without an ITEM
+        ' At MAXITEM rows only a message is shown. The row is still created, but without an ITEM
         ' number.
-        If DataTable1.Rows.Count > MAXITEM Then
+        If DataTable1.Rows.Count >= MAXITEM Then
             MsgBox("Maximum Item is " & MAXITEM)
             Exit Sub
         End If
