@@ -667,6 +667,7 @@ Partial Class STP01
         Me.TbxStampNo.Properties.Appearance.Options.UseFont = True
         Me.TbxStampNo.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.Flat
         Me.TbxStampNo.Properties.Mask.EditMask = "([A-Z])([0-9]{2})(0?[1-9]|1[012])([012]?[1-9]|[123]0|31)([0-9]{3})"
+        Me.TbxStampNo.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxStampNo.Size = New System.Drawing.Size(95, 24)
         Me.TbxStampNo.TabIndex = 5
         '
