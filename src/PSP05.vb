@@ -131,7 +131,7 @@ Public Class PSP05
             ' process time uses Substring(2, 7), which is the same characters counted from 0, so
             ' both must change together.
             sqlcomm.CommandText = sqlcomm.CommandText & " 	ON SUBSTRING(P.PS_NO,3,7) = R.REFNO  "
-            sqlcomm.CommandText = sqlcomm.CommandText & " 	AND P.ITEM = R.ITEM "
+            sqlcomm.CommandText = sqlcomm.CommandText & " 	AND CASE WHEN P.ITEM = 10 THEN 'A' ELSE CONVERT(VARCHAR(1),P.ITEM) END = R.ITEM "
             sqlcomm.CommandText = sqlcomm.CommandText & " 	AND P.[YEAR] = R.[YEAR] "
             sqlcomm.CommandText = sqlcomm.CommandText & " WHERE P.STORE_FLAG = '*'  "
             sqlcomm.CommandText = sqlcomm.CommandText & "  AND P.INV_DATE IS NOT NULL  "
@@ -248,6 +248,13 @@ Public Class PSP05
             Exit Sub
         End If
 
+        Dim listedRows() As DataRow = DataTable1.Select()
+        If listedRows.Length > 0 AndAlso Not listedRows(0).Item("PS_NO").ToString.StartsWith(TbxProcessDate.Text.Trim.Substring(8, 2) & TbxProcessDate.Text.Trim.Substring(3, 2) & TbxProcessDate.Text.Trim.Substring(0, 2)) Then
+            msgErr("ไม่มีข้อมูลที่จะโอน สำหรับวันที่นี้")
+            TbxProcessDate.Focus()
+            Exit Sub
+        End If
+
         ' Both branches below run the same PSP05_PROCESS loop, so a change to the parameters or
         ' the row mapping must be made in both. checkOldData reads by the date now in the box, not
         ' by the rows already listed.
@@ -260,10 +267,10 @@ Public Class PSP05
                 Dim saleyear As Integer = CInt(TbxProcessDate.Text.Trim.Substring(6, 4))
 
                 Dim isOK As Boolean = False ' Do not have unsuccessful records
-                sqlconn.Open()
-                Dim sqlTRAN As SqlClient.SqlTransaction
-                sqlTRAN = sqlconn.BeginTransaction
+                Dim sqlTRAN As SqlClient.SqlTransaction = Nothing
                 Try
+                    sqlconn.Open()
+                    sqlTRAN = sqlconn.BeginTransaction
                     Dim sqlcommDELETE As SqlClient.SqlCommand = sqlconn.CreateCommand
                     ' Built once and reused for each REFNO. It runs in the same transaction as the
                     ' inserts, so a failed insert also brings back the deleted rows.
@@ -388,7 +395,7 @@ Public Class PSP05
                     sqlTRAN.Commit()
                     isOK = True
                 Catch ex As Exception
-                    sqlTRAN.Rollback()
+                    If sqlTRAN IsNot Nothing Then sqlTRAN.Rollback()
                     msgErr(ex.Message)
                 Finally
                     sqlconn.Close()
@@ -406,10 +413,10 @@ Public Class PSP05
             Dim saleyear As Integer = CInt(TbxProcessDate.Text.Trim.Substring(6, 4))
 
             Dim isOK As Boolean = False ' Do not have unsuccessful records
-            sqlconn.Open()
-            Dim sqlTRAN As SqlClient.SqlTransaction
-            sqlTRAN = sqlconn.BeginTransaction
+            Dim sqlTRAN As SqlClient.SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                sqlTRAN = sqlconn.BeginTransaction
                 Dim sqlcomm As SqlClient.SqlCommand = sqlconn.CreateCommand
                 sqlcomm.CommandText = "[PSP05_PROCESS]"
                 sqlcomm.CommandType = CommandType.StoredProcedure
@@ -482,7 +489,7 @@ Public Class PSP05
                 sqlTRAN.Commit()
                 isOK = True
             Catch ex As Exception
-                sqlTRAN.Rollback()
+                If sqlTRAN IsNot Nothing Then sqlTRAN.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()

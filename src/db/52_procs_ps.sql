@@ -679,7 +679,8 @@ $$;
 -- PSP05_PROCESS: copies one store-flagged purchase line into the store's receipts (PS_RECEIVE,
 -- REFNO = characters 3-9 of PS_NO, ITEM, YEAR - the key PSP05 lists them by), with the whole
 -- quantity remaining. A receipt line already there (partly withdrawn, so the form kept it) takes
--- the new values and its remaining quantity moves by the change in quantity.
+-- the new values and its remaining quantity moves by the change in quantity. The tenth line is
+-- ITEM 'A', as receipts number it.
 CREATE FUNCTION psp05_process(p_ref_no text DEFAULT NULL, p_item text DEFAULT NULL,
     p_inv_date text DEFAULT NULL, p_do_no text DEFAULT NULL, p_vcode text DEFAULT NULL,
     p_pname text DEFAULT NULL, p_psize text DEFAULT NULL, p_pqty text DEFAULT NULL,
@@ -692,7 +693,7 @@ CREATE FUNCTION psp05_process(p_ref_no text DEFAULT NULL, p_item text DEFAULT NU
 RETURNS void LANGUAGE plpgsql AS $$
 DECLARE
     v_ref varchar := param_txt(p_ref_no);
-    v_item varchar := param_txt(p_item);
+    v_item varchar := CASE param_txt(p_item) WHEN '10' THEN 'A' ELSE param_txt(p_item) END;
     v_ip_no varchar;
     v_ip_item integer;
 BEGIN

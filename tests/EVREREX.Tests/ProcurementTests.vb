@@ -1090,6 +1090,32 @@ Public Class PSP05Tests
         End Try
         UI.Run(Sub() Assert.True(main.mnuPSP05.Enabled))
     End Sub
+
+    <Fact>
+    Public Sub TenthLineReceivedUnderTheLetterAIsListedAsTransferred()
+        Dim main = App.Main()
+        Dim k = NewKey("H")
+        Dim day = If(Date.Today.Day = 25, 24, 25)
+        Dim ps = (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & day.ToString("00") & "9" & RandomNumber(10, 99).ToString()
+        App.Scalar("DELETE FROM PS_PURCHASE_ITEM WHERE PS_NO LIKE @p0 AND PNAME = 'Store line'", ps.Substring(0, 6) & "%")
+        For i = 1 To 10
+            App.Scalar("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, VCODE, PNAME, PQTY, PPRC, BAMT, STORE_FLAG, INV_DATE, YEAR, MONTH) " &
+                       "VALUES ('0', @p0, @p1, @p2, 'Store line', 4, 2.5, 10, '*', @p3, @p4, @p5)", ps, i, k, New Date(ACC_YEAR, ACC_MONTH, day), ACC_YEAR, ACC_MONTH)
+        Next
+        ' The store keeps a tenth line under the letter A.
+        App.Scalar("INSERT INTO PS_RECEIVE (REFNO, ITEM, YEAR, PNAME, PQTY, REMAIN_QTY) VALUES (@p0, 'A', @p1, 'Store line', 4, 4)", ps.Substring(2, 7), ACC_YEAR)
+        Dim f = App.Open(Of PSP05)(main.mnuPSP05)
+        Try
+            UI.Run(Sub()
+                       TypeIn(f.TbxProcessDate, PeriodDay(day), f.BtnList)
+                       f.BtnList.PerformClick()
+                       Assert.Equal(10, f.BandedGridView1.RowCount)
+                       Assert.Equal("Y", f.BandedGridView1.GetRowCellValue(9, "ISEXIST").ToString)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
 End Class
 
 Public Class PSP07Tests
