@@ -180,7 +180,7 @@ Partial Public Class PSP08
             sql.Parameters.AddWithValue("@YEAR", ACC_YEAR)
             Dim sdr As SqlDataReader
             sdr = sql.ExecuteReader()
-            If sdr.Read Then
+            If sdr.Read AndAlso Not IsDBNull(sdr("MAX_VAT_NO")) Then
                 ' Expects VAT_NO to have a 5-character prefix and a 4-digit counter. The prefix is
                 ' kept and the counter goes up by one, so "…0041" becomes "…0042".
                 ResultNo = sdr("MAX_VAT_NO").ToString.Substring(0, 5) & (Val(sdr("MAX_VAT_NO").ToString.Substring(5, 4)) + 1).ToString("0000")
@@ -247,7 +247,9 @@ Partial Public Class PSP08
         ' The grid's new-item row is not yet in DataTable1, so its amount is added here to keep
         ' the totals current while typing.
         If GridView1.FocusedRowHandle = GridControl.NewItemRowHandle Then
-            PsAmt += Val(GridView1.GetDataRow(GridView1.FocusedRowHandle)("FAMT"))
+            If GridView1.GetDataRow(GridView1.FocusedRowHandle) IsNot Nothing Then
+                PsAmt += Val(GridView1.GetDataRow(GridView1.FocusedRowHandle)("FAMT").ToString)
+            End If
         End If
         ' Val gives 0 for a blank or non-numeric rate. For example, 1000 at 7 gives VAT 70 and a
         ' total of 1070.
