@@ -46,6 +46,7 @@ Partial Public Class PSP08
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -134,6 +135,7 @@ Partial Public Class PSP08
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -201,6 +203,7 @@ Partial Public Class PSP08
 
             Catch ex As Exception
                 MsgBox(ex.Message)
+                e.Valid = False
             Finally
                 sqlconn.Close()
             End Try
@@ -233,6 +236,7 @@ Partial Public Class PSP08
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -273,9 +277,8 @@ Partial Public Class PSP08
                                 e.Valid = False
                             End If
                         Else
-                            ' When no saved line matches this PO and note, the quantity is
-                            ' accepted without the ordered-quantity check.
-                            e.Valid = True
+                            ' When no saved line matches this PO and note, the ordered-quantity
+                            ' check is skipped and the earlier checks decide.
                         End If
                     Catch ex As Exception
                         MsgBox(ex.Message)
@@ -312,8 +315,8 @@ Partial Public Class PSP08
         If Not TbxPS_NO.Text = "" Then
             ' Characters 8-9 of the note number are its running number. It may be at most one
             ' above the last number: after 05, 06 is allowed and 07 is refused. Both texts must be
-            ' at least 9 characters long.
-            If Val(TbxPS_NO.Text.Substring(7, 2)) > Val(TbxLAST_NO.Text.Substring(7, 2)) + 1 Then '--- กรอกต้องเรียงลำดับ ---
+            ' at least 9 characters long for the check to run.
+            If TbxPS_NO.Text.Length >= 9 AndAlso TbxLAST_NO.Text.Length >= 9 AndAlso Val(TbxPS_NO.Text.Substring(7, 2)) > Val(TbxLAST_NO.Text.Substring(7, 2)) + 1 Then '--- กรอกต้องเรียงลำดับ ---
                 MsgBox("ต้องกรอกตามลำดับ")
                 TbxPS_NO.Focus()
 
