@@ -19,7 +19,7 @@ Partial Public Class PSP09
             ' The four tables are inner-joined, so a document with no matching PS_PSTYPE,
             ' PS_VENDER or PS_PSVENDER row returns nothing and the function returns False.
             ' VAT_FLAG, VAT_PCT and CASH_FLAG are selected twice, from V and from P. A lookup by
-            ' name returns the first match, so the boxes filled below show the vendor's values.
+            ' name returns the vendor's, so the document's own are read below by position.
             ' TOTAL_AMT is PS_AMT plus VAT_AMT, for example 1000 + 70 = 1070, and it is NULL if
             ' either part is NULL.
             SqlComm.CommandText = " select P.PS_NO, P.ACTYPE, convert(varchar(10),P.PS_DATE,103) PS_DATE " & _
@@ -58,11 +58,11 @@ Partial Public Class PSP09
 
                 ' Flags are stored as '*' for set; any other value, including NULL, unticks the
                 ' box.
-                ChkVAT_FLAG_Del.Checked = IIf(sdr("VAT_FLAG").ToString = "*", True, False)
-                TbxVAT_PCT_Del.Text = sdr("VAT_PCT").ToString
+                ChkVAT_FLAG_Del.Checked = IIf(sdr(13).ToString = "*", True, False)
+                TbxVAT_PCT_Del.Text = sdr(14).ToString
                 ChkREFUND_FLAG_Del.Checked = IIf(sdr("REFUND_FLAG").ToString = "*", True, False)
                 TbxVAT_NO_Del.Text = sdr("VAT_NO").ToString
-                ChkCASH_FLAG_Del.Checked = IIf(sdr("CASH_FLAG").ToString = "*", True, False)
+                ChkCASH_FLAG_Del.Checked = IIf(sdr(16).ToString = "*", True, False)
 
                 CboPS_CODE_Del.Text = sdr("PS_CODE").ToString
                 TbxPS_NAME_Del.Text = sdr("PS_NAME").ToString
@@ -121,11 +121,11 @@ Partial Public Class PSP09
 
                 TbxDUE_DATE.Text = sdr("DUE_DATE").ToString
 
-                ChkVAT_FLAG.Checked = IIf(sdr("VAT_FLAG").ToString = "*", True, False)
-                TbxVAT_PCT.Text = sdr("VAT_PCT").ToString
+                ChkVAT_FLAG.Checked = IIf(sdr(13).ToString = "*", True, False)
+                TbxVAT_PCT.Text = sdr(14).ToString
                 ChkREFUND_FLAG.Checked = IIf(sdr("REFUND_FLAG").ToString = "*", True, False)
                 TbxVAT_NO.Text = sdr("VAT_NO").ToString
-                ChkCASH_FLAG.Checked = IIf(sdr("CASH_FLAG").ToString = "*", True, False)
+                ChkCASH_FLAG.Checked = IIf(sdr(16).ToString = "*", True, False)
 
                 PSC = sdr("PS_CODE").ToString
                 TbxPS_NAME.Text = sdr("PS_NAME").ToString
@@ -177,7 +177,7 @@ Partial Public Class PSP09
             da.SelectCommand.CommandText = " select I.PS_NO, I.ACTYPE, I.ITEM, I.ACODE, I.PNAME, I.PSIZE, I.PQTY, I.PUNIT, I.BAMT " & _
                 " 	, I.[PERCENT] PCT, I.PO_NO, I.GCODE, I.PPRC " & _
                 " 	, O.GCODE OGCODE, O.PNAME ONAME, O.PSIZE OSIZE, O.PUNIT OUNIT, O.PQTY OQTY, O.RCV_QTY, '*' OLD_RECORD    " & _
-                ", I.BAMT * (100 - I.[PERCENT]) / 100 FAMT, I.BAMT * (100 - I.[PERCENT]) / 100 / I.PQTY PPRC    " & _
+                ", I.BAMT * (100 - I.[PERCENT]) / 100 FAMT, I.BAMT * (100 - I.[PERCENT]) / 100 / NULLIF(I.PQTY, 0) PPRC    " & _
                 ", I.VAT_FLAG " & _
                 " from PS_PURCHASE_ITEM I, PS_PURCHASE_ORDER O " & _
                 " where I.PS_NO = @PS_NO " & _

@@ -1248,6 +1248,34 @@ End Class
 
 Public Class PSP09Tests
     <Fact>
+    Public Sub DocumentsOwnVatFlagAndALineWithoutQuantityAreLoaded()
+        Dim main = App.Main()
+        Dim k = NewKey("L")
+        PsRefs(k)
+        Dim old = (ACC_YEAR Mod 100).ToString("00") & ACC_MONTH.ToString("00") & "05" & "8" & RandomNumber(10, 99).ToString()
+        ' Vendor k charges VAT; this bill of k was entered without it.
+        App.Scalar("INSERT INTO PS_PURCHASE (ACTYPE, PS_NO, PS_DATE, DO_NO, VCODE, PS_CODE, VAT_PCT, PS_AMT, VAT_AMT, YEAR, MONTH) " &
+                   "VALUES ('0', @p0, @p1, 'INV' + @p2, @p2, @p2, 0, 300, 0, @p3, @p4)", old, New Date(ACC_YEAR, ACC_MONTH, 5), k, ACC_YEAR, ACC_MONTH)
+        App.Scalar("INSERT INTO PS_PSVENDER (ACTYPE, PS_NO, VCODE, VNAME) VALUES ('0', @p0, @p1, 'Vendor ' + @p1)", old, k)
+        For i = 1 To 2
+            App.Scalar("INSERT INTO PS_PURCHASE_ITEM (ACTYPE, PS_NO, ITEM, ACODE, PNAME, PQTY, BAMT, PERCENT, YEAR, MONTH) " &
+                       "VALUES ('0', @p0, @p1, @p2, 'Prod', @p3, 150, 0, @p4, @p5)", old, i, k, 2 - i, ACC_YEAR, ACC_MONTH)
+        Next
+        Dim f = App.Open(Of PSP09)(main.mnuPSP09)
+        Try
+            UI.Run(Sub()
+                       f.RdoPOST_TYPE.SelectedIndex = 2
+                       TypeIn(f.TbxPS_NO_Del, old, f.TbxR_PS_NO)
+                       Assert.False(f.ChkVAT_FLAG_Del.Checked)
+                       Assert.False(f.ChkVAT_FLAG.Checked)
+                       Assert.Equal(2, f.GridView1.RowCount)
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub BillIsReversedAndEnteredAgainUnderAdjustmentNumbersOnce()
         Dim main = App.Main()
         Dim k = NewKey("L")
