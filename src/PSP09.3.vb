@@ -188,7 +188,7 @@ Partial Public Class PSP09
         Me.TbxDATE.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
         Me.TbxINV_DATE.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
         ' Defaults to today's day number placed in the accounting month and year.
-        Me.TbxDATE.Text = Date.Now.Day.ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
+        Me.TbxDATE.Text = Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") & "/" & ACC_MONTH.ToString("00") & "/" & ACC_YEAR.ToString("0000")
 
         ClearControl()
         SetPSNoMask()
@@ -353,14 +353,10 @@ Partial Public Class PSP09
            e.Column Is Me.GridView1.Columns("PCT") Or _
            e.Column Is Me.GridView1.Columns("PQTY") Then
             Dim rowDT As DataRow = Nothing
-            ' The new-item row has no DataTable1 index yet, so it is taken from the view. Other
-            ' rows map the handle to the data source index, because handles follow the grid's sort
-            ' order, not the table's.
-            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                rowDT = Me.GridView1.GetDataRow(e.RowHandle)
-            Else
-                rowDT = Me.DataTable1.Rows(Me.GridView1.GetDataSourceRowIndex(e.RowHandle))
-            End If
+            ' The row is taken from the view by its handle: the new-item row has no DataTable1
+            ' index yet, handles follow the grid's sort order, not the table's, and the table still
+            ' holds deleted rows.
+            rowDT = Me.GridView1.GetDataRow(e.RowHandle)
             ' FAMT is BAMT less the PCT discount, and PPRC is FAMT per unit. For example, BAMT
             ' 1000 with PCT 10 gives FAMT 900, and PQTY 4 then gives PPRC 225. Val reads empty or
             ' non-numeric text as 0, so a zero or blank PQTY sets PPRC to 0 instead of dividing by
