@@ -41,6 +41,8 @@ Partial Public Class PSP09
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.ErrorText = ex.Message
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -101,6 +103,7 @@ Partial Public Class PSP09
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -163,6 +166,7 @@ Partial Public Class PSP09
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -191,6 +195,7 @@ Partial Public Class PSP09
                     End If
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    e.Valid = False
                 Finally
                     sqlconn.Close()
                 End Try
@@ -206,10 +211,11 @@ Partial Public Class PSP09
                 Exit Sub
             End If
 
-            ' Only a value equal to zero is refused by this test.
-            If e.Value = 0 Then
+            ' Zero and negative values are refused by this test.
+            If Val(e.Value.ToString) <= 0 Then
                 e.ErrorText = "ห้ามมีค่าน้อยกว่า 1"
                 e.Valid = False
+                Exit Sub
             End If
 
             If rowCurrent.Item("OLD_RECORD").ToString = "*" Then

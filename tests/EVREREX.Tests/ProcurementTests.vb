@@ -1328,6 +1328,24 @@ Public Class PSP09Tests
         End Try
         UI.Run(Sub() Assert.True(main.mnuPSP09.Enabled))
     End Sub
+
+    <Fact>
+    Public Sub NegativeQuantityIsRefused()
+        Dim main = App.Main()
+        Dim f = App.Open(Of PSP09)(main.mnuPSP09)
+        Try
+            UI.Run(Sub()
+                       f.RdoPOST_TYPE.SelectedIndex = 1
+                       f.GridControl1.Focus()
+                       f.GridView1.AddNewRow()
+                       TypeCell(f.GridView1, "PQTY", "-2")
+                       Assert.Equal("ห้ามมีค่าน้อยกว่า 1", GridBody(f.GridControl1).CurrentCell.ErrorText)
+                       GridBody(f.GridControl1).CancelEdit()
+                   End Sub)
+        Finally
+            UI.Run(Sub() f.Close())
+        End Try
+    End Sub
 End Class
 
 Public Class ProcurementLockTests
