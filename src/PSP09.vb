@@ -329,10 +329,9 @@ Partial Public Class PSP09
 
             DR = SQLCmd.ExecuteReader
 
-            If DR.Read = True Then
+            If DR.Read = True AndAlso Not IsDBNull(DR("MAX_VAT_NO")) Then
                 ' The first five characters are kept and the next four are incremented, e.g. a max
-                ' ending "0041" gives "0042". With no VAT number in the period the value is "",
-                ' Substring throws, the message shows and "" is returned.
+                ' ending "0041" gives "0042". With no VAT number in the period "" is returned.
                 NewVATNo = DR("MAX_VAT_NO").ToString.Substring(0, 5) & (Val(DR("MAX_VAT_NO").ToString.Substring(5, 4)) + 1).ToString("0000")
             End If
         Catch ex As Exception
@@ -365,7 +364,7 @@ Partial Public Class PSP09
 
             DR = SQLCmd.ExecuteReader
 
-            If DR.Read = True Then
+            If DR.Read = True AndAlso Not IsDBNull(DR("MAX_VAT_NO")) Then
                 ' Same as GetNewVATNo but adds plus, so plus 2 reserves the number after the one
                 ' GetNewVATNo proposes.
                 NewVATNo = DR("MAX_VAT_NO").ToString.Substring(0, 5) & (Val(DR("MAX_VAT_NO").ToString.Substring(5, 4)) + plus).ToString("0000")
@@ -437,12 +436,14 @@ Partial Public Class PSP09
 
         For Each DR In DataTable1.Rows
 
-            PS_AMT = PS_AMT + Val(DR("FAMT").ToString)
+            If DR.RowState <> DataRowState.Deleted Then
+                PS_AMT = PS_AMT + Val(DR("FAMT").ToString)
+            End If
 
         Next
 
-        If GridView1.FocusedRowHandle = -999998 Then
-            PS_AMT = PS_AMT + Val(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("FAMT"))
+        If GridView1.FocusedRowHandle = -999998 AndAlso GridView1.GetDataRow(GridView1.FocusedRowHandle) IsNot Nothing Then
+            PS_AMT = PS_AMT + Val(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("FAMT").ToString)
         End If
 
         ' Val of an empty VAT percentage is 0. Amount 1000 at 7 gives VAT 70 and a total of 1070.
