@@ -214,7 +214,7 @@ Public Class REF22
     Private Sub GridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' Only acts while the grid has focus. Refilling the table in LoadTable also moves the
         ' focused row, and that must not overwrite what the user typed.
-        If GridControl1.IsFocused AndAlso e.FocusedRowHandle <> -999999 Then
+        If GridControl1.IsFocused AndAlso e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             tbxMCGROUP.Text = GridView1.GetFocusedRowCellValue("MCGROUP").ToString
             tbxMCGROUP_NAME.Text = GridView1.GetFocusedRowCellValue("MCGROUP_NAME").ToString
             tbxUSER_ID.Text = GridView1.GetFocusedRowCellValue("USER_ID").ToString
