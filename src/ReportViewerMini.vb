@@ -113,7 +113,7 @@ Public Class ReportViewerMini
             myTable.ApplyLogOnInfo(myTableLogonInfo)
             ' Tables whose name contains "proc" in any case get a qualified location, e.g.
             ' database Acc and location x give Acc.dbo.x.
-            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 Then
+            If myTable.Name.IndexOf("proc", StringComparison.OrdinalIgnoreCase) > -1 AndAlso Not myTable.Location.StartsWith(myConnectionInfo.DatabaseName & ".dbo.", StringComparison.OrdinalIgnoreCase) Then
                 myTable.Location = myConnectionInfo.DatabaseName & ".dbo." & myTable.Location
             End If
             myTable.LogOnInfo.ConnectionInfo.ServerName = myConnectionInfo.ServerName
