@@ -104,7 +104,7 @@ Public Class STD01
             If sqlread.Read Then
                 If Val(sqlread("has_data")) = 0 Then
                     btnSAVE.Visible = True
-                    btnCANCEL.Visible = True
+                    btnCANCEL.Visible = (btnSAVE.Text = "UPDATE")
                 Else
                     btnSAVE.Visible = False
                     btnCANCEL.Visible = False
@@ -193,7 +193,7 @@ Public Class STD01
             ' The flag is stored as "*" or NULL, never as "N" or a blank.
             sqlcomm.Parameters.AddWithValue("@P_EQUIPMENT_FLAG", IIf(ChkEQUIPMENT_FLAG.Checked = True, "*", DBNull.Value))
             sqlcomm.Parameters.AddWithValue("@P_REFER_PRC", ParamText(TbxREFER_PRC.Text))
-            sqlcomm.Parameters.AddWithValue("@P_GROUP_PCODE", IIf(Me.LueGROUP_PCODE.EditValue Is Nothing, DBNull.Value, LueGROUP_PCODE.EditValue))
+            sqlcomm.Parameters.AddWithValue("@P_GROUP_PCODE", IIf(Me.LueGROUP_PCODE.EditValue Is Nothing OrElse LueGROUP_PCODE.EditValue.ToString = "", DBNull.Value, LueGROUP_PCODE.EditValue))
             sqlcomm.Parameters.AddWithValue("@P_USER_ID", LoginUser)
 
             sqlcomm.ExecuteNonQuery()

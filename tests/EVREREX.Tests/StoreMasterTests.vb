@@ -36,6 +36,7 @@ Public Class STD01Tests
             UI.Run(Sub()
                        f.TbxPCODE.TakeKey(code)
                        Assert.Equal("ADD", f.btnSAVE.Text)
+                       Assert.False(f.btnCANCEL.Visible)
                        Assert.Equal("91", CStr(f.LueACCODE.EditValue))
                        f.CboPNAME.Focus()
                        f.CboPNAME.Text = "TEST PRODUCT"
