@@ -133,15 +133,20 @@ Partial Public Class STD01A
         If TbxPCODE.Text.Trim <> "" Then
             clearData()
             sqlconn.Open()
-            ' An unknown ledger type empties the box and keeps focus there, and no data is loaded.
-            If checkACC_CODE_LEDGER(sqlconn, TbxPCODE.Text.Substring(0, 2)) = False Then
-                msgErr("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่")
-                TbxPCODE.Text = ""
-                TbxPCODE.Focus()
-            Else
-                getData(sqlconn, TbxPCODE.Text.Trim)
-            End If
-            sqlconn.Close()
+            Try
+                ' An unknown ledger type empties the box and keeps focus there, and no data is loaded.
+                If checkACC_CODE_LEDGER(sqlconn, TbxPCODE.Text.Substring(0, 2)) = False Then
+                    msgErr("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่")
+                    TbxPCODE.Text = ""
+                    TbxPCODE.Focus()
+                Else
+                    getData(sqlconn, TbxPCODE.Text.Trim)
+                End If
+            Catch ex As Exception
+                msgErr(ex.Message)
+            Finally
+                sqlconn.Close()
+            End Try
         Else
             ' An empty code clears both the header and the sub-item entry fields.
             clearData()
@@ -158,14 +163,19 @@ Partial Public Class STD01A
         If TbxPCODE.Text.Trim <> "" Then
             clearData()
             sqlconn.Open()
-            If checkACC_CODE_LEDGER(sqlconn, TbxPCODE.Text.Substring(0, 2)) = False Then
-                msgErr("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่")
-                TbxPCODE.Text = ""
-                TbxPCODE.Focus()
-            Else
-                getData(sqlconn, TbxPCODE.Text.Trim)
-            End If
-            sqlconn.Close()
+            Try
+                If checkACC_CODE_LEDGER(sqlconn, TbxPCODE.Text.Substring(0, 2)) = False Then
+                    msgErr("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่")
+                    TbxPCODE.Text = ""
+                    TbxPCODE.Focus()
+                Else
+                    getData(sqlconn, TbxPCODE.Text.Trim)
+                End If
+            Catch ex As Exception
+                msgErr(ex.Message)
+            Finally
+                sqlconn.Close()
+            End Try
         Else
             clearData()
             TbxPCODE.Text = ""

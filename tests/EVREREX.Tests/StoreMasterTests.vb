@@ -174,6 +174,7 @@ Public Class STD01ATests
         Try
             UI.Run(Sub()
                        UI.ClearSaid()
+                       f.TbxPCODE.TakeKey("9")
                        f.TbxPCODE.TakeKey("0X-" & Digits(5) & "-00")
                        Assert.Equal("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่", UI.LastSaid())
                        Assert.Equal("", f.TbxPCODE.Text)
