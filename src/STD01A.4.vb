@@ -37,15 +37,18 @@ Partial Public Class STD01A
             ' This check runs even when the grid is empty. In that case TbxGPCODE was not refilled
             ' above, so the check uses whatever code the box already holds.
             sqlconn.Open()
-            If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
-                msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
-                BtnGUpdate.Visible = False
-                btnGDelete.Visible = False
-            Else
-                BtnGUpdate.Visible = True
-                btnGDelete.Visible = True
-            End If
-            sqlconn.Close()
+            Try
+                If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
+                    msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
+                    BtnGUpdate.Visible = False
+                    btnGDelete.Visible = False
+                Else
+                    BtnGUpdate.Visible = True
+                    btnGDelete.Visible = True
+                End If
+            Finally
+                sqlconn.Close()
+            End Try
 
         End If
 
@@ -82,15 +85,18 @@ Partial Public Class STD01A
             End If
 
             sqlconn.Open()
-            If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
-                msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
-                BtnGUpdate.Visible = False
-                btnGDelete.Visible = False
-            Else
-                BtnGUpdate.Visible = True
-                btnGDelete.Visible = True
-            End If
-            sqlconn.Close()
+            Try
+                If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
+                    msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
+                    BtnGUpdate.Visible = False
+                    btnGDelete.Visible = False
+                Else
+                    BtnGUpdate.Visible = True
+                    btnGDelete.Visible = True
+                End If
+            Finally
+                sqlconn.Close()
+            End Try
 
         End If
 
@@ -269,10 +275,10 @@ Partial Public Class STD01A
             TbxPCODE.Focus()
             Return False
         End If
-        ' Substring(9, 2) needs at least 11 characters, so a shorter code throws here instead of
-        ' showing the message. A main code must end in "00", because sub-items take suffixes from
+        ' Substring(9, 2) needs at least 11 characters, so a shorter code gets the message too.
+        ' A main code must end in "00", because sub-items take suffixes from
         ' the grid's NO.
-        If TbxPCODE.Text.Substring(9, 2) <> "00" Then
+        If TbxPCODE.Text.Length < 11 OrElse TbxPCODE.Text.Substring(9, 2) <> "00" Then
             msgErr("กรุณากรอก PCODE โดย 2 ตัวสุดท้าย = [00]")
             TbxPCODE.Focus()
             Return False

@@ -178,6 +178,9 @@ Public Class STD01ATests
                        f.TbxPCODE.TakeKey("0X-" & Digits(5) & "-00")
                        Assert.Equal("ไม่มีรหัสแยกประเภทนี้ โปรดกรอกใหม่", UI.LastSaid())
                        Assert.Equal("", f.TbxPCODE.Text)
+                       f.TbxPCODE.TakeKey("92-12")
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("กรุณากรอก PCODE โดย 2 ตัวสุดท้าย = [00]", UI.LastSaid())
 
                        f.TbxPCODE.TakeKey(group & "-00")
                        f.CboPNAME.Focus()
