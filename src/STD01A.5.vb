@@ -14,6 +14,8 @@ Partial Public Class STD01A
             ' picked among several matches is not fixed.
             If sqlReader.Read = True Then
                 TbxPCODE.Text = sqlReader.Item("PCODE").ToString.Trim
+            Else
+                TbxPCODE.Text = ""
             End If
         Catch ex As Exception
             DateFunction.msgErr(ex.Message)
