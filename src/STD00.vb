@@ -103,7 +103,7 @@ Public Class STD00
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If Me.TbxACType.Text = "" Then
+        If Me.TbxACType.Text.Trim() = "" Then
             MsgBox("กรุณากรอก [รหัสบัญชีแยกประเภท] ก่อนกดปุ่ม Save")
             Me.TbxACType.Focus()
             Return False
@@ -146,6 +146,7 @@ Public Class STD00
         ' returns "U" when the code exists and "A" when it does not, and stays empty if the query
         ' fails.
         PACTION = ISDATAEXIST()
+        If PACTION = "" Then Exit Sub
         Try
             SqlConn.Open()
             ' If the procedure throws, Commit is skipped, and closing the connection in Finally

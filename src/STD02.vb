@@ -98,7 +98,7 @@ Public Class STD02
         Next
     End Sub
     Private Function ValidateSave() As Boolean
-        If TbxPGroup.Text = "" Then
+        If TbxPGroup.Text.Trim = "" Then
             MsgBox("กรุณากรอก [รหัสหมวด] ก่อนกดปุ่ม Save")
             TbxPGroup.Focus()
             Return False
@@ -146,6 +146,7 @@ Public Class STD02
         ' ISDATAEXIST opens and closes SqlConn itself, so it has to run before SqlConn.Open here.
         ' Opening a connection that is already open throws.
         Dim RT As String = ISDATAEXIST()
+        If RT = "" Then Exit Sub
         Try
             SqlConn.Open()
             Dim SqlTnsx As SqlClient.SqlTransaction
@@ -242,7 +243,7 @@ Public Class STD02
     End Sub
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If (GridControl1.IsFocused = True) Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 TbxPGroup.Text = GridView1.GetFocusedRowCellValue("PGROUP").ToString
                 TbxPGroupName.Text = GridView1.GetFocusedRowCellValue("PGROUP_NAME").ToString
                 tbxUSERID.Text = GridView1.GetFocusedRowCellValue("USER_ID").ToString
