@@ -136,9 +136,10 @@ Public Class STD03
                     btnCancel.Text = "DELETE"
                 End If
             Else
-                ' When no row is found, only the save caption changes. btnCancel keeps whatever
-                ' caption it had before.
+                ' When no row is found, the save caption becomes "ADD" and btnCancel returns to
+                ' "DELETE".
                 btnSAVE.Text = "ADD"
+                btnCancel.Text = "DELETE"
             End If
 
         Catch ex As Exception
@@ -224,8 +225,9 @@ Public Class STD03
     Private Sub SaveData()
         ' ISDATAEXIST opens and closes SqlConn itself, so it must run before the Open below.
         ' Calling Open on a connection that is already open throws. If its query fails it returns
-        ' "", and that "" is passed as @p_ACTION.
+        ' "", and the save stops there.
         Dim pactionType As String = ISDATAEXIST()
+        If pactionType = "" Then Exit Sub
 
         Try
             Me.SqlConn.Open()
@@ -622,12 +624,28 @@ Public Class STD03
             End Try
         End If
     End Sub
+    Private Function NextItemNo() As Integer
+        NextItemNo = cmbItem.Properties.Items.Count + 1
+        Try
+            Me.SqlConn.Open()
+            Dim cmd1 As System.Data.SqlClient.SqlCommand = Me.SqlConn.CreateCommand()
+            cmd1.CommandText = "select isnull(max(Convert(int,ITEM)),0) + 1 from PS_RECEIVE " & _
+                                "where YEAR = @YEAR and REFNO = @REFNO"
+            cmd1.Parameters.AddWithValue("@YEAR", TbxYear.Text.Trim)
+            cmd1.Parameters.AddWithValue("@REFNO", TbxRefNo.Text.Trim)
+            NextItemNo = CInt(cmd1.ExecuteScalar())
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            Me.SqlConn.Close()
+        End Try
+    End Function
     Private Sub BtnNewItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnNewItem.Click
         ClearControl()
-        ' The new item number is the list count plus one. For example, items "1", "2" and "3" give
-        ' "4". The list holds only items whose CANCEL_FLAG is null. With item 2 of 1 to 3
-        ' cancelled, the count is 2 and this adds "3".
-        cmbItem.Properties.Items.Add((cmbItem.Properties.Items.Count + 1).ToString)
+        ' The new item number is one more than the highest stored item of the receipt, counting
+        ' cancelled items too. For example, items "1", "2" and "3" give "4", even when item 2 is
+        ' cancelled.
+        cmbItem.Properties.Items.Add(NextItemNo().ToString)
         ' Selecting the new entry raises SelectedIndexChanged. That clears the fields and calls
         ' LoadDetail, which finds no row and sets the save caption to "ADD".
         cmbItem.SelectedIndex = cmbItem.Properties.Items.Count - 1
