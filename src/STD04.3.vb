@@ -2,9 +2,12 @@ Imports System.Data.SqlClient
 Partial Public Class STD04
     Inherits System.Windows.Forms.Form
 
+    Private blnSaveDataCompleted As Boolean = False
+
     'save data to table
     Private Sub SaveData()
         Dim strAction As String = IIf(TbxPCode.IsDataExist, "U", "A")
+        blnSaveDataCompleted = False
         Try
             SqlConn.Open()
             'create transection
@@ -56,6 +59,7 @@ Partial Public Class STD04
 
             MyComm.ExecuteNonQuery()
             MyTrans.Commit()
+            blnSaveDataCompleted = True
             MsgBox("Save Data Completed.")
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -129,7 +133,7 @@ Partial Public Class STD04
     Private Sub BtnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
         If ValidateSave() = True Then
             SaveData()
-            LoadDetail()
+            If blnSaveDataCompleted Then LoadDetail()
         End If
     End Sub
 
