@@ -40,8 +40,11 @@ Public Class STD06
             ' The handler for focused-row changes skips while Tag is set, so filling the table
             ' does not run a detail query for every row added.
             GridView1.Tag = "FILLING"
-            cmdSeletTotal.Fill(DataTable1)
-            GridView1.Tag = Nothing
+            Try
+                cmdSeletTotal.Fill(DataTable1)
+            Finally
+                GridView1.Tag = Nothing
+            End Try
             If DataTable1.Rows.Count > 0 Then
                 ' Row changes were suppressed during the fill, so the first slip's details are
                 ' loaded here. An empty month leaves the cleared fields as they are.
