@@ -78,6 +78,8 @@ Public Class STD07
                 btnCANCEL.Visible = True
             Else
                 btnSAVE.Text = "ADD"
+                btnCANCEL.Visible = False
+                ChkCancelled.Checked = False
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -139,6 +141,9 @@ Public Class STD07
         ' This must run before sqlconn.Open below, because ISDATAEXIST opens and closes the same
         ' connection itself.
         Dim _Action As String = ISDATAEXIST()
+        If _Action = "" Then
+            Exit Sub
+        End If
 
         Try
             sqlconn.Open()
