@@ -77,6 +77,7 @@ Public Class STD10
                 ' When no row is found, the other fields are left as they are. Callers run
                 ' ClearControl first so values from a previous lookup do not remain.
                 btnSAVE.Text = "ADD"
+                btnCANCEL.Visible = False
             End If
 
         Catch ex As Exception
@@ -124,7 +125,7 @@ Public Class STD10
     ''' Only WH Code, WH Name and User ID 1 are required. User IDs 2 to 8 may be left empty.
     ''' </summary>
     Private Function ValidateSave() As Boolean
-        If TbxWH_CODE.Text = "" Then
+        If TbxWH_CODE.Text.Trim = "" Then
             MsgBox("กรุณากรอก [WH Code] ก่อนกดปุ่ม Save", MsgBoxStyle.OkOnly)
             TbxWH_CODE.Focus()
             Return False
@@ -147,6 +148,7 @@ Public Class STD10
         ' ISDATAEXIST opens and closes the shared connection itself, so it must run before this
         ' method opens it. Opening a SqlConnection that is already open throws.
         Dim ACTION As String = ISDATAEXIST()
+        If ACTION = "" Then Exit Sub
         Try
             sqlconn.Open()
             Dim sqlTrans As SqlTransaction = sqlconn.BeginTransaction
