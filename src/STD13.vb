@@ -103,7 +103,7 @@ Public Class STD13
     End Sub
 
     Private Function ValidateSave() As Boolean
-        If TbxGROUP_PCODE.Text = "" Then
+        If TbxGROUP_PCODE.Text.Trim = "" Then
             MsgBox("กรุณากรอก [รหัสกลุ่ม] ก่อนกดปุ่ม Save")
             TbxGROUP_PCODE.Focus()
             Return False
@@ -147,6 +147,7 @@ Public Class STD13
         ' ISDATAEXIST opens and closes the same shared connection itself, so it must run before
         ' the Open below. Calling it after Open would fail because the connection is already open.
         ACTION = ISDATAEXIST()
+        If ACTION = "" Then Exit Sub
 
         Try
             sqlconn.Open()
