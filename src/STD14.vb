@@ -134,6 +134,7 @@ Public Class STD14
                 ' The ADD/UPDATE caption is display only; SaveData decides the action through
                 ' ISDATAEXIST.
                 btnSAVE.Text = "ADD"
+                btnCancel.Text = "DELETE"
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
@@ -226,6 +227,7 @@ Public Class STD14
         ' ISDATAEXIST opens and closes SqlConn itself, so it has to run before the Open below.
         ' Calling it with the shared connection already open would throw.
         Dim ACTION As String = ISDATAEXIST()
+        If ACTION = "" Then Exit Sub
 
         Try
             SqlConn.Open()
@@ -536,8 +538,26 @@ Public Class STD14
 
     Private Sub BtnNewItem_Click(sender As System.Object, e As System.EventArgs) Handles BtnNewItem.Click
         ClearControl()
-        ' The next number is the list count plus one; with items 1, 2, 3 listed it adds "4".
-        cmbItem.Properties.Items.Add((cmbItem.Properties.Items.Count + 1).ToString)
+        ' The next number is one past the larger of the list count and the highest stored item,
+        ' cancelled items included; with items 1, 2, 3 stored it adds "4".
+        Dim nextItem As Integer = cmbItem.Properties.Items.Count + 1
+        Try
+            SqlConn.Open()
+            Dim mySqlCmd As SqlClient.SqlCommand = SqlConn.CreateCommand
+            mySqlCmd.CommandText = "select max(Convert(int,ITEM)) from PS_RECEIVE_SPECIAL" & _
+                " where NEW_YEAR = @NEW_YEAR and REFNO = @REFNO"
+            mySqlCmd.Parameters.AddWithValue("@NEW_YEAR", TbxNewYear.Text.Trim)
+            mySqlCmd.Parameters.AddWithValue("@REFNO", TbxRefNo.Text.Trim)
+            Dim maxItem As Object = mySqlCmd.ExecuteScalar()
+            If maxItem IsNot Nothing AndAlso Not IsDBNull(maxItem) Then
+                nextItem = Math.Max(nextItem, CInt(maxItem) + 1)
+            End If
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        Finally
+            SqlConn.Close()
+        End Try
+        cmbItem.Properties.Items.Add(nextItem.ToString)
         cmbItem.SelectedIndex = cmbItem.Properties.Items.Count - 1
     End Sub
 
