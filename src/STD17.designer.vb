@@ -1177,8 +1177,8 @@ Partial Class STD17
         Me.TbxSTD_PRC.Name = "TbxSTD_PRC"
         Me.TbxSTD_PRC.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.TbxSTD_PRC.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.TbxSTD_PRC.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
-        Me.TbxSTD_PRC.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxSTD_PRC.Properties.Mask.EditMask = "n"
+        Me.TbxSTD_PRC.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.TbxSTD_PRC.Properties.Mask.ShowPlaceHolders = False
         Me.TbxSTD_PRC.Size = New System.Drawing.Size(117, 22)
         Me.TbxSTD_PRC.TabIndex = 11
@@ -1202,8 +1202,8 @@ Partial Class STD17
         Me.TbxORDER_QTY.Name = "TbxORDER_QTY"
         Me.TbxORDER_QTY.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.TbxORDER_QTY.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.TbxORDER_QTY.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
-        Me.TbxORDER_QTY.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxORDER_QTY.Properties.Mask.EditMask = "n"
+        Me.TbxORDER_QTY.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.TbxORDER_QTY.Properties.Mask.ShowPlaceHolders = False
         Me.TbxORDER_QTY.Size = New System.Drawing.Size(117, 22)
         Me.TbxORDER_QTY.TabIndex = 10
@@ -1227,8 +1227,8 @@ Partial Class STD17
         Me.TbxREORDER.Name = "TbxREORDER"
         Me.TbxREORDER.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.TbxREORDER.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.TbxREORDER.Properties.Mask.EditMask = "([012][1-9]|[123]0|31)/(0[1-9]|1[012])/[0-9]{4}"
-        Me.TbxREORDER.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
+        Me.TbxREORDER.Properties.Mask.EditMask = "n"
+        Me.TbxREORDER.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.Numeric
         Me.TbxREORDER.Properties.Mask.ShowPlaceHolders = False
         Me.TbxREORDER.Size = New System.Drawing.Size(117, 22)
         Me.TbxREORDER.TabIndex = 9
