@@ -459,6 +459,8 @@ Public Class STF01
         ' the cancelled-code message.
         If check <> True Then
             MessageBox.Show("กรอกรหัสหน่วยงาน ไม่ถูกต้อง")
+            tbxSTF_GCODE.Text = ""
+            TbxSTF_GName.Text = ""
         End If
     End Sub
 End Class

@@ -446,6 +446,8 @@ Public Class STF01Tests
                        TypeIn(f.tbxSTF_GCODE, gcode, f.tbxSTF_NAME)
                        Assert.Equal({"รหัสหน่วยงานนี้ ยกเลิกแล้ว", "กรอกรหัสหน่วยงาน ไม่ถูกต้อง"}, UI.Said.ToArray())
                        Assert.Equal("", f.TbxSTF_GName.Text)
+                       ' the refused code does not stay in the box to be saved
+                       Assert.Equal("", f.tbxSTF_GCODE.Text)
                    End Sub)
         Finally
             UI.Run(Sub() f.Close())
