@@ -238,7 +238,7 @@ Public Class STF02
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused Then
-            If e.FocusedRowHandle = -999999 Then Exit Sub
+            If e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
 
             Me.TbxType.Text = GridView1.GetFocusedRowCellValue("STF_TYPE").ToString
             Me.tbxTYPE_NAME.Text = GridView1.GetFocusedRowCellValue("TYPE_NAME").ToString
