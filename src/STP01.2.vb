@@ -13,7 +13,7 @@ Partial Public Class STP01
         sqlconn.ConnectionString = Configuration.GetAccSqlConnString
         Call clearData()
         TbxRefNo.Text = ""
-        TbxCurrentDate.Text = (Date.Now.Day.ToString("00") & "/" & _
+        TbxCurrentDate.Text = (Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") & "/" & _
                                   ACC_MONTH.ToString("00") & "/" & _
                                   ACC_YEAR.ToString("0000"))
         Call clearGData()
@@ -92,12 +92,14 @@ Partial Public Class STP01
 
     Private Sub RearrangeItem(ByVal DT As DataTable, ByVal ItemColName As String)
         Dim I As Integer
+        Dim N As Integer = 0
         For I = 0 To DT.Rows.Count - 1
             If DT.Rows(I).RowState <> DataRowState.Deleted Then
-                If I + 1 = 10 Then
+                N += 1
+                If N = 10 Then
                     DT.Rows(I)(ItemColName) = "A"
                 Else
-                    DT.Rows(I)(ItemColName) = I + 1
+                    DT.Rows(I)(ItemColName) = N
                 End If
             End If
         Next
@@ -139,6 +141,8 @@ Partial Public Class STP01
             If reader.Read Then
                 If reader.Item("CANCEL_FLAG").ToString = "*" Then
                     msgErr("รหัสผู้ขายนี้ ยกเลิกแล้ว")
+                    TbxVCode.Text = ""
+                    TbxVName.Text = ""
                 Else
                     TbxVName.Text = reader.Item("VNAME").ToString
                 End If

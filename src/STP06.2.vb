@@ -60,7 +60,7 @@ Partial Public Class STP06
         clearGData()
 
         'set date
-        TbxSDate.Text = Date.Now.Day.ToString("00") & "/" & generalModule.ACC_MONTH.ToString("00") & "/" & generalModule.ACC_YEAR.ToString("0000")
+        TbxSDate.Text = Math.Min(Date.Now.Day, Date.DaysInMonth(generalModule.ACC_YEAR, generalModule.ACC_MONTH)).ToString("00") & "/" & generalModule.ACC_MONTH.ToString("00") & "/" & generalModule.ACC_YEAR.ToString("0000")
         TbxRefNo.Text = ""
         getLastNo()  'check lastno
 

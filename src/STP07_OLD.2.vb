@@ -53,9 +53,9 @@ Partial Public Class STP07_OLD
         TbxGCode.InitControlCustom(sqlconn, "GCODE", "", SearchQueryTemplateGCODE, CountItemTemplateGCODE, GetTopQryTemplateGCODE, GetUpQryTemplateGCODE, GetLastQryTemplateGCODE, GetDownQryTemplateGCODE, IsExistQryTemplateGCODE)
         clearData()
         clearGData()
-        ' Today's day with the accounting month and year, e.g. day 9, month 3, year 2024 gives
-        ' "09/03/2024".
-        TbxSDate.Text = DateTime.Now.Day.ToString("00") + "/" + ACC_MONTH.ToString("00") + "/" + ACC_YEAR.ToString("0000")
+        ' Today's day (at most the month's last day) with the accounting month and year, e.g. day 9,
+        ' month 3, year 2024 gives "09/03/2024"; day 31, month 2 gives "29/02/2024".
+        TbxSDate.Text = Math.Min(DateTime.Now.Day, DateTime.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + "/" + ACC_MONTH.ToString("00") + "/" + ACC_YEAR.ToString("0000")
         getLastNo()
         TbxRefNo.Text = ""
     End Sub

@@ -203,6 +203,8 @@ Public Class STP01Tests
         Dim main = App.Main()
         Dim vg = NewVendorAndDepartment()
         Dim pcode = NewProduct("Boot")
+        Dim gone = NewKey("V", 8)
+        App.Scalar("INSERT INTO PS_VENDER (VCODE, VNAME, CANCEL_FLAG) VALUES (@p0, 'Gone 11', '*')", gone)
         Dim f = App.Open(Of STP01)(main.mnuSTP01)
         Try
             UI.ClearSaid()
@@ -222,6 +224,11 @@ Public Class STP01Tests
                        TypeIn(f.TbxVCode, NewKey("X", 8), f.TbxStampNo)
                        Assert.Equal("ไม่มีรหัสผู้ขายนี้", UI.LastSaid())
                        Assert.Equal("", f.TbxVCode.Text)
+                       TypeIn(f.TbxVCode, vg(0), f.TbxStampNo)
+                       ' A cancelled vendor after a valid one leaves neither its code nor the old name.
+                       TypeIn(f.TbxVCode, gone, f.TbxStampNo)
+                       Assert.Equal("", f.TbxVCode.Text)
+                       Assert.Equal("", f.TbxVName.Text)
                        TypeIn(f.TbxVCode, vg(0), f.TbxStampNo)
                        TypeIn(f.tbxGGCODE, NewKey("X", 8), f.tbxGPQTY)
                        Assert.Equal("ไม่พบรหัสหน่วยงานที่ระบุหรือรหัสหน่วยงานนี้ได้ถูกยกเลิกไปแล้ว", UI.LastSaid())
