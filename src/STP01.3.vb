@@ -96,10 +96,10 @@ Partial Public Class STP01
 
         ' The receipt number must start with the month and then the day; a date with day 15 and
         ' month 04 needs a number starting "0415". It must be at least four characters long.
-        If Me.TbxRefNo.Text.Trim.Substring(0, 2) <> Me.TbxCurrentDate.Text.Trim.Substring(3, 2) Then
+        If Me.TbxRefNo.Text.Trim.PadRight(4).Substring(0, 2) <> Me.TbxCurrentDate.Text.Trim.Substring(3, 2) Then
             MessageBox.Show("เลขที่รับนี้ เดือนผิด")
             Exit Sub
-        ElseIf Me.TbxRefNo.Text.Trim.Substring(2, 2) <> Me.TbxCurrentDate.Text.Trim.Substring(0, 2) Then
+        ElseIf Me.TbxRefNo.Text.Trim.PadRight(4).Substring(2, 2) <> Me.TbxCurrentDate.Text.Trim.Substring(0, 2) Then
             MessageBox.Show("เลขที่รับนี้ วันที่ผิด")
             Exit Sub
         End If
@@ -196,9 +196,9 @@ Partial Public Class STP01
             Exit Sub
         End If
 
-        ' Rows marked Deleted are counted too. Adding is refused only when more than 99 rows
-        ' exist, so a 100th row can still be added.
-        If Me.DataTable1.Rows.Count > MAXITEM Then
+        ' Rows marked Deleted are not counted. Adding is refused once 99 rows exist, so a
+        ' 100th row cannot be added.
+        If Me.DataTable1.Select().Length >= MAXITEM Then
             MsgBox("Maximum Item is " & CStr(MAXITEM))
             Exit Sub
         End If

@@ -212,6 +212,8 @@ Public Class STP01Tests
                        Dim wrongMonth = (ACC_MONTH Mod 12 + 1).ToString("00")
                        TypeIn(f.TbxRefNo, wrongMonth & f.TbxCurrentDate.Text.Substring(0, 2) & "001", f.TbxInvNo)
                        Assert.Equal("เลขที่รับนี้ เดือนผิด", UI.LastSaid())
+                       TypeIn(f.TbxRefNo, ACC_MONTH.ToString("00") & "1", f.TbxInvNo)
+                       Assert.Equal("เลขที่รับนี้ วันที่ผิด", UI.LastSaid())
                        f.TbxRefNo.Text = ""
                        f.btnSAVE.PerformClick()
                        Assert.Equal("กรุณากรอกวันที่รับ", UI.LastSaid())
