@@ -18,7 +18,7 @@ Partial Public Class STP01
             dr1 = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
             ' When the key is unchanged, the row is updated in place with no duplicate scan, since
             ' the row would otherwise match itself.
-            If dr1("IP_NO").ToString = TbxIPNO.Text And dr1("ORDER_ITEM").ToString = TbxGOrderItem.Text Then
+            If dr1("IP_NO").ToString.Trim = TbxIPNO.Text.Trim And dr1("ORDER_ITEM").ToString = TbxGOrderItem.Text Then
                 If GridView1.FocusedRowHandle <> GridControl.InvalidRowHandle Then
                     dr2 = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
                     dr2("ITEM") = tbxGITEM.Text
@@ -32,9 +32,11 @@ Partial Public Class STP01
                     dr2("ORDER_ITEM") = IIf(TbxGOrderItem.Text = "", System.DBNull.Value, TbxGOrderItem.EditValue)
                     dr2("GCODE") = tbxGGCODE.Text
                     dr2("PQTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
-                    ' REMAIN_QTY is reset to PQTY, so the next time this row is selected its
-                    ' quantity counts as not withdrawn and stays editable.
-                    dr2("REMAIN_QTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
+                    ' REMAIN_QTY follows PQTY only while the quantity is editable, so a partly
+                    ' withdrawn row keeps its remaining quantity and its lock.
+                    If tbxGPQTY.Enabled Then
+                        dr2("REMAIN_QTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
+                    End If
                     dr2("BAMT") = IIf(tbxGBAMT.Text = "", System.DBNull.Value, tbxGBAMT.EditValue)
                     dr2("PERCENT") = IIf(tbxGPERCENT.Text = "", System.DBNull.Value, tbxGPERCENT.EditValue)
                     dr2("ORDER_REMAIN_QTY") = IIf(TbxGBqty.Text = "", System.DBNull.Value, TbxGBqty.EditValue)
@@ -58,7 +60,7 @@ Partial Public Class STP01
                 For Each row As DataRow In DataTable1.Rows
                     ' Rows with an empty or DBNull IP_NO or ORDER_ITEM never count as duplicates.
                     If row("IP_NO").ToString <> "" And row("ORDER_ITEM").ToString <> "" Then
-                        If row("IP_NO").ToString = TbxIPNO.Text.Trim And row("ORDER_ITEM").ToString = TbxGOrderItem.Text Then
+                        If row("IP_NO").ToString.Trim = TbxIPNO.Text.Trim And row("ORDER_ITEM").ToString = TbxGOrderItem.Text Then
                             i += 1
                         Else
                             i = i
@@ -87,7 +89,9 @@ Partial Public Class STP01
                     dr("ORDER_ITEM") = IIf(TbxGOrderItem.Text = "", System.DBNull.Value, TbxGOrderItem.EditValue)
                     dr("GCODE") = tbxGGCODE.Text
                     dr("PQTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
-                    dr("REMAIN_QTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
+                    If tbxGPQTY.Enabled Then
+                        dr("REMAIN_QTY") = IIf(tbxGPQTY.Text = "", System.DBNull.Value, tbxGPQTY.EditValue)
+                    End If
                     dr("BAMT") = IIf(tbxGBAMT.Text = "", System.DBNull.Value, tbxGBAMT.EditValue)
                     dr("PERCENT") = IIf(tbxGPERCENT.Text = "", System.DBNull.Value, tbxGPERCENT.EditValue)
                     dr("ORDER_REMAIN_QTY") = IIf(TbxGBqty.Text = "", System.DBNull.Value, TbxGBqty.EditValue)

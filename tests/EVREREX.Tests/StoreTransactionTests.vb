@@ -282,11 +282,17 @@ Public Class STP01Tests
                        f.btnGDelete.PerformClick()
                        Assert.Equal("Item ที่ 1ไม่สามารถลบได้เนื่องจากถูกเบิกไปหมดแล้ว", UI.LastSaid())
                        Assert.Equal(2, f.DataTable1.Rows.Count)
+                       ' Renaming the issued line keeps what is left of it (nothing).
+                       ClickGridRow(f.GridView1, 0)
+                       TypeIn(f.tbxGPNAME, "Mask 1", f.tbxGPSIZE)
+                       f.BtnGUpdate.PerformClick()
+                       f.btnSAVE.PerformClick()
                        f.btnCANCEL.PerformClick()
                        Assert.Equal(0, f.DataTable1.Rows.Count)
                    End Sub)
             Assert.Equal("ยกเลิกรายการเรียบร้อยโดยที่ " & vbCrLf & "ไอเท็มที่ 1 ไม่สามารถลบได้เนื่องจากถูกเบิกไปหมดแล้ว", UI.LastSaid())
             Assert.Equal("1", App.Scalar("SELECT STRING_AGG(ITEM, ',') FROM PS_RECEIVE WHERE [YEAR] = @p0 AND REFNO = @p1", ACC_YEAR, refno))
+            Assert.Equal(0D, CDec(App.Scalar("SELECT REMAIN_QTY FROM PS_RECEIVE WHERE [YEAR] = @p0 AND REFNO = @p1 AND ITEM = '1'", ACC_YEAR, refno)))
         Finally
             UI.Run(Sub() f.Close())
         End Try
