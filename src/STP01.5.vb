@@ -123,6 +123,7 @@ Partial Public Class STP01
                         ds.Close()
 
                     Catch ex As Exception
+                        tonext = False
                         MsgBox(ex.Message)
                     Finally
                         sqlconn.Close()
