@@ -18,6 +18,7 @@ Partial Public Class STP01
             Dim isOK As Boolean = False
             Dim item As String = "ไอเท็มที่ "
             sqlconn.Open()
+            Try
             Dim sqltrans As SqlTransaction = sqlconn.BeginTransaction
             Try
                 ' All rows are cancelled in one transaction. Any exception rolls back every row,
@@ -75,7 +76,11 @@ Partial Public Class STP01
                 sqltrans.Rollback()
                 msgErr(ex.Message)
             End Try
-            sqlconn.Close()
+            Catch exTrans As Exception
+                msgErr(exTrans.Message)
+            Finally
+                sqlconn.Close()
+            End Try
 
             If isComplete Then
                 ' The prefix holds no comma, so a comma means at least one item was skipped. The
@@ -128,7 +133,7 @@ Partial Public Class STP01
     Private Sub tbxGBAMT_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxGBAMT.Leave
         If tbxGBAMT.Text = "" Then Exit Sub
         ' The amount is reformatted with thousands separators and two decimals.
-        tbxGBAMT.Text = Val(tbxGBAMT.Text).ToString("#,##0.00")
+        tbxGBAMT.Text = Val(tbxGBAMT.Text.Replace(",", "")).ToString("#,##0.00")
     End Sub
 
     Private Sub tbxGORDER_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles tbxGORDER.Leave
