@@ -256,6 +256,7 @@ Public Class STP02
 
     Private Sub btnCLEAR_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCLEAR.Click
         TbxRefNoFrom.Text = ""
+        TbxRefNoTo.Text = ""
         DataTable1.Clear()
     End Sub
 
