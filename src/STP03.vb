@@ -497,22 +497,22 @@ Public Class STP03
                                      " [LAST_DATE1] = @P_LAST_DATE1, " & _
                                      " [LAST_VCODE1] = @P_LAST_VCODE1, " & _
                                      " [LAST_REFNO1] = @P_LAST_REFNO1, " & _
-                                     " [LAST_PRC2] = @P_LAST_PRC2, " & _
-                                     " [LAST_DATE2] = @P_LAST_DATE2, " & _
-                                     " [LAST_VCODE2] = @P_LAST_VCODE2, " & _
-                                     " [LAST_REFNO2] = @P_LAST_REFNO2, " & _
-                                     " [LAST_PRC3] = @P_LAST_PRC3, " & _
-                                     " [LAST_DATE3] = @P_LAST_DATE3, " & _
-                                     " [LAST_VCODE3] = @P_LAST_VCODE3, " & _
-                                     " [LAST_REFNO3] = @P_LAST_REFNO3, " & _
-                                     " [LAST_PRC4] = @P_LAST_PRC4, " & _
-                                     " [LAST_DATE4] = @P_LAST_DATE4, " & _
-                                     " [LAST_VCODE4] = @P_LAST_VCODE4, " & _
-                                     " [LAST_REFNO4] = @P_LAST_REFNO4, " & _
-                                     " [LAST_PRC5] = @P_LAST_PRC5, " & _
-                                     " [LAST_DATE5] = @P_LAST_DATE5, " & _
-                                     " [LAST_VCODE5] = @P_LAST_VCODE5, " & _
-                                     " [LAST_REFNO5] = @P_LAST_REFNO5, " & _
+                                     " [LAST_PRC2] = [LAST_PRC1], " & _
+                                     " [LAST_DATE2] = [LAST_DATE1], " & _
+                                     " [LAST_VCODE2] = [LAST_VCODE1], " & _
+                                     " [LAST_REFNO2] = [LAST_REFNO1], " & _
+                                     " [LAST_PRC3] = [LAST_PRC2], " & _
+                                     " [LAST_DATE3] = [LAST_DATE2], " & _
+                                     " [LAST_VCODE3] = [LAST_VCODE2], " & _
+                                     " [LAST_REFNO3] = [LAST_REFNO2], " & _
+                                     " [LAST_PRC4] = [LAST_PRC3], " & _
+                                     " [LAST_DATE4] = [LAST_DATE3], " & _
+                                     " [LAST_VCODE4] = [LAST_VCODE3], " & _
+                                     " [LAST_REFNO4] = [LAST_REFNO3], " & _
+                                     " [LAST_PRC5] = [LAST_PRC4], " & _
+                                     " [LAST_DATE5] = [LAST_DATE4], " & _
+                                     " [LAST_VCODE5] = [LAST_VCODE4], " & _
+                                     " [LAST_REFNO5] = [LAST_REFNO4], " & _
                                      " [USER_ID] = @P_USER_ID, " & _
                                      " [UPDATE_DATE] = GETDATE(), " & _
                                      "[UPDATE_TIME] = CONVERT(VARCHAR(5), GETDATE(), 108) " & _
@@ -714,8 +714,8 @@ Public Class STP03
                     dr_his1.Close()
                     If tmp_prchis1 Then
                         ' The new receipt goes into slot 1, and slots 1 to 4 move down to 2 to 5,
-                        ' so the old slot 5 is dropped. The moved values are the history as it
-                        ' stood when the list was loaded.
+                        ' so the old slot 5 is dropped. The moved values are taken by the UPDATE
+                        ' from the row as it stands now within this transaction.
                         cmd_price_his1.Parameters("@P_PCODE").Value = dr("PCODE")
                         cmd_price_his1.Parameters("@P_LAST_PRC1").Value = dr("R_PPRC")
                         cmd_price_his1.Parameters("@P_LAST_DATE1").Value = ThDate2DBDate(dr("INVDATE"))

@@ -931,6 +931,10 @@ Public Class STP03Tests
         Dim refno = NewReceiptNo(day)
         InsertReceiptLine(refno, "1", general, "1300", 5, 8, ip)
         InsertReceiptLine(refno, "2", personal, "1300", 2, 300)
+        ' Two lines of one product in one run: both prices are kept in its history.
+        Dim twice = NewProduct("Wire"), refno2 = NewReceiptNo(day)
+        InsertReceiptLine(refno2, "1", twice, "1300", 1, 4)
+        InsertReceiptLine(refno2, "2", twice, "1300", 1, 6)
         Dim dateText = PeriodDay(day)
         ' The menu asks the user to confirm the checklist first (answered Yes).
         Dim f = App.Open(Of STP03)(main.mnuSTP03)
@@ -952,6 +956,7 @@ Public Class STP03Tests
             Assert.Equal(2, CInt(App.Scalar("SELECT COUNT(*) FROM PS_PERSON_STUFF WHERE PCODE = @p0 AND GCODE = '1300'", personal)))
             Assert.Equal(2, CInt(App.Scalar("SELECT COUNT(*) FROM PS_RECEIVE WHERE [YEAR] = @p0 AND REFNO = @p1 AND COMPLETE_FLAG = '*'", ACC_YEAR, refno)))
             Assert.Equal(refno, App.Scalar("SELECT LAST_REFNO1 FROM PS_PRICE_HISTORY WHERE PCODE = @p0", general))
+            Assert.Equal(10D, CDec(App.Scalar("SELECT ISNULL(LAST_PRC1, 0) + ISNULL(LAST_PRC2, 0) FROM PS_PRICE_HISTORY WHERE PCODE = @p0", twice)))
             Assert.Equal("1.01", App.Scalar("SELECT SUBITEM FROM PS_REQUEST_ITEM WHERE IP_NO = @p0", ip))
             Assert.Equal(Date.Today, CDate(App.Scalar("SELECT WORK_DATE1 FROM PS_CALENDAR WHERE PROCESS_DATE = @p0", New Date(ACC_YEAR, ACC_MONTH, day))))
         Finally
