@@ -19,7 +19,7 @@ Partial Public Class STP04
         clearGData()   'clear ข้อมูล ใน Textbox
 
         'กำหนดค่าเริ่มต้น 
-        TbxSDate.Text = DateTime.Now.Day.ToString("00") & "/" & generalModule.ACC_MONTH.ToString("00") & "/" & generalModule.ACC_YEAR.ToString("0000")
+        TbxSDate.Text = Math.Min(DateTime.Now.Day, DateTime.DaysInMonth(generalModule.ACC_YEAR, generalModule.ACC_MONTH)).ToString("00") & "/" & generalModule.ACC_MONTH.ToString("00") & "/" & generalModule.ACC_YEAR.ToString("0000")
         ' No slip is loaded at start, so RefNo stays empty until one is entered.
         TbxRefNo.Text = ""
         'หา เลขที่รับ Running สุดท้าย
@@ -80,8 +80,9 @@ Partial Public Class STP04
     End Function
     Private Sub RearrangeItem(ByVal DT As DataTable, ByVal ItemColName As String)
         Dim R As Integer
-        ' The number comes from the row's index in Rows, which still holds deleted rows until
-        ' AcceptChanges. If the second of three rows is deleted, the others become 1 and 3.
+        Dim N As Integer = 0
+        ' Rows still holds deleted rows until AcceptChanges. They are skipped and not counted, so
+        ' if the second of three rows is deleted, the others become 1 and 2.
         For R = 0 To DT.Rows.Count - 1
 
             If DT.Rows(R).RowState = DataRowState.Deleted Then
@@ -89,7 +90,8 @@ Partial Public Class STP04
             End If
 
             'reset item index in datatable
-            DT.Rows(R).Item(ItemColName) = R + 1
+            N += 1
+            DT.Rows(R).Item(ItemColName) = N
         Next
     End Sub
     Private Sub getLastNo()
