@@ -345,7 +345,7 @@ Partial Public Class STD01A
     Private Sub btnGAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGAdd.Click
         If ValidateRow() Then
             ' The item number is padded to two digits, so the suffix can hold at most 99.
-            If Me.DataTable1.Rows.Count > MAXITEM Then
+            If Me.DataTable1.Rows.Count >= MAXITEM Then
                 MsgBox("Maximum Item is " & MAXITEM)
                 Return
             End If

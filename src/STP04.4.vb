@@ -60,7 +60,7 @@ Partial Public Class STP04
     Private Sub btnGAdd_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGAdd.Click
         If ValidateRow() = False Then Exit Sub
 
-        If DataTable1.Rows.Count > MAXITEM Then
+        If DataTable1.Rows.Count >= MAXITEM Then
             MsgBox("Maximum Item is " & MAXITEM)
             Exit Sub
         End If
