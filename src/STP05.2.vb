@@ -71,11 +71,13 @@ Partial Public Class STP05
 
     Private Sub RearrangeItem(ByVal DT As DataTable, ByVal ItemColName As String)
         'จัดเรียง Item ใหม่
+        Dim n As Integer = 0
         For i As Integer = 0 To DT.Rows.Count - 1
             If DT.Rows(i).RowState <> DataRowState.Deleted Then
-                ' Numbers follow the row index, counting deleted rows too, so a live row after a
-                ' deleted one leaves a gap: [live, deleted, live] gives 1 and 3.
-                DT.Rows(i).Item(ItemColName) = i + 1
+                ' Numbers count only live rows, so deleted rows leave no gap: [live, deleted, live]
+                ' gives 1 and 2.
+                n += 1
+                DT.Rows(i).Item(ItemColName) = n
             End If
         Next
     End Sub
@@ -272,9 +274,12 @@ Partial Public Class STP05
 
                 If DataTable1.Rows.Count > 0 Then
 
-                    ' Rows with a null ITEM are numbered 1, 2, 3 in the order read, counting only
-                    ' those rows, so ITEMs [1, null, null] become [1, 1, 2]. Fill leaves rows
+                    ' Rows with a null ITEM are numbered on from the largest existing ITEM in the
+                    ' order read, so ITEMs [1, null, null] become [1, 2, 3]. Fill leaves rows
                     ' Unchanged, and these assignments mark them Modified.
+                    For Each RowB As DataRow In DataTable1.Rows
+                        If RowB("ITEM").ToString <> "" AndAlso Num < Val(RowB("ITEM").ToString) Then Num = Val(RowB("ITEM").ToString)
+                    Next
                     For Each RowA As DataRow In DataTable1.Rows
 
                         If RowA("ITEM").ToString = "" Then
