@@ -80,7 +80,7 @@ Partial Public Class STP05
             dr.Close()
             If found Then
                 Dim ITEM As Integer = 1
-                ' Adds one row per unit of PQTY, numbered from 1 in ITEM. Units 0-9 get their
+                ' Adds one row per unit of PQTY not already in DataTable1, numbered from 1 in ITEM. Units 0-9 get their
                 ' digit as the suffix, 10 gets "A" and 11 gets "B". From 12 up the suffix is the
                 ' decimal text, such as "12". PQTY 3 gives ITEM 1, 2, 3 with suffixes "0", "1",
                 ' "2". A PQTY of 0 adds nothing. A non-integer PQTY makes CInt throw, and the
@@ -98,14 +98,16 @@ Partial Public Class STP05
                     OBJECT_NO = tbxOBJECT_NO.Text
                     OBJECT_NO = OBJECT_NO + OBJECT_ITEM
 
-                    Dim val_row As System.Data.DataRow
-                    val_row = Me.DataTable1.NewRow
+                    If Not HasObjectNo(OBJECT_NO) Then
+                        Dim val_row As System.Data.DataRow
+                        val_row = Me.DataTable1.NewRow
 
-                    val_row.Item("ITEM") = ITEM
-                    val_row.Item("OBJECT_NO") = OBJECT_NO
-                    DataTable1.Rows.Add(val_row)
-                    tbxOBJECT_NO.Enabled = True
-                    ITEM += 1
+                        val_row.Item("ITEM") = ITEM
+                        val_row.Item("OBJECT_NO") = OBJECT_NO
+                        DataTable1.Rows.Add(val_row)
+                        tbxOBJECT_NO.Enabled = True
+                        ITEM += 1
+                    End If
                 Next
             End If
         Catch ex As Exception
@@ -121,6 +123,15 @@ Partial Public Class STP05
         End If
     End Sub
 
+
+    Private Function HasObjectNo(ByVal objectNo As String) As Boolean
+        For Each row As System.Data.DataRow In Me.DataTable1.Rows
+            If row.RowState <> System.Data.DataRowState.Deleted AndAlso row.Item("OBJECT_NO").ToString.Trim = objectNo.Trim Then
+                Return True
+            End If
+        Next
+        Return False
+    End Function
 
     Private Sub tbxACODE_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles TbxACODE.Leave
         If TbxACODE.Text.Trim = "" Then
@@ -264,6 +275,8 @@ Partial Public Class STP05
             Else
                 Call msgErr("ไม่พบรหัสหน่วยงานที่ระบุ")
                 tbxGGName.Text = ""
+                tbxGGCode.Text = ""
+                tbxGGCode.Focus()
             End If
             dr.Close()
         Catch ex As Exception
@@ -309,9 +322,8 @@ Partial Public Class STP05
             Exit Sub
         End If
 
-        ' The add is refused only when the table already holds more than MAXITEM rows. With
-        ' MAXITEM 99, the table can reach 100 rows.
-        If DataTable1.Rows.Count > MAXITEM Then
+        ' The add is refused once the table holds MAXITEM rows, so it never exceeds 99 rows.
+        If DataTable1.Rows.Count >= MAXITEM Then
             MsgBox("Maximum Item is " & MAXITEM)
             Exit Sub
         End If
