@@ -119,8 +119,8 @@ Partial Public Class STP06
         Dim dayData As String
 
         'each year morn & month than last refno
-        If TbxSDate.Text.Trim() = "" Then
-            ' An empty date leaves TbxLastNo unchanged.
+        If TbxSDate.Text.Trim() = "" Or TbxSDate.Text.Split("/").Length < 2 Then
+            ' An empty date, or one without a slash to split at, leaves TbxLastNo unchanged.
             Exit Sub
         Else
             monthData = Me.TbxSDate.Text.Split("/")(1)

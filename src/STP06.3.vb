@@ -79,6 +79,7 @@ Partial Public Class STP06
                         ' Keeps the location kind that the machine lookups also set, so the form's
                         ' STF_TYPE matches the loaded slip.
                         STF_TYPE = sqlReader("STF_TYPE").ToString.Trim
+                        TEMP_GCODE = sqlReader("GCODE").ToString.Trim
                         TbxRefno2.Text = sqlReader("REFNO2").ToString
                         TbxRealDate.Text = sqlReader("REALDATE").ToString
                         b_ok = True
@@ -114,7 +115,7 @@ Partial Public Class STP06
                                          " FROM PS_WITHDRAW W LEFT JOIN PS_PRODUCT_CODE P ON W.PCODE = P.PCODE  " & _
                                          "	LEFT JOIN PS_STOCK_REMAIN ST ON W.PCODE = ST.PCODE AND W.[YEAR] = ST.[YEAR]  " & _
                                          "WHERE W.[REFNO] = @P_REFNO  " & _
-                                         " AND W.[YEAR] = @YEAR AND ST.[YEAR] = @YEAR   " & _
+                                         " AND W.[YEAR] = @YEAR   " & _
                                          " ORDER BY W.ITEM  "
 
 
@@ -251,9 +252,11 @@ Partial Public Class STP06
              Me.TbxSDate.Text.Trim = "" = False Then
             Dim S() As String = Me.TbxSDate.Text.Split("/")
             Dim MM, YY As String
-            YY = CStr(S(1)).PadLeft(2, "0")
-            MM = CStr(S(0)).PadLeft(2, "0")
-            Dim LAST_REFNO As String = YY + CStr(MM).PadLeft(2, "0")
+            If S.Length > 1 Then
+                YY = CStr(S(1)).PadLeft(2, "0")
+                MM = CStr(S(0)).PadLeft(2, "0")
+                Dim LAST_REFNO As String = YY + CStr(MM).PadLeft(2, "0")
+            End If
 
             ' The form is cleared before loading, so a reference that is not found or has the
             ' wrong type leaves an empty form rather than the previous slip.
@@ -595,9 +598,9 @@ Partial Public Class STP06
                 sqlreader = sqlcmd.ExecuteReader
 
                 If sqlreader.Read Then
-                    ' TEMP_GCODE is set only by the machine or special-location lookups, so a
-                    ' department is accepted only when it equals the department of the last
-                    ' location found. Until such a lookup succeeds, TEMP_GCODE is Nothing, which
+                    ' TEMP_GCODE is set by the machine or special-location lookups and by a loaded
+                    ' slip, so a department is accepted only when it equals the department of the
+                    ' last location found. Until one of these sets it, TEMP_GCODE is Nothing, which
                     ' VB compares as an empty string, so every department that is found is
                     ' rejected here.
                     If sqlreader("GCODE").ToString.Trim <> TEMP_GCODE Then

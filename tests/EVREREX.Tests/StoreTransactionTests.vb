@@ -735,14 +735,24 @@ Public Class STP06Tests
             Assert.Equal("บันทึกข้อมูลเรียบร้อย", UI.LastSaid())
             Assert.Equal(15D, Stock(k(3)))
             Assert.Equal("3", App.Scalar("SELECT ISSUE_TYPE FROM PS_WITHDRAW WHERE REFNO = @p0 AND [YEAR] = @p1", refno, ACC_YEAR))
+            ' The slip is found again with its line even when the product has no stock row of the year left.
+            App.Scalar("DELETE FROM PS_STOCK_REMAIN WHERE PCODE = @p0 AND [YEAR] = @p1", k(3), ACC_YEAR)
             UI.Run(Sub()
                        f.btnCLEAR.PerformClick()
                        Assert.Equal(refno, f.TbxLastNo.Text)
+                       TypeIn(f.TbxSDate, f.TbxSDate.Text, f.TbxRefNo)
                        TypeIn(f.TbxRefNo, refno, f.TbxEmpCode.popupTextbox)
                        Assert.Equal(k(0), f.TbxEmpCode.Text)
                        Assert.Equal(k(2), f.TbxMCCode.Text)
                        Assert.Equal(1, f.DataTable1.Rows.Count)
                        Assert.Equal(5D, CDec(f.DataTable1.Rows(0)("QTY")))
+                       ' The loaded department passes the department box.
+                       TypeIn(f.TbxGCode.popupTextbox, k(1), f.TbxJobNo)
+                       Assert.Equal(k(1), f.TbxGCode.Text)
+                       ' A date left unfinished, without a slash, then the number: no slip, and no crash.
+                       TypeIn(f.TbxSDate, "1", f.TbxRefNo)
+                       TypeIn(f.TbxRefNo, refno, f.TbxEmpCode.popupTextbox)
+                       Assert.Equal("", f.TbxEmpCode.Text)
                    End Sub)
         Finally
             UI.Run(Sub() f.Close())
