@@ -72,6 +72,7 @@ Partial Public Class STP04
             ' editor and the form switches to update mode.
             If _item = tbxGOBJECT_NO.Text.Trim Then
                 MessageBox.Show("เลขที่วัสดุนี้กรอกซ้ำ", "คำเตือน", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                GridView1.FocusedRowHandle = GridView1.GetRowHandle(_iRow)
 
                 tbxGITEM.Text = DataTable1.Rows(_iRow)("ITEM").ToString
                 tbxGOBJECT_NO.Text = DataTable1.Rows(_iRow)("OBJECT_NO").ToString

@@ -335,6 +335,7 @@ Partial Public Class STP05
             ' fields, and the form switches to update mode.
             If pk_object_no = tbxGOBJECT_NO.Text.Trim Then
                 MessageBox.Show("เลขที่วัสดุนี้กรอกซ้ำ", "คำเตือน", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                GridView1.FocusedRowHandle = GridView1.GetRowHandle(i)
                 tbxGItem.Text = Me.DataTable1.Rows(i).Item("ITEM").ToString
                 tbxGOBJECT_NO.Text = Me.DataTable1.Rows(i).Item("OBJECT_NO").ToString
                 tbxGNo.Text = Me.DataTable1.Rows(i).Item("GNO").ToString

@@ -215,7 +215,7 @@ Partial Public Class STP06
         If ValidateRow() = False Then Exit Sub
 
         ' The count is taken before the new row is added.
-        If DataTable1.Rows.Count > MAXITEM Then
+        If DataTable1.Rows.Count >= MAXITEM Then
             MsgBox("Maximum Item is " & MAXITEM)
             Exit Sub
         End If
@@ -229,6 +229,7 @@ Partial Public Class STP06
 
                 If t = TbxGPCODE.Text.Trim Then
                     MessageBox.Show("รหัสสินค้าแยกประเภทนี้กรอกซ้ำ", "คำเตือน", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                    GridView1.FocusedRowHandle = GridView1.GetRowHandle(i)
                     tbxGItem.Text = .Item("ITEM").ToString
                     TbxGPCODE.Text = .Item("PCODE").ToString
                     tbxGPNAME.Text = .Item("PNAME").ToString
