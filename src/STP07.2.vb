@@ -320,6 +320,8 @@ Partial Public Class STP07
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            GridControl1.Tag = Nothing
         End Try
     End Sub
 
@@ -350,6 +352,8 @@ Partial Public Class STP07
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            GridControl2.Tag = Nothing
         End Try
     End Sub
 
