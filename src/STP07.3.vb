@@ -186,11 +186,11 @@ Partial Public Class STP07
                     " CASE WHEN GCODE = '1300' THEN 'FREE' " & _
                     " 	 WHEN EXISTS(select W.OBJECT_NO " & _
                     " 				from PS_WITHDRAW W, PS_WITHDRAW_TRACKING T " & _
-                    " 				where W.REFNO = T.REFNO and T.STATUS = 'WITHDRAW' " & _
+                    " 				where W.REFNO = T.REFNO and W.[YEAR] = T.[YEAR] and T.STATUS = 'WITHDRAW' " & _
                     " 	  			  and W.OBJECT_NO = @OBJECT_NO and T.EMP_CODE = @EMP_CODE) and GCODE <> '1300' THEN 'SELF' " & _
                     " 	 WHEN NOT EXISTS(select W.OBJECT_NO " & _
                     " 				from PS_WITHDRAW W, PS_WITHDRAW_TRACKING T " & _
-                    " 				where W.REFNO = T.REFNO and T.STATUS = 'WITHDRAW' " & _
+                    " 				where W.REFNO = T.REFNO and W.[YEAR] = T.[YEAR] and T.STATUS = 'WITHDRAW' " & _
                     " 	  			  and W.OBJECT_NO = @OBJECT_NO and T.EMP_CODE = @EMP_CODE) and GCODE <> '1300' THEN 'ANOTHER' " & _
                     " END BELONG " & _
                     " from PS_PERSON_STUFF " & _
@@ -349,6 +349,7 @@ Partial Public Class STP07
 
     Private Sub BtnCancelWithdraw_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnCancelWithdraw.Click
         Dim RFNum As String = ""
+        Dim CancelOk As Boolean = False
         If MessageBox.Show("ต้องการยกเลิกการเบิกนี้ใช่หรือไม่?", "โปรดยืนยัน", MessageBoxButtons.OKCancel, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.OK Then
             Try
                 Dim drGrid As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
@@ -362,6 +363,7 @@ Partial Public Class STP07
                 cmd.Parameters.AddWithValue("@P_OBJECT_NO", drGrid("OBJECT_NO").ToString)
                 cmd.Parameters.AddWithValue("@P_USER_ID", LoginUser)
                 cmd.ExecuteNonQuery()
+                CancelOk = True
                 MsgBox("ยกเลิกการเบิกนี้เรียบร้อยแล้ว")
             Catch ex As Exception
                 MsgBox(ex.Message)
@@ -374,7 +376,7 @@ Partial Public Class STP07
             ' Only the slip row with the cancelled REFNO is removed. If no row matches, the slip
             ' is left unchanged.
             Dim SearchRow As Integer = FindGridRow(GridControl3, GridView3, "REFNO", RFNum)
-            If SearchRow <> -999999 Then
+            If CancelOk AndAlso SearchRow <> -999999 Then
                 DataTable3.Rows.Remove(GridView3.GetDataRow(SearchRow))
             End If
 
