@@ -192,9 +192,9 @@ Partial Public Class STP07
             Try
                 sqlconn.Open()
                 Dim sql As SqlClient.SqlCommand = sqlconn.CreateCommand
-                ' The three UPDATEs run as one batch. PS_WITHDRAW is matched on REFNO and PCODE,
-                ' and PS_WITHDRAW_TRACKING on REFNO alone, so every tracking row with that
-                ' reference gets the new issue number and price.
+                ' The three UPDATEs run as one batch. PS_WITHDRAW is matched on REFNO, YEAR, PCODE
+                ' and OBJECT_NO, and PS_WITHDRAW_TRACKING on REFNO, YEAR and OBJECT_NO, so only
+                ' this item's rows of that year get the new issue number and price.
                 sql.CommandText = " update PS_PERSON_STUFF " + _
                                   " set CURRENT_PRC = @P_CURRENT_PRC " + _
                                   "   , ISSUE_NO = @P_ISSUE_NO " + _
@@ -209,15 +209,16 @@ Partial Public Class STP07
                                   "   , REALDATE = @P_REALDATE " + _
                                   "   , [USER_ID] = @P_USER_ID " + _
                                   "   , [UPDATE_DATE] = GETDATE() " + _
-                                  " where REFNO = @P_REFNO and PCODE = @P_PCODE " + _
+                                  " where REFNO = @P_REFNO and PCODE = @P_PCODE and OBJECT_NO = @P_OBJECT_NO and [YEAR] = @P_YEAR " + _
                                   " update PS_WITHDRAW_TRACKING " + _
                                   " set ISSUE_NO = @P_ISSUE_NO " + _
                                   "   , CURRENT_PRC = @P_CURRENT_PRC " + _
                                   "   , [USER_ID] = @P_USER_ID " + _
                                   "   , [UPDATE_TIME] = GETDATE() " + _
-                                  " where REFNO = @P_REFNO "
+                                  " where REFNO = @P_REFNO and OBJECT_NO = @P_OBJECT_NO and [YEAR] = @P_YEAR "
 
                 sql.Parameters.AddWithValue("@P_REFNO", GTbxREFNO.Text.Trim)
+                sql.Parameters.AddWithValue("@P_YEAR", GridView1.GetFocusedRowCellValue("YEAR").ToString)
                 sql.Parameters.AddWithValue("@P_OBJECT_NO", GTbxOBJECT_NO.Text.Trim)
                 sql.Parameters.AddWithValue("@P_PCODE", GTbxPCODE.Text.Trim)
                 ' A Nothing EditValue throws here, and the Catch reports it before any UPDATE
@@ -310,7 +311,7 @@ Partial Public Class STP07
                               "                   ELSE 'RETURN' END " + _
                               "   , [USER_ID] = @USER_ID " + _
                               "   , [UPDATE_TIME] = GETDATE() " + _
-                              " WHERE EMP_CODE = @EMPLOYEE and REFNO = @REFNO AND [YEAR] = @YEAR "
+                              " WHERE EMP_CODE = @EMPLOYEE and REFNO = @REFNO AND [YEAR] = @YEAR AND OBJECT_NO = @OBJECT_NO "
 
             sql.Parameters.AddWithValue("@REFNO", RefNo)
             sql.Parameters.AddWithValue("@OBJECT_NO", ObjectNo)

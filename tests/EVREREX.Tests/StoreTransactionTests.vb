@@ -642,6 +642,10 @@ Public Class STP07Tests
                        Assert.Equal(k(2), f.DataTable5.Rows.Cast(Of DataRow)().Single()("OBJECT_NO"))
                        TakeEmployeeAndItem(f, k(0), k(2))
                        f.BtnWithdraw.PerformClick()
+                       ' Another piece of the same product under this number, and this piece under it a year before.
+                       App.Scalar("INSERT INTO PS_WITHDRAW (REFNO, [YEAR], PCODE, OBJECT_NO, ISSUE_NO) SELECT REFNO, [YEAR], PCODE, 'X' + OBJECT_NO, 'OLD' FROM PS_WITHDRAW WHERE OBJECT_NO = @p0 " &
+                                  "UNION ALL SELECT REFNO, [YEAR] - 1, PCODE, OBJECT_NO, 'OLD' FROM PS_WITHDRAW WHERE OBJECT_NO = @p0", k(2))
+                       App.Scalar("INSERT INTO PS_WITHDRAW_TRACKING (REFNO, [YEAR], EMP_CODE, STATUS, PCODE, OBJECT_NO, ISSUE_NO) SELECT REFNO, [YEAR], EMP_CODE, STATUS, PCODE, 'X' + OBJECT_NO, 'OLD' FROM PS_WITHDRAW_TRACKING WHERE OBJECT_NO = @p0", k(2))
                        f.GTbxISSUE_NO.Text = "ISS11"
                        f.GTbxPRC.EditValue = 45
                        f.BtnEdit.PerformClick()
@@ -650,6 +654,8 @@ Public Class STP07Tests
                    End Sub)
             Assert.Equal("ISS11", App.Scalar("SELECT ISSUE_NO FROM PS_PERSON_STUFF WHERE OBJECT_NO = @p0", k(2)))
             Assert.Equal(45D, CDec(App.Scalar("SELECT CURRENT_PRC FROM PS_WITHDRAW_TRACKING WHERE OBJECT_NO = @p0", k(2))))
+            Assert.Equal("OLD", App.Scalar("SELECT ISSUE_NO FROM PS_WITHDRAW_TRACKING WHERE OBJECT_NO = @p0", "X" & k(2)))
+            Assert.Equal(2, CInt(App.Scalar("SELECT COUNT(*) FROM PS_WITHDRAW WHERE PCODE = @p0 AND ISSUE_NO = 'OLD'", k(3))))
             UI.Run(Sub()
                        ClickGridRow(f.GridView1, 0)
                        f.ChkDAMAGE_FLAG.Checked = True
@@ -664,6 +670,7 @@ Public Class STP07Tests
                    End Sub)
             Assert.Equal("ชำรุด cracked", App.Scalar("SELECT REMARK FROM PS_PERSON_STUFF WHERE OBJECT_NO = @p0", k(2)))
             Assert.IsType(Of DBNull)(App.Scalar("SELECT DAMAGE_FLAG FROM PS_PERSON_STUFF WHERE OBJECT_NO = @p0", k(2)))
+            Assert.Equal("WITHDRAW", App.Scalar("SELECT STATUS FROM PS_WITHDRAW_TRACKING WHERE OBJECT_NO = @p0", "X" & k(2)))
             ' Lent to someone else, the item's past return can no longer change.
             App.Scalar("UPDATE PS_PERSON_STUFF SET GCODE = @p1, EMPLOYEE = @p2 WHERE OBJECT_NO = @p0", k(2), next1(1), next1(0))
             UI.Run(Sub()
