@@ -211,10 +211,11 @@ Partial Public Class STP06
             Catch ex As Exception
                 tran.Rollback()
                 DateFunction.msgErr(ex.Message)
+            Finally
+                ' The connection is closed whether the cancel commits or rolls back.
+                sqlconn.Close()
             End Try
 
-            ' The connection is closed whether the cancel commits or rolls back.
-            sqlconn.Close()
             If CHK Then
                 DateFunction.msgOK("ยกเลิกรายการเรียบร้อย")
                 clearData()

@@ -185,8 +185,9 @@ Partial Public Class STP07_OLD
             Catch ex As Exception
                 oTrans.Rollback()
                 msgErr(ex.Message)
+            Finally
+                sqlconn.Close()
             End Try
-            sqlconn.Close()
             If SucessFlag Then
                 msgOK("ยกเลิกรายการเรียบร้อย")
                 clearData()
