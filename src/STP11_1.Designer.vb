@@ -603,7 +603,7 @@ Partial Class STP11_1
         Me.TbxMonthBF.Name = "TbxMonthBF"
         Me.TbxMonthBF.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.TbxMonthBF.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.TbxMonthBF.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)"
+        Me.TbxMonthBF.Properties.Mask.EditMask = "(0?[1-9]|1[012])"
         Me.TbxMonthBF.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxMonthBF.Properties.Mask.ShowPlaceHolders = False
         Me.TbxMonthBF.Size = New System.Drawing.Size(61, 22)
