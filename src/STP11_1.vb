@@ -90,8 +90,13 @@ Public Class STP11_1
         If tbxBPCODE.Text.Trim <> "" And tbxEPCODE.Text.Trim <> "" And TbxYear.Text.Trim <> "" Then
             clearData()
             If sqlconn.State = ConnectionState.Closed Then sqlconn.Open()
-            getPList(sqlconn, tbxBPCODE.Text.Trim, tbxEPCODE.Text.Trim, CType(TbxYear.Text.Trim, Integer))
-            If sqlconn.State = ConnectionState.Open Then sqlconn.Close()
+            Try
+                getPList(sqlconn, tbxBPCODE.Text.Trim, tbxEPCODE.Text.Trim, CType(TbxYear.Text.Trim, Integer))
+            Catch ex As Exception
+                msgErr(ex.Message)
+            Finally
+                If sqlconn.State = ConnectionState.Open Then sqlconn.Close()
+            End Try
 
         Else
             clearData()
@@ -111,6 +116,9 @@ Public Class STP11_1
             Exit Sub
         ElseIf TbxSDate.Text.Trim = "" Then
             msgErr("กรุณาระบุวันที่ check stock")
+            Exit Sub
+        ElseIf Val(TbxSDate.Text.Trim.Substring(TbxSDate.Text.Trim.LastIndexOf("/") + 1)) <> Val(TbxYear.Text) Then
+            msgErr("[ช่องปีค.ศ.] และ [ปีของช่อง วันที่ check stock] ไม่ตรงกัน")
             Exit Sub
         ElseIf TbxMonthBF.Text.Trim = "" Then
             msgErr("กรุณาระบุ ปรับยอดยกมาเดือน")

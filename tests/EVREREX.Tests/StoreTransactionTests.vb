@@ -1355,6 +1355,11 @@ Public Class STP11_1Tests
                        Assert.Equal(20D, CDec(f.DataTable1.Rows.Cast(Of DataRow)().Single()("OLD_ST_QTY")))
                        f.GridView1.FocusedRowHandle = 0
                        TypeCell(f.GridView1, "ST_QTY", "17")
+                       ' A count date moved to another year after the search is not saved.
+                       TypeIn(f.TbxSDate, counted.Substring(0, 6) & (ACC_YEAR - 1).ToString(), f.TbxMonthBF)
+                       f.btnSAVE.PerformClick()
+                       Assert.Equal("[ช่องปีค.ศ.] และ [ปีของช่อง วันที่ check stock] ไม่ตรงกัน", UI.LastSaid())
+                       TypeIn(f.TbxSDate, counted, f.TbxMonthBF)
                        f.btnSAVE.PerformClick()
                        Assert.Equal(20D, CDec(f.DataTable1.Rows(0)("OLD_ST_QTY")))
                        Assert.Equal(17D, CDec(f.DataTable1.Rows(0)("ST_QTY")))
