@@ -400,9 +400,9 @@ RemoveSelected:
             If canDelete Then
                 If MessageBox.Show("ต้องการยกเลิกข้อมูล" & "  " & TbxPO_NO.Text.Trim & " " & "หรือไม่?", "Warning!", _
                               MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
-                    sqlconn.Open()
-                    Dim tran As SqlTransaction = sqlconn.BeginTransaction
                     Try
+                        sqlconn.Open()
+                        Dim tran As SqlTransaction = sqlconn.BeginTransaction
                         Dim sqlcomm As SqlCommand = sqlconn.CreateCommand
                         sqlcomm.CommandType = CommandType.StoredProcedure
                         sqlcomm.CommandText = "PSP01_CANCEL"

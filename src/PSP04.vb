@@ -161,10 +161,11 @@ Public Class PSP04
         End If
 
         Dim blnComplete As Boolean = False
-        sqlconn.Open()
-        Dim sqlTrans As SqlTransaction = sqlconn.BeginTransaction
+        Dim sqlTrans As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            sqlTrans = sqlconn.BeginTransaction
             Dim sqlComm As SqlCommand = sqlconn.CreateCommand
             sqlComm.CommandText = "[PSP04_PROC001]"
             sqlComm.CommandType = CommandType.StoredProcedure
@@ -194,7 +195,7 @@ Public Class PSP04
             sqlTrans.Commit()
             blnComplete = True
         Catch ex As Exception
-            sqlTrans.Rollback()
+            If sqlTrans IsNot Nothing Then sqlTrans.Rollback()
             DateFunction.msgErr(ex.Message)
         Finally
             sqlconn.Close()
@@ -229,9 +230,10 @@ Public Class PSP04
         ' The prompt shows both range ends, and both are required above.
         If DateFunction.msgQA("ต้องการยกเลิกข้อมูล PCODE ในเลขที่รับ " & tbxRefNoFrom.Text.Trim & " " & TbxRefNoTo.Text.Trim & " หรือไม่?") = Windows.Forms.DialogResult.Yes Then
             Dim blnComplete As Boolean = False
-            sqlconn.Open()
-            Dim sqlTrans As SqlTransaction = sqlconn.BeginTransaction
+            Dim sqlTrans As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                sqlTrans = sqlconn.BeginTransaction
                 Dim sqlComm As SqlCommand = sqlconn.CreateCommand
                 sqlComm.CommandText = "[PSP04_PROC002]"
                 sqlComm.CommandType = CommandType.StoredProcedure
@@ -248,7 +250,7 @@ Public Class PSP04
                 sqlTrans.Commit()
                 blnComplete = True
             Catch ex As Exception
-                sqlTrans.Rollback()
+                If sqlTrans IsNot Nothing Then sqlTrans.Rollback()
                 DateFunction.msgErr(ex.Message)
             Finally
                 sqlconn.Close()

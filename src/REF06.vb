@@ -117,11 +117,12 @@ Partial Public Class REF06
     End Function
 
     Private Sub SaveData()
-        sqlconn.Open()
         ' REF06_PROC001 adds or updates the part with its cutting steps, REF06_PROC004 then stores
         ' its pressing steps; both or neither are kept.
-        Dim tran As SqlClient.SqlTransaction = sqlconn.BeginTransaction
+        Dim tran As SqlClient.SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            tran = sqlconn.BeginTransaction
             Dim sqlcmd As SqlClient.SqlCommand = sqlconn.CreateCommand
             sqlcmd.Transaction = tran
             sqlcmd.CommandType = CommandType.StoredProcedure
@@ -179,7 +180,7 @@ Partial Public Class REF06
             tran.Commit()
             MsgBox("Save Data Completed.")
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             MsgBox(ex.Message)
         Finally
             sqlconn.Close()

@@ -200,11 +200,12 @@ Public Class REF13
 
         Dim result As Boolean = False
 
-        sqlconn.Open()
         ' The procedure runs in a transaction. Any exception rolls it back, and Finally closes the
         ' connection.
-        Dim tran As SqlTransaction = sqlconn.BeginTransaction
+        Dim tran As SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            tran = sqlconn.BeginTransaction
             Dim sqlCmd As SqlCommand = sqlconn.CreateCommand
             sqlCmd.Transaction = tran
             sqlCmd.CommandType = CommandType.StoredProcedure
@@ -226,7 +227,7 @@ Public Class REF13
             result = True
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             msgErr(ex.Message)
 
         Finally
@@ -260,9 +261,10 @@ Public Class REF13
 
         Dim result As Boolean = False
 
-        sqlconn.Open()
-        Dim tran As SqlTransaction = sqlconn.BeginTransaction
+        Dim tran As SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            tran = sqlconn.BeginTransaction
             Dim sqlCmd As SqlCommand = sqlconn.CreateCommand
             sqlCmd.Transaction = tran
             sqlCmd.CommandTimeout = 1000
@@ -275,7 +277,7 @@ Public Class REF13
             result = True
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             result = False
             msgErr(ex.Message)
 

@@ -297,12 +297,13 @@ Public Class REF17
 
         Dim IsComplete As Boolean = False
 
-        sqlconn.Open()
         ' The procedure call is committed only after ExecuteNonQuery returns. Any exception rolls
         ' it back and leaves IsComplete false, so the form keeps its values for another try.
-        Dim sqlTran As SqlTransaction = sqlconn.BeginTransaction
+        Dim sqlTran As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            sqlTran = sqlconn.BeginTransaction
             Dim sqlComm As SqlCommand = sqlconn.CreateCommand()
 
             With sqlComm
@@ -342,7 +343,7 @@ Public Class REF17
                 IsComplete = True
             End With
         Catch ex As Exception
-            sqlTran.Rollback()
+            If sqlTran IsNot Nothing Then sqlTran.Rollback()
             IsComplete = False
             msgErr(ex.Message)
         Finally
@@ -374,10 +375,11 @@ Public Class REF17
         If msgQA("ต้องการลบข้อมูลของสินค้ารหัส " & tbxGOODS_CODE.Text.Trim & " หรือไม่?") = Windows.Forms.DialogResult.Yes Then
             Dim IsComplete As Boolean = False
 
-            sqlconn.Open()
-            Dim sqlTran As SqlTransaction = sqlconn.BeginTransaction
+            Dim sqlTran As SqlTransaction = Nothing
 
             Try
+                sqlconn.Open()
+                sqlTran = sqlconn.BeginTransaction
                 Dim sqlComm As SqlCommand = sqlconn.CreateCommand()
 
                 With sqlComm
@@ -393,7 +395,7 @@ Public Class REF17
                     IsComplete = True
                 End With
             Catch ex As Exception
-                sqlTran.Rollback()
+                If sqlTran IsNot Nothing Then sqlTran.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()

@@ -147,11 +147,11 @@ Partial Public Class STD01A
 
         ' The main item, the sub-item deletions and the sub-item saves all share one transaction.
         ' Any failure rolls every one of them back.
-        sqlconn.Open()
-        Dim tr As SqlTransaction
-        tr = sqlconn.BeginTransaction
+        Dim tr As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            tr = sqlconn.BeginTransaction
             Dim sqlcomm As SqlCommand = sqlconn.CreateCommand
 
             sqlcomm.CommandText = "[STD01A_SAVE]"
@@ -240,7 +240,7 @@ Partial Public Class STD01A
         Catch ex As Exception
             ' On failure isSuccess stays False, so the form keeps its edits and the tables for
             ' another attempt.
-            tr.Rollback()
+            If tr IsNot Nothing Then tr.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()
@@ -339,10 +339,10 @@ Partial Public Class STD01A
         If ret = Windows.Forms.DialogResult.Yes Then
             Dim isSuccess As Boolean = False
 
-            sqlconn.Open()
-            Dim tr As SqlTransaction
-            tr = sqlconn.BeginTransaction
+            Dim tr As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                tr = sqlconn.BeginTransaction
 
                 Dim sqlcomm As SqlCommand = sqlconn.CreateCommand
 
@@ -387,7 +387,7 @@ Partial Public Class STD01A
                 isSuccess = True
 
             Catch ex As Exception
-                tr.Rollback()
+                If tr IsNot Nothing Then tr.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()

@@ -311,9 +311,10 @@ Partial Public Class STP01
             End If
         End If
 
-        sqlconn.Open()
-        Dim sqltran As SqlClient.SqlTransaction = sqlconn.BeginTransaction
+        Dim sqltran As SqlClient.SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            sqltran = sqlconn.BeginTransaction
             Dim objcmdHeader As SqlClient.SqlCommand
             ''--GenSeqNumber
             If act = "A" Then
@@ -440,7 +441,7 @@ Partial Public Class STP01
             ise = True
 
         Catch ex As Exception
-            sqltran.Rollback()
+            If sqltran IsNot Nothing Then sqltran.Rollback()
             DateFunction.msgErr(ex.Message)
         Finally
             sqlconn.Close()

@@ -17,8 +17,8 @@ Partial Public Class STP01
             Dim isComplete As Boolean = False
             Dim isOK As Boolean = False
             Dim item As String = "ไอเท็มที่ "
-            sqlconn.Open()
             Try
+            sqlconn.Open()
             Dim sqltrans As SqlTransaction = sqlconn.BeginTransaction
             Try
                 ' All rows are cancelled in one transaction. Any exception rolls back every row,

@@ -159,11 +159,11 @@ Public Class STP02
         End If
 
         Dim chk As Boolean = False
-        sqlconn.Open()
-        Dim t As SqlClient.SqlTransaction
-        t = sqlconn.BeginTransaction()
+        Dim t As SqlClient.SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            t = sqlconn.BeginTransaction()
             Dim cmd As SqlClient.SqlCommand = sqlconn.CreateCommand()
             cmd.CommandText = "[STP02_PROC001]"
             cmd.CommandType = CommandType.StoredProcedure
@@ -186,7 +186,7 @@ Public Class STP02
             t.Commit()
             chk = True
         Catch ex As Exception
-            t.Rollback()
+            If t IsNot Nothing Then t.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()
@@ -221,10 +221,10 @@ Public Class STP02
         If msgQA("ต้องการยกเลิกข้อมูล PCODE ในเลขที่รับ " & TbxRefNoFrom.Text.Trim & " " & _
                  TbxRefNoTo.Text.Trim & " หรือไม่?") = DialogResult.Yes Then
             Dim chk As Boolean = False
-            sqlconn.Open()
-            Dim t As SqlClient.SqlTransaction
-            t = sqlconn.BeginTransaction()
+            Dim t As SqlClient.SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                t = sqlconn.BeginTransaction()
                 Dim cmd As SqlClient.SqlCommand = sqlconn.CreateCommand()
                 cmd.CommandText = "[STP02_PROC002]"
                 cmd.CommandType = CommandType.StoredProcedure
@@ -241,7 +241,7 @@ Public Class STP02
                 t.Commit()
                 chk = True
             Catch ex As Exception
-                t.Rollback()
+                If t IsNot Nothing Then t.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()

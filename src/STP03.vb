@@ -306,7 +306,7 @@ Public Class STP03
             Exit Sub
         End If
         Dim result As Boolean
-        Dim tc As SqlClient.SqlTransaction
+        Dim tc As SqlClient.SqlTransaction = Nothing
         If Me.TbxProcessDate.Text.Trim <> "" Then
             Dim tmp_process_date As String
             Dim tmp_chkProcessDate As String
@@ -350,11 +350,10 @@ Public Class STP03
             End If
         End If
         result = False
-        sqlconn.Open()
-
-        tc = sqlconn.BeginTransaction
 
         Try
+            sqlconn.Open()
+            tc = sqlconn.BeginTransaction
             Dim cmd_stock_qty1, cmd_stock_qty2, cmd_pers_stuff As SqlClient.SqlCommand
             Dim cmd_receive As SqlClient.SqlCommand
             Dim cmd_price_his1, cmd_price_his2 As SqlClient.SqlCommand
@@ -789,7 +788,7 @@ Public Class STP03
         Catch ex As Exception
             ' An exception on any row undoes every posting of this run, including the stored
             ' procedure call.
-            tc.Rollback()
+            If tc IsNot Nothing Then tc.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()

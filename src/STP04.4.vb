@@ -332,12 +332,13 @@ Partial Public Class STP04
 
         ' ISDATAEXIST opens and closes the same sqlconn, so it has to run before this Open, not
         ' inside the transaction.
-        sqlconn.Open()
         ' Every command below must carry this transaction; SqlClient rejects a command on a
         ' connection with a pending local transaction unless the command is enlisted in it.
-        Dim tx As SqlTransaction = sqlconn.BeginTransaction
+        Dim tx As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            tx = sqlconn.BeginTransaction
             If _FLAG = "A" Then
                 '######################### Create DISBURSEMENT REFNO
                 Dim cmd_act As SqlClient.SqlCommand = sqlconn.CreateCommand()
@@ -434,7 +435,7 @@ Partial Public Class STP04
         Catch ex As Exception
             ' Any failure undoes the sequence, the deletes and every line saved so far, so nothing
             ' is kept in part.
-            tx.Rollback()
+            If tx IsNot Nothing Then tx.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()

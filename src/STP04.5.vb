@@ -15,9 +15,10 @@ Partial Public Class STP04
             Dim Rbool As Boolean = False
             Dim bool As Boolean = False
             Dim objectitem As String = "ไอเท็มที่ "
-            sqlconn.Open()
-            Dim sqlTrans As SqlTransaction = sqlconn.BeginTransaction()
+            Dim sqlTrans As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                sqlTrans = sqlconn.BeginTransaction()
                 ' Every row is deleted in one transaction, so one failed row undoes all of them;
                 ' an empty table calls nothing and still commits.
                 For Each dr As DataRow In DataTable1.Rows
@@ -40,10 +41,11 @@ Partial Public Class STP04
                 sqlTrans.Commit()
                 Rbool = True
             Catch ex As Exception
-                sqlTrans.Rollback()
+                If sqlTrans IsNot Nothing Then sqlTrans.Rollback()
                 msgErr(ex.Message)
+            Finally
+                sqlconn.Close()
             End Try
-            sqlconn.Close()
             ' The form is cleared only after a commit, so a failed cancel keeps the input for a
             ' retry.
             If Rbool Then

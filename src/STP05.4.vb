@@ -13,7 +13,7 @@ Partial Public Class STP05
 
     Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
         If Not validateSave() Then Return
-        Dim sqltran As SqlTransaction
+        Dim sqltran As SqlTransaction = Nothing
         Dim isSaved As Boolean = False
         Dim refNo As String = ""
         Dim refOutNo As String = ""
@@ -39,9 +39,9 @@ Partial Public Class STP05
         End If
         ' All deletes and saves share one transaction, so a failure undoes both the removal of the
         ' old lines and any new ones.
-        sqlconn.Open()
-        sqltran = sqlconn.BeginTransaction
         Try
+            sqlconn.Open()
+            sqltran = sqlconn.BeginTransaction
             ' The running reference number is generated inside the same transaction, so a rollback
             ' also undoes that call.
             If stmt = "A" Then
@@ -127,7 +127,7 @@ Partial Public Class STP05
         Catch ex As Exception
             ' The rollback reverts every delete and save made above, along with the generated
             ' number.
-            sqltran.Rollback()
+            If sqltran IsNot Nothing Then sqltran.Rollback()
             DateFunction.msgErr(ex.Message)
         Finally
             ' The connection is closed whether the work was committed or rolled back.
@@ -167,9 +167,10 @@ Partial Public Class STP05
         End If
         ' Nothing is deleted unless the user confirms with Yes.
         If DateFunction.msgQA("ต้องการยกเลิกข้อมูลเลขที่รับ " & TbxRefNo.Text.Trim & " หรือไม่?") = Windows.Forms.DialogResult.Yes Then
-            sqlconn.Open()
-            Dim sqltran As SqlTransaction = sqlconn.BeginTransaction
+            Dim sqltran As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                sqltran = sqlconn.BeginTransaction
                 ' Every line in DataTable1 is deleted for this reference inside one transaction,
                 ' so the cancel applies either to all lines or to none.
                 For Each item As DataRow In DataTable1.Rows
@@ -190,10 +191,11 @@ Partial Public Class STP05
                 sqltran.Commit()
                 isCancel = True
             Catch ex As Exception
-                sqltran.Rollback()
+                If sqltran IsNot Nothing Then sqltran.Rollback()
                 DateFunction.msgErr(ex.Message)
+            Finally
+                sqlconn.Close()
             End Try
-            sqlconn.Close()
 
             If isCancel Then
                 DateFunction.msgOK("ยกเลิกรายการเรียบร้อย")

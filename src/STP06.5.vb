@@ -74,10 +74,10 @@ Partial Public Class STP06
 
         ' The deletes and saves share one transaction. A failure in any line rolls back the
         ' deletes too, and the previous lines stay in place.
-        Dim tran As SqlTransaction
-        sqlconn.Open()
-        tran = sqlconn.BeginTransaction
+        Dim tran As SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            tran = sqlconn.BeginTransaction
             ''Delete
             For Each ROWD As DataRow In DataTable2.Rows
                 Dim commandDelete As SqlClient.SqlCommand = sqlconn.CreateCommand
@@ -152,7 +152,7 @@ Partial Public Class STP06
             tran.Commit()
             CHK = True
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             DateFunction.msgErr(ex.Message)
         Finally
             sqlconn.Close()
@@ -184,11 +184,10 @@ Partial Public Class STP06
             Dim FLAG As Boolean = False
             Dim strItem As String = "ไอเท็มที่ "
 
-            sqlconn.Open()
-
-            Dim tran As SqlTransaction
-            tran = sqlconn.BeginTransaction
+            Dim tran As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                tran = sqlconn.BeginTransaction
 
                 '''''Delete
                 For Each ROWD As DataRow In DataTable1.Rows
@@ -209,7 +208,7 @@ Partial Public Class STP06
                 CHK = True
 
             Catch ex As Exception
-                tran.Rollback()
+                If tran IsNot Nothing Then tran.Rollback()
                 DateFunction.msgErr(ex.Message)
             Finally
                 ' The connection is closed whether the cancel commits or rolls back.

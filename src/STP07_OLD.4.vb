@@ -11,7 +11,7 @@ Partial Public Class STP07_OLD
             Exit Sub
         End If
 
-        Dim oTrans As SqlTransaction
+        Dim oTrans As SqlTransaction = Nothing
         Dim SucessFlag As Boolean = False
         Dim RefNo As String = ""
         Dim NewRefNo As String = ""
@@ -38,10 +38,9 @@ Partial Public Class STP07_OLD
         End If
         ' Every command below must carry oTrans, because SqlClient rejects a command without it
         ' while the connection has an open transaction.
-        sqlconn.Open()
-        oTrans = sqlconn.BeginTransaction
-
         Try
+            sqlconn.Open()
+            oTrans = sqlconn.BeginTransaction
 
             ' A new number is generated only for inserts, and before STP07_SAVE, which receives
             ' it.
@@ -119,7 +118,7 @@ Partial Public Class STP07_OLD
         Catch ex As Exception
             ' Rollback discards the number generation, the deletes and the save together. The form
             ' keeps its entries so the user can retry.
-            oTrans.Rollback()
+            If oTrans IsNot Nothing Then oTrans.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()
@@ -163,9 +162,10 @@ Partial Public Class STP07_OLD
             Dim SucessFlag As Boolean = False
             Dim ChkPrint As Boolean = False
             Dim ss As String = "ไอเท็มที่ "
-            sqlconn.Open()
-            Dim oTrans As SqlTransaction = sqlconn.BeginTransaction()
+            Dim oTrans As SqlTransaction = Nothing
             Try
+                sqlconn.Open()
+                oTrans = sqlconn.BeginTransaction()
                 Dim SqlCmd = sqlconn.CreateCommand
                 SqlCmd.Transaction = oTrans
                 SqlCmd.Connection = sqlconn
@@ -183,7 +183,7 @@ Partial Public Class STP07_OLD
                 oTrans.Commit()
                 SucessFlag = True
             Catch ex As Exception
-                oTrans.Rollback()
+                If oTrans IsNot Nothing Then oTrans.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()

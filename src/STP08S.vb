@@ -388,10 +388,10 @@ Public Class STP08S
         ' The single procedure call runs inside a transaction. Any exception rolls it back and
         ' shows the error. The success message appears only after Commit.
         Dim isOK As Boolean = False
-        sqlconn.Open()
-        Dim trans As SqlTransaction
-        trans = sqlconn.BeginTransaction
+        Dim trans As SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            trans = sqlconn.BeginTransaction
             If Me.rdoType.SelectedIndex = 0 Then
                 ' The damage and loss branches send the same parameters. In both, ISSUE_DATE is
                 ' filled from the return date, not the issue date box. When neither flag is set,
@@ -481,7 +481,7 @@ Public Class STP08S
             trans.Commit()
             isOK = True
         Catch ex As Exception
-            trans.Rollback()
+            If trans IsNot Nothing Then trans.Rollback()
             DateFunction.msgErr(ex.Message)
         Finally
             sqlconn.Close()

@@ -308,12 +308,12 @@ Public Class STP10
         End If
         '----------------------------------------------------------------------------------
         Dim Complete As Boolean = False
-        ' Opens outside the Try. Finally closes the connection after either commit or rollback.
-        sqlconn.Open()
-        Dim transA As SqlTransaction
-        transA = sqlconn.BeginTransaction()
+        ' Opens inside the Try. Finally closes the connection after either commit or rollback.
+        Dim transA As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            transA = sqlconn.BeginTransaction()
             Dim cmd As SqlCommand = sqlconn.CreateCommand()
 
             cmd.Transaction = transA
@@ -357,7 +357,7 @@ Public Class STP10
         Catch ex As Exception
             ' Every product's update shares one transaction, so a single failed row undoes all of
             ' them.
-            transA.Rollback()
+            If transA IsNot Nothing Then transA.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()

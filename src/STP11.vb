@@ -83,13 +83,13 @@ Public Class STP11
             msgErr("ไม่มีรายการที่สามารถบันทึกข้อมูลได้ในตาราง")
         Else
             Dim isSave As Boolean = False
-            sqlconn.Open()
-            Dim trans As SqlTransaction
+            Dim trans As SqlTransaction = Nothing
 
             ' All rows are saved in one transaction. If any procedure call fails, everything is
             ' rolled back and nothing is stored.
-            trans = sqlconn.BeginTransaction
             Try
+                sqlconn.Open()
+                trans = sqlconn.BeginTransaction
                 For Each R As DataRow In DataTable1.Rows
                     Dim comm As SqlCommand = sqlconn.CreateCommand
 
@@ -106,7 +106,7 @@ Public Class STP11
                 trans.Commit()
                 isSave = True
             Catch ex As Exception
-                trans.Rollback()
+                If trans IsNot Nothing Then trans.Rollback()
                 msgErr(ex.Message)
             Finally
                 ' The connection closes whether the save succeeds or fails, so the reload below

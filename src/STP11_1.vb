@@ -133,11 +133,12 @@ Public Class STP11_1
 
 
         Dim retb As Boolean = False
-        sqlconn.Open()
         ' Every grid row is saved in one transaction. If any procedure call fails, all rows are
         ' rolled back and nothing is saved.
-        Dim tran As SqlTransaction = sqlconn.BeginTransaction
+        Dim tran As SqlTransaction = Nothing
         Try
+            sqlconn.Open()
+            tran = sqlconn.BeginTransaction
             For Each dr As DataRow In DataTable1.Rows
                 Dim cmd As SqlCommand = sqlconn.CreateCommand
                 cmd.CommandText = "[STP11_1_PROC001]"
@@ -162,7 +163,7 @@ Public Class STP11_1
             retb = True
 
         Catch ex As Exception
-            tran.Rollback()
+            If tran IsNot Nothing Then tran.Rollback()
             msgErr(ex.Message)
         Finally
             ' The connection is closed whether the save succeeds or fails. The reload below opens

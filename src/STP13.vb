@@ -28,10 +28,11 @@ Public Class STP13
 
     Private Sub btnSAVE_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSAVE.Click
         Dim ret As Boolean = False
-        sqlconn.Open()
-        Dim tx As SqlTransaction = sqlconn.BeginTransaction
+        Dim tx As SqlTransaction = Nothing
 
         Try
+            sqlconn.Open()
+            tx = sqlconn.BeginTransaction
             Dim sqlCmd As SqlCommand = sqlconn.CreateCommand
 
             sqlCmd.CommandText = "[STP13_PROC001]"
@@ -49,7 +50,7 @@ Public Class STP13
             tx.Commit()
             ret = True
         Catch ex As Exception
-            tx.Rollback()
+            If tx IsNot Nothing Then tx.Rollback()
             msgErr(ex.Message)
         Finally
             sqlconn.Close()

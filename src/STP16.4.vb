@@ -25,13 +25,13 @@ Partial Public Class STP16
             action = "U"
         End If
 
-        ' Open and BeginTransaction sit outside Try, so a failure here is not shown by the message
-        ' box and Finally does not run.
-        sqlconn.Open()
+        ' Open and BeginTransaction sit inside Try, so a failure here is shown by the message box
+        ' and Finally closes the connection.
         Dim sqltransaction As SqlTransaction
-        sqltransaction = sqlconn.BeginTransaction
 
         Try
+            sqlconn.Open()
+            sqltransaction = sqlconn.BeginTransaction
 
             'บันทึกทั้ง 2 กรณี
             Dim cmdPV As SqlCommand

@@ -14,12 +14,12 @@ Partial Public Class STP16
 
             v_action = "A"
 
-            sqlconn.Open()
             ' Both sequence procedures and the save run in this one transaction. If any step
             ' throws, Commit is never reached and the connection is closed in Finally with the
             ' work uncommitted.
-            Dim objTrn As SqlTransaction = sqlconn.BeginTransaction
             Try
+                sqlconn.Open()
+                Dim objTrn As SqlTransaction = sqlconn.BeginTransaction
 
                 If v_action = "A" Then
 

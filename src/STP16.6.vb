@@ -514,12 +514,11 @@ Partial Public Class STP16
                 If MessageBox.Show("ต้องการยกเลิกข้อมูล  " & Me.TbxPO_NO.Text.Trim & " หรือไม่?", "Warning!", _
                                     MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes Then
 
-                    sqlconn.Open()
-
                     ' Only PS_REQUEST rows are deleted. If the delete throws before Commit,
                     ' closing the connection in Finally rolls the open transaction back.
-                    Dim trans As SqlClient.SqlTransaction = Me.sqlconn.BeginTransaction
                     Try
+                        sqlconn.Open()
+                        Dim trans As SqlClient.SqlTransaction = Me.sqlconn.BeginTransaction
                         Dim cmd As SqlClient.SqlCommand = sqlconn.CreateCommand
                         cmd.CommandText = " DELETE FROM PS_REQUEST " & _
                                           " WHERE IP_NO = @p_IP_NO "
