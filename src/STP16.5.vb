@@ -196,6 +196,8 @@ Partial Public Class STP16
 
 
             Catch ex As Exception
+                TbxIP_NO.Text = ""
+                TbxPO_NO.Text = ""
                 MsgBox(ex.Message)
             Finally
                 ' Runs on both success and failure, so the shared connection is always closed when
