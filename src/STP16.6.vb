@@ -149,7 +149,7 @@ Partial Public Class STP16
         '@@ CHECK CONDITION BEFORE REMOVE DATA IN GRID
         If e.Button Is Me.GridControl1.EmbeddedNavigator.Buttons.Remove Then
             If Me.GridView1.FocusedRowHandle > -1 Then
-                Dim SelectedRow As System.Data.DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
+                Dim SelectedRow As System.Data.DataRow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
 
                 '@@ CHECK STP01 CONDITION 
                 Dim chk_STP01 As Boolean = False
@@ -208,14 +208,10 @@ Partial Public Class STP16
         If e.Column Is Me.GridView1.Columns("PCODE") Then
             If Me.GridView1.Columns("PCODE").ToString <> "" Then
                 Dim DrSelectedRow As System.Data.DataRow = Nothing
-                ' The new-item row is not in DataTable1 yet, so it is read from the view. Other
-                ' handles go through GetDataSourceRowIndex because row handles follow the grid's
-                ' sort and filter, not the table order.
-                If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                    DrSelectedRow = GridView1.GetDataRow(e.RowHandle)
-                Else
-                    DrSelectedRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-                End If
+                ' The row is read from the view by its handle: the new-item row is not in
+                ' DataTable1 yet, and row handles follow the grid's sort and filter, not the table
+                ' order.
+                DrSelectedRow = GridView1.GetDataRow(e.RowHandle)
 
                 Try
                     sqlconn.Open()
@@ -284,11 +280,7 @@ Partial Public Class STP16
         If e.Column Is Me.GridView1.Columns("ORDER_PACK_QTY") Then
             If Me.GridView1.Columns("ORDER_PACK_QTY").ToString <> "" Then
                 Dim DrSelectedRow As System.Data.DataRow = Nothing
-                If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                    DrSelectedRow = GridView1.GetDataRow(e.RowHandle)
-                Else
-                    DrSelectedRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
-                End If
+                DrSelectedRow = GridView1.GetDataRow(e.RowHandle)
 
                 ' The pack quantity is copied 1:1 with no pack-size factor. For example, 3.5 gives
                 ' ORDER_QTY 3.5, and non-numeric text gives 0.
@@ -302,11 +294,7 @@ Partial Public Class STP16
         If Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Dim DrSelectedRow As System.Data.DataRow = Nothing
             '@@ เช็คให้มั่นใจว่า โดน click at add new row
-            If Me.GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                DrSelectedRow = GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)
-            Else
-                DrSelectedRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(Me.GridView1.FocusedRowHandle))
-            End If
+            DrSelectedRow = GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)
             If DrSelectedRow Is Nothing Then Exit Sub
 
             ' Fields of a deleted row cannot be read at their current version, so such rows are
@@ -333,11 +321,7 @@ Partial Public Class STP16
 
             Dim DrSelectedRow As System.Data.DataRow = Nothing
             '@@ เช็คให้มั่นใจว่า โดน click at add new row
-            If Me.GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
-                DrSelectedRow = GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)
-            Else
-                DrSelectedRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(Me.GridView1.FocusedRowHandle))
-            End If
+            DrSelectedRow = GridView1.GetDataRow(Me.GridView1.FocusedRowHandle)
             If DrSelectedRow Is Nothing Then Exit Sub
 
             If DrSelectedRow.RowState <> DataRowState.Deleted Then
