@@ -201,7 +201,7 @@ Private Sub loadRefData()
     Try
         Dim sqlDa As New SqlDataAdapter
         sqlDa.SelectCommand = sqlconn.CreateCommand
-            sqlDa.SelectCommand.CommandText = " SELECT P.PCODE, P.PNAME, P.PSIZE " & _
+            sqlDa.SelectCommand.CommandText = " SELECT DISTINCT P.PCODE, P.PNAME, P.PSIZE " & _
                                         " FROM PS_PRODUCT_CODE P LEFT JOIN " & _
                                         " 	(SELECT PCODE, STOCK_QTY, LAST_PRC LPRC, CONVERT(VARCHAR(10),LAST_DATE,103) LDATE, LAST_VCODE LVCODE, NULL OBJECT_NO " & _
                                         " 	FROM PS_STOCK_REMAIN " & _

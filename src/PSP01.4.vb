@@ -30,9 +30,9 @@ Partial Public Class PSP01
             'ดึงข้อมูลสินค้ามาแสดงใน Repositoryitemlookupedit1
             Dim da As New SqlDataAdapter
             da.SelectCommand = sqlconn.CreateCommand
-            ' A product appears once for each stock row and once for each person-stuff row, so
-            ' codes can repeat in the list. @YEAR filters only the PS_STOCK_REMAIN branch.
-            da.SelectCommand.CommandText = " SELECT P.PCODE, P.PNAME, P.PSIZE " & _
+            ' The LEFT JOIN yields one row per stock or person-stuff row; DISTINCT folds these back
+            ' to one row per product. @YEAR filters only the PS_STOCK_REMAIN branch.
+            da.SelectCommand.CommandText = " SELECT DISTINCT P.PCODE, P.PNAME, P.PSIZE " & _
             " FROM PS_PRODUCT_CODE P LEFT JOIN " & _
             " 	(SELECT PCODE, STOCK_QTY, LAST_PRC LPRC, CONVERT(VARCHAR(10),LAST_DATE,103) LDATE, LAST_VCODE LVCODE, NULL OBJECT_NO " & _
             " 	FROM PS_STOCK_REMAIN " & _

@@ -270,9 +270,8 @@ Partial Public Class STP16
             Dim adap As New SqlDataAdapter
             adap.SelectCommand = sqlconn.CreateCommand
             ' Each product is left-joined to its stock row for the accounting year and to any
-            ' person-stuff rows. A product with no match appears once with null details, and one
-            ' with several matches appears once per match.
-            adap.SelectCommand.CommandText = " SELECT P.PCODE, P.PNAME, P.PSIZE " & _
+            ' person-stuff rows. DISTINCT keeps one row per product, however many rows match.
+            adap.SelectCommand.CommandText = " SELECT DISTINCT P.PCODE, P.PNAME, P.PSIZE " & _
             " FROM PS_PRODUCT_CODE P LEFT JOIN " & _
             " 	(SELECT PCODE, STOCK_QTY, LAST_PRC LPRC, CONVERT(VARCHAR(10),LAST_DATE,103) LDATE, LAST_VCODE LVCODE, NULL OBJECT_NO " & _
             " 	FROM PS_STOCK_REMAIN WHERE [YEAR] = @YEAR  " & _

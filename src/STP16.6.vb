@@ -101,8 +101,8 @@ Partial Public Class STP16
 
     ''' <summary>
     ''' Runs on every navigator button, not just Remove, and rebuilds the PCODE lookup list each
-    ''' time. The LEFT JOIN onto the UNION gives one row per stock or PS_PERSON_STUFF match, so a
-    ''' PCODE can appear more than once in the list.
+    ''' time. The LEFT JOIN onto the UNION gives one row per stock or PS_PERSON_STUFF match, and
+    ''' DISTINCT folds these back to one row per PCODE.
     ''' </summary>
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.ButtonClick
 
@@ -111,7 +111,7 @@ Partial Public Class STP16
 
             da.SelectCommand = sqlconn.CreateCommand
 
-            da.SelectCommand.CommandText = " SELECT P.PCODE, P.PNAME, P.PSIZE " & _
+            da.SelectCommand.CommandText = " SELECT DISTINCT P.PCODE, P.PNAME, P.PSIZE " & _
                                     " FROM PS_PRODUCT_CODE P LEFT JOIN  " & _
                                     "	(SELECT PCODE, STOCK_QTY, LAST_PRC LPRC, CONVERT(VARCHAR(10),LAST_DATE,103) LDATE, LAST_VCODE LVCODE, NULL OBJECT_NO  " & _
                                     "	FROM PS_STOCK_REMAIN WHERE [YEAR] = @YEAR   " & _

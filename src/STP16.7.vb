@@ -32,9 +32,9 @@ Partial Public Class STP16
         Try
             Dim sqldap As New SqlDataAdapter
             sqldap.SelectCommand = sqlconn.CreateCommand
-            ' The LEFT JOIN repeats a product once per stock or issued-item row, even though only
-            ' product columns are selected. A product with neither still appears once.
-            sqldap.SelectCommand.CommandText = " SELECT P.PCODE, P.PNAME, P.PSIZE  " & _
+            ' The LEFT JOIN yields one row per stock or issued-item row; DISTINCT folds these back to
+            ' one row per product. A product with neither still appears once.
+            sqldap.SelectCommand.CommandText = " SELECT DISTINCT P.PCODE, P.PNAME, P.PSIZE  " & _
                                                "FROM PS_PRODUCT_CODE P LEFT JOIN  " & vbTab & "(SELECT PCODE, STOCK_QTY, LAST_PRC LPRC, CONVERT(VARCHAR(10),LAST_DATE,103) LDATE, LAST_VCODE LVCODE, NULL OBJECT_NO  " & vbTab & "FROM PS_STOCK_REMAIN  " & vbTab & "UNION ALL  " & vbTab & "SELECT PCODE, 0 STOCK_QTY, FIRST_PRC LPRC, CONVERT(VARCHAR(10),OBJECT_DATE,103) LDATE, OBJECT_VCODE LVCODE, OBJECT_NO  " & vbTab & "FROM PS_PERSON_STUFF) PS ON P.PCODE = PS.PCODE  " & _
                                                "ORDER BY P.PCODE "
             Dim DtSearchSTP16 As New DataTable
