@@ -119,6 +119,7 @@ Public Class STR29
             myDA.Fill(datatable1)
         Catch ex As Exception
             MsgBox(ex.Message)
+            Throw
         Finally
             sqlconn.Close()
         End Try
@@ -259,13 +260,23 @@ Public Class STR29
             ' below; opening an already open SqlConnection throws. The log lookup is therefore
             ' made outside the transaction.
             datatable1.Clear()
-            listData()
+            Try
+                listData()
+            Catch
+                Exit Sub
+            End Try
 
             Dim existRow As Boolean = False
             existRow = IsStocklogExist()
-            sqlconn.Open()
-            Dim transact As SqlTransaction
-            transact = sqlconn.BeginTransaction
+            Dim transact As SqlTransaction = Nothing
+            Try
+                sqlconn.Open()
+                transact = sqlconn.BeginTransaction
+            Catch ex As Exception
+                sqlconn.Close()
+                msgErr(ex.Message)
+                Exit Sub
+            End Try
             Try
                 Dim sqlcomm1 As SqlCommand
                 sqlcomm1 = sqlconn.CreateCommand
@@ -285,9 +296,8 @@ Public Class STR29
                 sqlcomm1.Parameters.Add("@BALQTY", SqlDbType.VarChar)
                 sqlcomm1.Parameters.Add("@AVRPRC", SqlDbType.VarChar)
                 sqlcomm1.Parameters.Add("@PCODE", SqlDbType.VarChar)
-                ' At year end (choice 13) this statement targets the next year's row with MONTH =
-                ' 1. It changes only products that already have a row for that year. For the
-                ' others it runs before their row is inserted below.
+                ' At year end (choice 13) this statement is not run; the EOY update and the
+                ' next-year insert or update below cover that case.
                 sqlcomm1.Parameters.AddWithValue("@MOHTH", IIf(choice.ToString = 13, "1", choice.ToString))
                 sqlcomm1.Parameters.AddWithValue("@YEAR", IIf(choice.ToString = 13, (choiceYear + 1).ToString, TbxYear.Text.Trim))
                 sqlcomm1.Parameters.AddWithValue("@P_USER_ID", Configuration.LoginUser)
@@ -378,9 +388,8 @@ Public Class STR29
                 Dim sqlcomminslog As SqlCommand
                 sqlcomminslog = sqlconn.CreateCommand
 
-                ' With no rows loaded (no stock rows for the year, or listData failed and showed
-                ' its message), the balance updates, the log and the lock are all skipped. The
-                ' commit and the success message still run.
+                ' With no rows loaded (no stock rows for the year), the balance updates, the log
+                ' and the lock are all skipped. The commit and the success message still run.
                 If datatable1.Rows.Count > 0 Then
                     Dim lastPrcRemain As Decimal = 0.0
                     Dim totQty As Decimal = 0.0
@@ -409,7 +418,7 @@ Public Class STR29
                         sqlcomm1.Parameters("@BALQTY").Value = remainQty
                         sqlcomm1.Parameters("@AVRPRC").Value = lastPrcRemain
                         sqlcomm1.Parameters("@PCODE").Value = dr("PCODE")
-                        sqlcomm1.ExecuteNonQuery()
+                        If choice <> 13 Then sqlcomm1.ExecuteNonQuery()
 
                         If choice.ToString = "13" And dr("STOCK_EXIST").ToString = "N" Then
                             'ต้องรอให้ถึงเดือนสุดท้ายก่อน ถึงจะนำข้อมูลปีถัดไปเติมให้ 1 ทีเดียว 13 เดือน

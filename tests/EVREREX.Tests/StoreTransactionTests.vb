@@ -1275,6 +1275,7 @@ Public Class STR29Tests
             Assert.Equal(8D, CDec(StockColumn(carried, year, "EOY_QTY")))
             Assert.Equal(8D, CDec(StockColumn(carried, year + 1, "JAN_QTY")))
             Assert.Equal(3D, CDec(StockColumn(carried, year + 1, "JAN_PRC")))
+            Assert.IsType(Of DBNull)(StockColumn(carried, year + 1, "EOY_QTY"))
         Finally
             UI.Run(Sub() f.Close())
         End Try
