@@ -191,7 +191,7 @@ Partial Class STR49
         Me.TbxMonth.Name = "TbxMonth"
         Me.TbxMonth.Properties.BorderStyle = DevExpress.XtraEditors.Controls.BorderStyles.HotFlat
         Me.TbxMonth.Properties.CharacterCasing = System.Windows.Forms.CharacterCasing.Upper
-        Me.TbxMonth.Properties.Mask.EditMask = "([012]?[1-9]|[123]0|31)"
+        Me.TbxMonth.Properties.Mask.EditMask = "(0?[1-9]|1[012])"
         Me.TbxMonth.Properties.Mask.MaskType = DevExpress.XtraEditors.Mask.MaskType.RegEx
         Me.TbxMonth.Properties.Mask.ShowPlaceHolders = False
         Me.TbxMonth.Size = New System.Drawing.Size(95, 22)
