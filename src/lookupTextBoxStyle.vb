@@ -78,7 +78,7 @@ Public Class lookupTextBoxStyle
             ' A displayColIndex of 1 selects COL_1; any other value selects COL_2.
             displayValue = IIf(displayColIndex = 1, "COL_1", "COL_2")
             PopupContainerControl1.Width = col1Width + col2Width
-            PopupContainerControl1.Height = col1Width + col2Width
+            PopupContainerControl1.Height = 300
         End If
 
 
