@@ -56,9 +56,12 @@ Partial Public Class mainMenu
             ' change. Unsaved work in those windows is discarded, as the prompt warns.
             Me.XtraTabbedMdiManager1.Pages.Clear()
             releaseAllMenu()
-            ' This handler does not re-read the connection string or refresh the status bar after
-            ' the dialog; Load does both.
+            ' After the dialog this handler re-reads the connection string, refreshes the status
+            ' bar and applies permissions again, as Load does.
             selectServerForm.ShowDialog()
+            sqlconn.ConnectionString = Configuration.GetAccSqlConnString()
+            loadInitialInfo()
+            Me.SetUserPermission()
         End If
     End Sub
 
