@@ -200,10 +200,10 @@ Partial Public Class mainMenu
     Private Sub mnuAPR06_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAPR06.ItemClick
         Dim _ParamList As New Hashtable
         ' DATE is a two-digit day, then a two-digit month, then the year with no padding. The day
-        ' comes from the system clock, but the month and year come from the accounting period. For
+        ' comes from the system clock, capped at the last day of the period month, but the month and year come from the accounting period. For
         ' example, day 7 with ACC_MONTH 11 and ACC_YEAR 1234 gives "07111234". A year of fewer
         ' than four digits makes the string shorter.
-        _ParamList.Add("DATE", Date.Now.Day.ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
+        _ParamList.Add("DATE", Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
         Dim _Report As New APR06_Report
         Dim _View As New ReportViewerForm("APR06", _Report, _ParamList, mnuAPR06.Caption)
         _View.MdiParent = Me
@@ -222,7 +222,7 @@ Partial Public Class mainMenu
 
     Private Sub mnuAPR08_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAPR08.ItemClick
         Dim _ParamList As New Hashtable
-        _ParamList.Add("DATE", Date.Now.Day.ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
+        _ParamList.Add("DATE", Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
         Dim _Report As New APR08_Report
         Dim _View As New ReportViewerForm("APR08", _Report, _ParamList, mnuAPR08.Caption)
         _View.MdiParent = Me
@@ -241,7 +241,7 @@ Partial Public Class mainMenu
 
     Private Sub mnuAPR09_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAPR09.ItemClick
         Dim _ParamList As New Hashtable
-        _ParamList.Add("DATE", Date.Now.Day.ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
+        _ParamList.Add("DATE", Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
         Dim _Report As New APR09_Report
         Dim _View As New ReportViewerForm("APR09", _Report, _ParamList, mnuAPR09.Caption)
         _View.MdiParent = Me
@@ -250,7 +250,7 @@ Partial Public Class mainMenu
 
     Private Sub mnuAPR09A_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles mnuAPR09A.ItemClick
         Dim _ParamList As New Hashtable
-        _ParamList.Add("DATE", Date.Now.Day.ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
+        _ParamList.Add("DATE", Math.Min(Date.Now.Day, Date.DaysInMonth(ACC_YEAR, ACC_MONTH)).ToString("00") + ACC_MONTH.ToString("00") + ACC_YEAR.ToString)
         Dim _Report As New APR09A_Report
         Dim _View As New ReportViewerForm("APR09A", _Report, _ParamList, mnuAPR09A.Caption)
         _View.MdiParent = Me
