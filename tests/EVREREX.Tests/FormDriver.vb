@@ -1,6 +1,6 @@
 ' Test helper: what a user does on the program's forms (types into a box and leaves it, presses a key,
 ' clicks a grid row or a navigator button, types into a grid cell), and the unique keys, period days and
-' month locks the tests of every issue area set up.
+' month locks the tests of every area set up.
 Public Module FormDriver
     Private ReadOnly rnd As New Random()
 

@@ -1,4 +1,4 @@
-' The program's own controls and forms (issue 6): the key search box through a form that uses it,
+' The program's own controls and forms: the key search box through a form that uses it,
 ' the employee reference PED01 and the month lock PSD00, each opened from its main-menu item.
 
 ''' <summary>A search box's popup list, as a user picks from it.</summary>

@@ -1,4 +1,4 @@
-' The procurement forms (issues 8 and 9): each opened from its main-menu item, its job done through
+' The procurement forms: each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
 ''' <summary>Reference rows and printouts of the procurement tests.</summary>

@@ -1,4 +1,4 @@
-' The reference and setup forms (issue 7): each opened from its main-menu item, its job done through
+' The reference and setup forms: each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
 ''' <summary>The steps on these forms beyond FormDriver's: a new department code, a grid row picked by its

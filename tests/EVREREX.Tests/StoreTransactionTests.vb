@@ -1,4 +1,4 @@
-' The store transaction forms (issue 11): each opened from its main-menu item, its job done through
+' The store transaction forms: each opened from its main-menu item, its job done through
 ' the form, then the rules its code checks.
 
 ''' <summary>The rows these forms need, and a report preview as a user sees it (the base of the test classes here).</summary>
