@@ -207,7 +207,7 @@ Public Class PED00
     End Sub
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 TbxGCode.Text = GridView1.GetFocusedRowCellValue("GCODE").ToString()
                 tbxGNAME.Text = GridView1.GetFocusedRowCellValue("GNAME").ToString()
                 tbxGNAME_ENG.Text = GridView1.GetFocusedRowCellValue("GNAME_ENG").ToString()

@@ -297,10 +297,9 @@ Partial Public Class PSP01
             End If
         Next
 
-        ' -999999 is the grid's invalid row handle. -999998 is the new-item row, whose values are
-        ' not yet in DataTable1 and so must be added separately.
-        If GridView1.FocusedRowHandle <> -999999 Then
-            If GridView1.FocusedRowHandle = -999998 Then
+        ' The new-item row's values are not yet in DataTable1 and so must be added separately.
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
+            If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 If GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("PAMT").ToString <> "" Then
                     total = total + (Val(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("PAMT").ToString) - Val(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("DISCOUNT").ToString))
                 End If

@@ -462,9 +462,9 @@ Partial Public Class PSP01
     Private Sub GridControl1_EmbeddedNavigator_ButtonClick(ByVal sender As Object, ByVal e As DevExpress.XtraEditors.NavigatorButtonClickEventArgs) Handles GridControl1.EmbeddedNavigator.ButtonClick, GridControl2.EmbeddedNavigator.ButtonClick
         loadRefData()
         If e.Button Is GridControl1.EmbeddedNavigator.Buttons.Remove Then
-            If Not GridView1.FocusedRowHandle = -999999 Then
+            If Not GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Dim newrow As DataRow = Nothing
-                If GridView1.FocusedRowHandle = -999998 Then
+                If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                     newrow = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                 Else
                     If GridView1.FocusedRowHandle > -1 Then

@@ -218,7 +218,7 @@ Partial Public Class PSP02
 
             ' This one handle is read through GetDataRow. Every other handle is mapped through
             ' GetDataSourceRowIndex into DataTable3.
-            If e.RowHandle = -999998 Then
+            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 drv = GridView2.GetDataRow(e.RowHandle)
             Else
                 drv = DataTable3.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))
@@ -238,7 +238,7 @@ Partial Public Class PSP02
 
             Dim drv As DataRow = Nothing
 
-            If e.RowHandle = -999998 Then
+            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 drv = GridView2.GetDataRow(e.RowHandle)
             Else
                 drv = DataTable3.Rows(GridView2.GetDataSourceRowIndex(e.RowHandle))

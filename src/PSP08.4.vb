@@ -267,7 +267,7 @@ Partial Public Class PSP08
             Dim dtr_temp As DataRow = Nothing
             ' For this row handle the row is read from the view. Every other handle is mapped to
             ' its index in DataTable1.
-            If e.RowHandle = -999998 Then
+            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 dtr_temp = GridView1.GetDataRow(e.RowHandle)
             Else
                 dtr_temp = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))
@@ -281,7 +281,7 @@ Partial Public Class PSP08
 
         If e.Column Is GridView1.Columns("BAMT") Or e.Column Is GridView1.Columns("PCT") Or e.Column Is GridView1.Columns("PQTY") Or e.Column Is GridView1.Columns("PPRC") Then
             Dim dtr_temp As DataRow = Nothing
-            If e.RowHandle = -999998 Then
+            If e.RowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                 dtr_temp = GridView1.GetDataRow(e.RowHandle)
             Else
                 dtr_temp = DataTable1.Rows(GridView1.GetDataSourceRowIndex(e.RowHandle))

@@ -11,7 +11,7 @@ Partial Public Class PSP08
 
         ' A row with this handle is read through the view, not by data-source index like every
         ' other row.
-        If GridView1.FocusedRowHandle = -999998 Then
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             _dr = GridView1.GetDataRow(GridView1.FocusedRowHandle)
         Else
             _dr = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))

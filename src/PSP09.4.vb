@@ -13,7 +13,7 @@ Partial Public Class PSP09
 
         ' For this handle the row is read from the view. Every other handle is mapped through the
         ' data-source index into DataTable1.
-        If GridView1.FocusedRowHandle = -999998 Then
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
             rowCurrent = GridView1.GetDataRow(GridView1.FocusedRowHandle)
         Else
             rowCurrent = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))

@@ -442,7 +442,7 @@ Partial Public Class PSP09
 
         Next
 
-        If GridView1.FocusedRowHandle = -999998 AndAlso GridView1.GetDataRow(GridView1.FocusedRowHandle) IsNot Nothing Then
+        If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle AndAlso GridView1.GetDataRow(GridView1.FocusedRowHandle) IsNot Nothing Then
             PS_AMT = PS_AMT + Val(GridView1.GetDataRow(GridView1.FocusedRowHandle).Item("FAMT").ToString)
         End If
 

@@ -388,8 +388,7 @@ Partial Public Class STD01A
 
     Private Sub BtnGUpdate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnGUpdate.Click
         If ValidateRow() = True Then
-            ' -999999 is the XtraGrid invalid row handle, meaning no row is focused.
-            If Me.GridView1.FocusedRowHandle <> -999999 Then
+            If Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 Dim INSrow As Object
                 ' GetDataSourceRowIndex maps the view handle to the DataTable index, which can
                 ' differ when the view is sorted or filtered. PCODE and NO are left unchanged.
@@ -421,7 +420,7 @@ Partial Public Class STD01A
     End Sub
 
     Private Sub btnGDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnGDelete.Click
-        If (Me.GridView1.FocusedRowHandle <> -999999) Then
+        If (Me.GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle) Then
             If msgQA("ต้องการลบรายการที่เลือกออกจากตารางหรือไม่?") = Windows.Forms.DialogResult.Yes Then
                 ' Rows are collected first and removed afterwards, because removing rows inside
                 ' the loop would shift the source indices of the selected rows still to be read.

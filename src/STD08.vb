@@ -262,9 +262,8 @@ Public Class STD08
     Private Sub GridView1_FocusedRowChanged(ByVal sender As System.Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' As in GridView1_Click, focus changes made from code are ignored.
         If GridControl1.IsFocused Then
-            ' Grid handle -999999 is skipped, so field values are only read for other focused row
-            ' handles.
-            If e.FocusedRowHandle <> -999999 Then
+            ' Field values are only read when a row is focused.
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
 
                 TbxPCODE.Text = GridView1.GetFocusedRowCellValue("PCODE").ToString
                 tbxPNAME.Text = GridView1.GetFocusedRowCellValue("PNAME").ToString

@@ -253,7 +253,7 @@ Public Class STD13
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         If GridControl1.IsFocused Then
-            If e.FocusedRowHandle <> -999999 Then
+            If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 TbxGROUP_PCODE.Text = GridView1.GetFocusedRowCellValue("GROUP_PCODE").ToString
                 TbxGROUP_PNAME.Text = GridView1.GetFocusedRowCellValue("GROUP_PNAME").ToString
                 TbxGROUP_DEP.Text = GridView1.GetFocusedRowCellValue("GROUP_DEP").ToString

@@ -268,7 +268,7 @@ Public Class STF01
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
         ' Rows refocused by a reload happen while the grid does not have focus, so the editors
         ' keep what the user typed.
-        If Not GridControl1.IsFocused OrElse e.FocusedRowHandle = -999999 Then Exit Sub
+        If Not GridControl1.IsFocused OrElse e.FocusedRowHandle = DevExpress.XtraGrid.GridControl.InvalidRowHandle Then Exit Sub
 
         TbxSTF_CODE.Text = GridView1.GetFocusedRowCellValue("STF_CODE").ToString
         tbxSTF_NAME.Text = GridView1.GetFocusedRowCellValue("STF_NAME").ToString

@@ -279,7 +279,7 @@ Partial Public Class STP06
 
         If ValidateRow() = False Then Exit Sub
 
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             ' The focused view handle is mapped to a data-source index before DataTable1 is
             ' indexed, so a view handle is never used as a table index.
             With DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
@@ -308,10 +308,10 @@ Partial Public Class STP06
     End Sub
 
     Private Sub btnGDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGDelete.Click
-        If GridView1.FocusedRowHandle <> -999999 Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             If DateFunction.msgQA("ต้องการลบรายการที่เลือกออกจากตารางหรือไม่?") = Windows.Forms.DialogResult.Yes Then
                 Dim un As DataRow = Nothing
-                If GridView1.FocusedRowHandle = -999998 Then
+                If GridView1.FocusedRowHandle = DevExpress.XtraGrid.GridControl.NewItemRowHandle Then
                     un = GridView1.GetDataRow(GridView1.FocusedRowHandle)
                     un.Delete()
                 Else

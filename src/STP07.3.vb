@@ -209,9 +209,8 @@ Partial Public Class STP07
                             ' stock query above. If the row is not in the grid, the fields keep
                             ' the stock values.
                             GridView1.FocusedRowHandle = FindGridRow(GridControl1, GridView1, "OBJECT_NO", GTbxOBJECT_NO.Text.Trim)
-                            ' -999999 is the DevExpress invalid row handle, and it is treated here
-                            ' as no matching row.
-                            If GridView1.FocusedRowHandle <> -999999 Then
+                            ' The invalid row handle is treated here as no matching row.
+                            If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                                 ' The view handle is mapped back to the DataTable index, because
                                 ' sorting or grouping in the grid makes the two differ.
                                 Dim GridRow As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
@@ -376,7 +375,7 @@ Partial Public Class STP07
             ' Only the slip row with the cancelled REFNO is removed. If no row matches, the slip
             ' is left unchanged.
             Dim SearchRow As Integer = FindGridRow(GridControl3, GridView3, "REFNO", RFNum)
-            If CancelOk AndAlso SearchRow <> -999999 Then
+            If CancelOk AndAlso SearchRow <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
                 DataTable3.Rows.Remove(GridView3.GetDataRow(SearchRow))
             End If
 
@@ -394,7 +393,7 @@ Partial Public Class STP07
     Private Sub GridControl1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GridControl1.Click
         ' A Tag of "FILLING" means the grid is being refilled, so clicks during that time are
         ' ignored.
-        If GridView1.FocusedRowHandle <> -999999 And GridControl1.Tag <> "FILLING" Then
+        If GridView1.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle And GridControl1.Tag <> "FILLING" Then
             Dim GridRow As DataRow = DataTable1.Rows(GridView1.GetDataSourceRowIndex(GridView1.FocusedRowHandle))
             LoadTableTextBox(GridRow)
             BtnReturn.Enabled = True

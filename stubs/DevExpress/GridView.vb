@@ -310,8 +310,8 @@ Namespace DevExpress.XtraGrid.Views.Base
     Public MustInherit Class ColumnView
         Inherits BaseView
 
-        Private Const InvalidHandle As Integer = -999999
-        Private Const NewItemHandle As Integer = -999998
+        Private Const InvalidHandle As Integer = GridControl.InvalidRowHandle
+        Private Const NewItemHandle As Integer = GridControl.NewItemRowHandle
 
         Public Sub New()
             _columns = New GridColumnCollection(Me)
