@@ -1,4 +1,0 @@
-Partial Class PSP09
-    Inherits System.Windows.Forms.Form
-
-End Class

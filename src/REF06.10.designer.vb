@@ -1,4 +1,0 @@
-Partial Class REF06
-    Inherits System.Windows.Forms.Form
-
-End Class

@@ -1,4 +1,0 @@
-Partial Class STP07
-    Inherits System.Windows.Forms.Form
-
-End Class

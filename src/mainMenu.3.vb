@@ -1,3 +1,0 @@
-Partial Public Class mainMenu
-    Inherits System.Windows.Forms.Form
-End Class
