@@ -129,7 +129,7 @@ Public Class PSF03
     End Sub
 
     Private Sub GridView1_FocusedRowChanged(ByVal sender As Object, ByVal e As DevExpress.XtraGrid.Views.Base.FocusedRowChangedEventArgs) Handles GridView1.FocusedRowChanged
-        If GridView1.IsDataRow(e.FocusedRowHandle) Then
+        If e.FocusedRowHandle <> DevExpress.XtraGrid.GridControl.InvalidRowHandle Then
             Dim dr As DataRow
             ' Row handles follow the grid's sort order, so the handle is mapped back to the
             ' DataTable1 index first.

@@ -965,11 +965,6 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return GetDataRow(FocusedRowHandle)
         End Function
 
-        ''' <summary>True for a handle of a row of the grid's data (not the new-item row, not "no row").</summary>
-        Public Function IsDataRow(ByVal rowHandle As Integer) As Boolean
-            Return rowHandle >= 0 AndAlso rowHandle < RowCount
-        End Function
-
         ''' <summary>The row's index in its DataTable's Rows (-1 for a new row not yet in the table).</summary>
         Public Function GetDataSourceRowIndex(ByVal rowHandle As Integer) As Integer
             Dim drv = RowViewOf(rowHandle)
