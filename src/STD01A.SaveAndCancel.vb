@@ -37,18 +37,15 @@ Partial Public Class STD01A
             ' This check runs even when the grid is empty. In that case TbxGPCODE was not refilled
             ' above, so the check uses whatever code the box already holds.
             sqlconn.Open()
-            Try
-                If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
-                    msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
-                    BtnGUpdate.Visible = False
-                    btnGDelete.Visible = False
-                Else
-                    BtnGUpdate.Visible = True
-                    btnGDelete.Visible = True
-                End If
-            Finally
-                sqlconn.Close()
-            End Try
+            If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
+                msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
+                BtnGUpdate.Visible = False
+                btnGDelete.Visible = False
+            Else
+                BtnGUpdate.Visible = True
+                btnGDelete.Visible = True
+            End If
+            sqlconn.Close()
 
         End If
 
@@ -85,18 +82,15 @@ Partial Public Class STD01A
             End If
 
             sqlconn.Open()
-            Try
-                If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
-                    msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
-                    BtnGUpdate.Visible = False
-                    btnGDelete.Visible = False
-                Else
-                    BtnGUpdate.Visible = True
-                    btnGDelete.Visible = True
-                End If
-            Finally
-                sqlconn.Close()
-            End Try
+            If checkCanUpdate(sqlconn, TbxGPCODE.Text.Trim) = False Then
+                msgErr("ไม่สามารถแก้ไขรหัสแยกประเภทนี้ได้ค่ะ")
+                BtnGUpdate.Visible = False
+                btnGDelete.Visible = False
+            Else
+                BtnGUpdate.Visible = True
+                btnGDelete.Visible = True
+            End If
+            sqlconn.Close()
 
         End If
 
