@@ -272,12 +272,6 @@ Public Class STR29
             Try
                 sqlconn.Open()
                 transact = sqlconn.BeginTransaction
-            Catch ex As Exception
-                sqlconn.Close()
-                msgErr(ex.Message)
-                Exit Sub
-            End Try
-            Try
                 Dim sqlcomm1 As SqlCommand
                 sqlcomm1 = sqlconn.CreateCommand
                 sqlcomm1.Transaction = transact
@@ -519,7 +513,7 @@ Public Class STR29
                 msgOK("ประมวลผลเรียบร้อย")
             Catch ex As Exception
                 ' Any failing statement undoes every change made for every product in this run.
-                transact.Rollback()
+                If transact IsNot Nothing Then transact.Rollback()
                 msgErr(ex.Message)
             Finally
                 sqlconn.Close()
