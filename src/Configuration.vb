@@ -84,13 +84,9 @@ Module Configuration
                     CFAccountDatabase = cfgfile.GetString("DATABASE_" & serverID.ToString("00"), "DATABASE_ACCOUNT", "XXX")
                     CFGLDatabase = cfgfile.GetString("DATABASE_" & serverID.ToString("00"), "DATABASE_GL", "XXX")
                     CFUser = cfgfile.GetString("DATABASE_" & serverID.ToString("00"), "SQLUSER", "XXX")
-                    ' CFPasswd is set only for these two data sources; any other keeps its
+                    ' CFPasswd comes from the section's SQLPASSWORD key; without the key it keeps its
                     ' previous value, which is Nothing on first load.
-                    If CFDataSource = "SERVER1" Then
-                        CFPasswd = "<SQL_PASSWORD_SERVER1>"
-                    ElseIf CFDataSource = "remote-db.example" Then
-                        CFPasswd = "<SQL_PASSWORD_REMOTE>"
-                    End If
+                    CFPasswd = cfgfile.GetString("DATABASE_" & serverID.ToString("00"), "SQLPASSWORD", CFPasswd)
                 Catch ex As Exception
                     MsgBox(ex.Message)
                 End Try

@@ -79,13 +79,9 @@ Public Class selectServerForm
             Configuration.CFAccountDatabase = inifile.GetString("DATABASE_" & id_server.ToString("00"), "DATABASE_ACCOUNT", "XXX")
             Configuration.CFGLDatabase = inifile.GetString("DATABASE_" & id_server.ToString("00"), "DATABASE_GL", "XXX")
             Configuration.CFUser = inifile.GetString("DATABASE_" & id_server.ToString("00"), "SQLUSER", "XXX")
-            ' The password is picked only by data source name. Any other source leaves CFPasswd
+            ' The password is the section's SQLPASSWORD key. Without the key CFPasswd stays
             ' unchanged.
-            If Configuration.CFDataSource = "SERVER1" Then
-                Configuration.CFPasswd = "<SERVER1_PASSWORD>"
-            ElseIf Configuration.CFDataSource = "remote-db.example" Then
-                Configuration.CFPasswd = "<REMOTE_SERVER_PASSWORD>"
-            End If
+            Configuration.CFPasswd = inifile.GetString("DATABASE_" & id_server.ToString("00"), "SQLPASSWORD", Configuration.CFPasswd)
             result = True
         Else
             msgErr("กรุณาเลือก Server ก่อน")

@@ -75,18 +75,19 @@ Public Class ConfigurationTests
         Dim ini = WriteIni("[GENERAL]" & vbLf & "DATABASE_COUNT=2" & vbLf &
                            "[DATABASE_01]" & vbLf & "DESCRIPTION=OTHER" & vbLf & "IPFORMAT=10.99.99" & vbLf &
                            "[DATABASE_02]" & vbLf & "DESCRIPTION=HERE" & vbLf & "IPFORMAT=" & ThisNetwork() & vbLf &
-                           "DATABASE_ACCOUNT=ACC2" & vbLf)
-        Dim kept = {CFDescription, CFDataSource, CFDatabase, CFAccountDatabase, CFGLDatabase, CFUser}
+                           "DATABASE_ACCOUNT=ACC2" & vbLf & "SQLPASSWORD=PW2" & vbLf)
+        Dim kept = {CFDescription, CFDataSource, CFDatabase, CFAccountDatabase, CFGLDatabase, CFUser, CFPasswd}
         Try
             Dim found = Configuration.ConfigLoader(ini)
             Assert.Equal(New Object() {2}, found.ToArray())
             Assert.Equal("HERE", CStr(Configuration.CFDescription))
             Assert.Equal("ACC2", CStr(Configuration.CFAccountDatabase))
             Assert.Equal("XXX", CStr(Configuration.CFDataSource))
+            Assert.Equal("PW2", CStr(Configuration.CFPasswd))
         Finally
             ' The program's connection settings are shared by every test that follows.
             CFDescription = kept(0) : CFDataSource = kept(1) : CFDatabase = kept(2)
-            CFAccountDatabase = kept(3) : CFGLDatabase = kept(4) : CFUser = kept(5)
+            CFAccountDatabase = kept(3) : CFGLDatabase = kept(4) : CFUser = kept(5) : CFPasswd = kept(6)
         End Try
     End Sub
 
