@@ -145,21 +145,10 @@ Partial Public Class APD04
 
         'ยอดยกมา
         yearbalance = 0
-        ' The balance total is the opening balance plus all twelve monthly balances, not the
-        ' December balance. For example, an opening balance of 100 and 10 in each month gives 220.
-        yearbalance = Val(TbxBOY_BAL.EditValue) + _
-                  Val(TbxJAN_BAL.EditValue) + _
-                  Val(TbxFEB_BAL.EditValue) + _
-                  Val(TbxMAR_BAL.EditValue) + _
-                  Val(TbxAPR_BAL.EditValue) + _
-                  Val(TbxMAY_BAL.EditValue) + _
-                  Val(TbxJUN_BAL.EditValue) + _
-                  Val(TbxJUL_BAL.EditValue) + _
-                  Val(TbxAUG_BAL.EditValue) + _
-                  Val(TbxSEP_BAL.EditValue) + _
-                  Val(TbxOCT_BAL.EditValue) + _
-                  Val(TbxNOV_BAL.EditValue) + _
-                  Val(TbxDEC_BAL.EditValue)
+        ' Each month's balance already runs on from the month before, so the year's balance is
+        ' the opening balance plus the year's bills and adjustments less its payments. For
+        ' example, an opening balance of 100 with bills of 50 and payments of 30 gives 120.
+        yearbalance = Val(TbxBOY_BAL.EditValue) + yearbamount + yearcamount - yearpamount
 
         ' Val returns Double, and the implicit conversion to Decimal happens only after the whole
         ' sum. Binary rounding from adding the Double values can carry into these totals.

@@ -257,9 +257,9 @@ Public Class APD04Tests
                        f.TbxBOY_BAL.Focus()
                        Assert.Equal("UPDATE", f.btnSAVE.Text)
                        Assert.Equal(50D, CDec(f.TbxJAN_BAMT.EditValue))
-                       ' the year's totals: opening balance plus the monthly balances
+                       ' the year's totals: the balance is the opening balance plus the bills less the payments
                        Assert.Equal(50D, CDec(f.TbxTOTAL_BAMT.EditValue))
-                       Assert.Equal(220D, CDec(f.TbxTOTAL_BAL.EditValue))
+                       Assert.Equal(120D, CDec(f.TbxTOTAL_BAL.EditValue))
                        ' a year without a row starts empty: the amounts shown are not taken into it
                        Type(f.TbxYEAR, (Date.Now.Year + 1).ToString)
                        f.TbxBOY_BAL.Focus()
