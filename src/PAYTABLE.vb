@@ -92,8 +92,8 @@ Public Class PAYTABLE
         ' The month mask gives "MM/yyyy", so "03/2010" becomes month "03" and year "2010".
         accMonth = tbxMYBuy.Text.Split("/"c)(0)
         accYear = tbxMYBuy.Text.Split("/"c)(1)
-        sqlconn.Open()
         Try
+            sqlconn.Open()
             Dim sql As SqlClient.SqlCommand = sqlconn.CreateCommand
             If exist Then
                 sql.CommandText = "UPDATE PS_PAYTABLE " & _
@@ -141,8 +141,8 @@ Public Class PAYTABLE
         accYear = tbxMYBuy.Text.Split("/"c)(1)
         ' Answering anything but Yes leaves the row and the inputs untouched.
         If msgQA("ต้องการลบข้อมูลของเดือน/ปี " & tbxMYBuy.Text.Trim & " หรือไม่?") = Windows.Forms.DialogResult.Yes Then
-            sqlconn.Open()
             Try
+                sqlconn.Open()
                 Dim sql As SqlClient.SqlCommand = sqlconn.CreateCommand
                 sql.CommandText = "DELETE FROM PS_PAYTABLE " & _
                     "WHERE PS_MONTH = @P_MONTH AND PS_YEAR = @P_YEAR "

@@ -108,8 +108,8 @@ Public Class REF07
     End Function
     Private Sub SaveData()
         ' REF07_PROC001 adds the line or updates it by model and part.
-        sqlconn.Open()
         Try
+            sqlconn.Open()
             Dim sqlcmd As SqlCommand = sqlconn.CreateCommand
             sqlcmd.CommandType = CommandType.StoredProcedure
             sqlcmd.CommandText = "[REF07_PROC001]"
@@ -132,8 +132,8 @@ Public Class REF07
     ''' Runs REF07_PROC002 (cancels the line) or REF07_PROC003 (takes it back into use).
     ''' </summary>
     Private Sub CancelData(ByVal procName As String, ByVal doneText As String)
-        sqlconn.Open()
         Try
+            sqlconn.Open()
             Dim sqlcmd As SqlCommand = sqlconn.CreateCommand
             sqlcmd.CommandType = CommandType.StoredProcedure
             sqlcmd.CommandText = procName

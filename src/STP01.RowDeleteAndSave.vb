@@ -91,8 +91,8 @@ Partial Public Class STP01
 
                     ' Skip wheather data has been used for Stock
                     '-----------------------------------------------------------
-                    sqlconn.Open()
                     Try
+                        sqlconn.Open()
                         Dim objcmd As SqlClient.SqlCommand = sqlconn.CreateCommand
 
                         objcmd.CommandText = "SELECT COMPLETE_FLAG" _

@@ -837,6 +837,29 @@ Public Class PAYTABLETests
         Finally
             UI.Run(Sub() f.Close())
         End Try
+        ' a server that cannot be reached is said on Save and Delete, and the screen stays
+        Dim kept = CFDataSource
+        CFDataSource = "127.0.0.1,1"
+        Dim g = App.Open(Of PAYTABLE)(main.mnuPAYTABLE)
+        CFDataSource = kept
+        Try
+            Dim said = UI.Run(Function()
+                                  g.tbxMYBuy.Text = "04/2095"
+                                  FillDues(g, "05/05/2095")
+                                  UI.ClearSaid()
+                                  g.btnSAVE.PerformClick()
+                                  Dim onSave = UI.LastSaid()
+                                  UI.ClearSaid()
+                                  g.btnDELETE.PerformClick()
+                                  Return {onSave, UI.LastSaid(), g.tbxMYBuy.Text}
+                              End Function)
+            Assert.NotEqual("", said(0))
+            Assert.NotEqual("บันทึกข้อมูลเรียบร้อย", said(0))
+            Assert.NotEqual("", said(1))
+            Assert.Equal("04/2095", said(2))
+        Finally
+            UI.Run(Sub() g.Close())
+        End Try
     End Sub
 End Class
 
